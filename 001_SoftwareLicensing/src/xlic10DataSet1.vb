@@ -1,0 +1,5 @@
+Partial Class xlic10DataSet
+    Partial Class tblCountDataTable
+
+    End Class
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmJCJobsDetail
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblJTDProj As System.Windows.Forms.Label
+    Friend WithEvents gboxOverhead As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxContract As System.Windows.Forms.GroupBox
+    Friend WithEvents txtJobNo As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents lblMaintPctComp As System.Windows.Forms.Label
+    Friend WithEvents lblMaintTotRecvd As System.Windows.Forms.Label
+    Friend WithEvents lblMaintTotBilled As System.Windows.Forms.Label
+    Friend WithEvents txtMaintPctComp As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtMaintTotRecvd As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtMaintTotBilled As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtMaintLabor As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents lblMaintTotJob As System.Windows.Forms.Label
+    Friend WithEvents lblMaintLabor As System.Windows.Forms.Label
+    Friend WithEvents lblMaintMaterial As System.Windows.Forms.Label
+    Friend WithEvents gboxComments As System.Windows.Forms.GroupBox
+    Friend WithEvents txtMaintComments As System.Windows.Forms.TextBox
+    Friend WithEvents txtMaintTotJob As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtMaintMaterial As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents datpkrClosCODate As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents txtClosLoanType As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosAtty As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosLender As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosEM As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosRealtor As System.Windows.Forms.TextBox
+    Friend WithEvents cboClosSalesType As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents datpkrClosContDate As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosSoldDate As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents txtClosListPrice As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtClosOrigContract As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtClosChgOrd As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents txtClosTotContract As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents lblClosTermite As System.Windows.Forms.Label
+    Friend WithEvents lblClosAtty As System.Windows.Forms.Label
+    Friend WithEvents lblClosClientWalk As System.Windows.Forms.Label
+    Friend WithEvents lblEMRecd As System.Windows.Forms.Label
+    Friend WithEvents lblClosCompWalk As System.Windows.Forms.Label
+    Friend WithEvents lblClosKeys As System.Windows.Forms.Label
+    Friend WithEvents lblClosSeptic As System.Windows.Forms.Label
+    Friend WithEvents lblClosCODate As System.Windows.Forms.Label
+    Friend WithEvents lblClosOrigContract As System.Windows.Forms.Label
+    Friend WithEvents lblClosChgOrd As System.Windows.Forms.Label
+    Friend WithEvents lblClosTotContract As System.Windows.Forms.Label
+    Friend WithEvents lblClosContDate As System.Windows.Forms.Label
+    Friend WithEvents lblClosSoldDate As System.Windows.Forms.Label
+    Friend WithEvents lblClosSalesType As System.Windows.Forms.Label
+    Friend WithEvents lblClosRealtor As System.Windows.Forms.Label
+    Friend WithEvents lblClosLender As System.Windows.Forms.Label
+    Friend WithEvents lblClosingDate As System.Windows.Forms.Label
+    Friend WithEvents lblClosingTime As System.Windows.Forms.Label
+    Friend WithEvents lblClosContTerm As System.Windows.Forms.Label
+    Friend WithEvents lblClosTermReason As System.Windows.Forms.Label
+    Friend WithEvents lblClosComments As System.Windows.Forms.Label
+    Friend WithEvents lblClosLoanType As System.Windows.Forms.Label
+    Friend WithEvents lblClosListPrice As System.Windows.Forms.Label
+    Friend WithEvents txtClosComments As System.Windows.Forms.TextBox
+    Friend WithEvents txtClosTermReason As System.Windows.Forms.TextBox
+    Friend WithEvents datpkrClosContTerm As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosingDate As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosClientWalk As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosCompWalk As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosKeys As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents datpkrClosSeptic As Janus.Windows.CalendarCombo.CalendarCombo
+
+End Class
