@@ -242,7 +242,7 @@ Partial Public Class CometDatabaseDataSet
             Me.columnUsrAccCode.Unique = true
             Me.columnUsrAccCode.MaxLength = 20
             Me.columnUsrAccName.MaxLength = 30
-            Me.columnUsrPassword.MaxLength = 20
+            Me.columnUsrPassword.MaxLength = 24
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -2,7 +2,7 @@ Partial Public Class CometDatabaseDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.table000DBVersion = CType(MyBase.Tables("000DBVersion"),_000DBVersionDataTable)
         If (initTable = true) Then
             If (Not (Me.table000DBVersion) Is Nothing) Then

@@ -101,7 +101,7 @@ Public Class frmJCRptPhase
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Setting DialogResult closes a form that was shown with ShowDialog.
-        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -492,7 +492,7 @@ Partial Public Class MainDataSet
             Me.columnUsrAccCode.AllowDBNull = false
             Me.columnUsrAccCode.MaxLength = 20
             Me.columnUsrAccName.MaxLength = 30
-            Me.columnUsrPassword.MaxLength = 20
+            Me.columnUsrPassword.MaxLength = 24
         End Sub
         
     End Class

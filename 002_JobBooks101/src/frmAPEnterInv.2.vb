@@ -162,14 +162,14 @@ Partial Public Class frmAPEnterInv
 
 #Region "Form Details..."
 
-    Private Sub cboInvType_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboInvType_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboInvType.GotFocus
         ' -1 means nothing is selected, so fall back to type 0.
         If cboInvType.SelectedValue = -1 Then
             cboInvType.SelectedValue = 0
         End If
     End Sub
 
-    Private Sub cboInvType_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboInvType_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboInvType.SelectedValueChanged
 
         ' Only value "1" shows the check account, check number and check date fields. Every other
         ' value hides and clears them.
@@ -185,7 +185,7 @@ Partial Public Class frmAPEnterInv
         txtInvNo.Select()
     End Sub
 
-    Private Sub txtVenNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtVenNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVenNo.KeyDown
         If e.KeyCode = Keys.F5 Then
             ' The lookup writes its result into the control that had focus when F5 was pressed.
             frmAPVendorLookup.DestinationField = CType(sender, Control)
@@ -252,7 +252,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub txtVenNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtVenNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVenNo.LostFocus
         ValidateVendorNumber()
         CheckForExpiredWCGL()
     End Sub
@@ -430,7 +430,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub cboVendor_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboVendor_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboVendor.LostFocus
         If txtVenNo.Value = 0 And cboVendor.Text = "Select Vendor" Then
             ErrorProvider1.SetError(cboVendor, "Please enter a Vendor No. or select a Vendor from the lookup.")
             txtVenNo.Select()
@@ -440,7 +440,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub picVendorLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picVendorLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picVendorLookup.Click
         Dim pic1 As PictureBox
         pic1 = sender
         ' The PictureBox Tag must hold the name of an existing control. If no control has that
@@ -457,11 +457,11 @@ Partial Public Class frmAPEnterInv
         frmAPVendorLookup.Dispose()
     End Sub
 
-    Private Sub txtInvNo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInvNo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInvNo.GotFocus
         txtInvNo.SelectAll()
     End Sub
 
-    Private Sub txtInvNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtInvNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtInvNo.KeyDown
         If e.KeyCode = Keys.Return Or e.KeyCode = Keys.Tab Then
             ' An empty invoice number sends focus back to the previous field, the invoice type.
             If txtInvNo.Text = String.Empty Then
@@ -473,7 +473,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtInvNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInvNo.LostFocus
         'Check to see if vendor & invoice no combination is already in the data table
         '  if it is, this should be an edit amount, so go to the row for editing
         '  if not, start new row for the entry

@@ -283,7 +283,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub txtAmount_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAmount_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmount.GotFocus
         txtAmount.SelectAll()
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class frmAPEnterInv
     ''' Manual checks and invoices already on file never add grid lines from here. A zero amount
     ''' only raises the "Amount is required." error.
     ''' </summary>
-    Private Sub txtAmount_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtAmount_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmount.LostFocus
         If cboInvType.Text = "Manual Check" Then Exit Sub
 
         If bDupInv Then
@@ -329,7 +329,7 @@ Partial Public Class frmAPEnterInv
     ''' Fills in defaults for a new detail line from the header fields. After that it refreshes the
     ''' totals and the estimate display.
     ''' </summary>
-    Private Sub grdEX1_AddingRecord(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub grdEX1_AddingRecord(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles grdEX1.AddingRecord
         ' Keeps the row being added when its Selector cell is ticked.
         If Me.grdEX1.GetValue("Selector") = True Then AddedRowSelected = Me.grdEX1.CurrentRow
 

@@ -10,7 +10,7 @@ Partial Public Class frmAPEnterInv
 
 #Region "PROCEDURES/SUBROUTINES/FUNCTIONS/EVENTS"
 
-   Private Sub grdEX1_CellUpdated(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs)
+   Private Sub grdEX1_CellUpdated(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles grdEX1.CellUpdated
 
       Dim p As System.Drawing.Point
       Dim r As System.Drawing.Rectangle
@@ -289,7 +289,7 @@ Partial Public Class frmAPEnterInv
    ''' F5 opens the same five lookups as the column buttons in ColumnButtonClick, so keep the two
    ''' lists matching.
    ''' </summary>
-   Private Sub grdEX1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+   Private Sub grdEX1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdEX1.KeyDown
       Select Case e.KeyCode
          Case Keys.F5
             Select Case grdEX1.CurrentColumn.Key
@@ -403,7 +403,7 @@ Partial Public Class frmAPEnterInv
    ''' <summary>
    ''' These are the same lookups as F5 in KeyDown.
    ''' </summary>
-   Private Sub grdEX1_ColumnButtonClick(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs)
+   Private Sub grdEX1_ColumnButtonClick(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles grdEX1.ColumnButtonClick
       Select Case e.Column.Key
             'Lookups
          Case "DatTerm"
@@ -422,7 +422,7 @@ Partial Public Class frmAPEnterInv
    ''' <summary>
    ''' Totals are refreshed on every cell move, and the cell text is selected so typing replaces it.
    ''' </summary>
-   Private Sub grdEX1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub grdEX1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.CurrentCellChanged
       UpdateTotals()
       grdEX1.SelectCurrentCellText()
    End Sub
@@ -438,7 +438,7 @@ Partial Public Class frmAPEnterInv
    ''' <summary>
    ''' Editing the vendor clears both checks, so they run again for the new vendor.
    ''' </summary>
-   Private Sub cboVendor_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub cboVendor_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboVendor.TextChanged
       bVenNoValidated = False
       bWCGLDatesChecked = False
    End Sub

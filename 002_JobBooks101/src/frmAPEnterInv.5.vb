@@ -8,7 +8,7 @@ Partial Public Class frmAPEnterInv
     ''' Keeps the cached term and invoice date in step with the grid as the current cell moves,
     ''' restoring cleared values from the cache or the vendor default.
     ''' </summary>
-    Private Sub grdEX1_CurrentCellChanging(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.CurrentCellChangingEventArgs)
+    Private Sub grdEX1_CurrentCellChanging(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.CurrentCellChangingEventArgs) Handles grdEX1.CurrentCellChanging
 
         If Not e.Column Is Nothing Then
             Select Case e.Column.Key
@@ -94,7 +94,7 @@ Partial Public Class frmAPEnterInv
     ''' <summary>
     ''' Lets both dates be typed without separators.
     ''' </summary>
-    Private Sub grdEX1_ParseEditValue(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ParseEditValueEventArgs)
+    Private Sub grdEX1_ParseEditValue(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.ParseEditValueEventArgs) Handles grdEX1.ParseEditValue
 
         Select Case e.Column.Key
             Case "DatIDat"
@@ -116,7 +116,7 @@ Partial Public Class frmAPEnterInv
     ''' <summary>
     ''' Checks a cell before the grid commits it. Setting e.Cancel rejects the new value.
     ''' </summary>
-    Private Sub grdEX1_UpdatingCell(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.UpdatingCellEventArgs)
+    Private Sub grdEX1_UpdatingCell(ByVal sender As Object, ByVal e As Janus.Windows.GridEX.UpdatingCellEventArgs) Handles grdEX1.UpdatingCell
         Dim tmpPrj As String
         Dim tmpJb As String
         Dim tmpPh As String
@@ -508,7 +508,7 @@ Partial Public Class frmAPEnterInv
 
 #End Region
 
-    Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         ' The duplicate invoice check comes first, so a posted invoice number is refused before
         ' the required fields are looked at.
         If bDupInv Then

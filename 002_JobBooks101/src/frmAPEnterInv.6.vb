@@ -370,7 +370,7 @@ Partial Public Class frmAPEnterInv
     ''' The delete count is the checked rows plus the added row, if one is selected. UpdateTotals
     ''' runs even when nothing was deleted.
     ''' </summary>
-    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -436,7 +436,7 @@ Partial Public Class frmAPEnterInv
 
     End Sub
 
-    Private Sub txtChkAcctNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtChkAcctNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtChkAcctNo.KeyDown
         If e.KeyCode = Keys.F5 Then
             'Call the checking account lookup form to select one and then add it here
             frmGNChkAcctLookup.DestinationField = Nothing
@@ -469,7 +469,7 @@ Partial Public Class frmAPEnterInv
     ''' 1. Focus keeps returning to the box until that holds. The error icon is shown on the
     ''' description box.
     ''' </summary>
-    Private Sub txtChkAcctNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChkAcctNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChkAcctNo.LostFocus
         'Page152 Validate the Bank account when entered
         If txtChkAcctNo.Text = "" Or (txtChkAcctNo.Text = "0" And cboInvType.SelectedValue = 1) Then
             ErrorProvider1.SetError(txtChkAcct, "A valid checking account is required.")
@@ -479,7 +479,7 @@ Partial Public Class frmAPEnterInv
         End If
     End Sub
 
-    Private Sub txtChkDate_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtChkDate_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChkDate.LostFocus
         If cboInvType.Text = "Manual Check" Then
             If ValidateCheckInfo() Then
                 If txtAmount.Value <> 0 Then
@@ -511,7 +511,7 @@ Partial Public Class frmAPEnterInv
     ''' This does the same as the F5 branch of txtChkAcctNo_KeyDown, so the two should be changed
     ''' together.
     ''' </summary>
-    Private Sub picChkAcctLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picChkAcctLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picChkAcctLookup.Click
 
         frmGNChkAcctLookup.DestinationField = Nothing
         frmGNChkAcctLookup.ReturnValue = "ChkActNo"

@@ -10,7 +10,7 @@ Partial Public Class frmAPEnterInv
 
 #Region " Report Printing "
 
-    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         If grdEX1.RowCount > 1 Then
             If grdEX1.GetRow(0).Cells("DatAmnt").Value <> 0 And grdEX1.GetRow(0).Cells("DatGlNo").Text <> String.Empty Then
                 AcceptEntries()
@@ -157,7 +157,7 @@ Partial Public Class frmAPEnterInv
         ValidateCheckInfo = True
 
     End Function
-    Private Sub btnPost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPost.Click
 
         Dim frmPosting As Form
         Dim intReponse As Integer

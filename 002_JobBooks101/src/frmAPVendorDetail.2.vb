@@ -207,7 +207,7 @@ Partial Public Class frmAPVendorDetail
 #End Region
 
 #Region " Cancel Button Clicked "
-    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         ' SWModule is cleared on cancel, so a later open starts without the previous module
         ' setting.
@@ -219,7 +219,7 @@ Partial Public Class frmAPVendorDetail
     ''' <summary>
     ''' Performs validations and updates the APVEN table
     ''' </summary>
-    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         ' APVEN is refilled from the database before validation and saving. Add and edit then work
         ' against the current rows rather than those loaded when the list was opened.

@@ -282,7 +282,7 @@ Partial Public Class frmAPVendorDetail
     End Function
 
     'Terms Lookup
-    Private Sub picTerms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picTerms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTerms.Click
 
         'Setup current term
         frmAPTermsLookup.DestinationField = txtTerms
@@ -302,7 +302,7 @@ Partial Public Class frmAPVendorDetail
 #Region " GLPhase Lookup "
 
     'Phase Lookup
-    Private Sub picPhase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picPhase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPhase.Click
 
 
         ' The phase lookup is always opened on the "Default" book.
@@ -320,7 +320,7 @@ Partial Public Class frmAPVendorDetail
     End Sub
 
     'GL Code Lookup
-    Private Sub picGL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub picGL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picGL.Click
         'wire parameters and show form to user 
         frmGLAcctLookup.DestinationField = txtPhaseGL
         ' The account lookup is opened with the "Postable" argument.
@@ -335,7 +335,7 @@ Partial Public Class frmAPVendorDetail
 
 #Region " key down events "
 
-    Private Sub txtTerms_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtTerms_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTerms.KeyDown
         ' F5 opens the same lookup as clicking the picture. It fills the sending box, but unlike
         ' the click it does not select the returned text afterwards.
         If e.KeyCode = Keys.F5 Then
@@ -346,7 +346,7 @@ Partial Public Class frmAPVendorDetail
         End If
     End Sub
 
-    Private Sub txtPhaseGL_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtPhaseGL_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPhaseGL.KeyDown
         If e.KeyCode = Keys.F5 Then
             ' Uses the same "Default" book as the picture click, so both routes show the same
             ' phases.
@@ -364,7 +364,7 @@ Partial Public Class frmAPVendorDetail
 #Region "Tab Selection"
 
     ''tab control user interface logic (set focus on first field of the selected tab)
-    Private Sub UiTab1_SelectedTabChanged(ByVal sender As Object, ByVal e As Janus.Windows.UI.Tab.TabEventArgs)
+    Private Sub UiTab1_SelectedTabChanged(ByVal sender As Object, ByVal e As Janus.Windows.UI.Tab.TabEventArgs) Handles UiTab1.SelectedTabChanged
 
 
         ' While SWModule is empty, switching tabs leaves focus where it was.

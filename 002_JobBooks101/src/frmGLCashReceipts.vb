@@ -221,7 +221,7 @@ Public Class frmGLCashReceipts
                             ' tmpDate still equal to the 01/01/0001 sentinel means no date has
                             ' been entered yet, so the cell defaults to today. After that, a blank
                             ' date repeats the last one used.
-                            If DateDiff(DateInterval.Day, tmpDate, "01/01/0001") = 0 Then
+                            If DateDiff(DateInterval.Day, tmpDate, #1/1/0001#) = 0 Then
                                 grdEX1.SetValue("Date", Today.Date)
                                 tmpDate = grdEX1.CurrentRow.Cells("Date").Value
                             Else

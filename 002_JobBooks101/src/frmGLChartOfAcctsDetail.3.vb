@@ -483,7 +483,7 @@ Partial Public Class frmGLChartOfAcctsDetail
     ''' <summary>
     ''' DialogResult is set before Dispose so that a caller waiting on ShowDialog gets Cancel back.
     ''' </summary>
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         DialogResult = System.Windows.Forms.DialogResult.Cancel
         ' Dispose closes the window and releases the form. This instance cannot be shown again, so
         ' reopening the detail needs a new frmGLChartOfAcctsDetail.

@@ -53,7 +53,7 @@ Partial Public Class frmGLChartOfAcctsDetail
 #Region " Event Procedures "
 
 #Region " Form Load Procedures "
-    Private Sub frmGLChartOfAcctsDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmGLChartOfAcctsDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         modGlobal.gfn_EnterTab(Me)
 

@@ -346,7 +346,7 @@ Public Class frmGLJournalEntry
                     ' While tmpDate is still at its starting value, the first empty date defaults
                     ' to today, or to the prior fiscal year end in year-end mode. Later empty
                     ' dates reuse the last date used.
-                    If DateDiff(DateInterval.Day, tmpDate, "01/01/0001") = 0 Then
+                    If DateDiff(DateInterval.Day, tmpDate, #1/1/0001#) = 0 Then
                         If bYearEndJournalMode Then
                             grdEX1.SetValue("DatDate", frmMain.g_CmpFYEnd.AddYears(-1))
                         Else

@@ -315,7 +315,7 @@ Partial Public Class frmGNCompany
 
     End Sub
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Earlier error marks are cleared so only problems from this save attempt are flagged.
         ErrorProvider1.Clear()
         ' Any mode other than "Add" is saved as an edit.

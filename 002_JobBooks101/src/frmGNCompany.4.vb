@@ -347,7 +347,7 @@ Partial Public Class frmGNCompany
         Return bFormValid
     End Function
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub

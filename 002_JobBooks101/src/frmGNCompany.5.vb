@@ -128,7 +128,7 @@ Partial Public Class frmGNCompany
     ''' Pads a one-character company number to two characters, e.g. "7" becomes "07". Blank entries
     ''' and longer ones are left alone.
     ''' </summary>
-    Private Sub txtCompanyNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtCompanyNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCompanyNo.LostFocus
         'Used to ensure entries in the company table have a leading zero
         If Len(txtCompanyNo.Text) = 1 Then
             txtCompanyNo.Text = "0" & txtCompanyNo.Text
@@ -149,28 +149,28 @@ Partial Public Class frmGNCompany
         'Ensures they are all in the same format as in the Shact File
         txtARSalesTaxAcct.Text = FormatAccountNumber(txtARSalesTaxAcct.Text.ToString)
     End Sub
-    Private Sub txtLastCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLastCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLastCash.LostFocus
 
         'Ensures they are all in the same format as in the Shact File
         txtLastCash.Text = FormatAccountNumber(txtLastCash.Text.ToString)
     End Sub
-    Private Sub txtFirstCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtFirstCash_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstCash.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtFirstCash.Text = FormatAccountNumber(txtFirstCash.Text.ToString)
     End Sub
-    Private Sub txtLastBalance_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLastBalance_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLastBalance.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtLastBalance.Text = FormatAccountNumber(txtLastBalance.Text.ToString)
     End Sub
-    Private Sub txtFirstIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtFirstIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstIncome.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtFirstIncome.Text = FormatAccountNumber(txtFirstIncome.Text.ToString)
     End Sub
-    Private Sub txtLastIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLastIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLastIncome.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtLastIncome.Text = FormatAccountNumber(txtLastIncome.Text.ToString)
     End Sub
-    Private Sub txtLastRevenue_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtLastRevenue_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLastRevenue.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtLastRevenue.Text = FormatAccountNumber(txtLastRevenue.Text.ToString)
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class frmGNCompany
         'Ensures they are all in the same format as in the Shact File
         txtFirstCost.Text = FormatAccountNumber(txtFirstCost.Text.ToString)
     End Sub
-    Private Sub txtFirstExpense_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtFirstExpense_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFirstExpense.LostFocus
         'Ensures they are all in the same format as in the Shact File
         txtFirstExpense.Text = FormatAccountNumber(txtFirstExpense.Text.ToString)
     End Sub

@@ -202,12 +202,12 @@ Public Class frmGNStateDetail
         txtDesc.SelectAll()
     End Sub
 
-    Private Sub txtStNo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStNo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStNo.DoubleClick
         'Select whole text
         txtStNo.SelectAll()
     End Sub
 
-    Private Sub txtStNo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtStNo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStNo.GotFocus
         'Select whole text
         txtStNo.SelectAll()
     End Sub

@@ -502,7 +502,7 @@ Public Class frmJCDataEntry
                         If Not IsDate((grdEX1.CurrentRow.Cells("DatDate").Value)) Then
                             ' DateDiff of zero against 01/01/0001 means no date has been
                             ' remembered yet.
-                            If (DateDiff(DateInterval.Day, tmpDate, "01/01/0001") = 0L) Then
+                            If (DateDiff(DateInterval.Day, tmpDate, #1/1/0001#) = 0L) Then
                                 grdEX1.SetValue("DatDate", Today.Date)
                                 tmpDate = CType(grdEX1.CurrentRow.Cells("DatDate").Value, Date)
                             Else

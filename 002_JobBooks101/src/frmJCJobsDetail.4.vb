@@ -6,7 +6,7 @@ Partial Public Class frmJCJobsDetail
 
     'Accounts Revenue and Jobs Cost
 
-    Private Sub frmJCJobsDetail_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmJCJobsDetail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
 
         gfn_EnterTab(Me)

@@ -62,25 +62,25 @@ Namespace CometDatabaseDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataTable As CometDatabaseDataSet.qrySHACTRptDataTable) As Integer
+        Public Overridable Overloads Function Update(ByVal dataTable As CometDatabaseDataSet.qrySHACTRptDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataSet As CometDatabaseDataSet) As Integer
+        Public Overridable Overloads Function Update(ByVal dataSet As CometDatabaseDataSet) As Integer
             Return Me.Adapter.Update(dataSet, "qrySHACTRpt")
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+        Public Overridable Overloads Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Public Overridable Overloads Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function
     End Class

@@ -1,0 +1,35 @@
+-- DBTemplate_Payroll.mdb (an SQLite file standing in for the Jet database), copied to CP<no><year>.mdb
+-- for each new company. Only the G/L account columns that frmGLChgNum renumbers.
+-- The build runs: sqlite3 DBTemplate_Payroll.mdb < Payroll.sql
+
+CREATE TABLE Deductions (
+  DeductionGLCredit VARCHAR(13) COLLATE NOCASE,
+  DeductionGLDebit VARCHAR(13) COLLATE NOCASE
+);
+
+CREATE TABLE Employee (
+  DefGLNum VARCHAR(13) COLLATE NOCASE
+);
+
+CREATE TABLE MainCo (
+  FedL VARCHAR(13) COLLATE NOCASE,
+  FICAL VARCHAR(13) COLLATE NOCASE,
+  FutaL VARCHAR(13) COLLATE NOCASE,
+  SutaL VARCHAR(13) COLLATE NOCASE,
+  StateL VARCHAR(13) COLLATE NOCASE,
+  Local1L VARCHAR(13) COLLATE NOCASE,
+  Local2L VARCHAR(13) COLLATE NOCASE,
+  StateDL VARCHAR(13) COLLATE NOCASE,
+  FICAE VARCHAR(13) COLLATE NOCASE,
+  FutaE VARCHAR(13) COLLATE NOCASE,
+  SutaE VARCHAR(13) COLLATE NOCASE,
+  StateDE VARCHAR(13) COLLATE NOCASE
+);
+
+CREATE TABLE PRInput (
+  GL VARCHAR(13) COLLATE NOCASE
+);
+
+CREATE TABLE PRLaborD (
+  GL VARCHAR(13) COLLATE NOCASE
+);

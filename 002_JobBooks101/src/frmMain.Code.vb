@@ -1,0 +1,372 @@
+Partial Class frmMain
+
+#Region "Members created in InitializeComponent"
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents CometDataSet As JobBooks101.CometDatabaseDataSet
+    Friend WithEvents MainDataSet As JobBooks101.MainDataSet
+    Friend WithEvents PopupMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ribbonControl As Janus.Windows.Ribbon.Ribbon
+    Friend WithEvents ribPayables, ribJobCost, ribGenLedger, ribReceivables As Janus.Windows.Ribbon.RibbonTab
+    Friend WithEvents grpAPEntry, grpAPMaint, grpAPReports, grpAREntry, grpARMaint, grpARReports, grpGLEntry, grpGLMaint, grpGLReports, grpJCEntry, grpJCEstimates, grpJCMaint, grpJCReports As Janus.Windows.Ribbon.RibbonGroup
+    Friend WithEvents cmdAPBankRec, cmdAPChkReg, cmdAPInvEntry, cmdAPJTDDetails, cmdAPOpenItem, cmdAPQuickPay, cmdAPTerms, cmdAPVendors, cmdAPWriteChecks, cmdARCatg, cmdARCust, cmdARCustList, cmdAREntInv, cmdAROpnItm, cmdARPostPmts, cmdARPrtInv, cmdGLAcctInq, cmdGLCashRec, cmdGLChOfAcct, cmdGLFinan, cmdGLGenLedg, cmdGLJE, cmdGLSrcDesc, cmdGLTrial, cmdJCEnterClos, cmdJCEnterCosts, cmdJCEnterEst, cmdJCLoadEst, cmdJCRptJTD, cmdJCRptPhase, cmdJCRptSumm, cmdJCSetupJobs, cmdJCSetupProjects As Janus.Windows.Ribbon.ButtonCommand
+    Friend WithEvents cmdAbout, cmdConnectToDB, cmdDataDiagnostics, cmdDefinePrinter, cmdDefineSecurity, cmdDocumentation, cmdHelp, cmdHelpContents, cmdLogInAsDifferentUser, cmdOpenCompany, cmdPurchase, cmdSystemAdmin, cmdTools, cmdWebSite As Janus.Windows.Ribbon.DropDownCommand
+    Friend WithEvents tvwAPUtil, tvwARUtil, tvwGLUtil, tvwJCUtil, tvwPOUtil, tvwPRUtil As System.Windows.Forms.TreeView
+    Friend WithEvents uipReporting, uipReporting2 As Janus.Windows.UI.Dock.UIPanel
+    Friend WithEvents uipReportingContainer, uipReporting2Container As Janus.Windows.UI.Dock.UIPanelInnerContainer
+    Friend WithEvents pnlOutputOptions As System.Windows.Forms.Panel
+    Friend WithEvents btnPreview, btnPrint, btnPDF, btnMSWord, btnMSExcel, btnHTML As System.Windows.Forms.RadioButton
+    Friend WithEvents picPreview, picPrint, picPDF, picMSWord, picMSExcel, picHTML As System.Windows.Forms.PictureBox
+    Friend WithEvents StatusBar As Janus.Windows.UI.StatusBar.UIStatusBar
+    Friend WithEvents VisualStyleManager1 As Janus.Windows.Common.VisualStyleManager
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents objFileDialog As System.Windows.Forms.OpenFileDialog
+
+#End Region
+
+#Region "Globals"
+
+    Public g_MainConnection, g_DatabasePath, g_DBProvider, g_MainDBPath, g_CompanyConnection, g_CompanyDBPath, g_PayrollConnection As String
+    Public g_CurrentCompanyNumber, g_CmpNo As String
+    Public g_CmpDataRow As JobBooks101.MainDataSet.SHCMPRow
+    Public g_CmpFYStart, g_CmpFYEnd, g_CmpPeriod13Cutoff As Date
+    Public g_CmpAPJnl, g_CmpJCJnl, g_NumberJobs As Boolean
+    Public g_CmpAP, g_CmpAPRetn, g_CmpDiscount, g_CmpWC, g_CmpGenLiab, g_CmpBS, g_CmpBSL, g_CmpPL, g_CmpPLL, g_CmpProfitAcc, g_CmpGLRetnAcc As String
+    Public g_CmpName, g_CmpAddr1, g_CmpCSZ, g_CmpPhone, g_CmpFedID As String
+    Public g_CmpW2LF As Integer
+    Public g_UserIDLoggedIn, g_UserNameLoggedIn As String
+    Public g_UserIsAdmin As Boolean
+    Public g_LicDBPath, g_LicCompanyName, g_LicWorkstationID As String
+    Public g_LicNumLicensedWorkstations, g_LicNumberRuns As Integer
+    Public g_LicExpirationDate As Date
+    Public g_ReportName, g_ReportPath, g_ReportSQL As String
+    Public g_SelectedOutputOption As Integer
+    Public g_ReportWithP13, g_FinancialReport, g_FromPopupMenu As Boolean
+
+#End Region
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        MyBase.Dispose(disposing)
+    End Sub
+
+#Region "Start"
+
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        LoadAppConfig()
+        If CBool(AppConfig.Settings.Item("firstTimeLoading").Value) Then frmGNUpgrade.ShowDialog()
+        If Not CheckDBVersion(g_MainConnection, "Main") Then Close() : Exit Sub
+        InitializeMainAdapters()
+        If Not LicenseIsValid() Then Close() : Exit Sub
+        StartAfterLicense()
+    End Sub
+
+    ''' <summary>
+    ''' True when the licence on file has runs left and has not expired; the workstation is then
+    ''' registered and one run is used. Otherwise the key entry (frmGNWorkstations) is offered.
+    ''' </summary>
+    Public Function LicenseIsValid() As Boolean
+        SetLicDBPath()
+        LoadLicenseInfo()
+        If g_LicNumberRuns <= 0 Or g_LicExpirationDate < Today Then
+            If MsgBox("No valid JobBooks101 license is on file (expired or no runs left)." & vbNewLine & "Do you want to enter a license key now?", MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, "License") = MsgBoxResult.Yes Then frmGNWorkstations.ShowDialog()
+            If g_LicNumberRuns <= 0 Or g_LicExpirationDate < Today Then Return False
+        End If
+        frmGNWorkstations.CheckIfLicensedWorkstation()
+        SubtractLicRun()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The start after the licence check: the navigator for the selected tab, then the company list.
+    ''' </summary>
+    Public Sub StartAfterLicense()
+        ShowModule()
+        frmGNCompanies.Owner = Me
+        frmGNCompanies.Show()
+        frmGNCompanies.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Opens company CmpNo (SHCMP): its database, adapters and version check, and the g_Cmp* values.
+    ''' </summary>
+    Public Function OpenCompany(ByVal CmpNo As String) As Boolean
+        daCompanies.Fill(MainDataSet.SHCMP)
+        Dim r As JobBooks101.MainDataSet.SHCMPRow = MainDataSet.SHCMP.FindByCmpNo(CInt(CmpNo))
+        If r Is Nothing Then Return False
+        g_CurrentCompanyNumber = r.CmpNo.ToString
+        g_CmpNo = g_CurrentCompanyNumber.PadLeft(6, "0"c)
+        ChangeCompanyConnection(GetCompanyDB(g_CurrentCompanyNumber))
+        InitializeCompanyAdapters()
+        If Not CheckDBVersion(g_CompanyConnection, "Company") Then Return False
+
+        Dim D = Function(c As String) If(IsDBNull(r(c)), Nothing, CDate(r(c)))
+        g_CmpDataRow = r
+        g_CmpFYStart = D("cmpFYStart") : g_CmpFYEnd = D("cmpFYEnd") : g_CmpPeriod13Cutoff = D("cmpPeriod13Cutoff")
+        g_CmpAPJnl = r("CmpAPJnl").Equals(True) : g_CmpJCJnl = r("CmpJCJnl").Equals(True) : g_NumberJobs = r("CmpNbrJobs").Equals(True)
+        g_CmpAP = GetDBValue(r, "CmpAPAcc") : g_CmpAPRetn = GetDBValue(r, "CmpRetnAcc") : g_CmpDiscount = GetDBValue(r, "CmpDiscAcc")
+        g_CmpWC = GetDBValue(r, "CmpCompAcc") : g_CmpGenLiab = GetDBValue(r, "CmpGenLiabilityAcc")
+        g_CmpBS = GetDBValue(r, "CmpBS") : g_CmpBSL = GetDBValue(r, "CmpBSL") : g_CmpPL = GetDBValue(r, "CmpPL") : g_CmpPLL = GetDBValue(r, "CmpPLL")
+        g_CmpProfitAcc = GetDBValue(r, "CmpProfitAcc") : g_CmpGLRetnAcc = GetDBValue(r, "CmpGLRetnAcc")
+        g_CmpName = GetDBValue(r, "CmpName") : g_CmpAddr1 = GetDBValue(r, "CmpAdd1") : g_CmpPhone = GetDBValue(r, "CmpPhon") : g_CmpFedID = GetDBValue(r, "CmpFedId")
+        g_CmpCSZ = GetDBValue(r, "CmpCity") & ", " & GetDBValue(r, "CmpSt") & " " & GetDBValue(r, "CmpZip")
+        g_CmpW2LF = Val(GetDBValue(r, "cmpW2LF"))
+        ' The company's "passwords" setting (CmpResB), as frmGNCompany sets it.
+        cmdLogInAsDifferentUser.Enabled = r("CmpResB").Equals(True)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Logs in to the open company: the log-in dialog when the company uses passwords, else ADMN3.
+    ''' </summary>
+    Public Sub ShowLogIn()
+        If cmdLogInAsDifferentUser.Enabled Then
+            frmGNLogIn.ShowDialog()
+        Else
+            g_UserIDLoggedIn = "ADMN3" : g_UserNameLoggedIn = "ADMN3" : g_UserIsAdmin = True
+            ShowModule()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checks user and password against the company's admin users (main SHADM), then its users
+    ''' (SHUSR); on success sets the g_User* values and the rights of the selected tab.
+    ''' </summary>
+    Public Function LogIn(ByVal UserID As String, ByVal Password As String) As Boolean
+        daAdminUsers.Fill(MainDataSet.SHADM)
+        daSHUSRAdapter.Fill(CometDataSet.SHUSR)
+        Dim r As DataRow = MainDataSet.SHADM.FindByUsrCmpNoUsrAccCode(CInt(g_CurrentCompanyNumber), UserID)
+        If r Is Nothing Then r = CometDataSet.SHUSR.FindByUsrAccCode(UserID)
+        If r Is Nothing OrElse GetDBValue(r, "UsrPassword") <> Password OrElse Not r("UsrEnable").Equals(True) Then Return False
+        g_UserIDLoggedIn = r("UsrAccCode").ToString : g_UserNameLoggedIn = GetDBValue(r, "UsrAccName") : g_UserIsAdmin = r("UsrAdmin").Equals(True)
+        ShowModule()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Shows the navigator trees of the selected ribbon tab and sets the user's rights for it.
+    ''' </summary>
+    Private Sub ShowModule() Handles ribbonControl.SelectedTabChanged
+        Dim sMod As String = Choose(Array.IndexOf(New Object() {ribPayables, ribJobCost, ribGenLedger, ribReceivables}, ribbonControl.SelectedTab) + 1, "AP", "JC", "GL", "AR")
+        For Each ct As Control In New Control() {uipAPEntry1Container, uipReportingContainer, uipAPMaint1Container, uipReportsContainer}
+            For Each c As Control In ct.Controls
+                c.Visible = (Mid(c.Name, 4, 2) = sMod)
+            Next
+        Next
+        uiChkWriting.Visible = (sMod = "AP") : uiDrawSch.Visible = (sMod = "JC") : uiProcessing.Visible = False
+        ' Admin only (UpdateUserAccessOptions' "Tools" case is no tab).
+        cmdDefineSecurity.Enabled = g_UserIsAdmin : cmdDataDiagnostics.Enabled = g_UserIsAdmin : cmdSystemAdmin.Enabled = g_UserIsAdmin
+        If g_UserIDLoggedIn <> "" Then UpdateUserAccessOptions(ribbonControl.SelectedTab.Text, If(cmdLogInAsDifferentUser.Enabled, g_UserIDLoggedIn, "NotRequired"))
+    End Sub
+
+#End Region
+
+#Region "Navigation"
+
+    Private Sub tvw_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tvwAPChks.DoubleClick, tvwAPEntry.DoubleClick, tvwAPMaint.DoubleClick, tvwAPReports.DoubleClick, tvwAPUtil.DoubleClick,
+            tvwAREntry.DoubleClick, tvwARMaint.DoubleClick, tvwARReports.DoubleClick, tvwARUtil.DoubleClick, tvwGLEntry.DoubleClick, tvwGLMaint.DoubleClick, tvwGLReports.DoubleClick, tvwGLUtil.DoubleClick,
+            tvwJCDraw.DoubleClick, tvwJCEntry.DoubleClick, tvwJCMaint.DoubleClick, tvwJCReports.DoubleClick, tvwJCUtil.DoubleClick
+        Dim n As TreeNode = CType(sender, TreeView).SelectedNode
+        If n IsNot Nothing AndAlso n.Nodes.Count = 0 Then OpenEntry(CType(sender, TreeView).Name, n.Text)
+    End Sub
+
+    Private Sub ribbonControl_CommandClick(ByVal sender As Object, ByVal e As Janus.Windows.Ribbon.CommandEventArgs) Handles ribbonControl.CommandClick
+        Select Case e.Command.Name
+            Case "cmdAPInvEntry" : OpenEntry("tvwAPEntry", "Enter Invoices/Manual Chks")
+            Case "cmdAPWriteChecks" : OpenEntry("tvwAPChks", "Write Checks")
+            Case "cmdAPBankRec" : ShowForm(frmBRBankRec)
+            Case "cmdAPVendors" : OpenEntry("tvwAPMaint", "Vendors")
+            Case "cmdAPTerms" : OpenEntry("tvwAPMaint", "Terms")
+            Case "cmdAPOpenItem" : OpenEntry("tvwAPReports", "Open Item Aging")
+            Case "cmdAPChkReg" : OpenEntry("tvwAPReports", "Check Register")
+            Case "cmdAPJTDDetails", "cmdJCRptJTD" : ShowPopupMenu("JTD Detail")
+            Case "cmdJCRptPhase" : ShowPopupMenu("Job Cost by Phase")
+            Case "cmdJCRptSumm" : ShowPopupMenu("Job Cost Summary")
+            Case "cmdJCEnterCosts" : OpenEntry("tvwJCEntry", "Enter Job Costs")
+            Case "cmdJCEnterClos" : OpenEntry("tvwJCEntry", "Enter Closing Statements")
+            Case "cmdJCEnterEst" : OpenEntry("tvwJCMaint", "Enter Estimates")
+            Case "cmdJCLoadEst" : OpenEntry("tvwJCMaint", "Load Estimates")
+            Case "cmdJCSetupProjects" : OpenEntry("tvwJCMaint", "Projects")
+            Case "cmdJCSetupJobs" : OpenEntry("tvwJCMaint", "Jobs")
+            Case "cmdGLJE" : OpenEntry("tvwGLEntry", "Journal Entry")
+            Case "cmdGLCashRec" : OpenEntry("tvwGLEntry", "Cash Receipts")
+            Case "cmdGLChOfAcct" : OpenEntry("tvwGLMaint", "Chart of Accounts")
+            Case "cmdGLSrcDesc" : OpenEntry("tvwGLMaint", "Source Description")
+            Case "cmdGLAcctInq" : OpenEntry("tvwGLReports", "Account Balance Inquiry")
+            Case "cmdGLGenLedg" : OpenEntry("tvwGLReports", "General Ledger")
+            Case "cmdGLFinan" : OpenEntry("tvwGLReports", "Financial Statements")
+            Case "cmdGLTrial" : OpenEntry("tvwGLReports", "Trial Balance")
+            Case "cmdARPrtInv" : OpenEntry("tvwAREntry", "Print/Post Invoices")
+            Case "cmdARPostPmts" : OpenEntry("tvwAREntry", "Post Pmts/Credits")
+            Case "cmdARCust" : OpenEntry("tvwARMaint", "Customers")
+            Case "cmdARCatg" : OpenEntry("tvwARMaint", "Categories")
+            Case "cmdAROpnItm" : OpenEntry("tvwARReports", "Open Item Aging")
+            Case "cmdARCustList" : OpenEntry("tvwARReports", "Customer Lists")
+            Case "cmdOpenCompany" : StartAfterLicense()
+            Case "cmdLogInAsDifferentUser" : ShowLogIn()
+            Case "cmdConnectToDB"
+                If objFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso isValidJobBooks101Database(objFileDialog.FileName) AndAlso
+                   CheckDBVersion("Provider=" & g_DBProvider & ";Data Source=" & objFileDialog.FileName, "Main") Then
+                    AppConfig.Settings.Item("DBPath").Value = IO.Path.GetDirectoryName(objFileDialog.FileName)
+                    AppConfig.Commit()
+                    LoadAppConfig()
+                    InitializeMainAdapters()
+                    StartAfterLicense()
+                End If
+            Case "cmdDefinePrinter" : PrintDialog1.ShowDialog()
+            Case "cmdDefineSecurity" : ShowForm(frmGNSetupUsers)
+            Case "cmdDataDiagnostics" : ConvertNegativeGLEntries()
+            Case "cmdSystemAdmin" : ShowForm(frmGNSystemAdmin)
+            Case "cmdWebSite" : Process.Start("http://www.fabrikam.example")
+            Case "cmdPurchase" : frmGNWorkstations.ShowDialog()
+        End Select
+    End Sub
+
+    Private Sub ShowPopupMenu(ByVal sMenu As String)
+        SetPopupMenuOptions(sMenu)
+        PopupMenu.Show(Cursor.Position)
+    End Sub
+
+    Private Sub PopupMenu_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PopupMenu.ItemClicked
+        PopupMenu.Close()
+        g_FromPopupMenu = True
+        OpenEntry("tvwJCReports", e.ClickedItem.Text)
+        g_FromPopupMenu = False
+    End Sub
+
+    Private Sub OutputOption_CheckedChanged() Handles btnPreview.CheckedChanged, btnPrint.CheckedChanged, btnPDF.CheckedChanged, btnMSWord.CheckedChanged, btnMSExcel.CheckedChanged, btnHTML.CheckedChanged
+        SetDefaultOutputOption()
+    End Sub
+
+    ''' <summary>
+    ''' A dialog form is shown modal; any other opens in this MDI window (HideNav: it shows the
+    ''' navigator again itself when it closes).
+    ''' </summary>
+    Private Sub ShowForm(ByVal f As Form, Optional ByVal Title As String = Nothing, Optional ByVal HideNav As Boolean = False)
+        If Title IsNot Nothing Then f.Text = Title
+        If HideNav Then uipNavigator.Hide()
+        If f.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog Then
+            f.ShowDialog()
+        Else
+            f.MdiParent = Me
+            f.Show()
+            f.Activate()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens what a navigator entry stands for: Tree is the tree's name (tvwAPEntry...), Entry the
+    ''' entry's text (node texts repeat across trees and their Names repeat, so both are needed).
+    ''' </summary>
+    Public Sub OpenEntry(ByVal Tree As String, ByVal Entry As String)
+        Entry = Trim(Entry)
+        Select Case Mid(Tree, 4, 2) & ":" & Entry
+            ' Payables
+            Case "AP:Enter Invoices/Manual Chks"
+                If frmAPEnterInv.APDatTempHasRows() Then frmAPEnterInvWarning.ShowDialog()
+                ShowForm(frmAPEnterInv, , True)
+            Case "AP:Void Unposted Entry" : frmAPVoidInv.Mode = "Unposted" : ShowForm(frmAPVoidInv)
+            Case "AP:Void Posted Entry" : frmAPVoidInv.Mode = "Posted" : ShowForm(frmAPVoidInv)
+            Case "AP:Void Unpaid Rec. Charge" : ShowForm(frmAPVoidUnpaidRec)
+            Case "AP:Write Checks" : ShowForm(frmAPChks, , True)
+            Case "AP:Open Item Aging" : ShowForm(frmAPRptAging)
+            Case "AP:Check Register" : ShowForm(frmAPRptChkReg)
+            Case "AP:Vendor Lists" : ShowForm(frmAPRptVenLst)
+            Case "AP:Worker's Comp Insurance" : ShowForm(frmAPRptWCGL, "Worker's Compensation Insurance")
+            Case "AP:Worker's Comp Status" : ShowForm(frmAPRptWCGL, "Worker's Compensation Ins. Status")
+            Case "AP:General Liability Insurance" : ShowForm(frmAPRptWCGL, Entry)
+            Case "AP:General Liability Status" : ShowForm(frmAPRptWCGL, "General Liability Insurance Status")
+            Case "AP:Sub. Payment Summary" : ShowForm(frmAPRptWCGL, "Subcontractor Payment Summary")
+            Case "AP:Cash Flow Forecast" : ShowForm(frmAPRptCashFlow)
+            Case "AP:1099 Processing" : ShowForm(frmAPRpt1099)
+            Case "AP:Vendors" : ShowForm(frmAPVendor)
+            Case "AP:Terms" : ShowForm(frmAPTerms)
+            Case "AP:Worker's Comp Classes" : ShowForm(frmAPWCClass)
+            Case "AP:Recurring Charges" : ShowForm(frmAPRecChgs)
+            Case "AP:Clear Vendor Balances" : ShowForm(frmAPUtilClrVenBal)
+            Case "AP:Clear Check History" : ShowForm(frmAPUtilClrChkHist)
+            Case "AP:Change Check Number" : ShowForm(frmAPUtilChgChkNum)
+            Case "AP:Delete Voided Check" : ShowForm(frmAPUtilDelVoidChk)
+            ' Receivables
+            Case "AR:Print/Post Invoices" : ShowForm(frmARRptPrtInv)
+            Case "AR:Post Pmts/Credits" : ShowForm(frmARPostPmts)
+            Case "AR:Void Unposted Invoice" : frmARVoidInv.ShowDialog("Unposted")
+            Case "AR:Void Posted Invoice" : frmARVoidInv.ShowDialog("Posted")
+            Case "AR:Open Item Aging" : ShowForm(frmARRptAging)
+            Case "AR:Customer Lists" : ShowForm(frmARRptCustList)
+            Case "AR:Customer Activity", "AR:Invoice Register", "AR:Billing History by Job", "AR:Payment History", "AR:Sales Tax by County" : ShowForm(frmARRptHistory, Entry)
+            Case "AR:Customers" : ShowForm(frmARCust)
+            Case "AR:Payment Terms" : ShowForm(frmARTerms)
+            Case "AR:Categories" : ShowForm(frmARCategory)
+            Case "AR:State Table", "JC:State Table" : ShowForm(frmGNState)
+            Case "AR:County Table", "JC:County Table" : ShowForm(frmGNCountyTax)
+            Case "AR:Clear Category Balances" : ShowForm(frmARUtilClearCatg)
+            ' G/L
+            Case "GL:Journal Entry" : frmGLJournalEntry.bYearEndJournalMode = False : ShowForm(frmGLJournalEntry)
+            Case "GL:Year-End Journal Entry" : frmGLJournalEntry.bYearEndJournalMode = True : ShowForm(frmGLJournalEntry)
+            Case "GL:Cash Receipts" : ShowForm(frmGLCashReceipts)
+            Case "GL:Financial Statements" : ShowForm(frmGLRptFinancials)
+            Case "GL:General Ledger", "GL:Trial Balance" : frmGLRptGenLedger.ShowDialog(Entry)
+            Case "GL:Account Balance Inquiry" : ShowForm(frmGLAcctBalInquiry)
+            Case "GL:Journal List" : ShowForm(frmGLRptJnlList)
+            Case "GL:Chart of Accounts List" : ShowForm(frmGLRptChartOfAccts)
+            Case "GL:Chart of Accounts" : ShowForm(frmGLChartOfAccts)
+            Case "GL:Source Description" : ShowForm(frmGLSrcDescrip)
+            Case "GL:Departments" : ShowForm(frmGLDept)
+            Case "GL:Clear Transactions" : ShowForm(frmGLClearTrans)
+            Case "GL:Year End Company" : gfn_GLYearEnd()
+            Case "GL:Clear Account Amounts" : ShowForm(frmGLClearAcctAmts)
+            Case "GL:Insert $1 in All Accts" : InsertIntoAccts()
+            Case "GL:Change G/L Acct No" : ShowForm(frmGLChgNum)
+            Case "GL:Recalculate Financials" : frmGLRecalc.UnattendedMode = False : ShowForm(frmGLRecalc)
+            ' Job Cost
+            Case "JC:Enter Job Costs" : ShowForm(frmJCDataEntry, , True)
+            Case "JC:Enter Closing Statements" : ShowForm(frmJCClosingStmt)
+            Case "JC:Maintain Draw Schedules" : ShowForm(frmJCDrwSch)
+            Case "JC:Draw Schedule Template" : ShowForm(frmJCDrwSchTmp)
+            Case "JC:Print Draw Schedule" : ShowForm(frmJCDrwSchPrint)
+            Case "JC:Summary Report" : ShowForm(frmJCDrwSchPrintSumm)
+            Case "JC:Projects" : ShowForm(frmJCProjects)
+            Case "JC:Jobs" : ShowForm(frmJCJobs)
+            Case "JC:Job Cost Phases (All Jobs)" : ShowForm(frmJCJobPhase)
+            Case "JC:Enter Estimates" : ShowForm(frmJCEstimate, , True)
+            Case "JC:Load Estimates" : ShowForm(frmJCLoadEstimate, , True)
+            Case "JC:Lenders" : ShowForm(frmJCLender)
+            Case "JC:Clear Estimates from Jobs" : ShowForm(frmJCUtilClearEsts)
+            Case "JC:Delete Cost Phase Dictionary" : ShowForm(frmJCUtilDelPhDict)
+            ' Job Cost reports (tree entries and PopupMenu items)
+            Case "JC:Actual Costs", "JC:Markup Costs", "JC:Billings vs Cost-to-Date", "JC:Percentage Complete", "JC:Draw and Profit", "JC:Loan Draw Status",
+                 "JC:Draw Equity", "JC:Job Cost Profile", "JC:By Project", "JC:By Job Number", "JC:By Lot Number", "JC:Job List by Project",
+                 "JC:Job List by Job Number", "JC:Job List by Lot Number", "JC:Job Change Orders", "JC:Job Cost By Type", "JC:Job Cost by Type",
+                 "JC:Address Listing", "JC:Job Recap", "JC:Job Status"
+                Select Case Entry
+                    Case "By Project", "By Job Number", "By Lot Number" : Entry = "Job List - " & Entry
+                    Case "Job List by Project", "Job List by Job Number", "Job List by Lot Number" : Entry = Replace(Entry, " by ", " - By ")
+                    Case "Job Cost by Type" : Entry = "Job Cost By Type"
+                    Case "Address Listing" : Entry = "Job Address Listing"
+                    Case "Job Recap", "Job Status" : Entry &= " Report"
+                End Select
+                ShowForm(frmJCRptSumm, "Job Cost Summary - " & Entry)
+            Case "JC:Job Cost by Phase", "JC:Dollars Only", "JC:Dollars and Units", "JC:By Type Cost", "JC:Materials", "JC:Subcontractors", "JC:Labor",
+                 "JC:Equipment", "JC:Projected Final Cost Worksheet", "JC:Projected Final Cost Summary", "JC:Cost to Complete Inspection",
+                 "JC:Completed Phases", "JC:Costs by Square Ft", "JC:Over Estimate", "JC:Under Estimate", "JC:Projected Final - Absolute"
+                ShowForm(frmJCRptPhase, If(Entry = "Job Cost by Phase", "Job Phase - Job Cost by Phase", "Job Cost by Phase - " & Entry))
+            Case "JC:Comparison" : ShowForm(frmJCRptComp)
+            Case "JC:All Cost Items Detail", "JC:All Cost Items Summary", "JC:Summary by Date Detail", "JC:Summary by Date by Job",
+                 "JC:Vendor Audit Detail", "JC:Vendor Audit Summary", "JC:Monthly Report"
+                ShowForm(frmJCRptJTD, "Job to Date Cost - " & Replace(Entry, "Monthly Report", "Monthly Job Cost Report"))
+            Case "JC:Summary by Plan" : ShowForm(frmJCRptPlan, "Job Cost Summary by Plan")
+            Case "JC:By Plan - YTD" : ShowForm(frmJCRptPlan, "Job Cost By Plan - YTD")
+            Case "JC:Gross Profit by Project", "JC:Closing Statistics", "JC:Closing Stats by Plan", "JC:Closing Schedule", "JC:Sales Trends",
+                 "JC:Inventory Status", "JC:Inventory Equity"
+                ShowForm(frmJCRptGP, Entry)
+        End Select
+    End Sub
+
+#End Region
+
+End Class

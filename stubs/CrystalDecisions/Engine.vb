@@ -1,0 +1,121 @@
+' Stand-in for the Crystal Reports engine (CrystalDecisions.CrystalReports.Engine): a report document that
+' keeps what the code hands it (file name, selection formula, formula fields, parameter values, table logon)
+' and renders that as plain text. The .rpt file itself is not read.
+Imports CrystalDecisions.Shared
+
+Namespace CrystalDecisions.CrystalReports.Engine
+
+    Public Class ReportDocument
+        Public Property FileName As String = ""
+        Public Property RecordSelectionFormula As String = ""
+        Public ReadOnly Property Database As New Database
+        Public ReadOnly Property DataDefinition As New DataDefinition
+
+        ' A missing .rpt does not throw; the report only remembers its name.
+        Public Sub Load(ByVal filename As String)
+            Me.FileName = filename
+        End Sub
+
+        ' Nothing is held open, so there is nothing to release.
+        Public Sub Close()
+        End Sub
+
+        Public Sub ExportToDisk(ByVal formatType As ExportFormatType, ByVal fileName As String)
+            IO.File.WriteAllText(fileName, Render())
+        End Sub
+
+        ' The report as text: the viewer shows it and ExportToDisk writes it.
+        Public Function Render() As String
+            Dim lines As New List(Of String) From {"Report: " & FileName, "Selection formula: " & RecordSelectionFormula, "Formula fields:"}
+            For Each f As FormulaFieldDefinition In DataDefinition.FormulaFields
+                lines.Add("  " & f.Name & " = " & f.Text)
+            Next
+            lines.Add("Parameters:")
+            For Each p As ParameterFieldDefinition In DataDefinition.ParameterFields
+                Dim vals As New List(Of String)
+                For Each v As ParameterDiscreteValue In p.CurrentValues
+                    vals.Add(CStr(v.Value))
+                Next
+                lines.Add("  " & p.Name & " = " & String.Join(", ", vals))
+            Next
+            Return String.Join(vbCrLf, lines) & vbCrLf
+        End Function
+    End Class
+
+    Public Class Database
+        ' The tables come from the .rpt, which is not read, so this stays empty.
+        Public ReadOnly Property Tables As New List(Of Table)
+    End Class
+
+    Public Class Table
+        Public Property Name As String = ""
+        Public Property LogOnInfo As TableLogOnInfo
+
+        Public Sub ApplyLogOnInfo(ByVal logOnInfo As TableLogOnInfo)
+            Me.LogOnInfo = logOnInfo
+        End Sub
+    End Class
+
+    Public Class DataDefinition
+        Public ReadOnly Property FormulaFields As New FormulaFieldDefinitions
+        Public ReadOnly Property ParameterFields As New ParameterFieldDefinitions
+    End Class
+
+    Public Class FormulaFieldDefinition
+        Public Property Name As String = ""
+        Public Property Text As String = ""
+    End Class
+
+    ' The report's fields can't be read from the .rpt, so a field exists once the code names it.
+    Public Class FormulaFieldDefinitions
+        Inherits List(Of FormulaFieldDefinition)
+
+        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As FormulaFieldDefinition
+            Get
+                Dim f As FormulaFieldDefinition = Find(Function(x) String.Equals(x.Name, fieldName, StringComparison.OrdinalIgnoreCase))
+                If f Is Nothing Then
+                    f = New FormulaFieldDefinition With {.Name = fieldName}
+                    Add(f)
+                End If
+                Return f
+            End Get
+        End Property
+    End Class
+
+    Public Class ParameterFieldDefinition
+        Public Property Name As String = ""
+        Public ReadOnly Property CurrentValues As New ParameterValues
+
+        Public Sub ApplyCurrentValues(ByVal values As ParameterValues)
+            If values IsNot CurrentValues Then
+                CurrentValues.Clear()
+                CurrentValues.AddRange(values)
+            End If
+        End Sub
+    End Class
+
+    ' As with formula fields, a parameter exists once the code names it.
+    Public Class ParameterFieldDefinitions
+        Inherits List(Of ParameterFieldDefinition)
+
+        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As ParameterFieldDefinition
+            Get
+                Dim p As ParameterFieldDefinition = Find(Function(x) String.Equals(x.Name, fieldName, StringComparison.OrdinalIgnoreCase))
+                If p Is Nothing Then
+                    p = New ParameterFieldDefinition With {.Name = fieldName}
+                    Add(p)
+                End If
+                Return p
+            End Get
+        End Property
+
+        ' Without the .rpt the declared parameters are unknown and any name is accepted, so the report
+        ' counts as having parameters: at least 1, or as many as have been named.
+        Public Overloads ReadOnly Property Count As Integer
+            Get
+                Return Math.Max(1, MyBase.Count)
+            End Get
+        End Property
+    End Class
+
+End Namespace
