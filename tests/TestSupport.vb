@@ -89,7 +89,9 @@ Public Module TestSupport
                 End If
             ElseIf f.Modal AndAlso Handled.Add(f) Then
                 For Each kv In FormActions.ToList
-                    If kv.Key.IsInstanceOfType(f) Then kv.Value.Invoke(f)
+                    ' Run after this tick returns: a message box the action opens needs the next ticks.
+                    Dim act As Action(Of Form) = kv.Value
+                    If kv.Key.IsInstanceOfType(f) Then f.BeginInvoke(New MethodInvoker(Sub() act.Invoke(f)))
                 Next
             End If
         Next

@@ -1,5 +1,5 @@
 ' Stands in for the Janus WinForms controls: Janus.Windows.CalendarCombo.CalendarCombo, a date box
-' with a drop-down calendar, built on the WinForms DateTimePicker. It can also hold no date (Text
+' with a drop-down calendar, built around a WinForms DateTimePicker. It can also hold no date (Text
 ' "" or a date outside the picker's range): it then shows blank, Text is "" and Value is Nothing.
 Namespace Janus.Windows.CalendarCombo
 
@@ -24,15 +24,19 @@ Namespace Janus.Windows.CalendarCombo
     End Class
 
     Public Class CalendarCombo
-        Inherits DateTimePicker
+        Inherits Janus.Windows.Common.HostControl(Of DateTimePicker)
 
         Private _null As Boolean
         Private _format As DateFormat = DateFormat.Short
         Private _custom As String = ""
 
+        Public Event ValueChanged As EventHandler
+
         Public Sub New()
-            MyBase.Value = Date.Today
+            Inner.Value = Date.Today
             ShowValue()
+            AddHandler Inner.ValueChanged, Sub(s, e) OnValueChanged(e)
+            AddHandler Inner.CloseUp, Sub(s, e) If _null Then OnValueChanged(e)
         End Sub
 
         Public ReadOnly Property DropDownCalendar As New DropDownCalendar
@@ -40,6 +44,14 @@ Namespace Janus.Windows.CalendarCombo
         Public Property ShowNullButton As Boolean
         Public Property Nullable As Boolean
         Public Property ShowDropDown As Boolean = True
+        Public Property ShowUpDown As Boolean
+            Get
+                Return Inner.ShowUpDown
+            End Get
+            Set(ByVal value As Boolean)
+                Inner.ShowUpDown = value
+            End Set
+        End Property
 
         Public Property DateFormat As DateFormat
             Get
@@ -51,7 +63,7 @@ Namespace Janus.Windows.CalendarCombo
             End Set
         End Property
 
-        Public Shadows Property CustomFormat As String
+        Public Property CustomFormat As String
             Get
                 Return _custom
             End Get
@@ -61,25 +73,25 @@ Namespace Janus.Windows.CalendarCombo
             End Set
         End Property
 
-        Public Shadows Property Value As Date
+        Public Property Value As Date
             Get
-                Return If(_null, Nothing, MyBase.Value)
+                Return If(_null, Nothing, Inner.Value)
             End Get
             Set(ByVal value As Date)
-                If value < MinDate OrElse value > MaxDate Then
+                If value < Inner.MinDate OrElse value > Inner.MaxDate Then
                     _null = True
                     ShowValue()
-                ElseIf _null AndAlso MyBase.Value = value Then
+                ElseIf _null AndAlso Inner.Value = value Then
                     OnValueChanged(EventArgs.Empty)
                 Else
-                    MyBase.Value = value
+                    Inner.Value = value
                 End If
             End Set
         End Property
 
         Public Overrides Property Text As String
             Get
-                Return If(_null, "", MyBase.Text)
+                Return If(_null, "", Inner.Text)
             End Get
             Set(ByVal value As String)
                 If IsDate(value) Then
@@ -93,28 +105,23 @@ Namespace Janus.Windows.CalendarCombo
 
         ' Blank while there is no date, else the chosen format.
         Private Sub ShowValue()
-            MyBase.CustomFormat = If(_null, " ", _custom)
-            Format = If(_null, DateTimePickerFormat.Custom, CType(_format, DateTimePickerFormat))
+            Inner.CustomFormat = If(_null, " ", _custom)
+            Inner.Format = If(_null, DateTimePickerFormat.Custom, CType(_format, DateTimePickerFormat))
         End Sub
 
         ' A date the user picks or types (or an arrow or digit key) ends the blank state.
-        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
+        Protected Overridable Sub OnValueChanged(ByVal e As EventArgs)
             If _null Then
                 _null = False
                 ShowValue()
             End If
-            MyBase.OnValueChanged(e)
-        End Sub
-
-        Protected Overrides Sub OnCloseUp(ByVal e As EventArgs)
-            MyBase.OnCloseUp(e)
-            If _null Then OnValueChanged(e)
+            RaiseEvent ValueChanged(Me, e)
         End Sub
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.Delete AndAlso (Nullable OrElse ShowNullButton) Then
                 Text = ""
-                MyBase.OnValueChanged(e)
+                RaiseEvent ValueChanged(Me, e)
             ElseIf _null AndAlso (e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down OrElse Char.IsDigit(ChrW(e.KeyValue))) Then
                 OnValueChanged(e)
             End If

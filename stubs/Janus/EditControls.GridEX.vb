@@ -1,5 +1,5 @@
-' Stands in for the Janus GridEX edit controls (Janus.Windows.GridEX.EditControls): NumericEditBox, EditBox and
-' MaskedEditBox on WinForms' TextBox / MaskedTextBox, MultiColumnCombo on ComboBox with its list kept in a GridEX.
+' Stands in for the Janus GridEX edit controls (Janus.Windows.GridEX.EditControls): NumericEditBox and EditBox around a
+' WinForms TextBox, MaskedEditBox on MaskedTextBox, MultiColumnCombo around a ComboBox with its list kept in a GridEX.
 Imports System.ComponentModel
 Imports System.Globalization
 Imports Janus.Windows.GridEX
@@ -12,10 +12,44 @@ Namespace Janus.Windows.GridEX.EditControls
         End Function
     End Module
 
+    ''' <summary>The text box of NumericEditBox and EditBox, with the Janus text alignment setting.</summary>
+    Public Class EditBase
+        Inherits Janus.Windows.Common.HostControl(Of TextBox)
+
+        Public Property TextAlignment As TextAlignment
+            Get
+                Return If(Inner.TextAlign = HorizontalAlignment.Right, TextAlignment.Far, If(Inner.TextAlign = HorizontalAlignment.Center, TextAlignment.Center, TextAlignment.Near))
+            End Get
+            Set(ByVal value As TextAlignment)
+                Inner.TextAlign = ToAlign(value)
+            End Set
+        End Property
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Inner.ReadOnly
+            End Get
+            Set(ByVal value As Boolean)
+                Inner.ReadOnly = value
+            End Set
+        End Property
+        Public Property MaxLength As Integer
+            Get
+                Return Inner.MaxLength
+            End Get
+            Set(ByVal value As Integer)
+                Inner.MaxLength = value
+            End Set
+        End Property
+        Public Sub SelectAll()
+            Inner.SelectAll()
+        End Sub
+    End Class
+
     ''' <summary>A number box: Value is a Decimal (an Integer for FourByteSignedInteger); the text shows it in the format
-    ''' the designer set (FormatString, else Currency / Decimal / Numeric with DecimalDigits) and typing sets it.</summary>
+    ''' the designer set (FormatString, else Currency / Decimal / Numeric with DecimalDigits) whenever the box is not being
+    ''' typed in (text set by code is read as the number), and typing sets it.</summary>
     Public Class NumericEditBox
-        Inherits TextBox
+        Inherits EditBase
         Private m_value As Decimal
         Private m_formatting As Boolean
         Private m_digits As Integer = 2
@@ -24,17 +58,13 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Public Event ValueChanged As EventHandler
 
+        Public Sub New()
+            ShowValue()
+        End Sub
+
         Public Property VisualStyle As VisualStyle
         Public Property ValueType As NumericEditValueType
 
-        Public Property TextAlignment As TextAlignment
-            Get
-                Return If(TextAlign = HorizontalAlignment.Right, TextAlignment.Far, If(TextAlign = HorizontalAlignment.Center, TextAlignment.Center, TextAlignment.Near))
-            End Get
-            Set(ByVal value As TextAlignment)
-                TextAlign = ToAlign(value)
-            End Set
-        End Property
         Public Property DecimalDigits As Integer
             Get
                 Return m_digits
@@ -104,6 +134,21 @@ Namespace Janus.Windows.GridEX.EditControls
             End Try
         End Sub
 
+        ''' <summary>Text set by code while the box is not being typed in is read as the number and shown in the format.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                Dim d As Decimal
+                If Not Inner.Focused AndAlso (Trim(value) = "" OrElse Decimal.TryParse(value, NumberStyles.Any, CultureInfo.CurrentCulture, d)) Then
+                    Me.Value = d
+                Else
+                    MyBase.Text = value
+                End If
+            End Set
+        End Property
+
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             If Not m_formatting Then
                 Dim s As String = MyBase.Text.Trim()
@@ -131,18 +176,9 @@ Namespace Janus.Windows.GridEX.EditControls
         End Sub
     End Class
 
-    ''' <summary>A text box with the Janus text alignment setting.</summary>
+    ''' <summary>A text box.</summary>
     Public Class EditBox
-        Inherits TextBox
-
-        Public Property TextAlignment As TextAlignment
-            Get
-                Return If(TextAlign = HorizontalAlignment.Right, TextAlignment.Far, If(TextAlign = HorizontalAlignment.Center, TextAlignment.Center, TextAlignment.Near))
-            End Get
-            Set(ByVal value As TextAlignment)
-                TextAlign = ToAlign(value)
-            End Set
-        End Property
+        Inherits EditBase
     End Class
 
     ''' <summary>A masked box: Text holds the typed characters with the mask's literals, or "" when nothing was typed.</summary>
@@ -182,7 +218,7 @@ Namespace Janus.Windows.GridEX.EditControls
     ''' <summary>A combo whose items are the rows of its data source: the text is the DisplayMember field, Value the
     ''' ValueMember field of the chosen row (Nothing when the text names no row).</summary>
     Public Class MultiColumnCombo
-        Inherits ComboBox
+        Inherits Janus.Windows.Common.HostControl(Of ComboBox)
         Implements ISupportInitialize
         Private ReadOnly m_grid As New GridEX
         Private m_display As String = ""
@@ -196,6 +232,8 @@ Namespace Janus.Windows.GridEX.EditControls
             DropDownList = New MultiColumnComboDropDownList(Me, m_grid)
             AddHandler m_grid.Rebuilt, AddressOf Fill
             m_grid.Invoker = Me
+            AddHandler Inner.SelectedIndexChanged, Sub(s, e) CheckValue()
+            AddHandler Inner.DropDown, Sub(s, e) If [ReadOnly] Then BeginInvoke(New MethodInvoker(Sub() Inner.DroppedDown = False))
         End Sub
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
@@ -204,19 +242,35 @@ Namespace Janus.Windows.GridEX.EditControls
 
         Public ReadOnly Property DropDownList As MultiColumnComboDropDownList
         Public Property DesignTimeLayout As GridEXLayout
+        Public Property SelectedIndex As Integer
+            Get
+                Return Inner.SelectedIndex
+            End Get
+            Set(ByVal value As Integer)
+                Inner.SelectedIndex = value
+            End Set
+        End Property
+        Public Property SelectedItem As Object
+            Get
+                Return Inner.SelectedItem
+            End Get
+            Set(ByVal value As Object)
+                Inner.SelectedItem = value
+            End Set
+        End Property
         Public Property VisualStyle As VisualStyle
         Public Property [ReadOnly] As Boolean
 
         Public Property ComboStyle As ComboStyle
             Get
-                Return If(DropDownStyle = ComboBoxStyle.DropDownList, ComboStyle.DropDownList, ComboStyle.Combo)
+                Return If(Inner.DropDownStyle = ComboBoxStyle.DropDownList, ComboStyle.DropDownList, ComboStyle.Combo)
             End Get
             Set(ByVal value As ComboStyle)
-                DropDownStyle = If(value = ComboStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
+                Inner.DropDownStyle = If(value = ComboStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
             End Set
         End Property
 
-        Public Shadows Property DataSource As Object
+        Public Property DataSource As Object
             Get
                 Return m_grid.DataSource
             End Get
@@ -224,7 +278,7 @@ Namespace Janus.Windows.GridEX.EditControls
                 m_grid.DataSource = value
             End Set
         End Property
-        Public Shadows Property DataMember As String
+        Public Property DataMember As String
             Get
                 Return m_grid.DataMember
             End Get
@@ -235,7 +289,7 @@ Namespace Janus.Windows.GridEX.EditControls
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
             m_grid.SetDataBinding(dataSource, dataMember)
         End Sub
-        Public Shadows Property DisplayMember As String
+        Public Property DisplayMember As String
             Get
                 Return m_display
             End Get
@@ -244,7 +298,7 @@ Namespace Janus.Windows.GridEX.EditControls
                 Fill()
             End Set
         End Property
-        Public Shadows Property ValueMember As String
+        Public Property ValueMember As String
             Get
                 Return m_valueMember
             End Get
@@ -277,15 +331,15 @@ Namespace Janus.Windows.GridEX.EditControls
             Dim text As String = Me.Text
             m_filling = True
             Try
-                BeginUpdate()
-                Items.Clear()
+                Inner.BeginUpdate()
+                Inner.Items.Clear()
                 For Each r As GridEXRow In m_grid.GetRows()
-                    Items.Add(New Entry With {.Row = r, .Text = r.Cells(If(m_display = "", m_valueMember, m_display)).Text, .Value = r.Cells(If(m_valueMember = "", m_display, m_valueMember)).Value})
+                    Inner.Items.Add(New Entry With {.Row = r, .Text = r.Cells(If(m_display = "", m_valueMember, m_display)).Text, .Value = r.Cells(If(m_valueMember = "", m_display, m_valueMember)).Value})
                 Next
-                EndUpdate()
+                Inner.EndUpdate()
                 If keep IsNot Nothing Then
                     Value = keep
-                ElseIf DropDownStyle <> ComboBoxStyle.DropDownList Then
+                ElseIf Inner.DropDownStyle <> ComboBoxStyle.DropDownList Then
                     Me.Text = text
                 End If
             Finally
@@ -298,8 +352,8 @@ Namespace Janus.Windows.GridEX.EditControls
         Friend Function SelectedRow() As GridEXRow
             m_grid.Fresh()
             Dim i As Integer = SelectedIndex
-            If i < 0 OrElse Not String.Equals(Items(i).ToString(), Text, StringComparison.OrdinalIgnoreCase) Then i = FindStringExact(Text)
-            Return If(i >= 0, DirectCast(Items(i), Entry).Row, Nothing)
+            If i < 0 OrElse Not String.Equals(Inner.Items(i).ToString(), Text, StringComparison.OrdinalIgnoreCase) Then i = Inner.FindStringExact(Text)
+            Return If(i >= 0, DirectCast(Inner.Items(i), Entry).Row, Nothing)
         End Function
 
         Public Property Value As Object
@@ -311,15 +365,15 @@ Namespace Janus.Windows.GridEX.EditControls
                 m_grid.Fresh()
                 Dim found As Integer = -1
                 If value IsNot Nothing AndAlso Not IsDBNull(value) Then
-                    For i As Integer = 0 To Items.Count - 1
-                        If GridEXFilterCondition.SameValue(DirectCast(Items(i), Entry).Value, value) Then
+                    For i As Integer = 0 To Inner.Items.Count - 1
+                        If GridEXFilterCondition.SameValue(DirectCast(Inner.Items(i), Entry).Value, value) Then
                             found = i
                             Exit For
                         End If
                     Next
                 End If
                 SelectedIndex = found
-                If found < 0 AndAlso DropDownStyle <> ComboBoxStyle.DropDownList Then Text = ""
+                If found < 0 AndAlso Inner.DropDownStyle <> ComboBoxStyle.DropDownList Then Text = ""
                 CheckValue()
             End Set
         End Property
@@ -332,10 +386,6 @@ Namespace Janus.Windows.GridEX.EditControls
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
-        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
-            CheckValue()
-        End Sub
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e)
             CheckValue()
@@ -347,10 +397,6 @@ Namespace Janus.Windows.GridEX.EditControls
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             If [ReadOnly] AndAlso (e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Delete) Then e.Handled = True
             MyBase.OnKeyDown(e)
-        End Sub
-        Protected Overrides Sub OnDropDown(ByVal e As EventArgs)
-            MyBase.OnDropDown(e)
-            If [ReadOnly] Then BeginInvoke(New MethodInvoker(Sub() DroppedDown = False))
         End Sub
     End Class
 

@@ -1,4 +1,4 @@
-' Stands in for the Janus WinForms controls: Janus.Windows.EditControls.UIComboBox, built on the
+' Stands in for the Janus WinForms controls: Janus.Windows.EditControls.UIComboBox, built around a
 ' WinForms ComboBox. Each entry is a UIComboBoxItem (Text shown, Value returned); a bound DataSource
 ' is read into such items when it (or DisplayMember/ValueMember) is set.
 Imports System.ComponentModel
@@ -89,25 +89,29 @@ Namespace Janus.Windows.EditControls
     End Class
 
     Public Class UIComboBox
-        Inherits ComboBox
+        Inherits Janus.Windows.Common.HostControl(Of ComboBox)
 
         Private _source As Object
         Private _display As String = ""
         Private _valueMember As String = ""
         Private _readOnly As Boolean
 
+        Public Event SelectedIndexChanged As EventHandler
+        Public Event SelectedValueChanged As EventHandler
         Public Event SelectedItemChanged As EventHandler
         Public Event DroppingDown As CancelEventHandler
 
         Public Sub New()
             Items = New UIComboBoxItemCollection(Me)
+            AddHandler Inner.SelectedIndexChanged, AddressOf InnerSelectedIndexChanged
+            AddHandler Inner.DropDown, AddressOf InnerDropDown
         End Sub
 
-        Public Shadows ReadOnly Property Items As UIComboBoxItemCollection
+        Public ReadOnly Property Items As UIComboBoxItemCollection
 
-        Friend ReadOnly Property BaseItems As ObjectCollection
+        Friend ReadOnly Property BaseItems As ComboBox.ObjectCollection
             Get
-                Return MyBase.Items
+                Return Inner.Items
             End Get
         End Property
 
@@ -116,10 +120,10 @@ Namespace Janus.Windows.EditControls
 
         Public Property ComboStyle As ComboStyle
             Get
-                Return CType(DropDownStyle, ComboStyle)
+                Return CType(Inner.DropDownStyle, ComboStyle)
             End Get
             Set(ByVal value As ComboStyle)
-                DropDownStyle = CType(value, ComboBoxStyle)
+                Inner.DropDownStyle = CType(value, ComboBoxStyle)
             End Set
         End Property
 
@@ -134,16 +138,25 @@ Namespace Janus.Windows.EditControls
             End Set
         End Property
 
-        Public Shadows Property SelectedItem As UIComboBoxItem
+        Public Property SelectedIndex As Integer
             Get
-                Return TryCast(MyBase.SelectedItem, UIComboBoxItem)
+                Return Inner.SelectedIndex
             End Get
-            Set(ByVal value As UIComboBoxItem)
-                SelectedIndex = If(value Is Nothing, -1, MyBase.Items.IndexOf(value))
+            Set(ByVal value As Integer)
+                Inner.SelectedIndex = value
             End Set
         End Property
 
-        Public Shadows Property SelectedValue As Object
+        Public Property SelectedItem As UIComboBoxItem
+            Get
+                Return TryCast(Inner.SelectedItem, UIComboBoxItem)
+            End Get
+            Set(ByVal value As UIComboBoxItem)
+                SelectedIndex = If(value Is Nothing, -1, BaseItems.IndexOf(value))
+            End Set
+        End Property
+
+        Public Property SelectedValue As Object
             Get
                 Dim it As UIComboBoxItem = SelectedItem
                 Return If(it Is Nothing, Nothing, it.Value)
@@ -153,7 +166,7 @@ Namespace Janus.Windows.EditControls
             End Set
         End Property
 
-        Public Shadows Property DataSource As Object
+        Public Property DataSource As Object
             Get
                 Return _source
             End Get
@@ -163,7 +176,7 @@ Namespace Janus.Windows.EditControls
             End Set
         End Property
 
-        Public Shadows Property DisplayMember As String
+        Public Property DisplayMember As String
             Get
                 Return _display
             End Get
@@ -173,7 +186,7 @@ Namespace Janus.Windows.EditControls
             End Set
         End Property
 
-        Public Shadows Property ValueMember As String
+        Public Property ValueMember As String
             Get
                 Return _valueMember
             End Get
@@ -185,8 +198,8 @@ Namespace Janus.Windows.EditControls
 
         ' Index of the first item whose value equals the given one (numbers by value, else by text).
         Private Function FindValue(ByVal value As Object) As Integer
-            For i As Integer = 0 To MyBase.Items.Count - 1
-                Dim v As Object = CType(MyBase.Items(i), UIComboBoxItem).Value
+            For i As Integer = 0 To BaseItems.Count - 1
+                Dim v As Object = CType(BaseItems(i), UIComboBoxItem).Value
                 If Convert.ToString(v) = Convert.ToString(value) OrElse
                    (IsNumeric(v) AndAlso IsNumeric(value) AndAlso CDbl(v) = CDbl(value)) Then Return i
             Next
@@ -196,7 +209,7 @@ Namespace Janus.Windows.EditControls
         ' Reads the rows of the bound table into items; the chosen value stays chosen if it is still there.
         Private Sub Bind()
             Dim keep As Object = SelectedValue
-            MyBase.Items.Clear()
+            BaseItems.Clear()
             Dim view As DataView = If(TypeOf _source Is DataTable, CType(_source, DataTable).DefaultView, TryCast(_source, DataView))
             If view Is Nothing Then Return
             Dim cols As DataColumnCollection = view.Table.Columns
@@ -209,16 +222,16 @@ Namespace Janus.Windows.EditControls
             If keep IsNot Nothing Then SelectedIndex = FindValue(keep)
         End Sub
 
-        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
+        Private Sub InnerSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+            RaiseEvent SelectedIndexChanged(Me, e)
+            RaiseEvent SelectedValueChanged(Me, e)
             RaiseEvent SelectedItemChanged(Me, e)
         End Sub
 
-        Protected Overrides Sub OnDropDown(ByVal e As EventArgs)
+        Private Sub InnerDropDown(ByVal sender As Object, ByVal e As EventArgs)
             Dim c As New CancelEventArgs()
             RaiseEvent DroppingDown(Me, c)
-            MyBase.OnDropDown(e)
-            If c.Cancel Then BeginInvoke(New MethodInvoker(Sub() DroppedDown = False))
+            If c.Cancel Then BeginInvoke(New MethodInvoker(Sub() Inner.DroppedDown = False))
         End Sub
 
     End Class

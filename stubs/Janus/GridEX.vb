@@ -1,8 +1,14 @@
 ' Stands in for the Janus GridEX control (Janus.Windows.GridEX.GridEX): a grid on WinForms' DataGridView (virtual mode)
 ' that lists a bound source's rows (DataTable, DataView, BindingSource, DataSet + DataMember) or rows added unbound,
 ' filters, sorts and groups them itself, edits them into the source and raises the events the forms handle.
-' Columns come from the data source; a key the code names that the source lacks becomes an unbound column (the
-' designer's layout strings are not read).
+' Columns: when the designer's layout string (DesignTimeLayout.LayoutString) lists columns, the grid has those, in
+' that order, bound or unbound: AddItem(values) fills them by position and Cells(key) finds them by key. The layout
+' string read is this plain form (Caption, DataMember and Visible may be left out; Visible="False" hides a column):
+'   <GridEXLayoutData><RootTable><Columns>
+'     <Column Key="CheckNo" Caption="Check No" DataMember="CheckNo" Visible="True" /> ...
+'   </Columns></RootTable></GridEXLayoutData>
+' An empty or unreadable layout leaves the columns to the data source, and a key the code names that no column has
+' then becomes an unbound column; once a layout (or AddItem by position) has fixed the columns, such a key is an error.
 Imports System.ComponentModel
 
 Namespace Janus.Windows.GridEX
@@ -66,7 +72,42 @@ Namespace Janus.Windows.GridEX
         End Sub
 
 #Region "Appearance settings (kept; some shape the DataGridView)"
+        Private m_layout As GridEXLayout
+        Private m_fromLayout As Boolean
+        ''' <summary>True when the columns are fixed (by the layout, or by AddItem filling them by position): a key no column has is not made.</summary>
+        Friend KeysFixed As Boolean
+
         Public Property DesignTimeLayout As GridEXLayout
+            Get
+                Return m_layout
+            End Get
+            Set(ByVal value As GridEXLayout)
+                m_layout = value
+                If value Is Nothing OrElse String.IsNullOrEmpty(value.LayoutString) Then Return
+                Dim cols As New List(Of GridEXColumn)
+                Try
+                    Dim doc As New Xml.XmlDocument
+                    doc.LoadXml(value.LayoutString)
+                    For Each n As Xml.XmlElement In doc.SelectNodes("/GridEXLayoutData/RootTable/Columns/Column[@Key!='']")
+                        Dim c As New GridEXColumn(RootTable, n.GetAttribute("Key"))
+                        If n.HasAttribute("DataMember") Then c.DataMember = n.GetAttribute("DataMember")
+                        If n.HasAttribute("Caption") Then c.Caption = n.GetAttribute("Caption")
+                        c.Visible = Not String.Equals(n.GetAttribute("Visible"), "False", StringComparison.OrdinalIgnoreCase)
+                        cols.Add(c)
+                    Next
+                Catch ex As Xml.XmlException
+                End Try
+                If cols.Count = 0 Then Return
+                KeysFixed = True
+                m_fromLayout = True
+                RootTable.Columns.Items.Clear()
+                RootTable.Columns.Items.AddRange(cols)
+                For i As Integer = m_dgv.Columns.Count - 1 To 1 Step -1
+                    m_dgv.Columns.RemoveAt(i)
+                Next
+                If m_props IsNot Nothing Then TakeSourceColumns() Else SyncColumns()
+            End Set
+        End Property
         Public ReadOnly Property AlternatingRowFormatStyle As New GridEXFormatStyle
         Public Property VisualStyle As VisualStyle
         Public Property GroupByBoxVisible As Boolean
@@ -229,9 +270,18 @@ Namespace Janus.Windows.GridEX
             Rebuild()
         End Sub
 
-        ''' <summary>Makes a column for each field of the source, in its order; drops the fields of an earlier source.</summary>
+        ''' <summary>Makes a column for each field of the source, in its order; drops the fields of an earlier source.
+        ''' The layout's columns stay as they are; those naming a field take its type.</summary>
         Private Sub TakeSourceColumns()
             Dim cols As List(Of GridEXColumn) = RootTable.Columns.Items
+            If m_fromLayout Then
+                For Each c As GridEXColumn In cols
+                    Dim p As PropertyDescriptor = If(String.IsNullOrEmpty(c.DataMember), Nothing, m_props.Find(c.DataMember, True))
+                    If p IsNot Nothing Then c.DataType = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                Next
+                SyncColumns()
+                Return
+            End If
             Dim taken As New List(Of GridEXColumn)
             For Each p As PropertyDescriptor In m_props
                 If GetType(IList).IsAssignableFrom(p.PropertyType) Then Continue For
@@ -467,8 +517,10 @@ Namespace Janus.Windows.GridEX
             Dim r As New GridEXRow(Me, RowType.Record)
             For i As Integer = 0 To values.Length - 1
                 Dim c As GridEXColumn = If(i < RootTable.Columns.Count, RootTable.Columns(i), RootTable.Columns("Column" & i))
+                If c Is Nothing Then Throw New ArgumentException("More values than the grid's layout has columns.", "values")
                 r.Values(c.Key) = values(i)
             Next
+            If values.Length > 0 Then KeysFixed = True
             m_unbound.Add(r)
             Later()
             Return r
@@ -489,6 +541,8 @@ Namespace Janus.Windows.GridEX
             m_mode = saved
             If l Is Nothing Then Return
             RootTable.Columns.Items.Clear()
+            KeysFixed = False
+            m_fromLayout = False
             m_props = ListBindingHelper.GetListItemProperties(l)
             If TypeOf m_source Is DataSet OrElse TypeOf m_source Is DataTable Then DirectCast(l, DataView).Dispose()
             TakeSourceColumns()

@@ -129,7 +129,9 @@ Namespace Janus.Windows.GridEX
 
         Default Public ReadOnly Property Item(ByVal key As String) As GridEXCell
             Get
-                Return Item(m_row.Grid.RootTable.Columns(key))
+                Dim c As GridEXColumn = m_row.Grid.RootTable.Columns(key)
+                If c Is Nothing Then Throw New ArgumentException("The grid has no column '" & key & "'.", "key")
+                Return Item(c)
             End Get
         End Property
         Default Public ReadOnly Property Item(ByVal column As GridEXColumn) As GridEXCell

@@ -124,7 +124,7 @@ Namespace Janus.Windows.GridEX
         Text
     End Enum
 
-    ''' <summary>A saved layout: the designer hands it a layout string this replacement does not read.</summary>
+    ''' <summary>A saved layout: the designer hands it a layout string; GridEX reads the columns it lists (see GridEX.vb).</summary>
     Public Class GridEXLayout
         Public Property LayoutString As String
         Public ReadOnly Property LayoutReferences As New JanusLayoutReferenceCollection
@@ -216,7 +216,8 @@ Namespace Janus.Windows.GridEX
         End Sub
     End Class
 
-    ''' <summary>Columns by key. A key the grid does not know yet (no readable layout) adds an unbound column.</summary>
+    ''' <summary>Columns by key. A key the grid does not know yet adds an unbound column, unless its columns are fixed
+    ''' (a layout, or AddItem by position): then it is Nothing.</summary>
     Public Class GridEXColumnCollection
         Implements IEnumerable(Of GridEXColumn)
         Friend ReadOnly Table As GridEXTable
@@ -231,6 +232,7 @@ Namespace Janus.Windows.GridEX
                 If String.IsNullOrEmpty(key) Then Return Nothing
                 Dim c As GridEXColumn = Find(key)
                 If c Is Nothing Then
+                    If Table.Grid.KeysFixed Then Return Nothing
                     c = New GridEXColumn(Table, key)
                     Items.Add(c)
                     Table.Grid.SyncColumns()

@@ -1,5 +1,5 @@
 ' Stands in for the Janus controls' layout references (Janus.Windows.Common.Layouts): a layout keeps the objects the
-' designer hands it; this replacement reads no layout string.
+' designer hands it (GridEX reads only the column list of its layout string).
 Namespace Janus.Windows.Common.Layouts
 
     Public Class JanusLayoutReference

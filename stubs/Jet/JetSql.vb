@@ -94,8 +94,11 @@ Namespace Global.System.Data.OleDb
                 t.RemoveAt(t.Count - 1)
             End While
             params = 0
+            Dim inSet = False, depth = 0 ' in an UPDATE's SET list, a top-level "x = True" assigns; elsewhere it compares
             While i < t.Count
                 Dim s = t(i), us = U(s), prev = If(o.Count > 0, o(o.Count - 1), ""), nxt = If(i + 1 < t.Count, t(i + 1), "")
+                If s = "(" Then depth += 1 Else If s = ")" Then depth -= 1
+                If us = "SET" Then inSet = True Else If us = "WHERE" OrElse us = "FROM" Then inSet = False
                 Dim r = s, dateLike = False
                 If s(0) = """"c Then
                     r = "'" & s.Substring(1, s.Length - 2).Replace("""""", """").Replace("'", "''") & "'"
@@ -118,7 +121,7 @@ Namespace Global.System.Data.OleDb
                     If nxt = "(" AndAlso Fns.Contains(us) Then
                         r = "J_" & us
                     ElseIf us = "TRUE" OrElse us = "YES" Then
-                        If prev = "=" Then o(o.Count - 1) = "<>" : r = "0" Else If prev = "<>" Then o(o.Count - 1) = "=" : r = "0" Else r = "-1"
+                        If prev = "=" AndAlso Not (inSet AndAlso depth = 0) Then o(o.Count - 1) = "<>" : r = "0" Else If prev = "<>" Then o(o.Count - 1) = "=" : r = "0" Else r = "-1"
                     ElseIf us = "FALSE" OrElse us = "NO" Then
                         r = "0"
                     End If
