@@ -40,7 +40,7 @@ Public Module JobBooksStart
 
     Public ReadOnly Property MainDB As String
         Get
-            Return Path.Combine(DataFolder, "Main.mdb")
+            Return Path.Combine(DataFolder, "main.mdb")
         End Get
     End Property
 
@@ -48,7 +48,7 @@ Public Module JobBooksStart
     Public Function NewDataFolder() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "jbtests", Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
-        MakeDatabase("Main", Path.Combine(dir, "Main.mdb"))
+        MakeDatabase("Main", Path.Combine(dir, "main.mdb"))
         MakeDatabase("Company", Path.Combine(dir, "DBTemplate_Company.mdb"))
         MakeDatabase("Payroll", Path.Combine(dir, "DBTemplate_Payroll.mdb"))
         WriteConfig(dir)
@@ -150,3 +150,30 @@ Public Module JobBooksStart
     End Function
 
 End Module
+
+''' <summary>The UI tests share the programs' forms, so they run one at a time; at the end their forms are disposed.</summary>
+<CollectionDefinition("UI")>
+Public Class UICollection
+    Implements ICollectionFixture(Of UIForms)
+End Class
+
+Public Class UIForms
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Open forms, then the default instances, then the main form; forms the tests let go of are
+        ' finalized while their owner still stands (Mono's finalizers fail on a disposed owner).
+        Dim main As Form = JobBooks101.My.MyProject.Forms.frmMain
+        Dim forms As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        forms.AddRange(main.OwnedForms)
+        For Each fi In JobBooks101.My.MyProject.Forms.GetType.GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            If GetType(Form).IsAssignableFrom(fi.FieldType) AndAlso fi.GetValue(JobBooks101.My.MyProject.Forms) IsNot Nothing Then forms.Add(CType(fi.GetValue(JobBooks101.My.MyProject.Forms), Form))
+        Next
+        For Each f In forms
+            If Not f.IsDisposed AndAlso f IsNot main Then f.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        main.Dispose()
+    End Sub
+End Class

@@ -80,6 +80,8 @@ Public Module TestSupport
     Private ReadOnly Handled As New HashSet(Of Form)
 
     Private Sub DialogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DialogTimer.Tick
+        ' A dialog closed by hiding (a default instance) is handled again when it is shown again.
+        Handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             If f.GetType.Name = "MessageBoxForm" Then
                 If Handled.Add(f) Then

@@ -60,9 +60,9 @@ Partial Public Class frmGLChartOfAcctsDetail
         dr.ActBeg = txtBalBeginning.Value
         Dim sMonths() As String = {"Jan", "Feb", "Mar", "Apr", "May", "Jun", "Jul", "Aug", "Sep", "Oct", "Nov", "Dec", "Per13"}
         For i As Integer = 1 To 13
-            dr("ActBaln" & i) = CallByName(Me, "txtBal" & sMonths(i - 1), CallType.Get).Value
-            dr("ActPrior" & i) = CallByName(Me, "txtPrior" & sMonths(i - 1), CallType.Get).Value
-            dr("ActBugt" & i) = CallByName(Me, "txtBud" & sMonths(i - 1), CallType.Get).Value
+            dr("ActBaln" & i) = CType(Controls.Find("txtBal" & sMonths(i - 1), True)(0), Janus.Windows.GridEX.EditControls.NumericEditBox).Value
+            dr("ActPrior" & i) = CType(Controls.Find("txtPrior" & sMonths(i - 1), True)(0), Janus.Windows.GridEX.EditControls.NumericEditBox).Value
+            dr("ActBugt" & i) = CType(Controls.Find("txtBud" & sMonths(i - 1), True)(0), Janus.Windows.GridEX.EditControls.NumericEditBox).Value
         Next
         Try
             If FormMode = "Add" Then frmMain.CometDataSet.SHACT.AddSHACTRow(dr)

@@ -155,10 +155,10 @@ Public Class frmGNBackupRestore
                                         For Each grow As GridEXRow In gr
                                             ' The file name is built from grid cell text, e.g.
                                             ' CmpDBName "AB" and CmpYear "2021" give
-                                            ' "CAB2021.MDB". CmpYear is filled in by
+                                            ' "CAB2021.mdb". CmpYear is filled in by
                                             ' grdBackup_FormattingRow, so that derivation decides
                                             ' which file is zipped.
-                                            Dim sFileName As String = sDBPath & "C" & grow.Cells("CmpDBName").Text.ToString & grow.Cells("CmpYear").Text.ToString & ".MDB"
+                                            Dim sFileName As String = sDBPath & "C" & grow.Cells("CmpDBName").Text.ToString & grow.Cells("CmpYear").Text.ToString & ".mdb"
                                             'If this company file does not exist then warn the user...
                                             If File.Exists(sFileName) Then
                                                 ' An empty directory puts every entry at the archive

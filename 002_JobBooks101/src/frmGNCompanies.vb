@@ -29,6 +29,7 @@ Public Class frmGNCompanies
 
     Private Sub frmGNCompanies_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         daCompanies.Fill(frmMain.MainDataSet.SHCMP)
+        daAdminUsers.Fill(frmMain.MainDataSet.SHADM)
         grdCompanies.DataSource = frmMain.MainDataSet.SHCMP
     End Sub
 

@@ -19,6 +19,7 @@ Partial Public Class frmGNCompany
             ' The switch comes before the chart and phase prompts, whose Fill and Update calls
             ' follow it.
             Call ChangeCompanyConnection("C" & Me.txtCompanyNo.Text & Me.txtCompanyYear.Text & ".mdb")
+            InitializeCompanyAdapters()
 
             'Copy Default Accounts and Phases
             If MsgBox("Do you want to use the Default Chart of Accounts?", MsgBoxStyle.YesNo, "Default Chart of Accounts") = MsgBoxResult.No Then

@@ -1208,6 +1208,7 @@ Public Class frmJCClosingStmt
             daSHDATAdapter.Update(frmMain.CometDataSet.SHDAT)
             daBRDepositsAdapter.Update(frmMain.CometDataSet.BRDeposits)
             daJCJTDAdapter.Update(frmMain.CometDataSet.JCJTD)
+            daJCJPHAdapter.Update(frmMain.CometDataSet.JCJPH)
 
             frmMain.CometDataSet.JCCSTEMP.AcceptChanges()
             frmMain.CometDataSet.SHACT.AcceptChanges()

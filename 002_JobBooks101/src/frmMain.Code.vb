@@ -126,6 +126,7 @@ Partial Class frmMain
     Public Sub ShowLogIn()
         If cmdLogInAsDifferentUser.Enabled Then
             frmGNLogIn.ShowDialog()
+            frmGNLogIn.Dispose()
         Else
             g_UserIDLoggedIn = "ADMN3" : g_UserNameLoggedIn = "ADMN3" : g_UserIsAdmin = True
             ShowModule()
@@ -200,6 +201,7 @@ Partial Class frmMain
             Case "cmdGLGenLedg" : OpenEntry("tvwGLReports", "General Ledger")
             Case "cmdGLFinan" : OpenEntry("tvwGLReports", "Financial Statements")
             Case "cmdGLTrial" : OpenEntry("tvwGLReports", "Trial Balance")
+            Case "cmdAREntInv" : OpenEntry("tvwAREntry", "Enter Invoices")
             Case "cmdARPrtInv" : OpenEntry("tvwAREntry", "Print/Post Invoices")
             Case "cmdARPostPmts" : OpenEntry("tvwAREntry", "Post Pmts/Credits")
             Case "cmdARCust" : OpenEntry("tvwARMaint", "Customers")
@@ -292,6 +294,12 @@ Partial Class frmMain
             Case "AP:Change Check Number" : ShowForm(frmAPUtilChgChkNum)
             Case "AP:Delete Voided Check" : ShowForm(frmAPUtilDelVoidChk)
             ' Receivables
+            Case "AR:Enter Invoices"
+                ' No A/R invoice-entry form exists; its pre-step shows when unposted invoices wait.
+                Using cn As New System.Data.OleDb.OleDbConnection(g_CompanyConnection)
+                    cn.Open()
+                    If CInt(New System.Data.OleDb.OleDbCommand("SELECT COUNT(*) FROM ArInvMaster WHERE DatPost=False", cn).ExecuteScalar()) > 0 Then frmARInvEntryWarning.ShowDialog()
+                End Using
             Case "AR:Print/Post Invoices" : ShowForm(frmARRptPrtInv)
             Case "AR:Post Pmts/Credits" : ShowForm(frmARPostPmts)
             Case "AR:Void Unposted Invoice" : frmARVoidInv.ShowDialog("Unposted")

@@ -217,7 +217,7 @@ Module modGlobal
         ' together on each call.
         frmMain.g_CompanyDBPath = frmMain.g_DatabasePath & "\" & newDB
         frmMain.g_CompanyConnection = "Provider=" & frmMain.g_DBProvider & ";Data Source=" & frmMain.g_CompanyDBPath
-        frmMain.g_PayrollConnection = "Provider=" & frmMain.g_DBProvider & ";Data Source=" & Replace(frmMain.g_CompanyDBPath, "C", "CP", , , CompareMethod.Text)
+        frmMain.g_PayrollConnection = "Provider=" & frmMain.g_DBProvider & ";Data Source=" & frmMain.g_DatabasePath & "\" & Replace(newDB, "C", "CP", , 1, CompareMethod.Text)
 
     End Sub
 

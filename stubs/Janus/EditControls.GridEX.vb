@@ -210,6 +210,8 @@ Namespace Janus.Windows.GridEX.EditControls
                 Return MyBase.Text
             End Get
             Set(ByVal value As String)
+                ' Text longer than the mask (a formatted 000-000-00000 account in an 11-digit box) is kept whole, as set.
+                If MyBase.Mask <> "" AndAlso value IsNot Nothing AndAlso value.Length > MaskedTextProvider.Length Then MyBase.Mask = ""
                 MyBase.Text = value
             End Set
         End Property
@@ -225,6 +227,8 @@ Namespace Janus.Windows.GridEX.EditControls
         Private m_valueMember As String = ""
         Private m_last As Object
         Private m_filling As Boolean
+        ' A value set before the rows it names are listed (e.g. before the form binds the combo): chosen once they are.
+        Private m_pending As Object
 
         Public Event ValueChanged As EventHandler
 
@@ -327,7 +331,7 @@ Namespace Janus.Windows.GridEX.EditControls
         ''' <summary>Lists the data source's rows (those the drop-down list's filter passes), keeping the chosen value.</summary>
         Private Sub Fill()
             If m_display = "" AndAlso m_valueMember = "" Then Return
-            Dim keep As Object = Value
+            Dim keep As Object = If(Value, m_pending)
             Dim text As String = Me.Text
             m_filling = True
             Try
@@ -374,6 +378,7 @@ Namespace Janus.Windows.GridEX.EditControls
                 End If
                 SelectedIndex = found
                 If found < 0 AndAlso Inner.DropDownStyle <> ComboBoxStyle.DropDownList Then Text = ""
+                m_pending = If(found < 0, value, Nothing)
                 CheckValue()
             End Set
         End Property

@@ -109,6 +109,18 @@ Namespace Janus.Windows.EditControls
 
         Public ReadOnly Property Items As UIComboBoxItemCollection
 
+        ' Text no item has (set by code, e.g. a default before the list is filled) stays the combo's text until an item is chosen.
+        Private _freeText As String
+        Public Overrides Property Text As String
+            Get
+                Return If(SelectedIndex < 0 AndAlso _freeText IsNot Nothing, _freeText, MyBase.Text)
+            End Get
+            Set(ByVal value As String)
+                MyBase.Text = value
+                _freeText = If(SelectedIndex < 0, value, Nothing)
+            End Set
+        End Property
+
         Friend ReadOnly Property BaseItems As ComboBox.ObjectCollection
             Get
                 Return Inner.Items

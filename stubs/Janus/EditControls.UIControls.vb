@@ -34,7 +34,8 @@ Namespace Janus.Windows.EditControls
                 Return Inner.Checked
             End Get
             Set(ByVal value As Boolean)
-                Inner.Checked = value
+                ' Through CheckState, so CheckStateChanged is raised too (Mono's Checked raises only CheckedChanged).
+                Inner.CheckState = If(value, CheckState.Checked, CheckState.Unchecked)
             End Set
         End Property
         Public Property CheckState As CheckState

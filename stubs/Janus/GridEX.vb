@@ -3,7 +3,8 @@
 ' filters, sorts and groups them itself, edits them into the source and raises the events the forms handle.
 ' Columns: when the designer's layout string (DesignTimeLayout.LayoutString) lists columns, the grid has those, in
 ' that order, bound or unbound: AddItem(values) fills them by position and Cells(key) finds them by key. The layout
-' string read is this plain form (Caption, DataMember and Visible may be left out; Visible="False" hides a column):
+' string read is this plain form (Caption, DataMember and Visible may be left out; Visible="False" hides a column;
+' DefaultValue, if given, is what a new row's cell starts with):
 '   <GridEXLayoutData><RootTable><Columns>
 '     <Column Key="CheckNo" Caption="Check No" DataMember="CheckNo" Visible="True" /> ...
 '   </Columns></RootTable></GridEXLayoutData>
@@ -31,6 +32,8 @@ Namespace Janus.Windows.GridEX
         Private m_records As New List(Of GridEXRow)
         Private m_view As New List(Of GridEXRow)
         Private m_newRow As GridEXRow
+        ''' <summary>Rows the user added through the new-row line: shown until the filter is set again or a refetch.</summary>
+        Private ReadOnly m_added As New HashSet(Of GridEXRow)
         Private m_pos As Integer = -1
         Private m_col As Integer
         Private m_init, m_busy, m_editRaw, m_dirty, m_queued, m_ownView As Boolean
@@ -93,6 +96,7 @@ Namespace Janus.Windows.GridEX
                         If n.HasAttribute("DataMember") Then c.DataMember = n.GetAttribute("DataMember")
                         If n.HasAttribute("Caption") Then c.Caption = n.GetAttribute("Caption")
                         c.Visible = Not String.Equals(n.GetAttribute("Visible"), "False", StringComparison.OrdinalIgnoreCase)
+                        If n.HasAttribute("DefaultValue") Then c.DefaultValue = n.GetAttribute("DefaultValue")
                         cols.Add(c)
                     Next
                 Catch ex As Xml.XmlException
@@ -261,6 +265,7 @@ Namespace Janus.Windows.GridEX
             m_ownView = m_list IsNot Nothing AndAlso (TypeOf m_source Is DataSet OrElse TypeOf m_source Is DataTable)
             m_props = Nothing
             m_cache.Clear()
+            m_added.Clear()
             m_newRow = Nothing
             If m_list IsNot Nothing Then
                 m_props = ListBindingHelper.GetListItemProperties(m_list)
@@ -354,6 +359,7 @@ Namespace Janus.Windows.GridEX
             If m_init OrElse m_busy Then Return
             m_busy = True
             m_dirty = False
+            Dim bNoRow As Boolean = m_pos < 0
             If RowCheckStateChangedEvent IsNot Nothing Then ShowSelector()
             Try
                 Dim recs As New List(Of GridEXRow)
@@ -378,7 +384,7 @@ Namespace Janus.Windows.GridEX
                     recs.AddRange(m_unbound)
                 End If
                 Dim f As GridEXFilterCondition = RootTable.FilterCondition
-                If f IsNot Nothing Then recs = recs.FindAll(Function(r) f.Evaluate(r))
+                If f IsNot Nothing Then recs = recs.FindAll(Function(r) m_added.Contains(r) OrElse f.Evaluate(r))
                 Dim keys As New List(Of GridEXSortKey)
                 For Each g As GridEXGroup In RootTable.Groups
                     keys.Add(New GridEXSortKey(g.Column, g.SortOrder))
@@ -432,7 +438,7 @@ Namespace Janus.Windows.GridEX
                 Next
                 If m_newRow IsNot Nothing Then m_newRow.Pos = view.Count
                 If m_pos >= RowCountWithNew() Then m_pos = RowCountWithNew() - 1
-                If m_pos < 0 AndAlso view.Count > 0 Then m_pos = 0
+                If m_pos < 0 AndAlso RowCountWithNew() > 0 Then m_pos = 0
                 If m_dgv.RowCount <> RowCountWithNew() Then m_dgv.RowCount = RowCountWithNew()
                 ShowCurrent()
             Finally
@@ -440,6 +446,8 @@ Namespace Janus.Windows.GridEX
             End Try
             Redraw()
             RaiseEvent Rebuilt()
+            ' The first row the grid gets becomes the selected one.
+            If bNoRow AndAlso m_pos >= 0 AndAlso m_pos < m_view.Count Then RaiseEvent SelectionChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Function ShowNewRow() As Boolean
@@ -550,6 +558,10 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Public Sub Refetch()
+            Refilter()
+        End Sub
+        Friend Sub Refilter()
+            m_added.Clear()
             Rebuild()
         End Sub
         Public Overrides Sub Refresh()
@@ -564,6 +576,14 @@ Namespace Janus.Windows.GridEX
         Public Sub UpdateData()
             If m_dgv.IsCurrentCellInEditMode Then m_dgv.EndEdit()
             CommitNewRow()
+        End Sub
+        ''' <summary>The edit and a new row being typed are kept when the focus leaves the grid.</summary>
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            Dim bAdding As Boolean = m_newRow IsNot Nothing AndAlso m_newRow.Dirty
+            UpdateData()
+            ' The current row is then the added record.
+            If bAdding AndAlso m_newRow Is Nothing Then RaiseEvent CurrentCellChanged(Me, EventArgs.Empty)
+            MyBase.OnLeave(e)
         End Sub
 
         Public ReadOnly Property RowCount As Integer
@@ -614,6 +634,10 @@ Namespace Janus.Windows.GridEX
             m_busy = True
             Try
                 r.Data = DirectCast(m_list, IBindingList).AddNew()
+                For Each c As GridEXColumn In RootTable.Columns
+                    Dim p As PropertyDescriptor = If(c.DefaultValue Is Nothing, Nothing, Prop(c, r))
+                    If p IsNot Nothing Then p.SetValue(r.Data, c.DefaultValue)
+                Next
             Finally
                 m_busy = False
             End Try
@@ -629,6 +653,7 @@ Namespace Janus.Windows.GridEX
             End If
             m_newRow = Nothing
             r.RowType = RowType.Record
+            m_added.Add(r)
             If r.Data IsNot Nothing Then
                 If TypeOf r.Data Is DataRowView Then m_cache(DirectCast(r.Data, DataRowView).Row) = r
                 If TypeOf r.Data Is IEditableObject Then DirectCast(r.Data, IEditableObject).EndEdit()

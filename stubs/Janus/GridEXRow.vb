@@ -107,6 +107,9 @@ Namespace Janus.Windows.GridEX
             Dim p As PropertyDescriptor = Grid.Prop(col, Me)
             If p IsNot Nothing Then
                 If value Is Nothing OrElse (TypeOf value Is String AndAlso CStr(value) = "" AndAlso p.PropertyType IsNot GetType(String)) Then value = DBNull.Value
+                ' Number text in a number column is read as typed text is, currency and group marks and all.
+                Dim d As Decimal
+                If TypeOf value Is String AndAlso Array.IndexOf(New Type() {GetType(Single), GetType(Double), GetType(Decimal)}, p.PropertyType) >= 0 AndAlso Decimal.TryParse(CStr(value), Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, d) Then value = d
                 p.SetValue(Data, value)
             Else
                 Values(col.Key) = value

@@ -207,7 +207,7 @@ Namespace Janus.Windows.GridEX
             End Get
             Set(ByVal value As GridEXFilterCondition)
                 m_filter = value
-                Grid.Rebuild()
+                Grid.Refilter()
             End Set
         End Property
 
@@ -285,6 +285,7 @@ Namespace Janus.Windows.GridEX
         Public Property EditValueList As GridEXValueListItemCollection
         Public Property ColumnType As ColumnType
         Public Property CompareTarget As ColumnCompareTarget
+        Public Property DefaultValue As Object
 
         Public ReadOnly Property GridEX As GridEX
             Get

@@ -138,7 +138,9 @@ Namespace Janus.Windows.UI.Tab
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
+        ' Set-up done: the first tab is the selected one, and the form hears of it (SelectedTabChanged).
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If SelectedTab IsNot Nothing Then RaiseEvent SelectedTabChanged(Me, New TabEventArgs(SelectedTab))
         End Sub
     End Class
 

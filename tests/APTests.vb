@@ -1,0 +1,415 @@
+Imports JobBooks101
+
+''' <summary>Set-up rows the Payables jobs rest on, written straight into the company file, and user acts the forms need.</summary>
+Friend Module APSetup
+
+    Public Sub Exec(ByVal sSQL As String)
+        Query(CompanyDB, sSQL)
+    End Sub
+
+    ''' <summary>Term 1 (net 30, 2% in 10 days) and vendor 1, "Acme Lumber", on it.</summary>
+    Public Sub AddTermAndVendor()
+        Exec("INSERT INTO APTRM (TrmNo, TrmDDay, TrmDis, TrmDays, TrmDate, TrmDesc, Trmdisc) VALUES (1, 30, 2, 10, '0', 'Net 30', '0')")
+        Exec("INSERT INTO APVEN (VenNo, VenName, VenAdd1, VenCity, VenSt, VenZip, VenType, VenTerm) VALUES (1, 'Acme Lumber', '1 Mill Rd', 'Salem', 'OR', '97301', '1', 1)")
+    End Sub
+
+    ''' <summary>Moves the focus into a control and on to the next, as a user tabbing through does.</summary>
+    Public Sub LeaveControl(ByVal ctl As Control, ByVal nextCtl As Control)
+        ctl.Focus()
+        Pump(1)
+        nextCtl.Focus()
+        Pump(1)
+    End Sub
+
+    ''' <summary>Types into a cell of the grid's current row, as a user editing the cell does.</summary>
+    Public Sub TypeInCell(ByVal grd As Janus.Windows.GridEX.GridEX, ByVal sKey As String, ByVal sText As String)
+        Dim dgv As DataGridView = grd.Controls.OfType(Of DataGridView).First
+        Dim col As DataGridViewColumn = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) TypeOf c.Tag Is Janus.Windows.GridEX.GridEXColumn AndAlso CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = sKey)
+        dgv.Focus()
+        dgv.CurrentCell = dgv(col.Index, grd.Row)
+        dgv.CurrentCell.Value = sText
+        Pump(1)
+    End Sub
+
+End Module
+
+''' <summary>The Payables maintenance lists: vendors, terms, worker's comp classes, recurring charges.</summary>
+<Collection("UI")>
+Public Class APMaintenanceTests
+
+    <Fact>
+    Public Sub AVendorIsAddedEditedAndDeleted()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APTRM (TrmNo, TrmDDay, TrmDesc) VALUES (1, 30, 'Net 30')")
+        DoubleClickNode(m.tvwAPMaint, "Vendors")
+        Dim f = Forms.frmAPVendor
+        OnForm(Of frmAPVendorDetail)(Sub(d)
+                                         d.txtVenName.Text = "Acme Lumber"
+                                         d.txtTerms.Text = "1"
+                                         d.btnOK.PerformClick()
+                                     End Sub)
+        f.btnAdd.PerformClick()
+        Assert.Equal("Acme Lumber", Scalar(CompanyDB, "SELECT VenName FROM APVEN"))
+        WatchDialogs()
+        OnForm(Of frmAPVendorDetail)(Sub(d)
+                                         d.txtCity.Text = "Salem"
+                                         d.btnOK.PerformClick()
+                                     End Sub)
+        f.btnEdit.PerformClick()
+        Assert.Equal("Salem", Scalar(CompanyDB, "SELECT VenCity FROM APVEN"))
+        f.grdEX1.GetRow(0).IsChecked = True
+        Answer(MsgBoxResult.Yes)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APVEN")))
+    End Sub
+
+    <Fact>
+    Public Sub ATermIsAddedEditedAndDeleted()
+        Dim m = StartWithCompany()
+        DoubleClickNode(m.tvwAPMaint, "Terms")
+        Dim f = Forms.frmAPTerms
+        OnForm(Of frmAPTermsDetail)(Sub(d)
+                                        d.txtTermNo.Text = "5"
+                                        d.txtDesc.Text = "2% 10 Net 30"
+                                        d.txtDueDays.Text = "30"
+                                        d.txtDiscDays.Text = "10"
+                                        d.txtDiscPct.Text = "2"
+                                        d.btnOK.PerformClick()
+                                    End Sub)
+        f.btnAdd.PerformClick()
+        Assert.Equal("2% 10 Net 30|30|10", Scalar(CompanyDB, "SELECT TrmDesc || '|' || TrmDDay || '|' || TrmDays FROM APTRM WHERE TrmNo=5"))
+        WatchDialogs()
+        OnForm(Of frmAPTermsDetail)(Sub(d)
+                                        d.txtDueDays.Text = "45"
+                                        d.btnOK.PerformClick()
+                                    End Sub)
+        f.btnEdit.PerformClick()
+        Assert.Equal(45L, CLng(Scalar(CompanyDB, "SELECT TrmDDay FROM APTRM WHERE TrmNo=5")))
+        f.grdEX1.GetRow(0).IsChecked = True
+        Answer(MsgBoxResult.Yes)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APTRM")))
+    End Sub
+
+    <Fact>
+    Public Sub AWorkersCompClassIsAddedEditedAndDeleted()
+        Dim m = StartWithCompany()
+        DoubleClickNode(m.tvwAPMaint, "Worker's Comp Classes")
+        Dim f = Forms.frmAPWCClass
+        OnForm(Of frmAPWCClassDetail)(Sub(d)
+                                          d.txtClassNo.Text = "12"
+                                          d.txtDesc.Text = "Framing"
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        f.btnAdd.PerformClick()
+        Assert.Equal("Framing", Scalar(CompanyDB, "SELECT WclDesc FROM APWCL WHERE WclClas=12"))
+        WatchDialogs()
+        OnForm(Of frmAPWCClassDetail)(Sub(d)
+                                          d.txtDesc.Text = "Roofing"
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        f.btnEdit.PerformClick()
+        Assert.Equal("Roofing", Scalar(CompanyDB, "SELECT WclDesc FROM APWCL WHERE WclClas=12"))
+        f.grdEX1.GetRow(0).IsChecked = True
+        Answer(MsgBoxResult.Yes)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APWCL")))
+    End Sub
+
+    <Fact>
+    Public Sub ARecurringChargeIsAddedEditedAndDeleted()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        DoubleClickNode(m.tvwAPMaint, "Recurring Charges")
+        Dim f = Forms.frmAPRecChgs
+        OnForm(Of frmAPRecChgsDetail)(Sub(d)
+                                          d.txtChargeNo.Text = "3"
+                                          d.txtDesc.Text = "Truck lease"
+                                          d.txtVenNo.Text = "1"
+                                          APSetup.LeaveControl(d.txtVenNo, d.txtDesc)
+                                          d.txtFirstDueDate.Text = Today.ToShortDateString
+                                          d.txtNoPmts.Text = "12"
+                                          d.txtAcct1.Text = "000-420-00000"
+                                          d.txtAmt1.Text = "450"
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        f.btnAdd.PerformClick()
+        Assert.Equal("Truck lease|1|3|12|450", Scalar(CompanyDB, "SELECT RecDesc || '|' || RecVend || '|' || RecFreq || '|' || RecNum || '|' || RecAmt1 FROM APREC WHERE RecNo=3"))
+        WatchDialogs()
+        OnForm(Of frmAPRecChgsDetail)(Sub(d)
+                                          d.txtAmt1.Text = "475"
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        f.btnEdit.PerformClick()
+        Assert.Equal(475.0, CDbl(Scalar(CompanyDB, "SELECT RecAmt1 FROM APREC WHERE RecNo=3")))
+        f.grdEX1.GetRow(0).IsChecked = True
+        Answer(MsgBoxResult.Yes)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APREC")))
+    End Sub
+
+End Class
+
+''' <summary>Invoice entry and posting, and voiding entries.</summary>
+<Collection("UI")>
+Public Class APEntryTests
+
+    ''' <summary>Project 1 "Oak Ridge", its job 7 (costs to 000-420-00000) and the job's phase 100.</summary>
+    Private Sub AddJob()
+        APSetup.Exec("INSERT INTO JCPRJ (PrjNo, PrjAbr, PrjName) VALUES (1, 'OAK', 'Oak Ridge')")
+        APSetup.Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName, DesAccount) VALUES (1, 7, 'Lot 7', '000-420-00000')")
+        APSetup.Exec("INSERT INTO JCJPH (JPhPrNo, JPhJbNo, JPhPhNo, JPhDesc) VALUES (1, 7, 100, 'Framing')")
+    End Sub
+
+
+    ''' <summary>Enter Invoices: vendor 1, invoice INV-1 of 1000.00 on one line for job 7's phase 100, accepted.</summary>
+    Private Function EnterInvoice(ByVal m As frmMain, ByVal sInvNo As String) As frmAPEnterInv
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Dim f = Forms.frmAPEnterInv
+        f.txtVenNo.Text = "1"
+        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.txtInvNo.Text = sInvNo
+        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
+        f.txtAmount.Text = "1000"
+        APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
+        APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
+        APSetup.TypeInCell(f.grdEX1, "DatPhNo", "100")
+        f.btnAccept.Focus()
+        f.btnAccept.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AnInvoiceForAJobIsEnteredAndPosted()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        AddJob()
+        Dim f = EnterInvoice(m, "INV-1")
+        Assert.Equal("1000|1|7|100|000-420-00000|20.0", Scalar(CompanyDB, "SELECT DatAmnt || '|' || DatPrno || '|' || DatJbNo || '|' || DatPhNo || '|' || DatGlNo || '|' || DatDisc FROM APDATTEMP WHERE DatInNo='INV-1'"))
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Contains("1 record(s) posted successfully.", Messages)
+        Dim sBal As String = "ActBaln" & Today.Month
+        Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT " & sBal & " FROM SHACT WHERE ActAcct='000-420-00000'")))
+        Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT " & sBal & " FROM SHACT WHERE ActAcct='000-205-00000'")))
+        Assert.Equal(2L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHDAT WHERE DatSor='AP' AND DatRefr='INV-1'")))
+        Assert.Equal("1000|1|7|100|0", Scalar(CompanyDB, "SELECT DatAmnt || '|' || DatPrNo || '|' || DatJbNo || '|' || DatPhNo || '|' || DatPaidFlag FROM JCJTD WHERE DatInNo='INV-1'"))
+        Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT JPhJtdD FROM JCJPH WHERE JPhPhNo=100")))
+        Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT DesCost FROM JCDES WHERE DesJbNo=7")))
+        Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT VenPurYTD FROM APVEN WHERE VenNo=1")))
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APDATTEMP")))
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceNumberAlreadyPostedForTheVendorIsRefused()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO ApDatInv (apdatven, apdatinv) VALUES (1, 'INV-5')")
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatAmnt) VALUES ('AP', 1, 'INV-5', 10)")
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Dim f = Forms.frmAPEnterInv
+        f.txtVenNo.Text = "1"
+        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.txtInvNo.Text = "INV-5"
+        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
+        Assert.Contains("This invoice number has already been posted for this vendor." & vbCrLf & "Duplicates are not allowed.", Messages)
+        Messages.Clear()
+        f.btnAccept.PerformClick()
+        Assert.Equal({"This invoice number has already been posted for this vendor." & vbCrLf & "Duplicates are not allowed."}, Messages.ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub AcceptWithoutAVendorNumberGetsTheFormsMessage()
+        Dim m = StartWithCompany()
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Dim f = Forms.frmAPEnterInv
+        f.txtVenNo.Text = ""
+        f.btnAccept.PerformClick()
+        Assert.Contains("Vendor Number, Invoice Number, and Amount are all requried.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnpostedEntryIsVoided()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO ApDatInv (apdatven, apdatinv) VALUES (1, 'INV-2')")
+        APSetup.Exec("INSERT INTO APDATTEMP (DatVnNo, DatInNo, DatAmnt, DatGlNo, DatPost, DatOptrId) VALUES (1, 'INV-2', 250, '000-420-00000', 0, 'ADMN3')")
+        OnForm(Of frmAPVoidInv)(Sub(d)
+                                    d.txtVenNo.Text = "1"
+                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
+                                    d.cboInvoice.SelectedIndex = 0
+                                    Answer(MsgBoxResult.Yes)
+                                    d.btnVoid.PerformClick()
+                                    d.Close()
+                                End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Unposted Entry")
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APDATTEMP")))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnpaidRecurringChargeIsVoided()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatAmnt, DatPaidFlag) VALUES ('AP', 1, 'RecChg-3-1', 450, 0)")
+        OnForm(Of frmAPVoidUnpaidRec)(Sub(d)
+                                          d.txtVenNo.Text = "1"
+                                          APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
+                                    d.cboInvoice.SelectedIndex = 0
+                                          Answer(MsgBoxResult.Yes)
+                                          d.btnVoid.PerformClick()
+                                          d.Close()
+                                      End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Unpaid Rec. Charge")
+        Assert.Contains("Unpaid recurring charges voided successfully.", Messages)
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCJTD")))
+    End Sub
+
+End Class
+
+''' <summary>Check writing and bank reconciliation.</summary>
+<Collection("UI")>
+Public Class APChecksTests
+
+    ''' <summary>Clicks a ribbon button as the user does.</summary>
+    Private Sub ClickRibbon(ByVal cmd As Janus.Windows.Ribbon.CommandBase)
+        Dim items = CType(GetType(Janus.Windows.Ribbon.CommandBase).GetField("_items", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cmd), List(Of ToolStripItem))
+        items(0).PerformClick()
+        Pump()
+    End Sub
+
+    ''' <summary>Write Checks up to the printing (which needs a printer): the selected invoice, less its discount, is the check to write.</summary>
+    <Fact>
+    Public Sub SelectedInvoicesMakeUpTheChecksToWrite()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 1, 'INV-9', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20, '000-420-00000')")
+        DoubleClickNode(m.tvwAPChks, "Write Checks")
+        Dim f = Forms.frmAPChks
+        Assert.Equal(1, CInt(f.txtChkAct.Value))
+        OnForm(Of frmAPChksSelInv)(Sub(d)
+                                       d.btnSelectAll.PerformClick()
+                                       d.btnOK.PerformClick()
+                                   End Sub)
+        f.btnInvoices.PerformClick()
+        Dim rows = f.grdEX1.GetRows
+        Assert.Equal("Acme Lumber|980", rows.Single.GetChildRows.Single.Cells("VendorName").Value & "|" & rows.Single.GetChildRows.Single.Cells("NetCashRequirement").Value)
+        Assert.Equal(980D, CDec(f.txtCashReq.Value))
+        Assert.Equal(1L, CLng(Scalar(CompanyDB, "SELECT DatSelect<>0 FROM JCJTD")))
+    End Sub
+
+    <Fact>
+    Public Sub TheBankAccountIsReconciled()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 100, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 101, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 300, 0)")
+        OnForm(Of frmBRBankRec)(Sub(d)
+                                    Assert.Equal(2, d.grdEXChecks.RowCount)
+                                    d.grdEXChecks.GetRow(0).IsChecked = True
+                                    Answer(MsgBoxResult.Yes)
+                                    d.btnClear.PerformClick()
+                                    d.Close()
+                                End Sub)
+        ClickRibbon(m.cmdAPBankRec)
+        Assert.Equal("1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT (clr<>0) || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=100"))
+        Assert.Equal("0|", Scalar(CompanyDB, "SELECT (clr<>0) || '|' || ifnull(RecDate,'') FROM APCHKREG WHERE regCheckNo=101"))
+    End Sub
+
+End Class
+
+''' <summary>The Payables utilities.</summary>
+<Collection("UI")>
+Public Class APUtilityTests
+
+    <Fact>
+    Public Sub ClearVendorBalancesZeroesTheMonthsWorkersComp()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("UPDATE APVEN SET VenWithMTD=500, VenLabMTD=40, VenWithYTD=900")
+        OnForm(Of frmAPUtilClrVenBal)(Sub(d)
+                                          Answer(MsgBoxResult.Yes)
+                                          d.btnOK.PerformClick()
+                                          d.Close()
+                                      End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Clear Vendor Balances")
+        Assert.Equal("0|0|900", Scalar(CompanyDB, "SELECT VenWithMTD || '|' || VenLabMTD || '|' || VenWithYTD FROM APVEN"))
+    End Sub
+
+    <Fact>
+    Public Sub ClearCheckHistoryDeletesTheYearsChecks()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 90, '" & (CInt(CompanyYear) - 1) & "-03-01 00:00:00', 1)")
+        OnForm(Of frmAPUtilClrChkHist)(Sub(d)
+                                           d.txtYear.Text = CompanyYear
+                                           Answer(MsgBoxResult.Yes)
+                                           d.btnOK.PerformClick()
+                                           d.Close()
+                                       End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Clear Check History")
+        Assert.Equal(90L, CLng(Scalar(CompanyDB, "SELECT group_concat(regCheckNo) FROM APCHKREG")))
+    End Sub
+
+    <Fact>
+    Public Sub ChangeCheckNumberRenumbersTheCheckAndItsInvoices()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1)")
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatChNo, DatCAct, DatPaidFlag) VALUES ('AP', 1, 'INV-3', 100, 1, -1)")
+        OnForm(Of frmAPUtilChgChkNum)(Sub(d)
+                                          APSetup.TypeInCell(d.grdEX1, "regCheckNo", "150")
+                                          d.Close()
+                                      End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Change Check Number")
+        Assert.Equal(150L, CLng(Scalar(CompanyDB, "SELECT regCheckNo FROM APCHKREG")))
+        Assert.Equal(150L, CLng(Scalar(CompanyDB, "SELECT DatChNo FROM JCJTD")))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteVoidedCheckRemovesTheTickedVoidCheck()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regVoid) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1, -1)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regVoid) VALUES (1, 101, '" & CompanyYear & "-03-01 00:00:00', 1, 0)")
+        OnForm(Of frmAPUtilDelVoidChk)(Sub(d)
+                                           d.grdEX1.GetRow(0).IsChecked = True
+                                           Answer(MsgBoxResult.Yes)
+                                           d.btnDelete.PerformClick()
+                                           d.Close()
+                                       End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Delete Voided Check")
+        Assert.Equal(101L, CLng(Scalar(CompanyDB, "SELECT group_concat(regCheckNo) FROM APCHKREG")))
+    End Sub
+
+End Class
+
+''' <summary>The Payables reports: each form hands its report and formulas to the report viewer.</summary>
+<Collection("UI")>
+Public Class APReportTests
+
+    <Theory>
+    <InlineData("Open Item Aging", "APOpnitemAlph.rpt", "Open Item Aging - Detail by Name")>
+    <InlineData("Check Register", "APChkRgSum.rpt", "Check Register Report - Summary")>
+    <InlineData("Vendor Lists", "APVenlst.rpt", "Vendor List Report")>
+    <InlineData("Worker's Comp Insurance", "APWrkComp.rpt", "Worker's Compensation Insurance")>
+    <InlineData("Worker's Comp Status", "APWrkInsStatus.rpt", "Worker's Compensation Ins. Status")>
+    <InlineData("General Liability Insurance", "APGenLiabIns.rpt", "General Liability Insurance")>
+    <InlineData("General Liability Status", "APGenLiabStatus.rpt", "General Liability Insurance Status")>
+    <InlineData("Sub. Payment Summary", "APVenPmtSum.rpt", "Subcontractor Payment Summary")>
+    <InlineData("Cash Flow Forecast", "APCash.rpt", "Cash Flow Forecast")>
+    <InlineData("1099 Processing", "AP1099Preview.rpt", "1099 Preview")>
+    Public Sub AReportReachesTheViewer(ByVal sEntry As String, ByVal sReport As String, ByVal sTitle As String)
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        Query(MainDB, "UPDATE SHCMP SET CmpFedId='12-3456789'")
+        OnForm(Of Form)(Sub(d)
+                            CType(d.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                            If d.Visible Then d.Close()
+                        End Sub)
+        DoubleClickNode(m.tvwAPReports, sEntry)
+        Pump(10)
+        Dim rpt = Forms.frmGNReportView.oRpt
+        Assert.EndsWith(sReport, rpt.FileName)
+        Assert.Equal("'" & sTitle & "'", rpt.DataDefinition.FormulaFields("Title").Text)
+        Assert.Equal("'Test Builders Inc'", rpt.DataDefinition.FormulaFields("CmpName").Text)
+    End Sub
+
+End Class
