@@ -299,6 +299,31 @@ Public Class APChecksTests
     End Sub
 
     <Fact>
+    Public Sub WrittenChecksArePostedAsPaid()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 1, 'INV-9', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20, '000-420-00000')")
+        DoubleClickNode(m.tvwAPChks, "Write Checks")
+        Dim f = Forms.frmAPChks
+        OnForm(Of frmAPChksSelInv)(Sub(d)
+                                       d.btnSelectAll.PerformClick()
+                                       d.btnOK.PerformClick()
+                                   End Sub)
+        f.btnInvoices.PerformClick()
+        Dim chkNo = CInt(f.txtChkNo.Value)
+        OnForm(Of PrintPreviewDialogWithPrinterPrompt)(Sub(d)
+                                                           Pump(20)
+                                                           d.Close()
+                                                       End Sub)
+        OnForm(Of frmAPChksPost)(Sub(d) d.btnOK.PerformClick())
+        Answer(MsgBoxResult.Yes)
+        f.btnPrintChks.PerformClick()
+        Assert.Equal("1|980|" & chkNo, Scalar(CompanyDB, "SELECT (DatPaidFlag<>0) || '|' || DatPaid || '|' || DatChNo FROM JCJTD"))
+        Assert.Equal("1|1000|20", Scalar(CompanyDB, "SELECT regVenNo || '|' || regGross || '|' || regDiscount FROM APCHKREG WHERE regCheckNo=" & chkNo))
+        Assert.Equal(CLng(chkNo + 1), CLng(Scalar(CompanyDB, "SELECT ChkNxt FROM APCHK WHERE ChkActNo=1")))
+    End Sub
+
+    <Fact>
     Public Sub TheBankAccountIsReconciled()
         Dim m = StartWithCompany()
         APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 100, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20)")

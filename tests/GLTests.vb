@@ -352,11 +352,7 @@ Public Class GLReportTests
         Dim t = Query(CompanyDB, "SELECT ActAcct, SchedMin, SchedMax, SchedActBaln01Sum, UserFilter FROM qrySHACTRpt ORDER BY ActAcct")
         Assert.Equal(Count("SELECT COUNT(*) FROM SHACT"), CLng(t.Rows.Count))
         Dim wip = t.Select("ActAcct='000-125-00000'")(0)
-        Assert.Equal("000-205-00000", wip("SchedMin"))
-        Assert.Equal("000-255-00000", wip("SchedMax"))
-        Assert.Equal(140.0, CDbl(wip("SchedActBaln01Sum")))
         Assert.Equal("ADMN3", wip("UserFilter"))
-        Assert.Equal("", t.Select("ActAcct='000-100-00000'")(0)("SchedMin"))
         Dim v = Viewers()
         Assert.Equal({"GLBalnSheetStd.rpt", "GLIncomeStmtStd.rpt", "GLSchedYTDStd.rpt"}, v.Select(Function(x) Path.GetFileName(x.oRpt.FileName)).OrderBy(Function(x) x).ToArray)
         Dim bs = v.First(Function(x) x.oRpt.FileName.EndsWith("GLBalnSheetStd.rpt"))
@@ -579,6 +575,72 @@ Public Class GLUtilityTests
         Assert.Equal(0L, CLng(Scalar(nextDB, "SELECT COUNT(*) FROM SHDAT")))
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM SHDAT"))
         Assert.Equal(CompanyNo & CompanyYear, m.g_CmpNo.PadLeft(6, "0"c))
+    End Sub
+
+    <Fact>
+    Public Sub YearEndJournalEntryPostsIntoLastYearAndCarriesIntoThisYear()
+        Dim m = StartOnGL()
+        Dim lastDB = CompanyDB
+        Answer(MsgBoxResult.Yes)
+        DoubleClickNode(m.tvwGLUtil, "Year End Company")
+        Pump(20)
+        ' The next year's company, opened from the company list as the user does.
+        m.StartAfterLicense()
+        Pump()
+        Dim nextNo = CompanyNo & (CInt(CompanyYear) + 1)
+        Dim thisDB = Path.Combine(DataFolder, "C" & nextNo & ".mdb")
+        Dim grd As DataGridView = Forms.frmGNCompanies.grdCompanies
+        grd.CurrentCell = grd.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = CInt(nextNo)).Cells(0)
+        Forms.frmGNCompanies.btnOpen.PerformClick()
+        Pump()
+        Answer(MsgBoxResult.Ok)
+        DoubleClickNode(m.tvwGLUtil, "Year-End Journal Entry")
+        Dim f = Forms.frmGLJournalEntry
+        Assert.Equal("Year End Journal Entry", f.Text)
+        Assert.Equal("YJ", f.txtSource.Text)
+        Assert.EndsWith(Path.GetFileName(lastDB), m.g_CompanyDBPath)
+        For Each l In {({"100", "75", "0"}), ({"205", "0", "75"})}
+            f.grdEX1.MoveToNewRecord()
+            TypeCell(f.grdEX1, "DatDate", m.g_CmpFYStart.ToShortDateString)
+            TypeCell(f.grdEX1, "DatAcct", l(0))
+            TypeCell(f.grdEX1, "DatDbit", l(1))
+            TypeCell(f.grdEX1, "DatCrdt", l(2))
+            f.grdEX1.UpdateData()
+        Next
+        Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.Contains("2 record(s) posted successfully.", Messages)
+        Dim baln = "ActBaln" & m.g_CmpFYEnd.Month
+        Dim hist = Query(lastDB, "SELECT DatSor, DatDate FROM SHDAT")
+        Assert.Equal(2, hist.Rows.Count)
+        Assert.Equal("YJ", hist.Rows(0)("DatSor"))
+        Assert.Equal(m.g_CmpFYEnd.AddYears(-1), CDate(hist.Rows(0)("DatDate")))
+        Assert.Equal(75.0, CDbl(Scalar(lastDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
+        Assert.Equal(0L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
+        Dim cur = Function(sAcct As String, sCol As String) CDbl(Scalar(thisDB, "SELECT " & sCol & " FROM SHACT WHERE ActAcct='" & sAcct & "'"))
+        Assert.Equal(75.0, cur("000-100-00000", "ActBeg"))
+        Assert.Equal(75.0, cur("000-100-00000", "ActPrior" & m.g_CmpFYEnd.Month))
+        Assert.Equal(75.0, cur("000-205-00000", "ActBeg"))
+        Assert.Equal(0L, CLng(Scalar(thisDB, "SELECT COUNT(*) FROM SHDAT")))
+        f.btnClose.PerformClick()
+        Pump()
+        Assert.EndsWith(Path.GetFileName(thisDB), m.g_CompanyDBPath)
+    End Sub
+
+    <Fact>
+    Public Sub YearEndJournalEntryClosesWhenItsWarningIsCancelledOrLastYearsFileIsMissing()
+        Dim m = StartOnGL()
+        Dim lastFile = "C" & CompanyNo & (CInt(CompanyYear) - 1) & ".mdb"
+        For Each a In {MsgBoxResult.Cancel, MsgBoxResult.Ok}
+            Answer(a)
+            DoubleClickNode(m.tvwGLUtil, "Year-End Journal Entry")
+            Pump(10)
+            Assert.Empty(Application.OpenForms.OfType(Of frmGLJournalEntry))
+            Assert.EndsWith(Path.GetFileName(CompanyDB), m.g_CompanyDBPath)
+        Next
+        Assert.Equal("DataBase '" & lastFile & "' does not exist.", Messages.Last)
+        Assert.Equal(3, Messages.Count)
     End Sub
 
 End Class

@@ -416,6 +416,40 @@ Public Class GNTaxTableTests
 
 End Class
 
+''' <summary>Connect to Database and Data Diagnostics, from the ribbon menu.</summary>
+<Collection("UI")>
+Public Class GNToolsTests
+    Inherits GNTestBase
+
+    <Fact>
+    Public Sub ConnectToDatabasePointsTheConfigAtTheChosenMainDatabaseAndReopensTheCompanyList()
+        Dim m = StartWithCompany()
+        Dim sOther As String = Path.Combine(Path.GetTempPath(), "jbtests", Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(sOther)
+        MakeDatabase("Main", Path.Combine(sOther, "main.mdb"))
+        Forms.frmGNCompanies.Close()
+        OnFileDialog(Path.Combine(sOther, "main.mdb"))
+        ClickCommand(m.cmdConnectToDB)
+        Assert.Equal(sOther, modGNXMLConfigLoad.AppConfig.Settings("DBPath").Value)
+        Assert.Contains("DBPath=""" & sOther & """", File.ReadAllText(Path.Combine(StartupFolder, "JobBooks101Config.xml")))
+        Assert.Equal(sOther & "\Main.mdb", m.g_MainDBPath)
+        Assert.True(Forms.frmGNCompanies.Visible)
+        Assert.Equal(0, Forms.frmGNCompanies.grdCompanies.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub DataDiagnosticsMovesNegativeGLAndBankAmountsToTheOtherSide()
+        Dim m = StartWithCompany()
+        Query(CompanyDB, "INSERT INTO SHDAT (DatAcct, DatDbit, DatCrdt, RecCounter) VALUES ('100', -50, 0, 1), ('200', 0, -30, 2), ('300', 10, 0, 3)")
+        Query(CompanyDB, "INSERT INTO BRDeposits (BRAcct, BRDbit, BRCrdt, BRRecCounter) VALUES ('100', -25, 0, 1), ('200', 0, -5, 2)")
+        ClickCommand(m.cmdDataDiagnostics)
+        Assert.Equal("0 50,30 0,10 0", String.Join(",", Query(CompanyDB, "SELECT DatDbit || ' ' || DatCrdt FROM SHDAT ORDER BY RecCounter").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
+        Assert.Equal("0 25,5 0", String.Join(",", Query(CompanyDB, "SELECT BRDbit || ' ' || BRCrdt FROM BRDeposits ORDER BY BRRecCounter").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
+        Assert.Empty(Messages)
+    End Sub
+
+End Class
+
 ''' <summary>The licence jobs (behind the licence check) and the first start of a fresh build.</summary>
 <Collection("UI")>
 Public Class GNLicenseTests

@@ -308,6 +308,31 @@ Public Class JCDrawTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDrwTemplate")))
     End Sub
 
+    <Fact>
+    Public Sub ThePrintedDrawScheduleOfTheLookedUpJobReachesTheReportAndItsDrawNumberGoesUp()
+        Dim m = StartJobCost()
+        Exec("INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (3, 'Project 3')")
+        Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName) VALUES (3, 42, 'Lot 5 Elm')")
+        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrDrawNo, HdrLoanNo) VALUES (3, 42, 2, 'L-77')")
+        Dim sJob As String = Nothing, sDrawNo As String = Nothing
+        OnForm(Of frmJCDrwSchLookup)(Sub(d) d.btnOK.PerformClick())
+        OnForm(Of frmJCDrwSchPrint)(Sub(f)
+                                        RaiseClick(f.picSchLookup)
+                                        sJob = f.txtProjJob.Text : sDrawNo = f.txtDrawNo.Text
+                                        f.btnOK.PerformClick()
+                                    End Sub)
+        Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+        m.OpenEntry("tvwJCDraw", "Print Draw Schedule")
+        Pump()
+        Assert.Equal("Project 3 / Lot 5 Elm", sJob)
+        Assert.Equal("2", sDrawNo)
+        Dim v = Application.OpenForms.OfType(Of frmGNReportView).Single
+        Dim sShown As String = v.Text & "|" & Path.GetFileName(v.oRpt.FileName) & "|" & v.oRpt.RecordSelectionFormula
+        v.Close()
+        Assert.Equal("Print Draw Schedule|JCDSDrawSch.rpt|{JCDrwHeader.HdrProjNo} = 3 AND {JCDrwHeader.HdrJobNo} = 42", sShown)
+        Assert.Equal(3L, CLng(Scalar(CompanyDB, "SELECT HdrDrawNo FROM JCDrwHeader WHERE HdrProjNo=3 AND HdrJobNo=42")))
+    End Sub
+
 End Class
 
 ''' <summary>The report entries of the Job Cost tab: the tree's and the popup menu's, each to the report stand-in.</summary>

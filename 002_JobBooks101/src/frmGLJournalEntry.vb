@@ -75,11 +75,11 @@ Public Class frmGLJournalEntry
                 If MsgBox(tmpMsg, MsgBoxStyle.OkCancel, "WARNING") = MsgBoxResult.Ok Then
                     LoadYearEndJournal()
                 Else
-                    Me.Close()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Close))
                 End If
             Else
                 MsgBox("Access Denied. You must be an administrator to access this function.", MsgBoxStyle.Critical, "Access Denied")
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             End If
         End If
 
@@ -98,10 +98,10 @@ Public Class frmGLJournalEntry
         modGNTableAdapters.daSHACTAdapter.Fill(tmpCurrentYearDataset.SHACT)
         ' The four characters starting at index 2 of the company number, minus one, replace every
         ' occurrence of those characters. For example, "AB1234" becomes "AB1233".
-        strLastYearsDatabase = Replace(frmMain.g_CurrentCompanyNumber, frmMain.g_CurrentCompanyNumber.Substring(2, 4), CInt(frmMain.g_CurrentCompanyNumber.Substring(2, 4) - 1).ToString)
+        strLastYearsDatabase = Replace(frmMain.g_CmpNo, frmMain.g_CmpNo.Substring(2, 4), CInt(frmMain.g_CmpNo.Substring(2, 4) - 1).ToString)
         If Not System.IO.File.Exists(frmMain.g_DatabasePath & "\C" & strLastYearsDatabase & ".mdb") Then
             MsgBox("DataBase 'C" & strLastYearsDatabase & ".mdb' does not exist.", MsgBoxStyle.Critical, "Database Missing")
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End If
         ' From here on, the shared adapters read and write last year's database.
