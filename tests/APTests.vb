@@ -13,6 +13,13 @@ Friend Module APSetup
         Exec("INSERT INTO APVEN (VenNo, VenName, VenAdd1, VenCity, VenSt, VenZip, VenType, VenTerm) VALUES (1, 'Acme Lumber', '1 Mill Rd', 'Salem', 'OR', '97301', '1', 1)")
     End Sub
 
+    ''' <summary>Clicks a ribbon button as the user does.</summary>
+    Public Sub ClickRibbonButton(ByVal cmd As Janus.Windows.Ribbon.CommandBase)
+        Dim items = CType(GetType(Janus.Windows.Ribbon.CommandBase).GetField("_items", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cmd), List(Of ToolStripItem))
+        items(0).PerformClick()
+        Pump()
+    End Sub
+
     ''' <summary>Moves the focus into a control and on to the next, as a user tabbing through does.</summary>
     Public Sub LeaveControl(ByVal ctl As Control, ByVal nextCtl As Control)
         ctl.Focus()
@@ -154,21 +161,17 @@ End Class
 <Collection("UI")>
 Public Class APEntryTests
 
-    ''' <summary>Project 1 "Oak Ridge", its job 7 (costs to 000-420-00000) and the job's phase 100.</summary>
-    Private Sub AddJob()
+    ''' <summary>Vendor 1, project 1's job 7 (costs to 000-420-00000) with phase 100, then Enter Invoices: INV-1 of 1000.00 for that phase, accepted.</summary>
+    Private Function EnterInvoice(ByVal m As frmMain) As frmAPEnterInv
+        APSetup.AddTermAndVendor()
         APSetup.Exec("INSERT INTO JCPRJ (PrjNo, PrjAbr, PrjName) VALUES (1, 'OAK', 'Oak Ridge')")
         APSetup.Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName, DesAccount) VALUES (1, 7, 'Lot 7', '000-420-00000')")
         APSetup.Exec("INSERT INTO JCJPH (JPhPrNo, JPhJbNo, JPhPhNo, JPhDesc) VALUES (1, 7, 100, 'Framing')")
-    End Sub
-
-
-    ''' <summary>Enter Invoices: vendor 1, invoice INV-1 of 1000.00 on one line for job 7's phase 100, accepted.</summary>
-    Private Function EnterInvoice(ByVal m As frmMain, ByVal sInvNo As String) As frmAPEnterInv
         DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
         Dim f = Forms.frmAPEnterInv
         f.txtVenNo.Text = "1"
         APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
-        f.txtInvNo.Text = sInvNo
+        f.txtInvNo.Text = "INV-1"
         APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
         f.txtAmount.Text = "1000"
         APSetup.LeaveControl(f.txtAmount, f.grdEX1)
@@ -183,9 +186,7 @@ Public Class APEntryTests
     <Fact>
     Public Sub AnInvoiceForAJobIsEnteredAndPosted()
         Dim m = StartWithCompany()
-        APSetup.AddTermAndVendor()
-        AddJob()
-        Dim f = EnterInvoice(m, "INV-1")
+        Dim f = EnterInvoice(m)
         Assert.Equal("1000|1|7|100|000-420-00000|20.0", Scalar(CompanyDB, "SELECT DatAmnt || '|' || DatPrno || '|' || DatJbNo || '|' || DatPhNo || '|' || DatGlNo || '|' || DatDisc FROM APDATTEMP WHERE DatInNo='INV-1'"))
         Answer(MsgBoxResult.Yes)
         f.btnPost.PerformClick()
@@ -248,6 +249,43 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
+    Public Sub APostedEntryIsVoided()
+        Dim m = StartWithCompany()
+        Dim f = EnterInvoice(m)
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        OnForm(Of frmAPVoidInv)(Sub(d)
+                                    d.txtVenNo.Text = "1"
+                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
+                                    d.cboInvoice.SelectedIndex = 0
+                                    d.datpkrVoidDate.Value = Today
+                                    Answer(MsgBoxResult.Yes)
+                                    d.btnVoid.PerformClick()
+                                    d.Close()
+                                End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+        Assert.Contains("1 record(s) voided successfully.", Messages)
+        Assert.Equal("0|0|0", Scalar(CompanyDB, "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-420-00000', '000-205-00000', '" & m.g_CmpProfitAcc & "')"))
+        Assert.Equal("000-420-00000 0 1000|000-205-00000 1000 0", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 2"))
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCJTD")))
+        Assert.Equal("0|0|0", Scalar(CompanyDB, "SELECT (SELECT JPhJtdD FROM JCJPH) || '|' || (SELECT DesCost FROM JCDES) || '|' || (SELECT VenPurYTD FROM APVEN)"))
+    End Sub
+
+    <Fact>
+    Public Sub UnpostedEntriesBringTheWarningWhoseDeleteEmptiesTheBatch()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APDATTEMP (DatVnNo, DatInNo, DatAmnt, DatPost, DatOptrId) VALUES (1, 'INV-2', 250, 0, 'CLERK')")
+        OnForm(Of frmAPEnterInvWarning)(Sub(d)
+                                            Answer(MsgBoxResult.Yes)
+                                            d.btnDelete.PerformClick()
+                                        End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Assert.Contains("This option deletes all invoice entries in the current batch." & vbCrLf & "Are you sure you want to delete?", Messages)
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APDATTEMP")))
+        Assert.True(Forms.frmAPEnterInv.Visible)
+    End Sub
+
+    <Fact>
     Public Sub AnUnpaidRecurringChargeIsVoided()
         Dim m = StartWithCompany()
         APSetup.AddTermAndVendor()
@@ -271,27 +309,24 @@ End Class
 <Collection("UI")>
 Public Class APChecksTests
 
-    ''' <summary>Clicks a ribbon button as the user does.</summary>
-    Private Sub ClickRibbon(ByVal cmd As Janus.Windows.Ribbon.CommandBase)
-        Dim items = CType(GetType(Janus.Windows.Ribbon.CommandBase).GetField("_items", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cmd), List(Of ToolStripItem))
-        items(0).PerformClick()
-        Pump()
-    End Sub
-
-    ''' <summary>Write Checks up to the printing (which needs a printer): the selected invoice, less its discount, is the check to write.</summary>
-    <Fact>
-    Public Sub SelectedInvoicesMakeUpTheChecksToWrite()
-        Dim m = StartWithCompany()
+    ''' <summary>Vendor 1's posted invoice INV-9 (1000.00, discount 20), selected to pay on Write Checks.</summary>
+    Private Function SelectInvoiceToPay(ByVal m As frmMain) As frmAPChks
         APSetup.AddTermAndVendor()
         APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 1, 'INV-9', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20, '000-420-00000')")
         DoubleClickNode(m.tvwAPChks, "Write Checks")
-        Dim f = Forms.frmAPChks
-        Assert.Equal(1, CInt(f.txtChkAct.Value))
         OnForm(Of frmAPChksSelInv)(Sub(d)
                                        d.btnSelectAll.PerformClick()
                                        d.btnOK.PerformClick()
                                    End Sub)
-        f.btnInvoices.PerformClick()
+        Forms.frmAPChks.btnInvoices.PerformClick()
+        Return Forms.frmAPChks
+    End Function
+
+    ''' <summary>Write Checks up to the printing (which needs a printer): the selected invoice, less its discount, is the check to write.</summary>
+    <Fact>
+    Public Sub SelectedInvoicesMakeUpTheChecksToWrite()
+        Dim f = SelectInvoiceToPay(StartWithCompany())
+        Assert.Equal(1, CInt(f.txtChkAct.Value))
         Dim rows = f.grdEX1.GetRows
         Assert.Equal("Acme Lumber|980", rows.Single.GetChildRows.Single.Cells("VendorName").Value & "|" & rows.Single.GetChildRows.Single.Cells("NetCashRequirement").Value)
         Assert.Equal(980D, CDec(f.txtCashReq.Value))
@@ -300,16 +335,7 @@ Public Class APChecksTests
 
     <Fact>
     Public Sub WrittenChecksArePostedAsPaid()
-        Dim m = StartWithCompany()
-        APSetup.AddTermAndVendor()
-        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 1, 'INV-9', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20, '000-420-00000')")
-        DoubleClickNode(m.tvwAPChks, "Write Checks")
-        Dim f = Forms.frmAPChks
-        OnForm(Of frmAPChksSelInv)(Sub(d)
-                                       d.btnSelectAll.PerformClick()
-                                       d.btnOK.PerformClick()
-                                   End Sub)
-        f.btnInvoices.PerformClick()
+        Dim f = SelectInvoiceToPay(StartWithCompany())
         Dim chkNo = CInt(f.txtChkNo.Value)
         OnForm(Of PrintPreviewDialogWithPrinterPrompt)(Sub(d)
                                                            Pump(20)
@@ -335,9 +361,35 @@ Public Class APChecksTests
                                     d.btnClear.PerformClick()
                                     d.Close()
                                 End Sub)
-        ClickRibbon(m.cmdAPBankRec)
+        APSetup.ClickRibbonButton(m.cmdAPBankRec)
         Assert.Equal("1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT (clr<>0) || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=100"))
         Assert.Equal("0|", Scalar(CompanyDB, "SELECT (clr<>0) || '|' || ifnull(RecDate,'') FROM APCHKREG WHERE regCheckNo=101"))
+    End Sub
+
+    <Fact>
+    Public Sub TheBankReconciliationIsPrinted()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 100, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20)")
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        OnForm(Of frmBRBankRecRpt)(Sub(r)
+                                       r.btnPrint.PerformClick()
+                                       Pump(10)
+                                       rpt = Forms.frmGNReportView.oRpt
+                                       Forms.frmGNReportView.Close()
+                                       r.Close()
+                                   End Sub)
+        OnForm(Of frmBRBankRec)(Sub(d)
+                                    d.txtOpenBal.Value = 5000
+                                    Dim dgv = d.grdEXChecks.Controls.OfType(Of DataGridView).First
+                                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellEventArgs(0, 0)})
+                                    d.btnPrint.PerformClick()
+                                    d.Close()
+                                End Sub)
+        APSetup.ClickRibbonButton(m.cmdAPBankRec)
+        Assert.EndsWith("BRSummary.rpt", rpt.FileName)
+        Assert.Equal("{APCHKREG.RegChkAccNo} = 1 ", rpt.RecordSelectionFormula)
+        Dim ff = rpt.DataDefinition.FormulaFields
+        Assert.Equal("'Bank Reconciliation - Summary'|'Test Builders Inc'|5000|980|4020", ff("Title").Text & "|" & ff("CmpName").Text & "|" & ff("OpenBal").Text & "|" & ff("Checks").Text & "|" & ff("EndBalance").Text)
     End Sub
 
 End Class
@@ -435,6 +487,27 @@ Public Class APReportTests
         Assert.EndsWith(sReport, rpt.FileName)
         Assert.Equal("'" & sTitle & "'", rpt.DataDefinition.FormulaFields("Title").Text)
         Assert.Equal("'Test Builders Inc'", rpt.DataDefinition.FormulaFields("CmpName").Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheJTDDetailsOfTheRibbonReachTheViewerWithTheJobCostTitle()
+        Dim m = StartWithCompany()
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
+        OnForm(Of frmJCRptJTD)(Sub(d)
+                                   d.btnOK.PerformClick()
+                                   Pump(10)
+                                   rpt = Forms.frmGNReportView.oRpt
+                                   Forms.frmGNReportView.Close()
+                                   d.Close()
+                               End Sub)
+        APSetup.ClickRibbonButton(m.cmdAPJTDDetails)
+        Dim it = m.PopupMenu.Items.Cast(Of ToolStripItem).First(Function(x) x.Text = "Vendor Audit Summary")
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m.PopupMenu, {New ToolStripItemClickedEventArgs(it)})
+        Pump()
+        Assert.EndsWith("JcJtdSumVend.rpt", rpt.FileName)
+        Assert.Equal("Job to Date Cost - Vendor Audit Summary - All Items", CStr(rpt.DataDefinition.ParameterFields("Title").CurrentValues.Cast(Of CrystalDecisions.Shared.ParameterDiscreteValue).Single.Value))
+        Assert.Empty(rpt.DataDefinition.FormulaFields)
+        Assert.False(m.g_FromPopupMenu)
     End Sub
 
 End Class

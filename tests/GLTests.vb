@@ -353,6 +353,8 @@ Public Class GLReportTests
         Assert.Equal(Count("SELECT COUNT(*) FROM SHACT"), CLng(t.Rows.Count))
         Dim wip = t.Select("ActAcct='000-125-00000'")(0)
         Assert.Equal("ADMN3", wip("UserFilter"))
+        Assert.Equal({"000-205-00000", "000-255-00000"}, {wip("SchedMin"), wip("SchedMax")})
+        Assert.Equal(140.0, CDbl(wip("SchedActBaln01Sum")))
         Dim v = Viewers()
         Assert.Equal({"GLBalnSheetStd.rpt", "GLIncomeStmtStd.rpt", "GLSchedYTDStd.rpt"}, v.Select(Function(x) Path.GetFileName(x.oRpt.FileName)).OrderBy(Function(x) x).ToArray)
         Dim bs = v.First(Function(x) x.oRpt.FileName.EndsWith("GLBalnSheetStd.rpt"))

@@ -319,7 +319,7 @@ Public Class GNSecurityTests
         Pick(f.cboFields, "SorCode")
         f.txtFilterText.Text = "CS"
         f.btnFilter.PerformClick()
-        Assert.Equal(1, f.grdEX1.RowCount)
+        Assert.Equal(1, f.grdEX1.RecordCount)
         TypeCell(f.grdEX1, "SorDesc", "Closings")
         f.btnNoFilter.PerformClick()
         Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("SorCode"), ConditionOperator.Equal, "YJ", -1, 1))
@@ -446,6 +446,18 @@ Public Class GNToolsTests
         Assert.Equal("0 50,30 0,10 0", String.Join(",", Query(CompanyDB, "SELECT DatDbit || ' ' || DatCrdt FROM SHDAT ORDER BY RecCounter").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
         Assert.Equal("0 25,5 0", String.Join(",", Query(CompanyDB, "SELECT BRDbit || ' ' || BRCrdt FROM BRDeposits ORDER BY BRRecCounter").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
         Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub DefinePrinterShowsThePrintDialogAndKeepsWhatIsChosen()
+        Dim m = StartWithCompany()
+        OnNextForm(Of Form)(Sub(d)
+                                Dim grp = d.Controls.OfType(Of GroupBox).First(Function(g) g.Text = "Copies")
+                                grp.Controls.OfType(Of NumericUpDown).Single.Value = 2
+                                d.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                            End Sub)
+        ClickCommand(m.cmdDefinePrinter)
+        Assert.Equal(2S, m.PrintDialog1.PrinterSettings.Copies)
     End Sub
 
 End Class

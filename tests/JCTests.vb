@@ -309,6 +309,43 @@ Public Class JCDrawTests
     End Sub
 
     <Fact>
+    Public Sub ADrawScheduleGetsAPhaseLineButNotWithoutItsNameAndChangesItsLender()
+        Dim m = StartJobCost()
+        Exec("INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (3, 'Project 3')")
+        Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName) VALUES (3, 42, 'Lot 5 Elm')")
+        Exec("INSERT INTO JCDrLndr (LenderName) VALUES ('First Bank'), ('Second Bank')")
+        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrLender, HdrLoanNo) SELECT 3, 42, LenderID, 'L-77' FROM JCDrLndr WHERE LenderName='First Bank'")
+        Exec("INSERT INTO JCDrwDetail (DtlPrjNo, DtlJobNo, DtlPhaseID, DtlPhase, DtlPercent) VALUES (3, 42, 1, 'Foundation', 40)")
+        Dim iSecond = CInt(Scalar(CompanyDB, "SELECT LenderID FROM JCDrLndr WHERE LenderName='Second Bank'"))
+        DoubleClickNode(m.tvwJCDraw, "Maintain Draw Schedules")
+        Dim sErr As String = Nothing
+        OnForm(Of frmJCDrwSchEditAdd)(Sub(d)
+                                          d.txtPhaseID.Value = 2
+                                          d.btnOK.PerformClick()
+                                          sErr = d.ErrorProvider1.GetError(d.txtPhase)
+                                          d.txtPhase.Text = "Framing"
+                                          d.txtPercent.Value = 60
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        OnForm(Of frmJCDrwSchEditLndr)(Sub(d)
+                                           d.cboLender.Value = iSecond
+                                           d.txtLoanNo.Text = "L-88"
+                                           d.btnOK.PerformClick()
+                                       End Sub)
+        OnForm(Of frmJCDrwSchEdit)(Sub(d)
+                                       RaiseClick(d.btnAdd)
+                                       RaiseClick(d.btnChgLender)
+                                       RaiseClick(d.btnClose)
+                                   End Sub)
+        RaiseClick(Forms.frmJCDrwSch.btnEdit)
+        Assert.Equal("Phase is required.", sErr)
+        Assert.Equal("Framing 60", Scalar(CompanyDB, "SELECT DtlPhase || ' ' || DtlPercent FROM JCDrwDetail WHERE DtlPrjNo=3 AND DtlJobNo=42 AND DtlPhaseID=2"))
+        Dim h = Query(CompanyDB, "SELECT HdrLender, HdrLoanNo FROM JCDrwHeader WHERE HdrProjNo=3 AND HdrJobNo=42").Rows(0)
+        Assert.Equal(iSecond, CInt(h("HdrLender")))
+        Assert.Equal("L-88", h("HdrLoanNo"))
+    End Sub
+
+    <Fact>
     Public Sub ThePrintedDrawScheduleOfTheLookedUpJobReachesTheReportAndItsDrawNumberGoesUp()
         Dim m = StartJobCost()
         Exec("INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (3, 'Project 3')")
@@ -612,10 +649,8 @@ Public Class JCEntryTests
         TypeCell(g, "DatAmnt", "1000")
         TypeCell(g, "DatCredit", "000-100-00000")
         g.UpdateData()
-        ' The stub's grid counts the row being edited twice in the form's balance (RowCount leaves out the new row), so
-        ' the administrator's "post anyway" question is answered.
-        Answer(MsgBoxResult.Yes)
         RaiseClick(f.btnAccept)
+        Assert.DoesNotContain(Messages, Function(s) s.StartsWith("Credit and Debit entries out of balance"))
         Assert.Equal(2L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDATTEMP WHERE DatSorc='JC'")))
         Answer(MsgBoxResult.Yes)
         RaiseClick(f.btnPost)
@@ -673,8 +708,8 @@ Public Class JCClosingTests
         TypeCell(g, "DatAmnt", "500")
         TypeCell(g, "DatCredit", "000-100-00000")
         g.UpdateData()
-        ' Lines typed in stay shown though their source is set only on Accept.
-        Assert.Equal(2, g.RowCount)
+        ' Lines typed in stay shown though their source is set only on Accept (the new-row line is counted too).
+        Assert.Equal(3, g.RowCount)
         RaiseClick(f.btnAccept)
         Assert.Equal(2L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCCSTEMP WHERE DatSorc='CS' AND DatJbNo=42")))
         Answer(MsgBoxResult.Yes)

@@ -5,40 +5,79 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' Common body of the typed TableAdapters of CometDatabaseDataSet and MainDataSet: the adapter, its
-''' connection and ClearBeforeFill, Fill and Update of one table. The commands come from the typed
-''' DataTable (see TableAdapterCommands); a derived adapter adds only its named queries.
+''' connection and ClearBeforeFill, Fill and Update of one table (see TableAdapterCore). The commands
+''' come from the typed DataTable (see TableAdapterCommands); a derived adapter adds only its named queries.
 ''' </summary>
 Public MustInherit Class TableAdapterBase(Of TTable As {DataTable, New})
     Inherits System.ComponentModel.Component
 
-    Private _adapter As OleDbDataAdapter
+    Private ReadOnly _core As New TableAdapterCore(Of TTable)(False)
+
+    Friend Property Connection() As OleDbConnection
+        Get
+            Return Me._core.Connection
+        End Get
+        Set(ByVal value As OleDbConnection)
+            Me._core.Connection = value
+        End Set
+    End Property
+
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._core.ClearBeforeFill
+        End Get
+        Set(ByVal value As Boolean)
+            Me._core.ClearBeforeFill = value
+        End Set
+    End Property
+
+    ''' <summary>SELECT of all the table's columns, with no WHERE.</summary>
+    Protected ReadOnly Property SelectText() As String
+        Get
+            Return Me._core.SelectText
+        End Get
+    End Property
+
+    Public Overridable Function Fill(ByVal dataTable As TTable) As Integer
+        Return Me.FillBy(dataTable, Me.SelectText)
+    End Function
+
+    ''' <summary>Fills the table from a query; values are bound to its "?" in order.</summary>
+    Protected Function FillBy(ByVal dataTable As TTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Return Me._core.FillBy(dataTable, sql, values)
+    End Function
+
+    Public Overridable Function Update(ByVal dataTable As TTable) As Integer
+        Return Me._core.Update(dataTable)
+    End Function
+End Class
+
+''' <summary>
+''' The adapter of one typed table, its connection and ClearBeforeFill, with Fill and Update: the body
+''' of TableAdapterBase, held as well by the generated adapters that their other files fix to inherit
+''' Component. allColumns gives the designer's optimistic layout (see TableAdapterCommands).
+''' </summary>
+Friend NotInheritable Class TableAdapterCore(Of TTable As {DataTable, New})
+
+    Friend ReadOnly Adapter As OleDbDataAdapter
+
+    ''' <summary>SELECT of all the table's columns, with no WHERE.</summary>
+    Friend ReadOnly SelectText As String
+
+    Private ReadOnly _autoColumn As String
 
     Private _connection As OleDbConnection
 
-    Private _clearBeforeFill As Boolean = True
+    Friend ClearBeforeFill As Boolean = True
 
-    Private _selectText As String
-
-    Private _autoColumn As String
-
-    Private Sub InitAdapter()
+    Friend Sub New(ByVal allColumns As Boolean)
         Dim table As New TTable
-        Me._adapter = TableAdapterCommands.Build(table, False)
-        Me._selectText = Me._adapter.SelectCommand.CommandText
+        Me.Adapter = TableAdapterCommands.Build(table, allColumns)
+        Me.SelectText = Me.Adapter.SelectCommand.CommandText
         For Each column As DataColumn In table.Columns
             If column.AutoIncrement Then Me._autoColumn = column.ColumnName
         Next
-        TableAdapterCommands.SetConnection(Me._adapter, Me._connection)
     End Sub
-
-    Protected ReadOnly Property Adapter() As OleDbDataAdapter
-        Get
-            If (Me._adapter Is Nothing) Then
-                Me.InitAdapter()
-            End If
-            Return Me._adapter
-        End Get
-    End Property
 
     Friend Property Connection() As OleDbConnection
         Get
@@ -50,31 +89,8 @@ Public MustInherit Class TableAdapterBase(Of TTable As {DataTable, New})
         End Set
     End Property
 
-    Public Property ClearBeforeFill() As Boolean
-        Get
-            Return Me._clearBeforeFill
-        End Get
-        Set(ByVal value As Boolean)
-            Me._clearBeforeFill = value
-        End Set
-    End Property
-
-    ''' <summary>SELECT of all the table's columns, with no WHERE.</summary>
-    Protected ReadOnly Property SelectText() As String
-        Get
-            If (Me._adapter Is Nothing) Then
-                Me.InitAdapter()
-            End If
-            Return Me._selectText
-        End Get
-    End Property
-
-    Public Overridable Function Fill(ByVal dataTable As TTable) As Integer
-        Return Me.FillBy(dataTable, Me.SelectText)
-    End Function
-
     ''' <summary>Fills the table from a query; values are bound to its "?" in order.</summary>
-    Protected Function FillBy(ByVal dataTable As TTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+    Friend Function FillBy(ByVal dataTable As TTable, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Me.Adapter.SelectCommand = TableAdapterCommands.Command(sql, Me.Connection, values)
         If (Me.ClearBeforeFill = True) Then
             dataTable.Clear()
@@ -82,7 +98,7 @@ Public MustInherit Class TableAdapterBase(Of TTable As {DataTable, New})
         Return Me.Adapter.Fill(dataTable)
     End Function
 
-    Public Overridable Function Update(ByVal dataTable As TTable) As Integer
+    Friend Function Update(ByVal dataTable As TTable) As Integer
         Return TableAdapterCommands.Update(Me.Adapter, dataTable, Me._autoColumn)
     End Function
 End Class

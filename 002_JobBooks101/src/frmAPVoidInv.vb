@@ -802,7 +802,7 @@ Public Class frmAPVoidInv
 
                         ActRow(BalAcctNo) = ActRow(BalAcctNo) + APDRecBal
                         'Update YTD profit amount.
-                        UpdateYTDProfit(DatRow.DatGlNo, DatRow.DatAmnt * -1, False, datpkrVoidDate.Text)
+                        UpdateYTDProfit(DatRow.DatGlNo, DatRow.DatAmnt, False, datpkrVoidDate.Text)
 
                         'Insert records into BRDeposits and SHDAT tables
                         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

@@ -586,10 +586,11 @@ Namespace Janus.Windows.GridEX
             MyBase.OnLeave(e)
         End Sub
 
+        ''' <summary>The rows shown, the new-row line included (its position is the last, RowCount - 1).</summary>
         Public ReadOnly Property RowCount As Integer
             Get
                 Fresh()
-                Return m_view.Count
+                Return RowCountWithNew()
             End Get
         End Property
         Public ReadOnly Property RecordCount As Integer

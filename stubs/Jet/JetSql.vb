@@ -12,8 +12,17 @@ Namespace Global.System.Data.OleDb
         Friend Const DateFmt As String = "yyyy-MM-dd HH:mm:ss"
         Private ReadOnly Fns As String() = {"LEFT", "MID", "INSTR", "VAL", "YEAR", "MONTH", "DATEADD", "FORMAT", "ISNULL", "CCUR", "DATE", "NOW", "DMIN", "DMAX"}
         Private ReadOnly Stops As String() = {",", ";", "=", "<>", "<", ">", "<=", ">=", "&", "AND", "OR", "NOT", "AS", "FROM", "WHERE", "SELECT", "SET", "LIKE", "BETWEEN", "IS", "IN", "THEN", "ELSE", "WHEN", "ON", "HAVING", "BY", "VALUES", "INTO"}
-        ' The SQLite connection of the statement running on this thread (DMin/DMax query through it).
-        <ThreadStatic> Friend Cur As SqliteConnection
+        ' The SQLite connection of the statement running on this thread (DMin/DMax query through it). Kept in a named
+        ' thread slot: SQLite functions are registered process-wide, so the DMin/DMax of another program's copy of
+        ' these stubs in the same process may run this program's statement.
+        Friend Property Cur As SqliteConnection
+            Get
+                Return TryCast(Threading.Thread.GetData(Threading.Thread.GetNamedDataSlot("JetSql.Cur")), SqliteConnection)
+            End Get
+            Set(value As SqliteConnection)
+                Threading.Thread.SetData(Threading.Thread.GetNamedDataSlot("JetSql.Cur"), value)
+            End Set
+        End Property
         Private Registered As Boolean
 
         Friend Sub Register()

@@ -235,50 +235,29 @@ Namespace CometDatabaseDataSetTableAdapters
     Partial Public Class APVENTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _adapter As OleDbDataAdapter
-        
-        Private _connection As OleDbConnection
-        
-        Private _clearBeforeFill As Boolean = true
+        Private ReadOnly _core As New TableAdapterCore(Of CometDatabaseDataSet.APVENDataTable)(true)
         
         Private ReadOnly Property Adapter() As OleDbDataAdapter
             Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = TableAdapterCommands.Build(New CometDatabaseDataSet.APVENDataTable, true)
-                    TableAdapterCommands.SetConnection(Me._adapter, Me._connection)
-                End If
-                Return Me._adapter
+                Return Me._core.Adapter
             End Get
         End Property
         
         Friend Property Connection() As OleDbConnection
             Get
-                Return Me._connection
+                Return Me._core.Connection
             End Get
             Set
-                Me._connection = value
-                TableAdapterCommands.SetConnection(Me.Adapter, value)
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
+                Me._core.Connection = value
             End Set
         End Property
         
         Public Overridable Function Fill(ByVal dataTable As CometDatabaseDataSet.APVENDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me._core.FillBy(dataTable, Me._core.SelectText)
         End Function
         
         Public Overridable Overloads Function Update(ByVal dataTable As CometDatabaseDataSet.APVENDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
+            Return Me._core.Update(dataTable)
         End Function
     End Class
     
@@ -289,50 +268,29 @@ Namespace CometDatabaseDataSetTableAdapters
     Partial Public Class JCDESTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _adapter As OleDbDataAdapter
-        
-        Private _connection As OleDbConnection
-        
-        Private _clearBeforeFill As Boolean = true
+        Private ReadOnly _core As New TableAdapterCore(Of CometDatabaseDataSet.JCDESDataTable)(true)
         
         Private ReadOnly Property Adapter() As OleDbDataAdapter
             Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = TableAdapterCommands.Build(New CometDatabaseDataSet.JCDESDataTable, true)
-                    TableAdapterCommands.SetConnection(Me._adapter, Me._connection)
-                End If
-                Return Me._adapter
+                Return Me._core.Adapter
             End Get
         End Property
         
         Friend Property Connection() As OleDbConnection
             Get
-                Return Me._connection
+                Return Me._core.Connection
             End Get
             Set
-                Me._connection = value
-                TableAdapterCommands.SetConnection(Me.Adapter, value)
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
+                Me._core.Connection = value
             End Set
         End Property
         
         Public Overridable Function Fill(ByVal dataTable As CometDatabaseDataSet.JCDESDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me._core.FillBy(dataTable, Me._core.SelectText)
         End Function
         
         Public Overridable Overloads Function Update(ByVal dataTable As CometDatabaseDataSet.JCDESDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
+            Return Me._core.Update(dataTable)
         End Function
         
         '''<summary>The highest job number, or Nothing when there are no jobs.</summary>
@@ -352,17 +310,14 @@ Namespace CometDatabaseDataSetTableAdapters
     Partial Public Class qrySHACTRptTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _adapter As OleDbDataAdapter
-        
-        Private _clearBeforeFill As Boolean = true
+        Private ReadOnly _core As New TableAdapterCore(Of CometDatabaseDataSet.qrySHACTRptDataTable)(true)
         
         Private ReadOnly Property Adapter() As OleDbDataAdapter
             Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = TableAdapterCommands.Build(New CometDatabaseDataSet.qrySHACTRptDataTable, true)
-                    TableAdapterCommands.SetConnection(Me._adapter, Me.Connection)
+                If (Me._core.Connection Is Nothing) Then
+                    Me._core.Connection = Me.Connection
                 End If
-                Return Me._adapter
+                Return Me._core.Adapter
             End Get
         End Property
         
@@ -375,7 +330,7 @@ Namespace CometDatabaseDataSetTableAdapters
             End Get
             Set
                 Me._connection = value
-                TableAdapterCommands.SetConnection(Me.Adapter, value)
+                Me._core.Connection = value
                 For Each command As OleDbCommand In Me.CommandCollection
                     command.Connection = value
                 Next
@@ -393,10 +348,10 @@ Namespace CometDatabaseDataSetTableAdapters
         
         Public Property ClearBeforeFill() As Boolean
             Get
-                Return Me._clearBeforeFill
+                Return Me._core.ClearBeforeFill
             End Get
             Set
-                Me._clearBeforeFill = value
+                Me._core.ClearBeforeFill = value
             End Set
         End Property
         

@@ -21,50 +21,29 @@ Namespace MainDataSetTableAdapters
     Partial Public Class SHCMPTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _adapter As OleDbDataAdapter
-        
-        Private _connection As OleDbConnection
-        
-        Private _clearBeforeFill As Boolean = true
+        Private ReadOnly _core As New TableAdapterCore(Of MainDataSet.SHCMPDataTable)(true)
         
         Private ReadOnly Property Adapter() As OleDbDataAdapter
             Get
-                If (Me._adapter Is Nothing) Then
-                    Me._adapter = TableAdapterCommands.Build(New MainDataSet.SHCMPDataTable, true)
-                    TableAdapterCommands.SetConnection(Me._adapter, Me._connection)
-                End If
-                Return Me._adapter
+                Return Me._core.Adapter
             End Get
         End Property
         
         Friend Property Connection() As OleDbConnection
             Get
-                Return Me._connection
+                Return Me._core.Connection
             End Get
             Set
-                Me._connection = value
-                TableAdapterCommands.SetConnection(Me.Adapter, value)
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
+                Me._core.Connection = value
             End Set
         End Property
         
         Public Overridable Function Fill(ByVal dataTable As MainDataSet.SHCMPDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
+            Return Me._core.FillBy(dataTable, Me._core.SelectText)
         End Function
         
         Public Overridable Overloads Function Update(ByVal dataTable As MainDataSet.SHCMPDataTable) As Integer
-            Return Me.Adapter.Update(dataTable)
+            Return Me._core.Update(dataTable)
         End Function
     End Class
     
