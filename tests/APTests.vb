@@ -161,8 +161,8 @@ End Class
 <Collection("UI")>
 Public Class APEntryTests
 
-    ''' <summary>Vendor 1, project 1's job 7 (costs to 000-420-00000) with phase 100, then Enter Invoices: INV-1 of 1000.00 for that phase, accepted.</summary>
-    Private Function EnterInvoice(ByVal m As frmMain) As frmAPEnterInv
+    ''' <summary>Vendor 1, project 1's job 7 (costs to 000-420-00000) with phase 100, then Enter Invoices: INV-1 of 1000.00 for that phase, of the given type (0 invoice, 2 credit memo), accepted.</summary>
+    Private Function EnterInvoice(ByVal m As frmMain, Optional ByVal iType As Integer = 0) As frmAPEnterInv
         APSetup.AddTermAndVendor()
         APSetup.Exec("INSERT INTO JCPRJ (PrjNo, PrjAbr, PrjName) VALUES (1, 'OAK', 'Oak Ridge')")
         APSetup.Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName, DesAccount) VALUES (1, 7, 'Lot 7', '000-420-00000')")
@@ -171,6 +171,7 @@ Public Class APEntryTests
         Dim f = Forms.frmAPEnterInv
         f.txtVenNo.Text = "1"
         APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.cboInvType.SelectedIndex = iType
         f.txtInvNo.Text = "INV-1"
         APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
         f.txtAmount.Text = "1000"
@@ -249,11 +250,49 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
-    Public Sub APostedEntryIsVoided()
+    Public Sub APostedEntryIsVoidedAndAnotherStays()
         Dim m = StartWithCompany()
         Dim f = EnterInvoice(m)
+        f.txtVenNo.Text = "1"
+        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.txtInvNo.Text = "INV-2"
+        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
+        f.txtAmount.Text = "300"
+        APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
+        APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
+        APSetup.TypeInCell(f.grdEX1, "DatPhNo", "100")
+        f.btnAccept.Focus()
+        f.btnAccept.PerformClick()
         Answer(MsgBoxResult.Yes)
         f.btnPost.PerformClick()
+        OnForm(Of frmAPVoidInv)(Sub(d)
+                                    d.txtVenNo.Text = "1"
+                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
+                                    d.cboInvoice.Text = "INV-1"
+                                    d.datpkrVoidDate.Value = Today
+                                    Answer(MsgBoxResult.Yes)
+                                    d.btnVoid.PerformClick()
+                                    d.Close()
+                                End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+        Assert.Contains("1 record(s) voided successfully.", Messages)
+        Assert.Equal("300|-300|300", Scalar(CompanyDB, "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-205-00000', '" & m.g_CmpProfitAcc & "', '000-420-00000')"))
+        Assert.Equal("000-420-00000 0 1000|000-205-00000 1000 0", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 4"))
+        Assert.Equal("INV-2", Scalar(CompanyDB, "SELECT group_concat(DatInNo) FROM JCJTD"))
+        Assert.Equal("300|300|300", Scalar(CompanyDB, "SELECT (SELECT JPhJtdD FROM JCJPH) || '|' || (SELECT DesCost FROM JCDES) || '|' || (SELECT VenPurYTD FROM APVEN)"))
+    End Sub
+
+    <Fact>
+    Public Sub APostedCreditMemoIsVoided()
+        Dim m = StartWithCompany()
+        Dim f = EnterInvoice(m, 2)
+        ' The memo's line goes to a revenue account (group 3): the void must take back its profit and journal line as for an expense account.
+        APSetup.Exec("UPDATE APDATTEMP SET DatGlNo='000-350-00000'")
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Dim sBals As String = "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-205-00000', '" & m.g_CmpProfitAcc & "', '000-350-00000')"
+        Assert.Equal("-1000|1000|1000", Scalar(CompanyDB, sBals))
         OnForm(Of frmAPVoidInv)(Sub(d)
                                     d.txtVenNo.Text = "1"
                                     APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
@@ -265,10 +304,25 @@ Public Class APEntryTests
                                 End Sub)
         DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
         Assert.Contains("1 record(s) voided successfully.", Messages)
-        Assert.Equal("0|0|0", Scalar(CompanyDB, "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-420-00000', '000-205-00000', '" & m.g_CmpProfitAcc & "')"))
-        Assert.Equal("000-420-00000 0 1000|000-205-00000 1000 0", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 2"))
+        Assert.Equal("0|0|0", Scalar(CompanyDB, sBals))
+        Assert.Equal("000-350-00000 1000 0|000-205-00000 0 1000", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 2"))
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCJTD")))
         Assert.Equal("0|0|0", Scalar(CompanyDB, "SELECT (SELECT JPhJtdD FROM JCJPH) || '|' || (SELECT DesCost FROM JCDES) || '|' || (SELECT VenPurYTD FROM APVEN)"))
+    End Sub
+
+    <Fact>
+    Public Sub TheWarningsPostPostsTheWaitingBatch()
+        Dim m = StartWithCompany()
+        EnterInvoice(m).Close()
+        OnForm(Of frmAPEnterInvWarning)(Sub(d)
+                                            Answer(MsgBoxResult.Yes)
+                                            d.btnPost.PerformClick()
+                                        End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Assert.Contains("1 record(s) posted successfully.", Messages)
+        Assert.Equal("1000|-1000|1000", Scalar(CompanyDB, "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-205-00000', '" & m.g_CmpProfitAcc & "', '000-420-00000')"))
+        Assert.Equal("1000|1000|1000", Scalar(CompanyDB, "SELECT (SELECT DatAmnt FROM JCJTD) || '|' || (SELECT JPhJtdD FROM JCJPH) || '|' || (SELECT VenPurYTD FROM APVEN)"))
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APDATTEMP")))
     End Sub
 
     <Fact>

@@ -516,6 +516,35 @@ Public Class JCReportTests
     End Sub
 
     <Fact>
+    Public Sub TheJobsFormsPrintButtonReachesTheJobCostProfileOfTheJobTypedIn()
+        Dim m = StartJobCost()
+        DoubleClickNode(m.tvwJCMaint, "Jobs")
+        RaiseClick(Forms.frmJCJobs.btnPrint)
+        Assert.Contains("There are no Jobs currently set up.", Messages)
+        Forms.frmJCJobs.Close()
+        AddJobRows()
+        DoubleClickNode(m.tvwJCMaint, "Jobs")
+        Assert.Equal("Job Cost Summary - Job Cost Profile|JCProfile.rpt|{JCDes.DesStat} = 0  and {JCDes.DesPrNo} =  3 and {JCDes.DesJbNo} =  42",
+                     Run(Of frmJCRptSumm)(Sub() RaiseClick(Forms.frmJCJobs.btnPrint), Sub(d)
+                                                                                         d.txtProjNo.Text = "3"
+                                                                                         d.txtJobNo.Text = "42"
+                                                                                     End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub TheDrawSchedulesFormsPrintButtonReachesTheSummaryOfTheJobTypedIn()
+        Dim m = StartJobCost()
+        AddJobRows()
+        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrLoanNo) VALUES (3, 42, 'L-77')")
+        DoubleClickNode(m.tvwJCDraw, "Maintain Draw Schedules")
+        Assert.Equal("Draw Schedule Summary|JCDSSchedSum.rpt|{JCDrwHeader.HdrProjNo} =  3 and {JCDrwHeader.HdrJobNo} =  42",
+                     Run(Of frmJCDrwSchPrintSumm)(Sub() RaiseClick(Forms.frmJCDrwSch.btnPrint), Sub(d)
+                                                                                                  d.txtProjNo.Text = "3"
+                                                                                                  d.txtJobNo.Text = "42"
+                                                                                              End Sub))
+    End Sub
+
+    <Fact>
     Public Sub ThePlanAndGrossProfitEntriesReachTheReport()
         Dim m = StartJobCost()
         Dim plan = Leaves(m, "By Plan").Select(Function(n) Run(Of frmJCRptPlan)(Sub() DoubleClick(n))).ToList
@@ -552,6 +581,29 @@ Public Class JCEstimateTests
         Assert.Equal(15000.0, CDbl(j("DesEst")))
         Assert.Equal(2000.0, CDbl(j("DesEstL")))
         Assert.Equal(13000.0, CDbl(j("DesEstH")))
+    End Sub
+
+    <Fact>
+    Public Sub TheJobsFormsEstimatesButtonOpensTheChosenJobAndSavesItsEstimates()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        AddProjectAndJob(m, 3, 43, "Lot 6 Elm")
+        DoubleClickNode(m.tvwJCMaint, "Jobs")
+        Dim f = Forms.frmJCJobs
+        Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("DesJbNo"), Janus.Windows.GridEX.ConditionOperator.Equal, 43, -1, 1))
+        Dim sJob As String = Nothing
+        OnForm(Of frmJCEstimate)(Sub(e)
+                                     sJob = e.txtProject.Text & "/" & e.txtJob.Text & " " & e.txtJobName.Text & " " & e.grdEX1.RowCount
+                                     For Each r In e.grdEX1.GetRows
+                                         r.Cells("JPhEstD").Value = 100
+                                     Next
+                                     e.btnOK.PerformClick()
+                                 End Sub)
+        RaiseClick(f.btnEstimate)
+        Assert.Equal("3/43 Lot 6 Elm 5", sJob)
+        Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT SUM(JPhEstD) FROM JCJPH WHERE JPhJbNo=43")))
+        Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT DesEst FROM JCDES WHERE DesJbNo=43")))
+        Assert.Equal(0.0, CDbl(Scalar(CompanyDB, "SELECT SUM(JPhEstD) FROM JCJPH WHERE JPhJbNo=42")))
     End Sub
 
     <Fact>

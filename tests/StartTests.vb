@@ -24,6 +24,9 @@ Public Class StartTests
         Assert.True(File.Exists(CompanyDB))
         Assert.True(File.Exists(Path.Combine(DataFolder, "CP" & CompanyNo & CompanyYear & ".mdb")))
         Assert.Equal(1L, CLng(Scalar(MainDB, "SELECT COUNT(*) FROM SHADM WHERE UsrAccCode='ADMN3'")))
+        DoubleClickNode(m.tvwAPMaint, "Vendors")
+        Pump()
+        Assert.True(Forms.frmAPVendor.Width > m.uipNavigator.Width)
     End Sub
 
 End Class

@@ -718,15 +718,11 @@ Public Class frmAPVoidInv
             Dim DatDataRows() As CometDatabaseDataSet.JCJTDRow
             Dim DatRow As CometDatabaseDataSet.JCJTDRow
 
-            If frmMain.g_UserIDLoggedIn.Equals("ADMN3", StringComparison.CurrentCultureIgnoreCase) Then
-                DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatPost=False", "DatInNo"), CometDatabaseDataSet.JCJTDRow())
-            Else
-                ' Rows come from the cached JCJTD table, not from the grid, so the retainage rows
-                ' the grid leaves out are processed here too. btnVoid_Click fills that table only
-                ' when it is empty.
-                DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatVnNo=" & txtVenNo.Text & " And DatInNo='" & _
-                cboInvoice.Text & "' AND DatPaidFlag=False AND DatSource='AP'", "DatIdNo"), CometDatabaseDataSet.JCJTDRow())
-            End If
+            ' Rows come from the cached JCJTD table, not from the grid, so the retainage rows
+            ' the grid leaves out are processed here too. btnVoid_Click fills that table only
+            ' when it is empty.
+            DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatVnNo=" & txtVenNo.Text & " And DatInNo='" & _
+            cboInvoice.Text & "' AND DatPaidFlag=False AND DatSource='AP'", "DatIdNo"), CometDatabaseDataSet.JCJTDRow())
             'Make Sure we have the most current info from dbase.
             If frmMain.CometDataSet.SHACT.Rows.Count = 0 Then
                 daSHACTAdapter.Fill(frmMain.CometDataSet.SHACT)
@@ -1092,12 +1088,8 @@ Public Class frmAPVoidInv
             Dim DatDataRows() As CometDatabaseDataSet.JCJTDRow
             Dim DatRow As CometDatabaseDataSet.JCJTDRow
 
-            If frmMain.g_UserIDLoggedIn.Equals("ADMN3", StringComparison.CurrentCultureIgnoreCase) Then
-                DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatPost=False", "DatInNo"), CometDatabaseDataSet.JCJTDRow())
-            Else
-                DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatVnNo=" & txtVenNo.Text & " And DatInNo='" & _
-                cboInvoice.Text & "' AND DatPaidFlag=False AND DatSource='AP'", "DatIdNo"), CometDatabaseDataSet.JCJTDRow())
-            End If
+            DatDataRows = CType(frmMain.CometDataSet.JCJTD.Select("DatVnNo=" & txtVenNo.Text & " And DatInNo='" & _
+            cboInvoice.Text & "' AND DatPaidFlag=False AND DatSource='AP'", "DatIdNo"), CometDatabaseDataSet.JCJTDRow())
             'Make Sure we have the most current info from dbase.
             If frmMain.CometDataSet.SHACT.Rows.Count = 0 Then
                 daSHACTAdapter.Fill(frmMain.CometDataSet.SHACT)
@@ -1163,15 +1155,15 @@ Public Class frmAPVoidInv
                         End If
 
 
-                        ' The balance is subtracted here, the opposite of VoidInvoice. For DatAmnt
-                        ' 200 on a group 2 account, APDRecBal is -200 and the balance rises by
-                        ' 200; the journal debit is 200.
+                        ' The balance is subtracted here, the opposite of VoidInvoice. A 200 memo is
+                        ' stored as DatAmnt -200: on a group 2 account APDRecBal is 200 and the balance
+                        ' falls by 200; the journal debit is 200 whatever the group.
                         ActRow(BalAcctNo) = ActRow(BalAcctNo) - APDRecBal
                         'Update YTD profit amount.
-                        UpdateYTDProfit(DatRow.DatGlNo, APDRecBal * -1, True, datpkrVoidDate.Text)
+                        UpdateYTDProfit(DatRow.DatGlNo, DatRow.DatAmnt * -1, True, datpkrVoidDate.Text)
 
                         'reverse off amounts locally.
-                        APDRecBal = APDRecBal * -1     'reverse off the amount locally
+                        APDRecBal = DatRow.DatAmnt * -1     'reverse off the amount locally
 
                         'Insert records into BRDeposits and SHDAT tables
                         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

@@ -250,9 +250,9 @@ Public Class frmGLAcctLookup
 #Region "Control Handlers"
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.DialogResult = DialogResult.OK
-
         Call SetDestinationField()
+
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 
@@ -262,9 +262,9 @@ Public Class frmGLAcctLookup
     End Sub
 
     Private Sub grdEX1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
-        Me.DialogResult = DialogResult.OK
-
         Call SetDestinationField()
+
+        Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
 
@@ -291,8 +291,8 @@ Public Class frmGLAcctLookup
         Select Case e.KeyCode
             ' Enter accepts the current row the same way as OK.
             Case Keys.Enter
-                Me.DialogResult = DialogResult.OK
                 Call SetDestinationField()
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
         End Select
     End Sub

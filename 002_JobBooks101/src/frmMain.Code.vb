@@ -244,6 +244,11 @@ Partial Class frmMain
         SetDefaultOutputOption()
     End Sub
 
+    ''' <summary>The WorkSpace panel gives its room to the MDI forms once one opens.</summary>
+    Private Sub frmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        uipWorkSpace.Hide()
+    End Sub
+
     ''' <summary>
     ''' A dialog form is shown modal; any other opens in this MDI window (HideNav: it shows the
     ''' navigator again itself when it closes).

@@ -36,7 +36,7 @@ Namespace Janus.Windows.GridEX
         Private ReadOnly m_added As New HashSet(Of GridEXRow)
         Private m_pos As Integer = -1
         Private m_col As Integer
-        Private m_init, m_busy, m_editRaw, m_dirty, m_queued, m_ownView As Boolean
+        Private m_init, m_busy, m_editRaw, m_dirty, m_queued, m_ownView, m_pushing As Boolean
         Private m_allowEdit As InheritableBoolean = InheritableBoolean.True
         Private m_allowAddNew As InheritableBoolean = InheritableBoolean.False
         Friend Formatting As Boolean
@@ -496,6 +496,11 @@ Namespace Janus.Windows.GridEX
             Redraw()
         End Sub
 
+        ''' <summary>A value the code puts into the cell being edited shows in its editor (leaving the cell then keeps it, not the old text).</summary>
+        Friend Sub ValueSetByCode(ByVal r As GridEXRow, ByVal c As GridEXColumn)
+            If Not m_pushing AndAlso m_dgv.IsCurrentCellInEditMode AndAlso m_dgv.CurrentCell.RowIndex = r.Pos AndAlso m_dgv.CurrentCell.OwningColumn Is c.DgvColumn Then m_dgv.RefreshEdit()
+        End Sub
+
         Friend Sub GroupsChanged()
             m_groupRows.Clear()
             Rebuild()
@@ -534,11 +539,12 @@ Namespace Janus.Windows.GridEX
             Return r
         End Function
 
+        ''' <summary>Empties the grid: its unbound rows go and a data source it had is let go (rows come back only by binding again).</summary>
         Public Sub ClearItems()
             m_unbound.Clear()
             m_groupRows.Clear()
-            m_newRow = Nothing
-            Rebuild()
+            m_source = Nothing
+            Bind()
         End Sub
 
         ''' <summary>Rebuilds the columns from the data source's fields.</summary>
@@ -904,7 +910,12 @@ Namespace Janus.Windows.GridEX
         Private Sub m_dgv_CellValuePushed(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs) Handles m_dgv.CellValuePushed
             Dim c As GridEXColumn = TryCast(m_dgv.Columns(e.ColumnIndex).Tag, GridEXColumn)
             Dim r As GridEXRow = RowAt(e.RowIndex)
-            If c IsNot Nothing AndAlso r IsNot Nothing Then EditCell(r, c, e.Value)
+            m_pushing = True
+            Try
+                If c IsNot Nothing AndAlso r IsNot Nothing Then EditCell(r, c, e.Value)
+            Finally
+                m_pushing = False
+            End Try
         End Sub
 
         ''' <summary>A user's edit: ParseEditValue, UpdatingCell (may change or cancel it), the write, then CellValueChanged, CellUpdated.</summary>

@@ -119,6 +119,7 @@ Namespace Janus.Windows.GridEX
                 End If
             End If
             Dirty = True
+            Grid.ValueSetByCode(Me, col)
             Grid.Redraw()
         End Sub
     End Class
