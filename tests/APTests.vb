@@ -169,20 +169,39 @@ Public Class APEntryTests
         APSetup.Exec("INSERT INTO JCJPH (JPhPrNo, JPhJbNo, JPhPhNo, JPhDesc) VALUES (1, 7, 100, 'Framing')")
         DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
         Dim f = Forms.frmAPEnterInv
+        TypeInvoice(f, "INV-1", "1000", iType)
+        Return f
+    End Function
+
+    ''' <summary>Types one invoice of vendor 1 for phase 100 of job 7 into Enter Invoices, as a user tabs through it, and accepts it.</summary>
+    Private Sub TypeInvoice(ByVal f As frmAPEnterInv, ByVal sInvNo As String, ByVal sAmount As String, Optional ByVal iType As Integer = 0)
         f.txtVenNo.Text = "1"
         APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
         f.cboInvType.SelectedIndex = iType
-        f.txtInvNo.Text = "INV-1"
+        f.txtInvNo.Text = sInvNo
         APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
-        f.txtAmount.Text = "1000"
+        f.txtAmount.Text = sAmount
         APSetup.LeaveControl(f.txtAmount, f.grdEX1)
         APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
         APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
         APSetup.TypeInCell(f.grdEX1, "DatPhNo", "100")
         f.btnAccept.Focus()
         f.btnAccept.PerformClick()
-        Return f
-    End Function
+    End Sub
+
+    ''' <summary>Void Posted Entry on vendor 1's invoice sInvNo, dated today, answered Yes.</summary>
+    Private Sub VoidEntry(ByVal m As frmMain, ByVal sInvNo As String)
+        OnForm(Of frmAPVoidInv)(Sub(d)
+                                    d.txtVenNo.Text = "1"
+                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
+                                    d.cboInvoice.Text = sInvNo
+                                    d.datpkrVoidDate.Value = Today
+                                    Answer(MsgBoxResult.Yes)
+                                    d.btnVoid.PerformClick()
+                                    d.Close()
+                                End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+    End Sub
 
     <Fact>
     Public Sub AnInvoiceForAJobIsEnteredAndPosted()
@@ -253,29 +272,10 @@ Public Class APEntryTests
     Public Sub APostedEntryIsVoidedAndAnotherStays()
         Dim m = StartWithCompany()
         Dim f = EnterInvoice(m)
-        f.txtVenNo.Text = "1"
-        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
-        f.txtInvNo.Text = "INV-2"
-        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
-        f.txtAmount.Text = "300"
-        APSetup.LeaveControl(f.txtAmount, f.grdEX1)
-        APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
-        APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
-        APSetup.TypeInCell(f.grdEX1, "DatPhNo", "100")
-        f.btnAccept.Focus()
-        f.btnAccept.PerformClick()
+        TypeInvoice(f, "INV-2", "300")
         Answer(MsgBoxResult.Yes)
         f.btnPost.PerformClick()
-        OnForm(Of frmAPVoidInv)(Sub(d)
-                                    d.txtVenNo.Text = "1"
-                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
-                                    d.cboInvoice.Text = "INV-1"
-                                    d.datpkrVoidDate.Value = Today
-                                    Answer(MsgBoxResult.Yes)
-                                    d.btnVoid.PerformClick()
-                                    d.Close()
-                                End Sub)
-        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+        VoidEntry(m, "INV-1")
         Assert.Contains("1 record(s) voided successfully.", Messages)
         Assert.Equal("300|-300|300", Scalar(CompanyDB, "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-205-00000', '" & m.g_CmpProfitAcc & "', '000-420-00000')"))
         Assert.Equal("000-420-00000 0 1000|000-205-00000 1000 0", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 4"))
@@ -293,16 +293,7 @@ Public Class APEntryTests
         f.btnPost.PerformClick()
         Dim sBals As String = "SELECT group_concat(ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-205-00000', '" & m.g_CmpProfitAcc & "', '000-350-00000')"
         Assert.Equal("-1000|1000|1000", Scalar(CompanyDB, sBals))
-        OnForm(Of frmAPVoidInv)(Sub(d)
-                                    d.txtVenNo.Text = "1"
-                                    APSetup.LeaveControl(d.txtVenNo, d.cboInvoice)
-                                    d.cboInvoice.SelectedIndex = 0
-                                    d.datpkrVoidDate.Value = Today
-                                    Answer(MsgBoxResult.Yes)
-                                    d.btnVoid.PerformClick()
-                                    d.Close()
-                                End Sub)
-        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+        VoidEntry(m, "INV-1")
         Assert.Contains("1 record(s) voided successfully.", Messages)
         Assert.Equal("0|0|0", Scalar(CompanyDB, sBals))
         Assert.Equal("000-350-00000 1000 0|000-205-00000 0 1000", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM SHDAT WHERE RecCounter > 2"))
