@@ -287,27 +287,31 @@ Public Class GLEntryTests
         Query(CompanyDB, "INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (1, 'Oak Ridge')")
         Query(CompanyDB, "INSERT INTO JCDES (DesPrNo, DesJbNo, DesRecd) VALUES (1, 7, 0)")
         OnForm(Of frmGLCashReceipts)(Sub(f)
-                                         f.cboSource.SelectedValue = "AR"
-                                         Dim g = f.grdEX1
-                                         g.MoveToNewRecord()
-                                         TypeCell(g, "CheckingAccount", "100")
-                                         TypeCell(g, "Date", Today.ToShortDateString)
-                                         TypeCell(g, "ProjNum", "1")
-                                         TypeCell(g, "JobNum", "7")
-                                         TypeCell(g, "Amount", "500")
-                                         TypeCell(g, "Account", "0")
-                                         g.UpdateData()
-                                         f.btnAccept.PerformClick()
+                                         ' Accept leaves the form open: a second receipt follows the first.
+                                         For Each sAmount In {"500", "40"}
+                                             f.cboSource.SelectedValue = "AR"
+                                             Dim g = f.grdEX1
+                                             g.MoveToNewRecord()
+                                             TypeCell(g, "CheckingAccount", "100")
+                                             TypeCell(g, "Date", Today.ToShortDateString)
+                                             TypeCell(g, "ProjNum", "1")
+                                             TypeCell(g, "JobNum", "7")
+                                             TypeCell(g, "Amount", sAmount)
+                                             TypeCell(g, "Account", "0")
+                                             g.UpdateData()
+                                             f.btnAccept.PerformClick()
+                                         Next
                                          Answer(MsgBoxResult.Yes)
-                                         ClickLater(f.btnPost)
+                                         f.btnPost.PerformClick()
+                                         f.btnClose.PerformClick()
                                      End Sub)
         DoubleClickNode(m.tvwGLEntry, "Cash Receipts")
         Dim baln = "ActBaln" & Today.Month
-        Assert.Equal(500.0, CDbl(Acct("000-100-00000", baln)))
-        Assert.Equal(-500.0, CDbl(Acct("000-000-00000", baln)))
-        Assert.Equal(2L, Count("SELECT COUNT(*) FROM SHDAT WHERE PostedFrom='CashReceipts' AND DatRefr='1-7'"))
+        Assert.Equal(540.0, CDbl(Acct("000-100-00000", baln)))
+        Assert.Equal(-540.0, CDbl(Acct("000-000-00000", baln)))
+        Assert.Equal(4L, Count("SELECT COUNT(*) FROM SHDAT WHERE PostedFrom='CashReceipts' AND DatRefr='1-7'"))
         Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLCRTEMP"))
-        Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT DesRecd FROM JCDES WHERE DesJbNo=7")))
+        Assert.Equal(540.0, CDbl(Scalar(CompanyDB, "SELECT DesRecd FROM JCDES WHERE DesJbNo=7")))
     End Sub
 
 End Class
@@ -601,29 +605,34 @@ Public Class GLUtilityTests
         Assert.Equal("Year End Journal Entry", f.Text)
         Assert.Equal("YJ", f.txtSource.Text)
         Assert.EndsWith(Path.GetFileName(lastDB), m.g_CompanyDBPath)
-        For Each l In {({"100", "75", "0"}), ({"205", "0", "75"})}
-            f.grdEX1.MoveToNewRecord()
-            TypeCell(f.grdEX1, "DatDate", m.g_CmpFYStart.ToShortDateString)
-            TypeCell(f.grdEX1, "DatAcct", l(0))
-            TypeCell(f.grdEX1, "DatDbit", l(1))
-            TypeCell(f.grdEX1, "DatCrdt", l(2))
-            f.grdEX1.UpdateData()
+        ' A first entry accepted (its rows stay shown, dated last year's end), then a second one.
+        For Each sAmount In {"75", "20"}
+            For Each l In {({"100", sAmount, "0"}), ({"205", "0", sAmount})}
+                f.grdEX1.MoveToNewRecord()
+                TypeCell(f.grdEX1, "DatDate", m.g_CmpFYStart.ToShortDateString)
+                TypeCell(f.grdEX1, "DatAcct", l(0))
+                TypeCell(f.grdEX1, "DatDbit", l(1))
+                TypeCell(f.grdEX1, "DatCrdt", l(2))
+                f.grdEX1.UpdateData()
+            Next
+            RaiseClick(f.btnAccept)
         Next
+        Assert.Equal(4L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
         Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
         f.btnPost.PerformClick()
         Pump()
-        Assert.Contains("2 record(s) posted successfully.", Messages)
+        Assert.Contains("4 record(s) posted successfully.", Messages)
         Dim baln = "ActBaln" & m.g_CmpFYEnd.Month
         Dim hist = Query(lastDB, "SELECT DatSor, DatDate FROM SHDAT")
-        Assert.Equal(2, hist.Rows.Count)
+        Assert.Equal(4, hist.Rows.Count)
         Assert.Equal("YJ", hist.Rows(0)("DatSor"))
         Assert.Equal(m.g_CmpFYEnd.AddYears(-1), CDate(hist.Rows(0)("DatDate")))
-        Assert.Equal(75.0, CDbl(Scalar(lastDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
+        Assert.Equal(95.0, CDbl(Scalar(lastDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
         Assert.Equal(0L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
         Dim cur = Function(sAcct As String, sCol As String) CDbl(Scalar(thisDB, "SELECT " & sCol & " FROM SHACT WHERE ActAcct='" & sAcct & "'"))
-        Assert.Equal(75.0, cur("000-100-00000", "ActBeg"))
-        Assert.Equal(75.0, cur("000-100-00000", "ActPrior" & m.g_CmpFYEnd.Month))
-        Assert.Equal(75.0, cur("000-205-00000", "ActBeg"))
+        Assert.Equal(95.0, cur("000-100-00000", "ActBeg"))
+        Assert.Equal(95.0, cur("000-100-00000", "ActPrior" & m.g_CmpFYEnd.Month))
+        Assert.Equal(95.0, cur("000-205-00000", "ActBeg"))
         Assert.Equal(0L, CLng(Scalar(thisDB, "SELECT COUNT(*) FROM SHDAT")))
         f.btnClose.PerformClick()
         Pump()

@@ -505,7 +505,7 @@ Public Class frmGLJournalEntry
                 grdEX1.Row = tmpRow.Position
                 grdEX1.Col = grdEX1.CurrentRow.Cells("DatDate").Column.Index
                 Return False
-            ElseIf tmpRow.Cells("DatDate").Value < frmMain.g_CmpFYStart Or tmpRow.Cells("DatDate").Value > frmMain.g_CmpPeriod13Cutoff Then
+            ElseIf Not bYearEndJournalMode AndAlso (tmpRow.Cells("DatDate").Value < frmMain.g_CmpFYStart Or tmpRow.Cells("DatDate").Value > frmMain.g_CmpPeriod13Cutoff) Then
                 MsgBox("Row " & (tmpRow.Position + 1).ToString & " does not meet validation.  Each row must have a date within the Fiscal Year or Period 13.", MsgBoxStyle.Exclamation, "Validation")
                 grdEX1.Row = tmpRow.Position
                 grdEX1.Col = grdEX1.CurrentRow.Cells("DatDate").Column.Index
