@@ -510,9 +510,17 @@ Public Class JCReportTests
     End Sub
 
     <Fact>
-    Public Sub TheDrawScheduleSummaryReachesTheReport()
+    Public Sub TheDrawScheduleSummaryReachesTheReportFromTheTreeAndThePrintButton()
         Dim m = StartJobCost()
         Assert.StartsWith("Draw Schedule Summary|JCDSSchedSum.rpt|", Run(Of frmJCDrwSchPrintSumm)(Sub() DoubleClickNode(m.tvwJCDraw, "Summary Report")))
+        AddJobRows()
+        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrLoanNo) VALUES (3, 42, 'L-77')")
+        DoubleClickNode(m.tvwJCDraw, "Maintain Draw Schedules")
+        Assert.Equal("Draw Schedule Summary|JCDSSchedSum.rpt|{JCDrwHeader.HdrProjNo} =  3 and {JCDrwHeader.HdrJobNo} =  42",
+                     Run(Of frmJCDrwSchPrintSumm)(Sub() RaiseClick(Forms.frmJCDrwSch.btnPrint), Sub(d)
+                                                                                                  d.txtProjNo.Text = "3"
+                                                                                                  d.txtJobNo.Text = "42"
+                                                                                              End Sub))
     End Sub
 
     <Fact>
@@ -529,19 +537,6 @@ Public Class JCReportTests
                                                                                          d.txtProjNo.Text = "3"
                                                                                          d.txtJobNo.Text = "42"
                                                                                      End Sub))
-    End Sub
-
-    <Fact>
-    Public Sub TheDrawSchedulesFormsPrintButtonReachesTheSummaryOfTheJobTypedIn()
-        Dim m = StartJobCost()
-        AddJobRows()
-        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrLoanNo) VALUES (3, 42, 'L-77')")
-        DoubleClickNode(m.tvwJCDraw, "Maintain Draw Schedules")
-        Assert.Equal("Draw Schedule Summary|JCDSSchedSum.rpt|{JCDrwHeader.HdrProjNo} =  3 and {JCDrwHeader.HdrJobNo} =  42",
-                     Run(Of frmJCDrwSchPrintSumm)(Sub() RaiseClick(Forms.frmJCDrwSch.btnPrint), Sub(d)
-                                                                                                  d.txtProjNo.Text = "3"
-                                                                                                  d.txtJobNo.Text = "42"
-                                                                                              End Sub))
     End Sub
 
     <Fact>

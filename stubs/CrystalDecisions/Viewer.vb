@@ -1,5 +1,6 @@
 ' Stand-in for the Crystal Reports WinForms viewer (CrystalDecisions.Windows.Forms): a read-only text box
-' showing the report source as text (file name, selection formula, formula fields, parameter values); PrintReport prints that text on the default printer.
+' showing the report source as text (file name, selection formula, formula fields, parameter values);
+' PrintReport prints that text on the default printer.
 Imports CrystalDecisions.CrystalReports.Engine
 
 Namespace CrystalDecisions.Windows.Forms

@@ -15,12 +15,13 @@ Namespace Global.System.Data.OleDb
         ' The SQLite connection of the statement running on this thread (DMin/DMax query through it). Kept in a named
         ' thread slot: SQLite functions are registered process-wide, so the DMin/DMax of another program's copy of
         ' these stubs in the same process may run this program's statement.
+        Private ReadOnly CurSlot As LocalDataStoreSlot = Threading.Thread.GetNamedDataSlot("JetSql.Cur")
         Friend Property Cur As SqliteConnection
             Get
-                Return TryCast(Threading.Thread.GetData(Threading.Thread.GetNamedDataSlot("JetSql.Cur")), SqliteConnection)
+                Return TryCast(Threading.Thread.GetData(CurSlot), SqliteConnection)
             End Get
             Set(value As SqliteConnection)
-                Threading.Thread.SetData(Threading.Thread.GetNamedDataSlot("JetSql.Cur"), value)
+                Threading.Thread.SetData(CurSlot, value)
             End Set
         End Property
         Private Registered As Boolean
