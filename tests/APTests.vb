@@ -154,7 +154,7 @@ End Class
 <Collection("UI")>
 Public Class APEntryTests
 
-    ''' <summary>Vendor 1, project 1's job 7 (costs to 000-420-00000) with phase 100, then Enter Invoices: INV-1 of 1000.00 for that phase, of the given type (0 invoice, 2 credit memo), accepted.</summary>
+    ''' <summary>Vendor 1, project 1's job 7 (costs to 000-420-00000) with phase 100, then Enter Invoices: INV-1 of 1000.00 for that phase, of the given type (0 invoice, 1 manual check, 2 credit memo), accepted.</summary>
     Private Function EnterInvoice(ByVal m As frmMain, Optional ByVal iType As Integer = 0) As frmAPEnterInv
         APSetup.AddTermAndVendor()
         APSetup.Exec("INSERT INTO JCPRJ (PrjNo, PrjAbr, PrjName) VALUES (1, 'OAK', 'Oak Ridge')")
@@ -166,7 +166,7 @@ Public Class APEntryTests
         Return f
     End Function
 
-    ''' <summary>Types one invoice of vendor 1 for phase 100 of job 7 into Enter Invoices, as a user tabs through it, and accepts it.</summary>
+    ''' <summary>Types one invoice of vendor 1 for phase 100 of job 7 into Enter Invoices, as a user tabs through it, and accepts it; a manual check is check 501 of the default account, dated today, without discount.</summary>
     Private Sub TypeInvoice(ByVal f As frmAPEnterInv, ByVal sInvNo As String, ByVal sAmount As String, Optional ByVal iType As Integer = 0)
         f.txtVenNo.Text = "1"
         APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
@@ -175,6 +175,12 @@ Public Class APEntryTests
         APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
         f.txtAmount.Text = sAmount
         APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        If iType = 1 Then
+            f.txtChkNo.Text = "501"
+            f.txtChkDate.Text = Today.ToString("MM/dd/yyyy")
+            APSetup.LeaveControl(f.txtChkDate, f.grdEX1)
+            APSetup.TypeInCell(f.grdEX1, "DatDisc", "0")
+        End If
         APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
         APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
         APSetup.TypeInCell(f.grdEX1, "DatPhNo", "100")
@@ -213,6 +219,20 @@ Public Class APEntryTests
         Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT DesCost FROM JCDES WHERE DesJbNo=7")))
         Assert.Equal(1000.0, CDbl(Scalar(CompanyDB, "SELECT VenPurYTD FROM APVEN WHERE VenNo=1")))
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APDATTEMP")))
+    End Sub
+
+    <Fact>
+    Public Sub AManualCheckIsEnteredAndPostedAsPaid()
+        Dim m = StartWithCompany()
+        Dim f = EnterInvoice(m, 1)
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Contains("1 record(s) posted successfully.", Messages)
+        Assert.Equal("1000|1|1000|501|1", Scalar(CompanyDB, "SELECT DatAmnt || '|' || (DatPaidFlag<>0) || '|' || DatPaid || '|' || DatChNo || '|' || DatCAct FROM JCJTD WHERE DatInNo='INV-1'"))
+        Assert.Equal("1|501|" & Today.ToString("yyyy-MM-dd") & "|1|1000|0", Scalar(CompanyDB, "SELECT regChkAccNo || '|' || regCheckNo || '|' || substr(regDate,1,10) || '|' || regVenNo || '|' || regGross || '|' || regDiscount FROM APCHKREG"))
+        Assert.Equal("000-100-00000 -1000|000-205-00000 0|000-420-00000 1000", Scalar(CompanyDB, "SELECT group_concat(ActAcct || ' ' || ActBaln" & Today.Month & ", '|') FROM SHACT WHERE ActAcct IN ('000-100-00000', '000-205-00000', '000-420-00000')"))
+        Assert.Equal("1000|1000|1000", Scalar(CompanyDB, "SELECT (SELECT JPhJtdD FROM JCJPH) || '|' || (SELECT DesCost FROM JCDES) || '|' || (SELECT VenPurYTD FROM APVEN)"))
+        Assert.False(f.APDatTempHasRows())
     End Sub
 
     <Fact>

@@ -809,7 +809,7 @@ Public Class frmARPostPmts
             ' Get appropriate related JCDES details to avoid redundant calls to database
             ' afterwards if necessary
             If tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntProjNo").ToString <> "0" And CLng(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntJobNo").ToString) <> 0 Then
-                tmpJCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntProjNo").ToString, CLng(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntJobNo").ToString))
+                GetNeededJCDESDetails(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntProjNo").ToString, CLng(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntJobNo").ToString))
                 If tmpJCDESRow Is Nothing Then
                     Me.Cursor = Cursors.Default
                     MsgBox("Invoice " & tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntInvNo").ToString & " was created for a job that does not exist anymore. It cannot be posted.", MsgBoxStyle.Critical, "Job Not Found")
