@@ -75,7 +75,7 @@ Public Class GNCompanyTests
 
     <Fact>
     Public Sub ACompanyAddedWithoutTheDefaultListsHasNoAccountsNorPhasesAndAsksForPasswords()
-        Dim m = StartWithCompany()
+        StartWithCompany()
         Dim f = CompanyList(Cmp)
         OnNextForm(Of frmGNCompany)(Sub(d)
                                         d.txtCompanyNo.Text = "02"
@@ -94,7 +94,6 @@ Public Class GNCompanyTests
         Assert.Contains(Messages, Function(s) s.StartsWith("Don't forget to set your G/L"))
         Assert.Equal(1L, MainCount("SELECT COUNT(*) FROM SHCMP WHERE CmpResB<>0 AND CmpName='Second Builders' AND CmpNo=" & CInt("02" & CompanyYear)))
         Assert.Equal(1L, MainCount("SELECT COUNT(*) FROM SHADM WHERE UsrAccCode='ADMN3' AND UsrCmpNo=" & CInt("02" & CompanyYear)))
-        Assert.True(m.cmdLogInAsDifferentUser.Enabled)
     End Sub
 
     <Fact>
@@ -237,6 +236,26 @@ Public Class GNCompanyTests
         Assert.Equal(iAccounts, Scalar(CompanyDB, "SELECT COUNT(*) FROM SHACT"))
     End Sub
 
+
+    <Fact>
+    Public Sub EditingAnotherCompanyLeavesTheOpenCompanyOpenInEveryPart()
+        Dim m = StartWithCompany()
+        AddCompanyThroughList("02", "Second Builders")
+        Dim iOther As Integer = CInt("02" & CompanyYear)
+        OnNextForm(Of frmGNCompany)(Sub(d)
+                                        d.txtAddr1.Text = "9 Side St"
+                                        d.chkPasswords.Checked = True
+                                        d.btnOK.PerformClick()
+                                    End Sub)
+        CompanyList(iOther).btnEdit.PerformClick()
+        Assert.Equal("9 Side St", Scalar(MainDB, "SELECT CmpAdd1 FROM SHCMP WHERE CmpNo=" & iOther))
+        Assert.Equal(Cmp, CInt(m.g_CurrentCompanyNumber))
+        Assert.Equal("Test Builders Inc", m.g_CmpName)
+        Assert.EndsWith("\" & Path.GetFileName(CompanyDB), m.g_CompanyConnection)
+        Assert.False(m.cmdLogInAsDifferentUser.Enabled)
+        Assert.Equal("ADMN3", m.g_UserIDLoggedIn)
+    End Sub
+
 End Class
 
 ''' <summary>Define Security, log-in as a different user and System Administration, from the ribbon menu.</summary>
@@ -328,6 +347,26 @@ Public Class GNSecurityTests
         f.btnClose.PerformClick()
         Assert.Equal("Closings", Scalar(CompanyDB, "SELECT SorDesc FROM GLSOR WHERE SorCode='CS'"))
         Assert.Equal(4L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM GLSOR")))
+    End Sub
+
+
+    <Fact>
+    Public Sub CancelOnTheLogInToACompanyWithPasswordsLeavesNoUserNorRightsThere()
+        Dim m = StartWithCompany()
+        AddCompanyThroughList("02", "Second Builders", True)
+        OnNextForm(Of frmGNLogIn)(Sub(l) l.btnCancel.PerformClick())
+        CompanyList(CInt("02" & CompanyYear)).btnOpen.PerformClick()
+        Assert.Equal("", m.g_UserIDLoggedIn)
+        Assert.False(m.g_UserIsAdmin)
+        Assert.False(m.cmdDefineSecurity.Enabled)
+        Assert.False(m.uipNavigator.Visible)
+        Assert.False(m.ribbonControl.Enabled)
+        ' The company list stays for another try; a company without passwords opens as before.
+        Forms.frmGNCompanies.grdCompanies.CurrentCell = Forms.frmGNCompanies.grdCompanies.Rows(0).Cells(0)
+        Forms.frmGNCompanies.btnOpen.PerformClick()
+        Assert.Equal("ADMN3", m.g_UserIDLoggedIn)
+        Assert.True(m.uipNavigator.Visible)
+        Assert.True(m.ribbonControl.Enabled)
     End Sub
 
 End Class
@@ -422,19 +461,23 @@ Public Class GNToolsTests
     Inherits GNTestBase
 
     <Fact>
-    Public Sub ConnectToDatabasePointsTheConfigAtTheChosenMainDatabaseAndReopensTheCompanyList()
+    Public Sub ConnectToDatabaseToAFolderWithoutAValidLicenseIsRefusedAsTheStartRefuses()
         Dim m = StartWithCompany()
         Dim sOther As String = Path.Combine(Path.GetTempPath(), "jbtests", Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(sOther)
         MakeDatabase("Main", Path.Combine(sOther, "main.mdb"))
+        MakeDatabase("xlic10", Path.Combine(sOther, "xlic10.mdb"))
+        ' The licence read at the start (behind the check) stays in memory until another is read.
+        m.g_LicNumberRuns = 10
+        m.g_LicExpirationDate = Today.AddYears(1)
         Forms.frmGNCompanies.Close()
         OnFileDialog(Path.Combine(sOther, "main.mdb"))
+        Answer(MsgBoxResult.Ok, MsgBoxResult.No)
         ClickCommand(m.cmdConnectToDB)
         Assert.Equal(sOther, modGNXMLConfigLoad.AppConfig.Settings("DBPath").Value)
-        Assert.Contains("DBPath=""" & sOther & """", File.ReadAllText(Path.Combine(StartupFolder, "JobBooks101Config.xml")))
-        Assert.Equal(sOther & "\Main.mdb", m.g_MainDBPath)
-        Assert.True(Forms.frmGNCompanies.Visible)
-        Assert.Equal(0, Forms.frmGNCompanies.grdCompanies.RowCount)
+        Assert.Contains(Messages, Function(s) s.StartsWith("No valid JobBooks101 license"))
+        Assert.True(m.IsDisposed)
+        Assert.False(Forms.frmGNCompanies.Visible)
     End Sub
 
     <Fact>

@@ -88,4 +88,22 @@ Public Class SoftwareLicensingTests
         Assert.True(frm.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub CopyPutsTheWholeKeyOnTheClipboardAfterEachGenerateAndAfterAReopen()
+        Dim frm = Start()
+        For Each sCompany In {"Acme Builders", "Bay Homes"}
+            frm.txtCompany.Text = sCompany
+            frm.btnGenerate.PerformClick()
+            Clipboard.SetText("nothing copied")
+            frm.btnCopy.PerformClick()
+            Assert.Equal(frm.txtKey.Text, Clipboard.GetText())
+        Next
+        frm.Dispose()
+        Dim again = Start()
+        Clipboard.SetText("nothing copied")
+        again.btnCopy.PerformClick()
+        Assert.Equal(again.txtKey.Text, Clipboard.GetText())
+        again.Dispose()
+    End Sub
+
 End Class

@@ -73,6 +73,7 @@ Public Class frmMain
                 txtWorkstationCount.Enabled = False
                 btnGenerate.Enabled = False
                 txtKey.Select()
+                txtKey.SelectAll()
             End If
 
         Else
@@ -151,6 +152,7 @@ Public Class frmMain
         'Display Encrypted Licensing to the user
         txtKey.Text = strKeyEncrypted
         txtKey.Select()
+        txtKey.SelectAll()
 
     End Sub
 

@@ -46,9 +46,11 @@ Public Class frmGNCompanies
 
     ''' <summary>
     ''' Add and Edit use a new frmGNCompany each time (it disposes itself on closing); Edit and Copy
-    ''' work on the selected company through g_CurrentCompanyNumber.
+    ''' work on the selected company through g_CurrentCompanyNumber, and the company forms switch the
+    ''' connection to the company they work on, so the company that was open is opened again after.
     ''' </summary>
     Private Sub btnCompany_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click, btnEdit.Click, btnCopy.Click, btnBackup.Click
+        Dim strOpenCompany As String = frmMain.g_CmpNo
         If sender Is btnEdit Or sender Is btnCopy Then
             If SelectedCompany() = "" Then Exit Sub
             frmMain.g_CurrentCompanyNumber = SelectedCompany()
@@ -63,6 +65,7 @@ Public Class frmGNCompanies
         f.ShowDialog()
         Visible = True
         daCompanies.Fill(frmMain.MainDataSet.SHCMP)
+        If strOpenCompany <> "" Then frmMain.OpenCompany(strOpenCompany)
     End Sub
 
 End Class

@@ -122,10 +122,20 @@ Partial Class frmMain
 
     ''' <summary>
     ''' Logs in to the open company: the log-in dialog when the company uses passwords, else ADMN3.
+    ''' A cancelled log-in leaves no user, with the rights of none (UpdateUserAccessOptions hides the
+    ''' navigator and locks the ribbon), and shows the company list again.
     ''' </summary>
     Public Sub ShowLogIn()
+        ' A log-in shows the navigator again that a cancelled one hid.
+        uipNavigator.Show()
         If cmdLogInAsDifferentUser.Enabled Then
-            frmGNLogIn.ShowDialog()
+            If frmGNLogIn.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                g_UserIDLoggedIn = ""
+                g_UserNameLoggedIn = ""
+                g_UserIsAdmin = False
+                StartAfterLicense()
+                UpdateUserAccessOptions(ribbonControl.SelectedTab.Text, g_UserIDLoggedIn)
+            End If
             frmGNLogIn.Dispose()
         Else
             g_UserIDLoggedIn = "ADMN3" : g_UserNameLoggedIn = "ADMN3" : g_UserIsAdmin = True
@@ -217,7 +227,14 @@ Partial Class frmMain
                     AppConfig.Commit()
                     LoadAppConfig()
                     InitializeMainAdapters()
-                    StartAfterLicense()
+                    ' The licence file moved with the data folder: the start's check on it, not on the
+                    ' licence read from the folder left behind.
+                    g_LicNumberRuns = 0
+                    If LicenseIsValid() Then
+                        StartAfterLicense()
+                    Else
+                        Close()
+                    End If
                 End If
             Case "cmdDefinePrinter" : PrintDialog1.ShowDialog()
             Case "cmdDefineSecurity" : ShowForm(frmGNSetupUsers)
