@@ -55,14 +55,17 @@ Public Class frmGNCompanies
             If SelectedCompany() = "" Then Exit Sub
             frmMain.g_CurrentCompanyNumber = SelectedCompany()
         End If
-        Dim f As Form
+        Dim frm As Form
         Select Case True
-            Case sender Is btnCopy : f = frmGNCopyCompany
-            Case sender Is btnBackup : f = frmGNBackupRestore
-            Case Else : f = New frmGNCompany With {.FormMode = CType(sender, Button).Text}
+            Case sender Is btnCopy
+                frm = frmGNCopyCompany
+            Case sender Is btnBackup
+                frm = frmGNBackupRestore
+            Case Else
+                frm = New frmGNCompany With {.FormMode = CType(sender, Button).Text}
         End Select
         Visible = False
-        f.ShowDialog()
+        frm.ShowDialog()
         Visible = True
         daCompanies.Fill(frmMain.MainDataSet.SHCMP)
         If strOpenCompany <> "" Then frmMain.OpenCompany(strOpenCompany)
