@@ -360,6 +360,19 @@ Public Class APEntryTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCJTD")))
     End Sub
 
+    <Fact>
+    Public Sub AManualCheckOnAJobWithoutAPhaseIsPosted()
+        Dim m = StartWithCompany()
+        Dim f = EnterInvoice(m, 1)
+        APSetup.Exec("UPDATE APDATTEMP SET DatPhNo=NULL")
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Contains("1 record(s) posted successfully.", Messages)
+        Assert.Equal("1000|7||1", Scalar(CompanyDB, "SELECT DatAmnt || '|' || DatJbNo || '|' || ifnull(DatPhNo, '') || '|' || (DatPaidFlag<>0) FROM JCJTD WHERE DatInNo='INV-1'"))
+        Assert.Equal("1000|1000|0", Scalar(CompanyDB, "SELECT DesCost || '|' || DesJtdH || '|' || (SELECT JPhJtdD FROM JCJPH) FROM JCDES"))
+        Assert.Equal(1L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APCHKREG WHERE regCheckNo=501")))
+    End Sub
+
 End Class
 
 ''' <summary>Check writing and bank reconciliation.</summary>
@@ -392,7 +405,10 @@ Public Class APChecksTests
 
     <Fact>
     Public Sub WrittenChecksArePostedAsPaid()
-        Dim f = SelectInvoiceToPay(StartWithCompany())
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APVEN (VenNo, VenName, VenTerm) VALUES (2, 'Birch Supply', 1)")
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 2, 'INV-5', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 500, 10, '000-420-00000')")
+        Dim f = SelectInvoiceToPay(m)
         Dim chkNo = CInt(f.txtChkNo.Value)
         OnForm(Of PrintPreviewDialogWithPrinterPrompt)(Sub(d)
                                                            Pump(20)
@@ -401,25 +417,30 @@ Public Class APChecksTests
         OnForm(Of frmAPChksPost)(Sub(d) d.btnOK.PerformClick())
         Answer(MsgBoxResult.Yes)
         f.btnPrintChks.PerformClick()
-        Assert.Equal("1|980|" & chkNo, Scalar(CompanyDB, "SELECT (DatPaidFlag<>0) || '|' || DatPaid || '|' || DatChNo FROM JCJTD"))
-        Assert.Equal("1|1000|20", Scalar(CompanyDB, "SELECT regVenNo || '|' || regGross || '|' || regDiscount FROM APCHKREG WHERE regCheckNo=" & chkNo))
-        Assert.Equal(CLng(chkNo + 1), CLng(Scalar(CompanyDB, "SELECT ChkNxt FROM APCHK WHERE ChkActNo=1")))
+        Assert.Equal("1|980|" & chkNo & ",1|490|" & chkNo + 1, Scalar(CompanyDB, "SELECT group_concat((DatPaidFlag<>0) || '|' || DatPaid || '|' || DatChNo) FROM (SELECT * FROM JCJTD ORDER BY DatVnNo)"))
+        Assert.Equal("1|1000|20,2|500|10", Scalar(CompanyDB, "SELECT group_concat(regVenNo || '|' || regGross || '|' || regDiscount) FROM APCHKREG WHERE regCheckNo>=" & chkNo))
+        Assert.Equal(-1470.0, CDbl(Scalar(CompanyDB, "SELECT ActBaln" & Today.Month & " FROM SHACT WHERE ActAcct='000-100-00000'")))
+        Assert.Equal(CLng(chkNo + 2), CLng(Scalar(CompanyDB, "SELECT ChkNxt FROM APCHK WHERE ChkActNo=1")))
     End Sub
 
     <Fact>
     Public Sub TheBankAccountIsReconciled()
         Dim m = StartWithCompany()
-        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 100, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 1000, 20)")
-        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 101, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 300, 0)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 100, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 750, 0)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 101, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 1176, 0)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross, regDiscount) VALUES (1, 102, '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 99.95, 0)")
+        Dim sShown As String = ""
         OnForm(Of frmBRBankRec)(Sub(d)
-                                    Assert.Equal(2, d.grdEXChecks.RowCount)
-                                    d.grdEXChecks.GetRow(0).IsChecked = True
+                                    TickRow(d.grdEXChecks, 0)
+                                    TickRow(d.grdEXChecks, 2)
+                                    sShown = d.grdEXChecks.RowCount & "|" & d.grdEXChecks.GetRow(2).Cells("Amount").Value & "|" & d.txtRecapChks.Value
                                     Answer(MsgBoxResult.Yes)
                                     d.btnClear.PerformClick()
                                     d.Close()
                                 End Sub)
         ClickRibbon(m.cmdAPBankRec)
-        Assert.Equal("1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT (clr<>0) || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=100"))
+        Assert.Equal("3|99.95|849.95", sShown)
+        Assert.Equal("1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT (clr<>0) || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=102"))
         Assert.Equal("0|", Scalar(CompanyDB, "SELECT (clr<>0) || '|' || ifnull(RecDate,'') FROM APCHKREG WHERE regCheckNo=101"))
     End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class frmAPEnterInv
             JCJTDDatId += CType(1, Short)
 
             If Not ChkRow.IsDatPhNoNull Then UpdateJCJPHCosts(CStr(ChkRow.DatPrno), CStr(ChkRow.DatJbNo), CStr(ChkRow.DatPhNo), ChkRow.DatAmnt)
-            If Not ChkRow.IsDatJbNoNull Then UpdateJCDESCosts(CStr(ChkRow.DatPrno), CStr(ChkRow.DatJbNo), CStr(ChkRow.DatPhNo), ChkRow.DatAmnt)
+            If Not ChkRow.IsDatJbNoNull Then UpdateJCDESCosts(CStr(ChkRow.DatPrno), CStr(ChkRow.DatJbNo), GetDBValue(ChkRow, "DatPhNo"), ChkRow.DatAmnt)
 
             ' Vendor totals move as for an invoice (type 1 is counted with type 0).
             If Not myVendor Is Nothing Then

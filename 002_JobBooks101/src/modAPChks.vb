@@ -318,7 +318,7 @@ Module modAPChks
             Dim ChkNo As Long = grdRow.Cells("CheckNo").Value
             Dim venRow As CometDatabaseDataSet.APVENRow = frmMain.CometDataSet.APVEN.FindByVenNo(grdRow.Cells("VendorNo").Value)
             Dim rows() As CometDatabaseDataSet.JCJTDRow = CheckInvoices(venRow.VenNo)
-            Dim dGross, dDisc, dGenLiab, dRetn, dNet As Double
+            Dim dGross As Double = 0, dDisc As Double = 0, dGenLiab As Double = 0, dRetn As Double = 0, dNet As Double = 0
             Dim acctAmts As New Dictionary(Of String, Double)
             Dim recPaid As New List(Of String)
 

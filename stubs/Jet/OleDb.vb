@@ -407,7 +407,10 @@ Namespace Global.System.Data.OleDb
         Public Overrides Function GetDataTypeName(ordinal As Integer) As String
             Return r.GetDataTypeName(ordinal)
         End Function
+        ' A computed column has no declared type, and SQLite types it by its first value, a whole currency amount
+        ' being an integer there; Jet gives a sum or difference of currency amounts a currency type, fractions kept.
         Public Overrides Function GetFieldType(ordinal As Integer) As Type
+            If r.GetDataTypeName(ordinal) = "" AndAlso r.GetFieldType(ordinal) Is GetType(Long) Then Return GetType(Decimal)
             Return r.GetFieldType(ordinal)
         End Function
         Public Overrides Function GetValue(ordinal As Integer) As Object
