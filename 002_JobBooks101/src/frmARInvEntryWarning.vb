@@ -10,7 +10,7 @@ Public Class frmARInvEntryWarning
         'PERFORM process to print reports and/or post A/R Invoices
         If MsgBox("Do you want to print and/or post invoices?", MsgBoxStyle.YesNo, "Print/Post Entries Confirmation") = MsgBoxResult.Yes Then
             ' Modal, so this warning stays open until the print/post screen closes.
-            frmARRptPrtInv.ShowDialog()
+            frmARInvPrintPost.ShowDialog()
         End If
         ' Restored on either answer, before closing.
         Me.Cursor = Cursors.Default

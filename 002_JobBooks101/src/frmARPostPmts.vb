@@ -445,7 +445,7 @@ Public Class frmARPostPmts
                    
                     ' Handle total selected and individual payments of invoices
                     If bMultipleInv Then
-                        AREntryDataRow("EntAmt") = row.Cells("DatInvTotal").Value
+                        AREntryDataRow("EntAmt") = row.Cells("DatInvBal").Value
                     Else
                         AREntryDataRow("EntAmt") = txtAmt.Value
                     End If
@@ -786,6 +786,10 @@ Public Class frmARPostPmts
             Exit Sub
 
         End If
+
+        ' The entries may be for several customers, and choosing a customer refilled ArInvMaster with that
+        ' customer's invoices only: load them all for UpdateARINVMASTER
+        daARInvMasterAdapter.Fill(frmMain.CometDataSet.ArInvMaster)
 
         ' Fillout RecCounter variable
         Dim RecMaxCount = daBRDepositsAdapter.GetMaxRecCounter

@@ -648,20 +648,6 @@ Public Class frmARVoidInv
             Call UpdateSHDATandBRDEPOSITS(cboInvoice.Text, cboCustomer.Text)
 
             If bPostError = False Then
-                Call UpdateARCUS(cboCustomer.Value, InvoiceTotal)
-            End If
-
-            'Only update the JCDES files if a project and job number were used for the invoice
-            If bPostError = False And ProjectNo <> "0" And JobNo <> 0 Then
-                Call UpdateJCDES(ProjectNo, JobNo, InvoiceTotal)
-            End If
-
-            'Only update the JCJTD files if a project and job number were used for the invoice
-            If bPostError = False And ProjectNo <> "0" And JobNo <> 0 Then
-                Call UpdateJCJTD()
-            End If
-
-            If bPostError = False Then
                 Dim iCtr As Integer = 0
                 Dim arrayInvMasterData() As System.Data.DataRow
                 arrayInvMasterData = frmMain.CometDataSet.ArInvMaster.Select("InvNo='" & FilterLiteral(cboInvoice.Text) & "'")
@@ -689,6 +675,21 @@ Public Class frmARVoidInv
             End If
 
         Next
+
+        ' The customer's charges and the job's billing change once for the invoice, not once a line.
+        If bPostError = False Then
+            Call UpdateARCUS(cboCustomer.Value, InvoiceTotal)
+        End If
+
+        'Only update the JCDES files if a project and job number were used for the invoice
+        If bPostError = False And ProjectNo <> "0" And JobNo <> 0 Then
+            Call UpdateJCDES(ProjectNo, JobNo, InvoiceTotal)
+        End If
+
+        'Only update the JCJTD files if a project and job number were used for the invoice
+        If bPostError = False And ProjectNo <> "0" And JobNo <> 0 Then
+            Call UpdateJCJTD()
+        End If
 
         If bPostError = False Then
 

@@ -305,7 +305,7 @@ Partial Class frmMain
                     cn.Open()
                     If CInt(New System.Data.OleDb.OleDbCommand("SELECT COUNT(*) FROM ArInvMaster WHERE DatPost=False", cn).ExecuteScalar()) > 0 Then frmARInvEntryWarning.ShowDialog()
                 End Using
-            Case "AR:Print/Post Invoices" : ShowForm(frmARRptPrtInv)
+            Case "AR:Print/Post Invoices" : ShowForm(frmARInvPrintPost)
             Case "AR:Post Pmts/Credits" : ShowForm(frmARPostPmts)
             Case "AR:Void Unposted Invoice" : frmARVoidInv.ShowDialog("Unposted")
             Case "AR:Void Posted Invoice" : frmARVoidInv.ShowDialog("Posted")

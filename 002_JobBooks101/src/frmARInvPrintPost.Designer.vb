@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmARRptPrtInv
+Partial Class frmARInvPrintPost
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -22,7 +22,7 @@ Partial Class frmARRptPrtInv
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmARRptPrtInv))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmARInvPrintPost))
         Dim UiComboBoxItem6 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem
         Dim UiComboBoxItem7 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem
         Dim UiComboBoxItem8 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem
@@ -35,6 +35,7 @@ Partial Class frmARRptPrtInv
         Me.btnSelectAll = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.btnPrint = New System.Windows.Forms.Button()
+        Me.btnPost = New System.Windows.Forms.Button()
         Me.grdEX1 = New Janus.Windows.GridEX.GridEX()
         Me.cboReportsDest = New Janus.Windows.EditControls.UIComboBox()
         Me.lblReportsDest = New System.Windows.Forms.Label()
@@ -102,6 +103,17 @@ Partial Class frmARRptPrtInv
         Me.btnPrint.Text = " &Print"
         Me.btnPrint.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnPrint.UseVisualStyleBackColor = True
+        '
+        'btnPost
+        '
+        Me.btnPost.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnPost.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPost.Location = New System.Drawing.Point(259, 381)
+        Me.btnPost.Name = "btnPost"
+        Me.btnPost.Size = New System.Drawing.Size(75, 27)
+        Me.btnPost.TabIndex = 64
+        Me.btnPost.Text = "P&ost"
+        Me.btnPost.UseVisualStyleBackColor = True
         '
         'grdEX1
         '
@@ -226,7 +238,7 @@ Partial Class frmARRptPrtInv
         Me.lblInvDate.TabIndex = 63
         Me.lblInvDate.Text = "Invoice Date"
         '
-        'frmARRptPrtInv
+        'frmARInvPrintPost
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -243,13 +255,14 @@ Partial Class frmARRptPrtInv
         Me.Controls.Add(Me.grdEX1)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.btnPrint)
+        Me.Controls.Add(Me.btnPost)
         Me.Controls.Add(Me.btnUnselectAll)
         Me.Controls.Add(Me.btnSelectAll)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "frmARRptPrtInv"
+        Me.Name = "frmARInvPrintPost"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Print Invoice"
@@ -262,6 +275,7 @@ Partial Class frmARRptPrtInv
     Friend WithEvents btnSelectAll As System.Windows.Forms.Button
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents btnPost As System.Windows.Forms.Button
     Friend WithEvents grdEX1 As Janus.Windows.GridEX.GridEX
     Friend WithEvents cboReportsDest As Janus.Windows.EditControls.UIComboBox
     Friend WithEvents lblReportsDest As System.Windows.Forms.Label

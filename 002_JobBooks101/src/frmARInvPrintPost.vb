@@ -1,4 +1,4 @@
-Public Class frmARRptPrtInv
+Public Class frmARInvPrintPost
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Callers of ShowDialog read this result; setting it also closes a modal dialog.
