@@ -470,7 +470,7 @@ Partial Class frmMain
                     End If
                 End Using
             Case "AR:Print/Post Invoices"
-                ShowForm(frmARRptPrtInv)
+                ShowForm(frmARInvPrintPost)
             Case "AR:Post Pmts/Credits"
                 ShowForm(frmARPostPmts)
             Case "AR:Void Unposted Invoice"
