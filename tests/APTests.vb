@@ -419,7 +419,8 @@ Public Class APChecksTests
                                     d.Close()
                                 End Sub)
         ClickRibbon(m.cmdAPBankRec)
-        Assert.Equal("1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT (clr<>0) || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=100"))
+        ' Cleared is stored as Jet's True, -1, which year-end's "BRClr = -1" looks for.
+        Assert.Equal("-1|" & Today.ToString("yyyy-MM-dd"), Scalar(CompanyDB, "SELECT clr || '|' || substr(RecDate,1,10) FROM APCHKREG WHERE regCheckNo=100"))
         Assert.Equal("0|", Scalar(CompanyDB, "SELECT (clr<>0) || '|' || ifnull(RecDate,'') FROM APCHKREG WHERE regCheckNo=101"))
     End Sub
 
