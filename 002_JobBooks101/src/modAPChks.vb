@@ -51,11 +51,18 @@ Module modAPChks
                 If rec.IsRecDateNull OrElse rec.RecNum <= rec.RecPmnt Then Continue For
                 ' Frequency codes: 0 annually, 1 semi-annually, 2 quarterly, 3 monthly, 4 weekly.
                 Dim dueDate As Date
-                If rec.RecFreq = 4 Then
-                    dueDate = rec.RecDate.AddDays(7 * rec.RecPmnt)
-                Else
-                    dueDate = rec.RecDate.AddMonths(Choose(Math.Min(rec.RecFreq + 1, 4), 12, 6, 3, 1) * rec.RecPmnt)
-                End If
+                Select Case rec.RecFreq
+                    Case 0
+                        dueDate = rec.RecDate.AddMonths(12 * rec.RecPmnt)
+                    Case 1
+                        dueDate = rec.RecDate.AddMonths(6 * rec.RecPmnt)
+                    Case 2
+                        dueDate = rec.RecDate.AddMonths(3 * rec.RecPmnt)
+                    Case 4
+                        dueDate = rec.RecDate.AddDays(7 * rec.RecPmnt)
+                    Case Else
+                        dueDate = rec.RecDate.AddMonths(rec.RecPmnt)
+                End Select
                 If dueDate > frmAPChks.datpkrChkDate.Value Then Continue For
                 Dim sInvNo As String = "RecChg-" & rec.RecNo & "-" & (rec.RecPmnt + 1)
                 Dim cmd As New OleDb.OleDbCommand("SELECT Count(*) FROM JCJTD WHERE DatVnNo=? AND DatInNo=?", cn)
@@ -141,14 +148,20 @@ Module modAPChks
                     venRow = frmMain.CometDataSet.APVEN.FindByVenNo(.arrVendorsOverflow(.CurrentVnIndex))
                     Dim nPageLines As Integer = Math.Min(45, rows.Length - LineIndex)
                     DrawSummary(e.Graphics, 0, venRow, .arrChksOverflow(.CurrentVnIndex), rows, nPageLines, "")
-                    If LineIndex >= rows.Length Then .CurrentVnIndex += 1 : LineIndex = 0
+                    If LineIndex >= rows.Length Then
+                        .CurrentVnIndex += 1
+                        LineIndex = 0
+                    End If
                 End If
                 e.HasMorePages = .CurrentVnIndex < .arrVendorsOverflow.Count
                 Exit Sub
             End If
 
             Do
-                If .CurrentVnIndex >= .VendorRows.Length Then e.HasMorePages = False : Exit Sub
+                If .CurrentVnIndex >= .VendorRows.Length Then
+                    e.HasMorePages = False
+                    Exit Sub
+                End If
                 rows = CheckInvoices(.VendorRows(.CurrentVnIndex)("DatVnNo"))
                 If rows.Length > 0 Then Exit Do
                 .CurrentVnIndex += 1
@@ -199,40 +212,43 @@ Module modAPChks
     End Sub
 
     ''' <summary>Invoice lines LineIndex onwards (nLines of them) with a heading, at iTop.</summary>
-    Private Sub DrawSummary(ByVal g As Graphics, ByVal iTop As Integer, ByVal venRow As CometDatabaseDataSet.APVENRow, ByVal ChkNo As Long, _
+    Private Sub DrawSummary(ByVal oGraphics As Graphics, ByVal iTop As Integer, ByVal venRow As CometDatabaseDataSet.APVENRow, ByVal ChkNo As Long, _
                             ByVal rows() As CometDatabaseDataSet.JCJTDRow, ByVal nLines As Integer, ByVal sNote As String)
         Dim fnt As New Font("Courier New", 9)
-        Dim y As Integer = iTop + 70
-        g.DrawString(venRow.VenName & " (" & venRow.VenNo & ")", fnt, Brushes.Black, 40, iTop + 20)
-        g.DrawString("Check No. " & ChkNo & "   " & frmAPChks.datpkrChkDate.Value.ToShortDateString, fnt, Brushes.Black, 500, iTop + 20)
-        g.DrawString(String.Format("{0,-17}{1,-12}{2,14}{3,14}{4,14}", "Invoice", "Date", "Gross", "Deductions", "Net"), fnt, Brushes.Black, 40, iTop + 45)
+        Dim iLineTop As Integer = iTop + 70
+        oGraphics.DrawString(venRow.VenName & " (" & venRow.VenNo & ")", fnt, Brushes.Black, 40, iTop + 20)
+        oGraphics.DrawString("Check No. " & ChkNo & "   " & frmAPChks.datpkrChkDate.Value.ToShortDateString, fnt, Brushes.Black, 500, iTop + 20)
+        oGraphics.DrawString(String.Format("{0,-17}{1,-12}{2,14}{3,14}{4,14}", "Invoice", "Date", "Gross", "Deductions", "Net"), fnt, Brushes.Black, 40, iTop + 45)
         For i As Integer = 1 To nLines
             Dim row As CometDatabaseDataSet.JCJTDRow = rows(LineIndex)
             Dim dGross As Double = IIf(row.DatAPRetn, row.DatAPRetainage, row.DatAmnt)
-            g.DrawString(String.Format("{0,-17}{1,-12}{2,14:#,##0.00}{3,14:#,##0.00}{4,14:#,##0.00}", row.DatInNo, row.DatIDat.ToShortDateString, _
-                         dGross, dGross - LineNet(row), LineNet(row)), fnt, Brushes.Black, 40, y)
-            y += 20
+            oGraphics.DrawString(String.Format("{0,-17}{1,-12}{2,14:#,##0.00}{3,14:#,##0.00}{4,14:#,##0.00}", row.DatInNo, row.DatIDat.ToShortDateString, _
+                         dGross, dGross - LineNet(row), LineNet(row)), fnt, Brushes.Black, 40, iLineTop)
+            iLineTop += 20
             LineIndex += 1
         Next
-        g.DrawString(sNote, fnt, Brushes.Black, 40, y + 5)
+        oGraphics.DrawString(sNote, fnt, Brushes.Black, 40, iLineTop + 5)
     End Sub
 
     ''' <summary>The check: number, date, amount in figures and words, payee and address.</summary>
-    Private Sub DrawCheck(ByVal g As Graphics, ByVal iTop As Integer, ByVal venRow As CometDatabaseDataSet.APVENRow, ByVal dAmount As Double, ByVal bVoid As Boolean)
+    Private Sub DrawCheck(ByVal oGraphics As Graphics, ByVal iTop As Integer, ByVal venRow As CometDatabaseDataSet.APVENRow, ByVal dAmount As Double, ByVal bVoid As Boolean)
         Dim fnt As New Font("Courier New", 10)
-        g.DrawString(CStr(CurrentCheckNumber), fnt, Brushes.Black, 700, iTop + 20)
-        g.DrawString(frmAPChks.datpkrChkDate.Value.ToShortDateString, fnt, Brushes.Black, 560, iTop + 80)
+        oGraphics.DrawString(CStr(CurrentCheckNumber), fnt, Brushes.Black, 700, iTop + 20)
+        oGraphics.DrawString(frmAPChks.datpkrChkDate.Value.ToShortDateString, fnt, Brushes.Black, 560, iTop + 80)
         If bVoid Then
-            g.DrawString("VOID", fnt, Brushes.Black, 700, iTop + 80)
-            g.DrawString("*** VOID *** VOID *** VOID ***", fnt, Brushes.Black, 40, iTop + 120)
+            oGraphics.DrawString("VOID", fnt, Brushes.Black, 700, iTop + 80)
+            oGraphics.DrawString("*** VOID *** VOID *** VOID ***", fnt, Brushes.Black, 40, iTop + 120)
         Else
-            g.DrawString("**" & Format(dAmount, "#,##0.00"), fnt, Brushes.Black, 700, iTop + 80)
-            g.DrawString(ConvertDollarsToWords(dAmount.ToString("0.00", CultureInfo.InvariantCulture)), fnt, Brushes.Black, 40, iTop + 120)
+            oGraphics.DrawString("**" & Format(dAmount, "#,##0.00"), fnt, Brushes.Black, 700, iTop + 80)
+            oGraphics.DrawString(ConvertDollarsToWords(dAmount.ToString("0.00", CultureInfo.InvariantCulture)), fnt, Brushes.Black, 40, iTop + 120)
         End If
-        Dim y As Integer = iTop + 170
+        Dim iLineTop As Integer = iTop + 170
         For Each sLine As String In New String() {venRow.VenName, GetDBValue(venRow, "VenAdd1"), GetDBValue(venRow, "VenAdd2"), _
                 GetDBValue(venRow, "VenCity") & "  " & GetDBValue(venRow, "VenSt") & "  " & GetDBValue(venRow, "VenZip")}
-            If sLine.Trim <> String.Empty Then g.DrawString(sLine, fnt, Brushes.Black, 80, y) : y += 18
+            If sLine.Trim <> String.Empty Then
+                oGraphics.DrawString(sLine, fnt, Brushes.Black, 80, iLineTop)
+                iLineTop += 18
+            End If
         Next
     End Sub
 
@@ -344,7 +360,10 @@ Module modAPChks
                     If Not recRow Is Nothing Then
                         frmMain.CometDataSet.APRECPAY.AddAPRECPAYRow(recRow.RecNo, GetDBValue(recRow, "RecDesc"), venRow.VenNo, ChkDate, row.DatAmnt, ChkNo, ChkAct, row.DatGlNo)
                         recRow.RecPTD += row.DatAmnt
-                        If Not recPaid.Contains(row.DatInNo) Then recPaid.Add(row.DatInNo) : recRow.RecPmnt += 1
+                        If Not recPaid.Contains(row.DatInNo) Then
+                            recPaid.Add(row.DatInNo)
+                            recRow.RecPmnt += 1
+                        End If
                     End If
                 Else
                     AddAmt(acctAmts, frmMain.g_CmpAP, row.DatAmnt - row.DatAPRetainage)

@@ -14,16 +14,29 @@ Module modAPReports
             Select Case frmToSetup.Text
                 Case "1099 Preview"
                     ' Company address lines read by frmAPRpt1099.
-                    SetFormulas(frmToSetup, frmAPRpt1099, 7, "'")
+                    .Item("Formula1").Text = "'" & frmAPRpt1099.Formula1 & "'"
+                    .Item("Formula2").Text = "'" & frmAPRpt1099.Formula2 & "'"
+                    .Item("Formula3").Text = "'" & frmAPRpt1099.Formula3 & "'"
+                    .Item("Formula4").Text = "'" & frmAPRpt1099.Formula4 & "'"
+                    .Item("Formula5").Text = "'" & frmAPRpt1099.Formula5 & "'"
+                    .Item("Formula6").Text = "'" & frmAPRpt1099.Formula6 & "'"
+                    .Item("Formula7").Text = "'" & frmAPRpt1099.Formula7 & "'"
                 Case "Cash Flow Forecast"
-                    SetFormulas(frmToSetup, frmAPRptCashFlow, 6, "")
+                    .Item("Formula1").Text = frmAPRptCashFlow.Formula1
+                    .Item("Formula2").Text = frmAPRptCashFlow.Formula2
+                    .Item("Formula3").Text = frmAPRptCashFlow.Formula3
                     .Item("Formula4").Text = CStr(frmAPRptCashFlow.txtProjPRCost.Value)
                     .Item("Formula5").Text = CStr(frmAPRptCashFlow.txtAddRedCash.Value)
+                    .Item("Formula6").Text = frmAPRptCashFlow.Formula6
                     .Item("RptDate").Text = CrDate(frmAPRptCashFlow.txtDate.Value)
                 Case "Vendor List Report", "Vendor Activity Report", "Telephone Book Report", "Vendor Profile Report", _
                      "Card List Report", "Label Type 5160", "Label Type 5162", "Label Type 5366", "Label Type 5385"
                     ' Formula1 to Formula5 already hold formula text (a quoted literal or True).
-                    SetFormulas(frmToSetup, frmAPRptVenLst, 5, "")
+                    .Item("Formula1").Text = frmAPRptVenLst.Formula1
+                    .Item("Formula2").Text = frmAPRptVenLst.Formula2
+                    .Item("Formula3").Text = frmAPRptVenLst.Formula3
+                    .Item("Formula4").Text = frmAPRptVenLst.Formula4
+                    .Item("Formula5").Text = frmAPRptVenLst.Formula5
                     .Item("SortOrder").Text = frmAPRptVenLst.crSortOrder
                 Case "Worker's Compensation Insurance", "Worker's Compensation Ins. Status", "General Liability Insurance", _
                      "General Liability Insurance Status", "Subcontractor Payment Summary"
@@ -42,20 +55,10 @@ Module modAPReports
     End Sub
 
     ''' <summary>
-    ''' Copies the form's public Formula1 to FormulaN fields into the same-named formula fields,
-    ''' wrapped in Quote (empty for numbers and ready-made formula text).
-    ''' </summary>
-    Public Sub SetFormulas(ByVal frmToSetup As frmGNReportView, ByVal frm As Object, ByVal Count As Integer, ByVal Quote As String)
-        For i As Integer = 1 To Count
-            frmToSetup.oRpt.DataDefinition.FormulaFields.Item("Formula" & i).Text = Quote & CallByName(frm, "Formula" & i, CallType.Get) & Quote
-        Next
-    End Sub
-
-    ''' <summary>
     ''' A date as a Crystal date literal, e.g. Date(2008,03,31).
     ''' </summary>
-    Public Function CrDate(ByVal d As Date) As String
-        Return "Date(" & Format(d, "yyyy,MM,dd") & ")"
+    Public Function CrDate(ByVal dtDate As Date) As String
+        Return "Date(" & Format(dtDate, "yyyy,MM,dd") & ")"
     End Function
 
     ''' <summary>

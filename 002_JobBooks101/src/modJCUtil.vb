@@ -13,10 +13,14 @@ Module modJCUtil
     Private Function CostGroup(ByVal PhaseType As Object) As String
         If IsDBNull(PhaseType) Then Return "H"
         Select Case CInt(PhaseType)
-            Case 4 : Return "L"
-            Case 5 : Return "D"
-            Case 6 : Return "M"
-            Case Else : Return "H"
+            Case 4
+                Return "L"
+            Case 5
+                Return "D"
+            Case 6
+                Return "M"
+            Case Else
+                Return "H"
         End Select
     End Function
 
