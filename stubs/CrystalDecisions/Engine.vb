@@ -27,16 +27,16 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ' The report as text: the viewer shows it and ExportToDisk writes it.
         Public Function Render() As String
             Dim lines As New List(Of String) From {"Report: " & FileName, "Selection formula: " & RecordSelectionFormula, "Formula fields:"}
-            For Each f As FormulaFieldDefinition In DataDefinition.FormulaFields
-                lines.Add("  " & f.Name & " = " & f.Text)
+            For Each fld As FormulaFieldDefinition In DataDefinition.FormulaFields
+                lines.Add("  " & fld.Name & " = " & fld.Text)
             Next
             lines.Add("Parameters:")
-            For Each p As ParameterFieldDefinition In DataDefinition.ParameterFields
+            For Each prm As ParameterFieldDefinition In DataDefinition.ParameterFields
                 Dim vals As New List(Of String)
-                For Each v As ParameterDiscreteValue In p.CurrentValues
-                    vals.Add(CStr(v.Value))
+                For Each prmValue As ParameterDiscreteValue In prm.CurrentValues
+                    vals.Add(CStr(prmValue.Value))
                 Next
-                lines.Add("  " & p.Name & " = " & String.Join(", ", vals))
+                lines.Add("  " & prm.Name & " = " & String.Join(", ", vals))
             Next
             Return String.Join(vbCrLf, lines) & vbCrLf
         End Function
@@ -72,12 +72,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As FormulaFieldDefinition
             Get
-                Dim f As FormulaFieldDefinition = Find(Function(x) String.Equals(x.Name, fieldName, StringComparison.OrdinalIgnoreCase))
-                If f Is Nothing Then
-                    f = New FormulaFieldDefinition With {.Name = fieldName}
-                    Add(f)
-                End If
-                Return f
+                For Each fld As FormulaFieldDefinition In Me
+                    If String.Equals(fld.Name, fieldName, StringComparison.OrdinalIgnoreCase) Then Return fld
+                Next
+                Dim newField As New FormulaFieldDefinition With {.Name = fieldName}
+                Add(newField)
+                Return newField
             End Get
         End Property
     End Class
@@ -100,12 +100,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As ParameterFieldDefinition
             Get
-                Dim p As ParameterFieldDefinition = Find(Function(x) String.Equals(x.Name, fieldName, StringComparison.OrdinalIgnoreCase))
-                If p Is Nothing Then
-                    p = New ParameterFieldDefinition With {.Name = fieldName}
-                    Add(p)
-                End If
-                Return p
+                For Each prm As ParameterFieldDefinition In Me
+                    If String.Equals(prm.Name, fieldName, StringComparison.OrdinalIgnoreCase) Then Return prm
+                Next
+                Dim newParam As New ParameterFieldDefinition With {.Name = fieldName}
+                Add(newParam)
+                Return newParam
             End Get
         End Property
 

@@ -9,6 +9,10 @@ Namespace CrystalDecisions.Windows.Forms
         Inherits System.Windows.Forms.TextBox
 
         Private m_Source As Object
+        ' The lines being printed, the next one to print and the font, while PrintReport runs.
+        Private m_PrintLines As String()
+        Private m_NextLine As Integer
+        Private m_PrintFont As Font
 
         Public Sub New()
             Multiline = True
@@ -40,20 +44,24 @@ Namespace CrystalDecisions.Windows.Forms
         Public Sub PrintReport()
             Dim rpt As ReportDocument = TryCast(m_Source, ReportDocument)
             If rpt Is Nothing Then Return
-            Dim lines As String() = rpt.Render().TrimEnd().Split({vbCrLf}, StringSplitOptions.None)
-            Dim n As Integer = 0
-            Using doc As New Printing.PrintDocument With {.DocumentName = IO.Path.GetFileName(rpt.FileName)}, f As New Font("Courier New", 10)
-                AddHandler doc.PrintPage, Sub(s, e)
-                                              Dim y As Single = e.MarginBounds.Top
-                                              Do
-                                                  e.Graphics.DrawString(lines(n), f, Brushes.Black, e.MarginBounds.Left, y)
-                                                  y += f.GetHeight(e.Graphics)
-                                                  n += 1
-                                              Loop While n < lines.Length AndAlso y + f.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
-                                              e.HasMorePages = n < lines.Length
-                                          End Sub
+            m_PrintLines = rpt.Render().TrimEnd().Split({vbCrLf}, StringSplitOptions.None)
+            m_NextLine = 0
+            Using doc As New Printing.PrintDocument With {.DocumentName = IO.Path.GetFileName(rpt.FileName)}, fnt As New Font("Courier New", 10)
+                m_PrintFont = fnt
+                AddHandler doc.PrintPage, AddressOf doc_PrintPage
                 doc.Print()
             End Using
+        End Sub
+
+        ' One page: lines from m_NextLine down to the bottom margin.
+        Private Sub doc_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs)
+            Dim yPos As Single = e.MarginBounds.Top
+            Do
+                e.Graphics.DrawString(m_PrintLines(m_NextLine), m_PrintFont, Brushes.Black, e.MarginBounds.Left, yPos)
+                yPos += m_PrintFont.GetHeight(e.Graphics)
+                m_NextLine += 1
+            Loop While m_NextLine < m_PrintLines.Length AndAlso yPos + m_PrintFont.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
+            e.HasMorePages = m_NextLine < m_PrintLines.Length
         End Sub
     End Class
 

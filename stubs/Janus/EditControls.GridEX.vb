@@ -119,8 +119,10 @@ Namespace Janus.Windows.GridEX.EditControls
         Private Function FormatNumber(ByVal d As Decimal) As String
             If Not String.IsNullOrEmpty(m_format) Then Return d.ToString(m_format)
             Select Case m_mask
-                Case NumericEditFormatMask.Currency : Return d.ToString("C" & m_digits)
-                Case NumericEditFormatMask.Decimal : Return d.ToString("N" & m_digits)
+                Case NumericEditFormatMask.Currency
+                    Return d.ToString("C" & m_digits)
+                Case NumericEditFormatMask.Decimal
+                    Return d.ToString("N" & m_digits)
             End Select
             Return d.ToString("F" & m_digits)
         End Function

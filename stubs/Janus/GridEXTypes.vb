@@ -464,10 +464,14 @@ Namespace Janus.Windows.GridEX
             Dim s As String = If(v Is Nothing OrElse IsDBNull(v), "", v.ToString())
             Dim t As String = If(Value1 Is Nothing OrElse IsDBNull(Value1), "", Value1.ToString())
             Select Case ConditionOperator
-                Case ConditionOperator.Equal : Return SameValue(v, Value1)
-                Case ConditionOperator.NotEqual : Return Not SameValue(v, Value1)
-                Case ConditionOperator.BeginsWith : Return s.StartsWith(t, StringComparison.OrdinalIgnoreCase)
-                Case ConditionOperator.Contains : Return s.IndexOf(t, StringComparison.OrdinalIgnoreCase) >= 0
+                Case ConditionOperator.Equal
+                    Return SameValue(v, Value1)
+                Case ConditionOperator.NotEqual
+                    Return Not SameValue(v, Value1)
+                Case ConditionOperator.BeginsWith
+                    Return s.StartsWith(t, StringComparison.OrdinalIgnoreCase)
+                Case ConditionOperator.Contains
+                    Return s.IndexOf(t, StringComparison.OrdinalIgnoreCase) >= 0
                 Case ConditionOperator.Like
                     Return LCase(s) Like LCase(t.Replace("%", "*").Replace("_", "?"))
                 Case ConditionOperator.In, ConditionOperator.IsAnyOf

@@ -178,7 +178,8 @@ Namespace Global.DAO
         Private ReadOnly db As Database, tbl As String, dt As New DataTable
         Private pos As Integer, nw As DataRow
         Friend Sub New(d As Database, name As String)
-            db = d : tbl = name
+            db = d
+            tbl = name
             Using a As New OleDbDataAdapter("SELECT * FROM [" & name & "]", d.Cn)
                 a.Fill(dt)
             End Using

@@ -40,12 +40,18 @@ Namespace Global.System.Data.OleDb
             Dim t As New List(Of String), i = 0
             While i < sql.Length
                 Dim c = sql(i), j = i + 1
-                If Char.IsWhiteSpace(c) Then i += 1 : Continue While
+                If Char.IsWhiteSpace(c) Then
+                    i += 1
+                    Continue While
+                End If
                 If "'""[`#".IndexOf(c) >= 0 Then
                     Dim e = If(c = "["c, "]"c, c)
                     Do
                         j = sql.IndexOf(e, j)
-                        If j < 0 Then j = sql.Length - 1 : Exit Do
+                        If j < 0 Then
+                            j = sql.Length - 1
+                            Exit Do
+                        End If
                         If (c = "'"c OrElse c = """"c) AndAlso j + 1 < sql.Length AndAlso sql(j + 1) = e Then j += 2 Else Exit Do
                     Loop
                     j += 1
@@ -113,9 +119,12 @@ Namespace Global.System.Data.OleDb
                 If s(0) = """"c Then
                     r = "'" & s.Substring(1, s.Length - 2).Replace("""""", """").Replace("'", "''") & "'"
                 ElseIf s(0) = "#"c Then
-                    r = "'" & ToDate(s.Trim("#"c)).Value.ToString(DateFmt, CultureInfo.InvariantCulture) & "'" : dateLike = True
+                    r = "'" & ToDate(s.Trim("#"c)).Value.ToString(DateFmt, CultureInfo.InvariantCulture) & "'"
+                    dateLike = True
                 ElseIf s = "?" OrElse s(0) = "@"c Then
-                    r = "@p" & params : params += 1 : dateLike = True
+                    r = "@p" & params
+                    params += 1
+                    dateLike = True
                 ElseIf s = "!" Then
                     r = "."
                 ElseIf s(0) = "["c AndAlso nxt = "." AndAlso (s.Contains("\") OrElse s.Contains("/") OrElse U(s).EndsWith(".MDB]")) Then
@@ -131,14 +140,23 @@ Namespace Global.System.Data.OleDb
                     If nxt = "(" AndAlso Fns.Contains(us) Then
                         r = "J_" & us
                     ElseIf us = "TRUE" OrElse us = "YES" Then
-                        If prev = "=" AndAlso Not (inSet AndAlso depth = 0) Then o(o.Count - 1) = "<>" : r = "0" Else If prev = "<>" Then o(o.Count - 1) = "=" : r = "0" Else r = "-1"
+                        If prev = "=" AndAlso Not (inSet AndAlso depth = 0) Then
+                            o(o.Count - 1) = "<>"
+                            r = "0"
+                        ElseIf prev = "<>" Then
+                            o(o.Count - 1) = "="
+                            r = "0"
+                        Else
+                            r = "-1"
+                        End If
                     ElseIf us = "FALSE" OrElse us = "NO" Then
                         r = "0"
                     End If
                 End If
                 ' Jet date arithmetic: date ± days.
                 If dateLike AndAlso i + 2 < t.Count AndAlso (nxt = "-" OrElse nxt = "+") AndAlso IsNumeric(t(i + 2)) Then
-                    r = "J_DPLUS(" & r & "," & nxt & t(i + 2) & ")" : i += 2
+                    r = "J_DPLUS(" & r & "," & nxt & t(i + 2) & ")"
+                    i += 2
                 End If
                 o.Add(r)
                 i += 1
@@ -152,14 +170,20 @@ Namespace Global.System.Data.OleDb
             End If
             ' UPDATE (T) SET, FROM (T)
             For k = o.Count - 3 To 1 Step -1
-                If o(k) = "(" AndAlso o(k + 2) = ")" AndAlso {"UPDATE", "FROM"}.Contains(U(o(k - 1))) Then o.RemoveAt(k + 2) : o.RemoveAt(k)
+                If o(k) = "(" AndAlso o(k + 2) = ")" AndAlso {"UPDATE", "FROM"}.Contains(U(o(k - 1))) Then
+                    o.RemoveAt(k + 2)
+                    o.RemoveAt(k)
+                End If
             Next
             ' SELECT TOP n -> LIMIT n
             Dim limit = ""
             Dim sel = FindTop(o, 0, "SELECT")
             If sel >= 0 Then
                 Dim tp = sel + If(sel + 1 < o.Count AndAlso U(o(sel + 1)) = "DISTINCT", 2, 1)
-                If tp + 1 < o.Count AndAlso U(o(tp)) = "TOP" Then limit = " LIMIT " & o(tp + 1) : o.RemoveRange(tp, 2)
+                If tp + 1 < o.Count AndAlso U(o(tp)) = "TOP" Then
+                    limit = " LIMIT " & o(tp + 1)
+                    o.RemoveRange(tp, 2)
+                End If
             End If
             If verb = "UPDATE" Then UpdateJoin(o)
             If sel >= 0 Then ExpandAliases(o, sel)
@@ -184,7 +208,8 @@ Namespace Global.System.Data.OleDb
                 Dim tgt = Seg(o, 1, kw), b = Seg(o, jn + 1, onx), c = Seg(o, onx + 1, st)
                 Dim sets = Seg(o, st + 1, If(w < 0, o.Count, w)), wh = If(w < 0, "", " AND (" & Seg(o, w + 1, o.Count) & ")")
                 Dim n = Tokenize("UPDATE " & tgt & " SET " & sets & " FROM " & b & " WHERE (" & c & ")" & wh)
-                o.Clear() : o.AddRange(n)
+                o.Clear()
+                o.AddRange(n)
                 st = FindTop(o, 1, "SET")
             End If
             Dim k = st + 1
@@ -207,7 +232,9 @@ Namespace Global.System.Data.OleDb
                 For x = k To e - 1
                     Dim nm = o(x).Trim("["c, "]"c)
                     If map.ContainsKey(nm) AndAlso o(x - 1) <> "." AndAlso U(o(x - 1)) <> "AS" AndAlso (x + 1 >= o.Count OrElse (o(x + 1) <> "." AndAlso o(x + 1) <> "(")) Then
-                        item.Add("(") : item.AddRange(map(nm)) : item.Add(")")
+                        item.Add("(")
+                        item.AddRange(map(nm))
+                        item.Add(")")
                     Else
                         item.Add(o(x))
                     End If
@@ -215,11 +242,15 @@ Namespace Global.System.Data.OleDb
                 Dim a = FindTop(item, 0, "AS")
                 If a > 0 AndAlso a + 1 < item.Count Then map(item(a + 1).Trim("["c, "]"c)) = item.Take(a).ToList()
                 n.AddRange(item)
-                If e >= o.Count OrElse o(e) <> "," Then n.AddRange(o.Skip(e)) : Exit Do
+                If e >= o.Count OrElse o(e) <> "," Then
+                    n.AddRange(o.Skip(e))
+                    Exit Do
+                End If
                 n.Add(",")
                 k = e + 1
             Loop
-            o.Clear() : o.AddRange(n)
+            o.Clear()
+            o.AddRange(n)
         End Sub
 
         ' Jet a & b: text concatenation where Null counts as ''. Innermost (deepest) chains first.
@@ -228,7 +259,10 @@ Namespace Global.System.Data.OleDb
                 Dim i = -1, dp = 0, best = -1
                 For k = 0 To o.Count - 1
                     If o(k) = "(" Then dp += 1 Else If o(k) = ")" Then dp -= 1
-                    If o(k) = "&" AndAlso dp > best Then i = k : best = dp
+                    If o(k) = "&" AndAlso dp > best Then
+                        i = k
+                        best = dp
+                    End If
                 Next
                 If i <= 0 Then Exit Do
                 Dim st = i - 1, d = 0
@@ -287,7 +321,10 @@ Namespace Global.System.Data.OleDb
                 Else
                     For Each m As Match In Regex.Matches(ex, "\[([^\]]+)\]|\w+")
                         Dim w = m.Value.Trim("["c, "]"c)
-                        If types.ContainsKey(w) Then ty = types(w) : Exit For
+                        If types.ContainsKey(w) Then
+                            ty = types(w)
+                            Exit For
+                        End If
                     Next
                 End If
                 If Regex.IsMatch(ty, "CHAR|TEXT|MEMO", RegexOptions.IgnoreCase) Then ty &= " COLLATE NOCASE"
@@ -334,85 +371,101 @@ Namespace Global.System.Data.OleDb
         Protected MustOverride Function F(a As Object()) As Object
     End Class
 
-    <SqliteFunction(Name:="J_LEFT", Arguments:=2)> Friend Class JLeft : Inherits JetFn
+    <SqliteFunction(Name:="J_LEFT", Arguments:=2)> Friend Class JLeft
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)), Nothing, Left(CStr(a(0)), CInt(a(1))))
         End Function
     End Class
-    <SqliteFunction(Name:="J_MID", Arguments:=3)> Friend Class JMid : Inherits JetFn
+    <SqliteFunction(Name:="J_MID", Arguments:=3)> Friend Class JMid
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)), Nothing, Mid(CStr(a(0)), CInt(a(1)), CInt(a(2))))
         End Function
     End Class
-    <SqliteFunction(Name:="J_INSTR", Arguments:=3)> Friend Class JInStr : Inherits JetFn
+    <SqliteFunction(Name:="J_INSTR", Arguments:=3)> Friend Class JInStr
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(1)) OrElse IsNul(a(2)), Nothing, CLng(InStr(CInt(a(0)), CStr(a(1)), CStr(a(2)), CompareMethod.Text)))
         End Function
     End Class
-    <SqliteFunction(Name:="J_INSTR", Arguments:=2)> Friend Class JInStr2 : Inherits JetFn
+    <SqliteFunction(Name:="J_INSTR", Arguments:=2)> Friend Class JInStr2
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)) OrElse IsNul(a(1)), Nothing, CLng(InStr(CStr(a(0)), CStr(a(1)), CompareMethod.Text)))
         End Function
     End Class
-    <SqliteFunction(Name:="J_VAL", Arguments:=1)> Friend Class JVal : Inherits JetFn
+    <SqliteFunction(Name:="J_VAL", Arguments:=1)> Friend Class JVal
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)), Nothing, CObj(Val(CStr(a(0)))))
         End Function
     End Class
-    <SqliteFunction(Name:="J_YEAR", Arguments:=1)> Friend Class JYear : Inherits JetFn
+    <SqliteFunction(Name:="J_YEAR", Arguments:=1)> Friend Class JYear
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return CType(ToDate(a(0))?.Year, Long?)
         End Function
     End Class
-    <SqliteFunction(Name:="J_MONTH", Arguments:=1)> Friend Class JMonth : Inherits JetFn
+    <SqliteFunction(Name:="J_MONTH", Arguments:=1)> Friend Class JMonth
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return CType(ToDate(a(0))?.Month, Long?)
         End Function
     End Class
-    <SqliteFunction(Name:="J_DATEADD", Arguments:=3)> Friend Class JDateAdd : Inherits JetFn
+    <SqliteFunction(Name:="J_DATEADD", Arguments:=3)> Friend Class JDateAdd
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Dim d = ToDate(a(2))
             Return If(d Is Nothing, Nothing, CObj(DateAdd(CStr(a(0)), CDbl(a(1)), d.Value)))
         End Function
     End Class
-    <SqliteFunction(Name:="J_DPLUS", Arguments:=2)> Friend Class JDPlus : Inherits JetFn
+    <SqliteFunction(Name:="J_DPLUS", Arguments:=2)> Friend Class JDPlus
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             If IsNul(a(0)) Then Return Nothing
             If TypeOf a(0) Is String AndAlso Not IsNumeric(a(0)) Then Return ToDate(a(0)).Value.AddDays(CDbl(a(1)))
             Return CDbl(a(0)) + CDbl(a(1))
         End Function
     End Class
-    <SqliteFunction(Name:="J_FORMAT", Arguments:=2)> Friend Class JFormat : Inherits JetFn
+    <SqliteFunction(Name:="J_FORMAT", Arguments:=2)> Friend Class JFormat
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)), Nothing, JetFormat(a(0), CStr(a(1))))
         End Function
     End Class
-    <SqliteFunction(Name:="J_ISNULL", Arguments:=1)> Friend Class JIsNull : Inherits JetFn
+    <SqliteFunction(Name:="J_ISNULL", Arguments:=1)> Friend Class JIsNull
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return IsNul(a(0))
         End Function
     End Class
-    <SqliteFunction(Name:="J_CCUR", Arguments:=1)> Friend Class JCCur : Inherits JetFn
+    <SqliteFunction(Name:="J_CCUR", Arguments:=1)> Friend Class JCCur
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return If(IsNul(a(0)), Nothing, CObj(Math.Round(CDbl(a(0)), 4)))
         End Function
     End Class
-    <SqliteFunction(Name:="J_DATE", Arguments:=0)> Friend Class JDate : Inherits JetFn
+    <SqliteFunction(Name:="J_DATE", Arguments:=0)> Friend Class JDate
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return Today
         End Function
     End Class
-    <SqliteFunction(Name:="J_NOW", Arguments:=0)> Friend Class JNow : Inherits JetFn
+    <SqliteFunction(Name:="J_NOW", Arguments:=0)> Friend Class JNow
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return Now
         End Function
     End Class
-    <SqliteFunction(Name:="J_DMIN", Arguments:=3)> Friend Class JDMin : Inherits JetFn
+    <SqliteFunction(Name:="J_DMIN", Arguments:=3)> Friend Class JDMin
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return Domain("MIN", a)
         End Function
     End Class
-    <SqliteFunction(Name:="J_DMAX", Arguments:=3)> Friend Class JDMax : Inherits JetFn
+    <SqliteFunction(Name:="J_DMAX", Arguments:=3)> Friend Class JDMax
+        Inherits JetFn
         Protected Overrides Function F(a As Object()) As Object
             Return Domain("MAX", a)
         End Function

@@ -10,11 +10,36 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Enum OleDbType
-        Empty = 0 : SmallInt = 2 : [Integer] = 3 : [Single] = 4 : [Double] = 5 : Currency = 6 : [Date] = 7 : BSTR = 8
-        [Boolean] = 11 : [Variant] = 12 : [Decimal] = 14 : TinyInt = 16 : UnsignedTinyInt = 17 : UnsignedSmallInt = 18
-        UnsignedInt = 19 : BigInt = 20 : Guid = 72 : Binary = 128 : [Char] = 129 : WChar = 130 : Numeric = 131
-        DBDate = 133 : DBTime = 134 : DBTimeStamp = 135 : VarChar = 200 : LongVarChar = 201 : VarWChar = 202
-        LongVarWChar = 203 : VarBinary = 204 : LongVarBinary = 205
+        Empty = 0
+        SmallInt = 2
+        [Integer] = 3
+        [Single] = 4
+        [Double] = 5
+        Currency = 6
+        [Date] = 7
+        BSTR = 8
+        [Boolean] = 11
+        [Variant] = 12
+        [Decimal] = 14
+        TinyInt = 16
+        UnsignedTinyInt = 17
+        UnsignedSmallInt = 18
+        UnsignedInt = 19
+        BigInt = 20
+        Guid = 72
+        Binary = 128
+        [Char] = 129
+        WChar = 130
+        Numeric = 131
+        DBDate = 133
+        DBTime = 134
+        DBTimeStamp = 135
+        VarChar = 200
+        LongVarChar = 201
+        VarWChar = 202
+        LongVarWChar = 203
+        VarBinary = 204
+        LongVarBinary = 205
     End Enum
 
     Public NotInheritable Class OleDbSchemaGuid
@@ -141,7 +166,12 @@ Namespace Global.System.Data.OleDb
             If _state <> ConnectionState.Open Then Return
             SyncLock Shared_
                 Dim e = Shared_(_file)
-                If e.Value = 1 Then Shared_.Remove(_file) : e.Key.Close() Else Shared_(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value - 1)
+                If e.Value = 1 Then
+                    Shared_.Remove(_file)
+                    e.Key.Close()
+                Else
+                    Shared_(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value - 1)
+                End If
             End SyncLock
             Sql = Nothing
             _state = ConnectionState.Closed
@@ -203,7 +233,8 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly _conn As OleDbConnection
         Friend ReadOnly Inner As SqliteTransaction
         Friend Sub New(c As OleDbConnection, t As SqliteTransaction)
-            _conn = c : Inner = t
+            _conn = c
+            Inner = t
         End Sub
         Protected Overrides ReadOnly Property DbConnection As DbConnection
             Get
@@ -234,10 +265,13 @@ Namespace Global.System.Data.OleDb
             CommandText = cmdText
         End Sub
         Public Sub New(cmdText As String, connection As OleDbConnection)
-            CommandText = cmdText : _conn = connection
+            CommandText = cmdText
+            _conn = connection
         End Sub
         Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
-            CommandText = cmdText : _conn = connection : _tx = transaction
+            CommandText = cmdText
+            _conn = connection
+            _tx = transaction
         End Sub
 
         Public Overrides Property CommandText As String = ""
@@ -344,7 +378,9 @@ Namespace Global.System.Data.OleDb
         Inherits DbDataReader
         Private ReadOnly r As SqliteDataReader, cn As SqliteConnection, _closeConn As OleDbConnection
         Friend Sub New(reader As SqliteDataReader, sqlConn As SqliteConnection, closeConn As OleDbConnection)
-            r = reader : cn = sqlConn : _closeConn = closeConn
+            r = reader
+            cn = sqlConn
+            _closeConn = closeConn
         End Sub
         Public Overrides ReadOnly Property Depth As Integer
             Get
@@ -475,26 +511,36 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
         Public Sub New(name As String, value As Object)
-            ParameterName = name : Me.Value = value
+            ParameterName = name
+            Me.Value = value
         End Sub
         Public Sub New(name As String, dataType As OleDbType)
-            ParameterName = name : OleDbType = dataType
+            ParameterName = name
+            OleDbType = dataType
         End Sub
         Public Sub New(name As String, dataType As OleDbType, size As Integer)
-            Me.New(name, dataType) : Me.Size = size
+            Me.New(name, dataType)
+            Me.Size = size
         End Sub
         Public Sub New(name As String, dataType As OleDbType, size As Integer, srcColumn As String)
-            Me.New(name, dataType, size) : SourceColumn = srcColumn
+            Me.New(name, dataType, size)
+            SourceColumn = srcColumn
         End Sub
         Public Sub New(parameterName As String, dbType As OleDbType, size As Integer, direction As ParameterDirection, isNullable As Boolean,
                        precision As Byte, scale As Byte, srcColumn As String, srcVersion As DataRowVersion, value As Object)
             Me.New(parameterName, dbType, size, srcColumn)
-            Me.Direction = direction : Me.IsNullable = isNullable : SourceVersion = srcVersion : Me.Value = value
+            Me.Direction = direction
+            Me.IsNullable = isNullable
+            SourceVersion = srcVersion
+            Me.Value = value
         End Sub
         Public Sub New(parameterName As String, dbType As OleDbType, size As Integer, direction As ParameterDirection, precision As Byte, scale As Byte,
                        sourceColumn As String, sourceVersion As DataRowVersion, sourceColumnNullMapping As Boolean, value As Object)
             Me.New(parameterName, dbType, size, sourceColumn)
-            Me.Direction = direction : Me.SourceVersion = sourceVersion : Me.SourceColumnNullMapping = sourceColumnNullMapping : Me.Value = value
+            Me.Direction = direction
+            Me.SourceVersion = sourceVersion
+            Me.SourceColumnNullMapping = sourceColumnNullMapping
+            Me.Value = value
         End Sub
 
         Public Property OleDbType As OleDbType = OleDbType.VarWChar
@@ -516,7 +562,10 @@ Namespace Global.System.Data.OleDb
             End Get
             Set(value As DbType)
                 For i = 0 To Types.GetLength(0) - 1
-                    If CType(Types(i, 0), DbType) = value Then OleDbType = CType(Types(i, 1), OleDbType) : Return
+                    If CType(Types(i, 0), DbType) = value Then
+                        OleDbType = CType(Types(i, 1), OleDbType)
+                        Return
+                    End If
                 Next
                 OleDbType = OleDbType.Variant
             End Set
@@ -561,7 +610,8 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
         Public Overloads Function Add(value As OleDbParameter) As OleDbParameter
-            L.Add(value) : Return value
+            L.Add(value)
+            Return value
         End Function
         Public Overloads Function Add(name As String, dataType As OleDbType) As OleDbParameter
             Return Add(New OleDbParameter(name, dataType))
@@ -577,7 +627,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function Add(value As Object) As Integer
-            L.Add(DirectCast(value, OleDbParameter)) : Return L.Count - 1
+            L.Add(DirectCast(value, OleDbParameter))
+            Return L.Count - 1
         End Function
         Public Overrides Sub AddRange(values As Array)
             For Each v In values
@@ -700,7 +751,8 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommandBuilder
         Inherits DbCommandBuilder
         Public Sub New(adapter As OleDbDataAdapter)
-            QuotePrefix = "[" : QuoteSuffix = "]"
+            QuotePrefix = "["
+            QuoteSuffix = "]"
             DataAdapter = adapter
         End Sub
         Friend Sub Updating(e As RowUpdatingEventArgs)
