@@ -360,6 +360,40 @@ Public Class APEntryTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCJTD")))
     End Sub
 
+    <Fact>
+    Public Sub AnInvoiceOfThreeLinesForAJobIsTypedWithoutAFalsePhaseMessage()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        APSetup.Exec("INSERT INTO JCPRJ (PrjNo, PrjAbr, PrjName) VALUES (1, 'OAK', 'Oak Ridge')")
+        APSetup.Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName, DesAccount) VALUES (1, 7, 'Lot 7', '000-420-00000')")
+        APSetup.Exec("INSERT INTO JCJPH (JPhPrNo, JPhJbNo, JPhPhNo, JPhDesc) VALUES (1, 7, 100, 'Framing'), (1, 7, 200, 'Roofing'), (1, 7, 300, 'Siding')")
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Dim f = Forms.frmAPEnterInv
+        f.txtVenNo.Text = "1"
+        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.txtInvNo.Text = "INV-1"
+        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
+        f.txtAmount.Text = "1000"
+        APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        ' Each line: amount, project, job, phase; then back to the amount box, whose leaving opens the next line.
+        For Each l In {({"500", "100"}), ({"300", "200"}), ({"200", "300"})}
+            APSetup.TypeInCell(f.grdEX1, "DatAmnt", l(0))
+            APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
+            APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
+            APSetup.TypeInCell(f.grdEX1, "DatPhNo", l(1))
+            APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        Next
+        ' The first line's phase is retyped in its cell, then + accepts the invoice.
+        Dim dgv As DataGridView = f.grdEX1.Controls.OfType(Of DataGridView).First
+        f.grdEX1.Row = 0
+        f.grdEX1.Col = f.grdEX1.RootTable.Columns("DatPhNo").Index
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = "200"
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv.EditingControl, {New KeyPressEventArgs("+"c)})
+        Assert.Empty(Messages)
+        Assert.Equal("500 1 7 200|300 1 7 200|200 1 7 300", Scalar(CompanyDB, "SELECT group_concat(DatAmnt || ' ' || DatPrno || ' ' || DatJbNo || ' ' || DatPhNo, '|') FROM (SELECT * FROM APDATTEMP ORDER BY DatPhNo)"))
+    End Sub
+
 End Class
 
 ''' <summary>Check writing and bank reconciliation.</summary>

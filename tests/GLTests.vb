@@ -314,6 +314,34 @@ Public Class GLEntryTests
         Assert.Equal(540.0, CDbl(Scalar(CompanyDB, "SELECT DesRecd FROM JCDES WHERE DesJbNo=7")))
     End Sub
 
+    <Fact>
+    Public Sub AnEntryRefusedOutOfBalanceIsCorrectedAndPostsItsThreeLines()
+        Dim m = StartOnGL()
+        Dim f = OpenJournal(m, "ar")
+        Dim g = f.grdEX1
+        AddLine(g, "100", "60", "0")
+        ' A refused account retyped in the same cell of the new line stays.
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAcct", "777")
+        TypeCell(g, "DatAcct", "504")
+        TypeCell(g, "DatDbit", "40")
+        TypeCell(g, "DatCrdt", "0")
+        g.UpdateData()
+        AddLine(g, "350", "0", "90")
+        Answer(MsgBoxResult.No)
+        RaiseClick(f.btnAccept)
+        Assert.Contains(Messages, Function(s) s.StartsWith("Credit and Debit entries out of balance by"))
+        g.Row = 2
+        TypeCell(g, "DatCrdt", "100")
+        Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.Contains("3 record(s) posted successfully.", Messages)
+        Assert.Equal("000-100-00000 60 0|000-350-00000 0 100|000-504-00000 40 0", Scalar(CompanyDB, "SELECT group_concat(DatAcct || ' ' || DatDbit || ' ' || DatCrdt, '|') FROM (SELECT * FROM SHDAT ORDER BY DatAcct)"))
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLDATTEMP"))
+    End Sub
+
 End Class
 
 ''' <summary>G/L reports: what reaches the report stand-in, and the inquiry's balances.</summary>

@@ -330,6 +330,33 @@ Public Class GNSecurityTests
         Assert.Equal(4L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM GLSOR")))
     End Sub
 
+    <Fact>
+    Public Sub NewUsersTickedAdminOnTheNewRowAreSavedWithTheirAdminRows()
+        Dim m = StartWithCompany()
+        OnNextForm(Of frmGNSetupUsers)(Sub(u)
+                                           Dim dgv As DataGridView = u.grdEX1.Controls.OfType(Of DataGridView).First
+                                           For Each sUser In {"BOSS", "CHIEF"}
+                                               u.grdEX1.MoveToNewRecord()
+                                               TypeCell(u.grdEX1, "User ID", sUser)
+                                               TypeCell(u.grdEX1, "Name", sUser & " Smith")
+                                               TypeCell(u.grdEX1, "Password", "pw1")
+                                               TypeCell(u.grdEX1, "Enable", True)
+                                               TypeCell(u.grdEX1, "UsrAdmin", True)
+                                               ' The first row is kept with the grid's update, the second by a click on the first row.
+                                               If sUser = "BOSS" Then
+                                                   u.grdEX1.UpdateData()
+                                               Else
+                                                   dgv.CurrentCell = dgv(dgv.CurrentCell.ColumnIndex, 0)
+                                               End If
+                                           Next
+                                           u.btnOK.PerformClick()
+                                       End Sub)
+        ClickCommand(m.cmdDefineSecurity)
+        Assert.Empty(Messages)
+        Assert.Equal("BOSS BOSS Smith pw1|CHIEF CHIEF Smith pw1", Scalar(MainDB, "SELECT group_concat(UsrAccCode || ' ' || UsrAccName || ' ' || UsrPassword, '|') FROM (SELECT * FROM SHADM WHERE UsrAdmin<>0 AND UsrEnable<>0 AND UsrCmpNo=" & Cmp & " AND UsrAccCode<>'ADMN3' ORDER BY UsrAccCode)"))
+        Assert.Equal(16L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHACC WHERE AccDataEntry<>0 AND AccAccCode IN ('BOSS', 'CHIEF')")))
+    End Sub
+
 End Class
 
 ''' <summary>The State and County tables, from the A/R and the Job Cost maintenance trees.</summary>

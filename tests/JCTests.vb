@@ -714,6 +714,41 @@ Public Class JCEntryTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDATTEMP")))
     End Sub
 
+    <Fact>
+    Public Sub AnEntryRefusedOutOfBalanceIsCorrectedAndBooksTheCostToThePhase()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
+        Dim f = Forms.frmJCDataEntry
+        f.txtSource.Text = "JC"
+        LeaveBox(f.txtSource)
+        Dim g = f.grdEX1
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatPrNo", "3")
+        TypeCell(g, "DatJbNo", "42")
+        TypeCell(g, "DatPhNo", "400")
+        TypeCell(g, "DatAmnt", "1250.50")
+        g.UpdateData()
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", "1200")
+        TypeCell(g, "DatCredit", "000-100-00000")
+        g.UpdateData()
+        Answer(MsgBoxResult.No)
+        RaiseClick(f.btnAccept)
+        Assert.Contains(Messages, Function(s) s.StartsWith("Credit and Debit entries out of balance"))
+        g.Row = 1
+        TypeCell(g, "DatAmnt", "1250.50")
+        RaiseClick(f.btnAccept)
+        Answer(MsgBoxResult.Yes)
+        RaiseClick(f.btnPost)
+        Pump()
+        Assert.Equal(1250.5, CDbl(Scalar(CompanyDB, "SELECT JPhJtdD FROM JCJPH WHERE JPhJbNo=42 AND JPhPhNo=400")))
+        Assert.Equal(1250.5, CDbl(Scalar(CompanyDB, "SELECT DesCost FROM JCDES WHERE DesJbNo=42")))
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDATTEMP")))
+    End Sub
+
 End Class
 
 ''' <summary>Closing statements: the job the statement closes must keep its own WIP account.</summary>

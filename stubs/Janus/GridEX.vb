@@ -37,6 +37,8 @@ Namespace Janus.Windows.GridEX
         Private m_pos As Integer = -1
         Private m_col As Integer
         Private m_init, m_busy, m_editRaw, m_dirty, m_queued, m_ownView, m_pushing As Boolean
+        ''' <summary>The text the cell's editor began with.</summary>
+        Private m_editText As String
         Private m_allowEdit As InheritableBoolean = InheritableBoolean.True
         Private m_allowAddNew As InheritableBoolean = InheritableBoolean.False
         Friend Formatting As Boolean
@@ -652,8 +654,12 @@ Namespace Janus.Windows.GridEX
         Private Sub CommitNewRow()
             Dim r As GridEXRow = m_newRow
             If r Is Nothing OrElse Not r.Dirty Then Return
+            ' While AddingRecord and RecordAdded run, the row being added is the current row.
+            Dim iPos As Integer = m_pos
+            m_pos = r.Pos
             Dim ce As New CancelEventArgs
             RaiseEvent AddingRecord(Me, ce)
+            m_pos = iPos
             If ce.Cancel Then
                 CancelNewRow()
                 Return
@@ -668,7 +674,9 @@ Namespace Janus.Windows.GridEX
                 m_unbound.Add(r)
             End If
             Rebuild()
+            m_pos = r.Pos
             RaiseEvent RecordAdded(Me, EventArgs.Empty)
+            m_pos = iPos
         End Sub
         Private Sub CancelNewRow()
             Dim r As GridEXRow = m_newRow
@@ -694,6 +702,8 @@ Namespace Janus.Windows.GridEX
             Set(ByVal value As Integer)
                 Fresh()
                 If value < 0 OrElse value >= RowCountWithNew() Then Return
+                ' The cell being edited is written while its row is still the current one.
+                If m_pos <> value AndAlso m_dgv.IsCurrentCellInEditMode Then m_dgv.EndEdit()
                 If m_pos <> value AndAlso m_pos = m_view.Count Then CommitNewRow()
                 m_pos = value
                 ShowCurrent()
@@ -884,12 +894,17 @@ Namespace Janus.Windows.GridEX
                 Dim v As Object = r.GetValue(c)
                 e.Value = TypeOf v Is Boolean AndAlso CBool(v)
             ElseIf m_editRaw AndAlso m_dgv.CurrentCell IsNot Nothing AndAlso m_dgv.CurrentCell.RowIndex = e.RowIndex AndAlso m_dgv.CurrentCell.ColumnIndex = e.ColumnIndex Then
-                Dim v As Object = r.GetValue(c)
-                e.Value = If(v Is Nothing OrElse IsDBNull(v), "", If(TypeOf v Is Date, c.FormatValue(v), v.ToString()))
+                e.Value = EditText(r, c)
             Else
                 e.Value = r.Cells(c).Text
             End If
         End Sub
+
+        ''' <summary>The text an editor shows for a cell: its raw value (a date in the column's format).</summary>
+        Private Shared Function EditText(ByVal r As GridEXRow, ByVal c As GridEXColumn) As String
+            Dim v As Object = r.GetValue(c)
+            Return If(v Is Nothing OrElse IsDBNull(v), "", If(TypeOf v Is Date, c.FormatValue(v), v.ToString()))
+        End Function
 
         Private Sub m_dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles m_dgv.CellBeginEdit
             Dim r As GridEXRow = RowAt(e.RowIndex)
@@ -902,12 +917,15 @@ Namespace Janus.Windows.GridEX
             RaiseEvent EditingCell(Me, ee)
             e.Cancel = ee.Cancel
             m_editRaw = Not ee.Cancel
+            m_editText = EditText(r, c)
         End Sub
         Private Sub m_dgv_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles m_dgv.CellEndEdit
             m_editRaw = False
         End Sub
 
         Private Sub m_dgv_CellValuePushed(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs) Handles m_dgv.CellValuePushed
+            ' An editor left with the text it began with is no edit: the user typed nothing into the cell.
+            If m_dgv.IsCurrentCellInEditMode AndAlso m_dgv.CurrentCell.RowIndex = e.RowIndex AndAlso m_dgv.CurrentCell.ColumnIndex = e.ColumnIndex AndAlso Convert.ToString(e.Value) = m_editText Then Return
             Dim c As GridEXColumn = TryCast(m_dgv.Columns(e.ColumnIndex).Tag, GridEXColumn)
             Dim r As GridEXRow = RowAt(e.RowIndex)
             m_pushing = True

@@ -28,9 +28,11 @@ Namespace Janus.Windows.GridEX
         Public Property GroupCaption As String
         Public ReadOnly Property Cells As GridEXCellCollection
 
-        ''' <summary>The bound list item (a DataRowView for a DataTable or DataView source); Nothing when unbound.</summary>
+        ''' <summary>The bound list item (a DataRowView for a DataTable or DataView source); Nothing when unbound and on the
+        ''' new-row line until its record is added.</summary>
         Public ReadOnly Property DataRow As Object
             Get
+                If RowType = RowType.NewRecord Then Return Nothing
                 Return Data
             End Get
         End Property
