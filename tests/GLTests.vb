@@ -167,7 +167,6 @@ Public Class GLMaintenanceTests
     <Fact>
     Public Sub ADepartmentIsAddedEditedCopiedAndDeletedWithItsAccounts()
         Dim m = StartOnGL()
-        Query(CompanyDB, "INSERT INTO GLDept (DeptNo, DeptName) VALUES (0, 'Main')")
         DoubleClickNode(m.tvwGLMaint, "Departments")
         Dim f = Forms.frmGLDept
         OnForm(Of frmGLDeptDetail)(Sub(d)
@@ -182,9 +181,10 @@ Public Class GLMaintenanceTests
         Pump()
         Assert.Equal("Shop Floor", Scalar(CompanyDB, "SELECT DeptName FROM GLDept WHERE DeptNo=5"))
 
-        Dim acctCount = Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '000-%'")
+        ' The shipped chart's department 000 is listed and copies to 025 with its 24 accounts.
         OnForm(Of frmGLCopyDepart)(Sub(c)
-                                       c.txtNewGL.Text = "100"
+                                       c.txtNewGL.Text = "25"
+                                       LeaveControl(c.txtNewGL)
                                        c.txtNewGLName.Text = "North"
                                        c.btnOK.PerformClick()
                                    End Sub)
@@ -192,19 +192,38 @@ Public Class GLMaintenanceTests
         Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("DeptNo"), ConditionOperator.Equal, 0, -1, 1))
         f.btnCopy.PerformClick()
         Pump()
-        Assert.Equal("North", Scalar(CompanyDB, "SELECT DeptName FROM GLDept WHERE DeptNo=100"))
-        Assert.Equal(acctCount, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '100-%'"))
-        Assert.Equal("Cash in Bank", Acct("100-100-00000", "ActDesc"))
+        Assert.Equal("North", Scalar(CompanyDB, "SELECT DeptName FROM GLDept WHERE DeptNo=25"))
+        Assert.Equal(24L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '025-%'"))
+        Assert.Equal("Cash in Bank", Acct("025-100-00000", "ActDesc"))
 
-        Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("DeptNo"), ConditionOperator.Equal, 100, -1, 1))
+        Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("DeptNo"), ConditionOperator.Equal, 25, -1, 1))
         f.grdEX1.GetRow.IsChecked = True
         Answer(MsgBoxResult.Yes)
         f.btnDelete.PerformClick()
         Pump()
-        Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLDept WHERE DeptNo=100"))
-        Assert.Equal(0L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '100-%'"))
-        Assert.Equal(acctCount, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '000-%'"))
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLDept WHERE DeptNo=25"))
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '025-%'"))
+        Assert.Equal(24L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '000-%'"))
         Assert.Contains("Department(s) deleted successfully.", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ASourceCodeUsedTwiceGetsTheFormsMessage()
+        Dim m = StartOnGL()
+        DoubleClickNode(m.tvwGLMaint, "Source Description")
+        Dim sErr As String = Nothing
+        OnForm(Of frmGLSrcDescripDetail)(Sub(d)
+                                             d.txtSrcCode.Text = "AP"
+                                             d.txtDesc.Text = "Payables Again"
+                                             d.btnOK.PerformClick()
+                                             sErr = d.ErrorProvider1.GetError(d.txtDesc)
+                                             d.btnCancel.PerformClick()
+                                         End Sub)
+        Forms.frmGLSrcDescrip.btnAdd.PerformClick()
+        Pump()
+        Assert.Equal("Source Description already exists.", sErr)
+        Assert.Empty(Messages)
+        Assert.Equal("Accounts Payable", Scalar(CompanyDB, "SELECT SorDesc FROM GLSOR WHERE SorCode='AP'"))
     End Sub
 
 End Class
@@ -286,26 +305,38 @@ Public Class GLEntryTests
         Dim m = StartOnGL()
         Query(CompanyDB, "INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (1, 'Oak Ridge')")
         Query(CompanyDB, "INSERT INTO JCDES (DesPrNo, DesJbNo, DesRecd) VALUES (1, 7, 0)")
-        OnForm(Of frmGLCashReceipts)(Sub(f)
-                                         ' Accept leaves the form open: a second receipt follows the first.
-                                         For Each sAmount In {"500", "40"}
-                                             f.cboSource.SelectedValue = "AR"
-                                             Dim g = f.grdEX1
-                                             g.MoveToNewRecord()
-                                             TypeCell(g, "CheckingAccount", "100")
-                                             TypeCell(g, "Date", Today.ToShortDateString)
-                                             TypeCell(g, "ProjNum", "1")
-                                             TypeCell(g, "JobNum", "7")
-                                             TypeCell(g, "Amount", sAmount)
-                                             TypeCell(g, "Account", "0")
-                                             g.UpdateData()
-                                             f.btnAccept.PerformClick()
-                                         Next
-                                         Answer(MsgBoxResult.Yes)
-                                         f.btnPost.PerformClick()
-                                         f.btnClose.PerformClick()
-                                     End Sub)
+        ' It opens in the main window, not as a dialog (one would close at Accept).
+        OnForm(Of frmGLCashReceipts)(Sub(d) d.Close())
         DoubleClickNode(m.tvwGLEntry, "Cash Receipts")
+        Dim f = Forms.frmGLCashReceipts
+        Assert.Same(m, f.MdiParent)
+        f.cboSource.SelectedValue = "AR"
+        Dim g = f.grdEX1
+        For Each sAmount In {"500", "40"}
+            g.MoveToNewRecord()
+            TypeCell(g, "CheckingAccount", "100")
+            TypeCell(g, "Date", Today.ToShortDateString)
+            TypeCell(g, "ProjNum", "1")
+            TypeCell(g, "JobNum", "7")
+            TypeCell(g, "Amount", sAmount)
+            TypeCell(g, "Account", "0")
+            g.UpdateData()
+        Next
+        ' Accept, Print and Post leave the form open.
+        f.btnAccept.PerformClick()
+        Pump()
+        Assert.True(f.Visible)
+        Assert.Equal(4L, Count("SELECT COUNT(*) FROM GLCRTEMP"))
+        f.btnPrint.PerformClick()
+        Dim v = Viewers().Single
+        Assert.EndsWith("GLCRJournal.rpt", v.oRpt.FileName)
+        Assert.True(f.Visible)
+        v.Close()
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.True(f.Visible)
+        f.btnClose.PerformClick()
         Dim baln = "ActBaln" & Today.Month
         Assert.Equal(540.0, CDbl(Acct("000-100-00000", baln)))
         Assert.Equal(-540.0, CDbl(Acct("000-000-00000", baln)))
@@ -605,34 +636,46 @@ Public Class GLUtilityTests
         Assert.Equal("Year End Journal Entry", f.Text)
         Assert.Equal("YJ", f.txtSource.Text)
         Assert.EndsWith(Path.GetFileName(lastDB), m.g_CompanyDBPath)
-        ' A first entry accepted (its rows stay shown, dated last year's end), then a second one.
-        For Each sAmount In {"75", "20"}
+        ' A first entry dated last year is accepted (its rows stay shown, dated last year's end),
+        ' then a second one; a third, dated this year, is refused at Post until it is re-dated.
+        For Each sAmount In {"75", "20", "5"}
             For Each l In {({"100", sAmount, "0"}), ({"205", "0", sAmount})}
                 f.grdEX1.MoveToNewRecord()
-                TypeCell(f.grdEX1, "DatDate", m.g_CmpFYStart.ToShortDateString)
+                TypeCell(f.grdEX1, "DatDate", m.g_CmpFYStart.AddYears(If(sAmount = "5", 0, -1)).ToShortDateString)
                 TypeCell(f.grdEX1, "DatAcct", l(0))
                 TypeCell(f.grdEX1, "DatDbit", l(1))
                 TypeCell(f.grdEX1, "DatCrdt", l(2))
                 f.grdEX1.UpdateData()
             Next
-            RaiseClick(f.btnAccept)
+            If sAmount <> "5" Then RaiseClick(f.btnAccept)
         Next
         Assert.Equal(4L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.Equal("Row 5 does not meet validation.  Each row must have a date within the Fiscal Year or Period 13.", Messages.Last)
+        Assert.Equal(4L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
+        For Each r In f.grdEX1.GetRows
+            r.Cells("DatDate").Value = m.g_CmpFYEnd.AddYears(-1)
+        Next
+        ' The new line the refused check moved to is left empty (Esc).
+        f.grdEX1.MoveToNewRecord()
+        f.grdEX1.GetRow.Delete()
         Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
         f.btnPost.PerformClick()
         Pump()
-        Assert.Contains("4 record(s) posted successfully.", Messages)
+        Assert.Contains("6 record(s) posted successfully.", Messages)
         Dim baln = "ActBaln" & m.g_CmpFYEnd.Month
         Dim hist = Query(lastDB, "SELECT DatSor, DatDate FROM SHDAT")
-        Assert.Equal(4, hist.Rows.Count)
+        Assert.Equal(6, hist.Rows.Count)
         Assert.Equal("YJ", hist.Rows(0)("DatSor"))
         Assert.Equal(m.g_CmpFYEnd.AddYears(-1), CDate(hist.Rows(0)("DatDate")))
-        Assert.Equal(95.0, CDbl(Scalar(lastDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
+        Assert.Equal(100.0, CDbl(Scalar(lastDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
         Assert.Equal(0L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
         Dim cur = Function(sAcct As String, sCol As String) CDbl(Scalar(thisDB, "SELECT " & sCol & " FROM SHACT WHERE ActAcct='" & sAcct & "'"))
-        Assert.Equal(95.0, cur("000-100-00000", "ActBeg"))
-        Assert.Equal(95.0, cur("000-100-00000", "ActPrior" & m.g_CmpFYEnd.Month))
-        Assert.Equal(95.0, cur("000-205-00000", "ActBeg"))
+        Assert.Equal(100.0, cur("000-100-00000", "ActBeg"))
+        Assert.Equal(100.0, cur("000-100-00000", "ActPrior" & m.g_CmpFYEnd.Month))
+        Assert.Equal(100.0, cur("000-205-00000", "ActBeg"))
         Assert.Equal(0L, CLng(Scalar(thisDB, "SELECT COUNT(*) FROM SHDAT")))
         f.btnClose.PerformClick()
         Pump()

@@ -105,14 +105,13 @@ Public Class LookupTests
         DoubleClickNode(m.tvwAPChks, "Write Checks")
         RaiseClick(Forms.frmAPChks.picChkActLookup)
         got.Add(Forms.frmAPChks.txtChkAct.Text)
-        OnDialog(Of frmGLCashReceipts)(Sub(f)
-                                           f.cboSource.SelectedValue = "AR"
-                                           f.grdEX1.MoveToNewRecord()
-                                           ClickColumnButton(f.grdEX1, "CheckingAccount")
-                                           got.Add(CStr(f.grdEX1.GetValue("CheckingAccount")))
-                                           f.btnClose.PerformClick()
-                                       End Sub)
         DoubleClickNode(m.tvwGLEntry, "Cash Receipts")
+        Dim f = Forms.frmGLCashReceipts
+        f.cboSource.SelectedValue = "AR"
+        f.grdEX1.MoveToNewRecord()
+        ClickColumnButton(f.grdEX1, "CheckingAccount")
+        got.Add(CStr(f.grdEX1.GetValue("CheckingAccount")))
+        f.btnClose.PerformClick()
         Assert.Equal({"1,2", "1,2"}, listed)
         Assert.Equal({"2", "000-205-00000"}, got)
     End Sub

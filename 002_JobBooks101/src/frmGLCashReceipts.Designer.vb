@@ -151,6 +151,7 @@ Partial Class frmGLCashReceipts
         'btnAccept
         '
         Me.btnAccept.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnAccept.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnAccept.Image = CType(resources.GetObject("btnAccept.Image"), System.Drawing.Image)
         Me.btnAccept.Location = New System.Drawing.Point(3, 3)
         Me.btnAccept.Name = "btnAccept"
@@ -162,6 +163,7 @@ Partial Class frmGLCashReceipts
         'btnPost
         '
         Me.btnPost.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnPost.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnPost.Image = CType(resources.GetObject("btnPost.Image"), System.Drawing.Image)
         Me.btnPost.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnPost.Location = New System.Drawing.Point(254, 3)
@@ -174,6 +176,7 @@ Partial Class frmGLCashReceipts
         'btnPrint
         '
         Me.btnPrint.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnPrint.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnPrint.Image = My.Resources.Resources.print
         Me.btnPrint.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnPrint.Location = New System.Drawing.Point(170, 3)

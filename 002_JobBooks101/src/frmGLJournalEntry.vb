@@ -494,6 +494,9 @@ Public Class frmGLJournalEntry
     ''' once AcceptRoutine has run.
     ''' </summary>
     Private Function AcceptEntries() As Boolean
+        ' Year-end mode checks the dates against last year's range, as its posting does.
+        Dim tmpYears As Integer = 0
+        If bYearEndJournalMode Then tmpYears = -1
         txtDesc.Visible = False
         If grdEX1.Row <> grdEX1.RowCount - 1 Then
             grdEX1.Row = grdEX1.RowCount - 1
@@ -505,7 +508,7 @@ Public Class frmGLJournalEntry
                 grdEX1.Row = tmpRow.Position
                 grdEX1.Col = grdEX1.CurrentRow.Cells("DatDate").Column.Index
                 Return False
-            ElseIf Not bYearEndJournalMode AndAlso (tmpRow.Cells("DatDate").Value < frmMain.g_CmpFYStart Or tmpRow.Cells("DatDate").Value > frmMain.g_CmpPeriod13Cutoff) Then
+            ElseIf tmpRow.Cells("DatDate").Value < frmMain.g_CmpFYStart.AddYears(tmpYears) Or tmpRow.Cells("DatDate").Value > frmMain.g_CmpPeriod13Cutoff.AddYears(tmpYears) Then
                 MsgBox("Row " & (tmpRow.Position + 1).ToString & " does not meet validation.  Each row must have a date within the Fiscal Year or Period 13.", MsgBoxStyle.Exclamation, "Validation")
                 grdEX1.Row = tmpRow.Position
                 grdEX1.Col = grdEX1.CurrentRow.Cells("DatDate").Column.Index

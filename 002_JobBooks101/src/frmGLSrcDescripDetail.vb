@@ -67,7 +67,7 @@ Public Class frmGLSrcDescripDetail
                 txtSrcCode.Select()
             End If
 
-            Dim rowSrcCode As CometDatabaseDataSet.GLSORRow = frmMain.CometDataSet.GLSOR.FindBySorCode(txtDesc.Text)
+            Dim rowSrcCode As CometDatabaseDataSet.GLSORRow = frmMain.CometDataSet.GLSOR.FindBySorCode(txtSrcCode.Text)
             If Not (rowSrcCode Is Nothing) Then
                 ValidateForm = False
                 ErrorProvider1.SetError(txtDesc, "Source Description already exists.")

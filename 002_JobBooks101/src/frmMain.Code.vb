@@ -321,7 +321,11 @@ Partial Class frmMain
             ' G/L
             Case "GL:Journal Entry" : frmGLJournalEntry.bYearEndJournalMode = False : ShowForm(frmGLJournalEntry)
             Case "GL:Year-End Journal Entry" : frmGLJournalEntry.bYearEndJournalMode = True : ShowForm(frmGLJournalEntry)
-            Case "GL:Cash Receipts" : ShowForm(frmGLCashReceipts)
+            Case "GL:Cash Receipts"
+                ' Its Accept, Post and Print buttons carry a DialogResult: it opens in this window, not as a dialog.
+                frmGLCashReceipts.MdiParent = Me
+                frmGLCashReceipts.Show()
+                frmGLCashReceipts.Activate()
             Case "GL:Financial Statements" : ShowForm(frmGLRptFinancials)
             Case "GL:General Ledger", "GL:Trial Balance" : frmGLRptGenLedger.ShowDialog(Entry)
             Case "GL:Account Balance Inquiry" : ShowForm(frmGLAcctBalInquiry)

@@ -1050,8 +1050,8 @@ CREATE VIEW qryTEMPListRecs AS SELECT
   GROUP BY R.UserFilter, R.RptDate, R.ActAcct, R.SchedMin, R.SchedMax;
 
 -- First rows: version, the ADMN3 administrator with full rights, the accounts that
--- frmGNCompany.SetDefaultAccounts names, the posting source codes, one default checking
--- account and the default cost phase list.
+-- frmGNCompany.SetDefaultAccounts names and their department 000, the posting source
+-- codes, one default checking account and the default cost phase list.
 INSERT INTO "000DBVersion" (VersionNo) VALUES ('7.5');
 INSERT INTO SHUSR (UsrAccCode, UsrAccName, UsrEnable, UsrPassword, UsrAdmin) VALUES ('ADMN3', 'ADMN3', -1, '<DEFAULT_ADMIN_PASSWORD>', -1);
 INSERT INTO SHACC (AccModule, AccAccCode, AccDataEntry, AccReports, AccMaintenance, AccUtilities) VALUES ('AP', 'ADMN3', -1, -1, -1, -1);
@@ -1086,6 +1086,7 @@ INSERT INTO SHACT (ActAcct, ActType, ActGroup, ActOpt, ActDesc) VALUES ('000-490
 INSERT INTO SHACT (ActAcct, ActType, ActGroup, ActOpt, ActDesc) VALUES ('000-500-00000', '1', '4', 0, 'Expenses');
 INSERT INTO SHACT (ActAcct, ActType, ActGroup, ActOpt, ActDesc) VALUES ('000-504-00000', '0', '4', 0, 'Bank Charges');
 INSERT INTO SHACT (ActAcct, ActType, ActGroup, ActOpt, ActDesc) VALUES ('000-999-99998', '5', '4', 0, 'Net Income');
+INSERT INTO GLDept (DeptNo, DeptName) VALUES (0, 'Main');
 INSERT INTO GLSOR (SorCode, SorDesc) VALUES ('AP', 'Accounts Payable');
 INSERT INTO GLSOR (SorCode, SorDesc) VALUES ('AR', 'Accounts Receivable');
 INSERT INTO GLSOR (SorCode, SorDesc) VALUES ('CS', 'Closing Statements');
