@@ -550,6 +550,33 @@ Public Class JCReportTests
                       "Inventory Status|JCInvStatus.rpt", "Inventory Equity|JCInvEquity.rpt")
     End Sub
 
+    <Fact>
+    Public Sub JobChangeOrdersAndThePlanReportsSelectTheChosenProjectJobSupervisorPlanAndStatus()
+        Dim m = StartJobCost()
+        AddJobRows()
+        Dim co = Leaves(m, "Summary").First(Function(n) n.Text.Trim = "Job Change Orders")
+        Assert.Equal("Job Cost Summary - Job Change Orders|JCChgOrder.rpt|{JCDes.DesStat} = 0  and {JCDes.DesPrNo} =  3 and {JCDes.DesJbNo} =  42",
+                     Run(Of frmJCRptSumm)(Sub() DoubleClick(co), Sub(d)
+                                                                    d.txtProjNo.Text = "3"
+                                                                    d.txtJobNo.Text = "42"
+                                                                End Sub))
+        Assert.Equal("Job Cost Summary - Job Change Orders - By Supervisor|JCChgOrderSupr.rpt|{JCDes.DesStat} = 0  and {JCDes.DesSupr} = 'Smith'",
+                     Run(Of frmJCRptSumm)(Sub() PopupItem(m, m.cmdJCRptSumm, "Job Change Orders"), Sub(d)
+                                                                                                      d.cboRptType.SelectedIndex = 1
+                                                                                                      d.cboSupervisorList.Text = "Smith"
+                                                                                                  End Sub))
+        Dim plan = Leaves(m, "By Plan")
+        Assert.Equal("Job Cost Summary by Plan|JCSumPl.rpt|{JCDES.DesStat}= 0 and {JCDES.DesPrNo}=3",
+                     Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(0)), Sub(d) d.txtProjNo.Text = "3"))
+        Assert.Equal("Job Cost by Plan - YTD|JCYTD.rpt|{JCDES.DesStat}= 1 and {JCDES.DesPlan}='Ranch A'",
+                     Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(1)), Sub(d) d.cboPlan.Text = "Ranch A"))
+        Assert.Equal("Job Cost by Plan - YTD|JCYTD.rpt|{JCDES.DesPlan}='Ranch A'",
+                     Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(1)), Sub(d)
+                                                                         d.cboJobStatus.SelectedIndex = 2
+                                                                         d.cboPlan.Text = "Ranch A"
+                                                                     End Sub))
+    End Sub
+
 End Class
 
 ''' <summary>Estimates: entered on a job, loaded from one job to another, cleared.</summary>
@@ -618,6 +645,37 @@ Public Class JCEstimateTests
         Assert.Contains("Estimate(s) loaded successfully.", Messages)
         Assert.Equal(5000.0, CDbl(Scalar(CompanyDB, "SELECT JPhEstD FROM JCJPH WHERE JPhJbNo=43 AND JPhPhNo=500")))
         Assert.Equal(15000.0, CDbl(Scalar(CompanyDB, "SELECT DesEst FROM JCDES WHERE DesJbNo=43")))
+    End Sub
+
+    <Fact>
+    Public Sub EstimatesEnteredOnAJobAreThenLoadedIntoTwoOthers()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        AddProjectAndJob(m, 3, 43, "Lot 6 Elm")
+        AddProjectAndJob(m, 3, 44, "Lot 7 Elm")
+        OnForm(Of frmJCEstimate)(Sub(f)
+                                     f.txtProject.Text = "3"
+                                     f.txtJob.Text = "42"
+                                     LeaveBox(f.txtJob)
+                                     For Each r In f.grdEX1.GetRows
+                                         r.Cells("JPhEstD").Value = CInt(r.Cells("JPhPhNo").Value) * 10
+                                     Next
+                                     f.btnOK.PerformClick()
+                                 End Sub)
+        DoubleClickNode(m.tvwJCMaint, "Enter Estimates")
+        DoubleClickNode(m.tvwJCMaint, "Load Estimates")
+        Dim l = Forms.frmJCLoadEstimate
+        l.grdEX1.GetRows.First(Function(r) CInt(r.Cells("DesJbNo").Value) = 42).IsChecked = True
+        For Each r In l.grdEX2.GetRows
+            r.IsChecked = CInt(r.Cells("DesJbNo").Value) <> 42
+        Next
+        Answer(MsgBoxResult.Yes)
+        RaiseClick(l.btnLoad)
+        Assert.Contains("Estimate(s) loaded successfully.", Messages)
+        For Each iJob In {43, 44}
+            Assert.Equal(15000.0, CDbl(Scalar(CompanyDB, "SELECT SUM(JPhEstD) FROM JCJPH WHERE JPhJbNo=" & iJob)))
+            Assert.Equal(15000.0, CDbl(Scalar(CompanyDB, "SELECT DesEst FROM JCDES WHERE DesJbNo=" & iJob)))
+        Next
     End Sub
 
     <Fact>

@@ -70,6 +70,8 @@ Public Class frmJCEstimate
 
     Private Sub frmJCEstimate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
+        ' The shared JCJPH table held one job's phases here: every job's go back for the other forms.
+        daJCJPHAdapter.Fill(frmMain.CometDataSet.JCJPH)
         Dispose()
 
     End Sub

@@ -149,13 +149,21 @@ Public Class frmJCRptPlan
             Case "Job Cost Summary by Plan"
                 If txtProjNo.Text <> "0" Then
                     ' The project number goes in unquoted, as a number.
-                    frmMain.g_ReportSQL = "{JCDES.DesPrNo}=" & txtProjNo.Text
+                    If frmMain.g_ReportSQL = "" Then
+                        frmMain.g_ReportSQL = "{JCDES.DesPrNo}=" & txtProjNo.Text
+                    Else
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{JCDES.DesPrNo}=" & txtProjNo.Text
+                    End If
                 End If
             Case "Job Cost By Plan - YTD"
                 If cboPlan.Text <> "" Then
                     ' Single quotes are doubled so the plan name stays inside the string literal,
                     ' e.g. O'Neil becomes 'O''Neil'.
-                    frmMain.g_ReportSQL = "{JCDES.DesPlan}='" & cboPlan.Text.Replace("'", "''") & "'"
+                    If frmMain.g_ReportSQL = "" Then
+                        frmMain.g_ReportSQL = "{JCDES.DesPlan}='" & cboPlan.Text.Replace("'", "''") & "'"
+                    Else
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{JCDES.DesPlan}='" & cboPlan.Text.Replace("'", "''") & "'"
+                    End If
                 End If
         End Select
 

@@ -484,7 +484,7 @@ Public Class frmJCRptSumm
         Select Case Me.Text
             ' The table holding project and job numbers differs per report: JCJPH for these three,
             ' JCDes for the status and listing reports, and JCJTD for cost by type. A title in
-            ' none of these cases, such as Job Change Orders, gets no project or job term.
+            ' none of these cases gets no project or job term.
             Case "Job Cost Summary - Actual Costs", "Job Cost Summary - Markup Costs", "Job Cost Summary - Job Recap Report"
                 If txtProjNo.Text <> "0" Then
                     If frmMain.g_ReportSQL <> String.Empty Then
@@ -521,7 +521,8 @@ Public Class frmJCRptSumm
                  "Job Cost Summary - Draw and Profit", "Job Cost Summary - Loan Draw Status", _
                  "Job Cost Summary - Draw Equity", "Job Cost Summary - Job Cost Profile", _
                  "Job Cost Summary - Job List - By Project", "Job Cost Summary - Job List - By Job Number", _
-                 "Job Cost Summary - Job List - By Lot Number", "Job Cost Summary - Job Address Listing"
+                 "Job Cost Summary - Job List - By Lot Number", "Job Cost Summary - Job Address Listing", _
+                 "Job Cost Summary - Job Change Orders"
                 If txtProjNo.Text <> "0" Then
                     If frmMain.g_ReportSQL <> String.Empty Then
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCDes.DesPrNo} =  " & txtProjNo.Text & ""
@@ -534,6 +535,14 @@ Public Class frmJCRptSumm
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCDes.DesJbNo} =  " & txtJobNo.Text & ""
                     Else
                         frmMain.g_ReportSQL = "{JCDes.DesJbNo} >=  " & txtJobNo.Text & ""
+                    End If
+                End If
+                ' The supervisor list has a choice only for Job Change Orders by supervisor.
+                If cboSupervisorList.Text <> String.Empty Then
+                    If frmMain.g_ReportSQL <> String.Empty Then
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCDes.DesSupr} = '" & cboSupervisorList.Text.Replace("'", "''") & "'"
+                    Else
+                        frmMain.g_ReportSQL = "{JCDes.DesSupr} = '" & cboSupervisorList.Text.Replace("'", "''") & "'"
                     End If
                 End If
 
