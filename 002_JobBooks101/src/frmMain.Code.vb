@@ -503,7 +503,10 @@ Partial Class frmMain
                 frmGLJournalEntry.bYearEndJournalMode = True
                 ShowForm(frmGLJournalEntry)
             Case "GL:Cash Receipts"
-                ShowForm(frmGLCashReceipts)
+                ' Its Accept, Post and Print buttons carry a DialogResult: it opens in this window, not as a dialog.
+                frmGLCashReceipts.MdiParent = Me
+                frmGLCashReceipts.Show()
+                frmGLCashReceipts.Activate()
             Case "GL:Financial Statements"
                 ShowForm(frmGLRptFinancials)
             Case "GL:General Ledger", "GL:Trial Balance"
