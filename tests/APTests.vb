@@ -388,14 +388,21 @@ Public Class APEntryTests
         APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
         f.txtAmount.Text = "1000"
         APSetup.LeaveControl(f.txtAmount, f.grdEX1)
-        ' Each line: amount, project, job, phase; then back to the amount box, whose leaving opens the next line.
-        For Each l In {({"500", "100"}), ({"300", "200"}), ({"200", "300"})}
+        ' Each line: amount, project, job, phase (the third left without one); then back to the amount box, whose leaving opens the next line.
+        For Each l In {({"500", "100"}), ({"300", "200"}), ({"200", ""})}
             APSetup.TypeInCell(f.grdEX1, "DatAmnt", l(0))
             APSetup.TypeInCell(f.grdEX1, "DatPrno", "1")
             APSetup.TypeInCell(f.grdEX1, "DatJbNo", "7")
-            APSetup.TypeInCell(f.grdEX1, "DatPhNo", l(1))
+            If l(1) <> "" Then APSetup.TypeInCell(f.grdEX1, "DatPhNo", l(1))
             APSetup.LeaveControl(f.txtAmount, f.grdEX1)
         Next
+        ' Accept refuses the line without a phase; the focus leaves the grid (its empty new line adds nothing), then the phase is typed.
+        f.btnAccept.Focus()
+        f.btnAccept.PerformClick()
+        Assert.Equal({"Row 3 does not meet validation.  Each row with a entered Job must have a valid Phase."}, Messages.ToArray)
+        APSetup.LeaveControl(f.grdEX1, f.txtAmount)
+        APSetup.TypeInCell(f.grdEX1, "DatPhNo", "300")
+        Messages.Clear()
         ' The first line's phase is retyped in its cell, then + accepts the invoice.
         Dim dgv As DataGridView = f.grdEX1.Controls.OfType(Of DataGridView).First
         f.grdEX1.Row = 0

@@ -310,9 +310,10 @@ Public Class GLEntryTests
         DoubleClickNode(m.tvwGLEntry, "Cash Receipts")
         Dim f = Forms.frmGLCashReceipts
         Assert.Same(m, f.MdiParent)
-        f.cboSource.SelectedValue = "AR"
         Dim g = f.grdEX1
+        ' Each receipt is accepted on its own; choosing the source again brings back the accepted ones.
         For Each sAmount In {"500", "40"}
+            f.cboSource.SelectedValue = "AR"
             g.MoveToNewRecord()
             TypeCell(g, "CheckingAccount", "100")
             TypeCell(g, "Date", Today.ToShortDateString)
@@ -321,11 +322,11 @@ Public Class GLEntryTests
             TypeCell(g, "Amount", sAmount)
             TypeCell(g, "Account", "0")
             g.UpdateData()
+            ' Accept, Print and Post leave the form open.
+            f.btnAccept.PerformClick()
+            Pump()
+            Assert.True(f.Visible)
         Next
-        ' Accept, Print and Post leave the form open.
-        f.btnAccept.PerformClick()
-        Pump()
-        Assert.True(f.Visible)
         Assert.Equal(4L, Count("SELECT COUNT(*) FROM GLCRTEMP"))
         f.btnPrint.PerformClick()
         Dim v = Viewers().Single
@@ -693,9 +694,6 @@ Public Class GLUtilityTests
         For Each r In f.grdEX1.GetRows
             r.Cells("DatDate").Value = m.g_CmpFYEnd.AddYears(-1)
         Next
-        ' The new line the refused check moved to is left empty (Esc).
-        f.grdEX1.MoveToNewRecord()
-        f.grdEX1.GetRow.Delete()
         Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
         f.btnPost.PerformClick()
         Pump()

@@ -364,6 +364,8 @@ Namespace Janus.Windows.GridEX
             Dim bNoRow As Boolean = m_pos < 0
             If RowCheckStateChangedEvent IsNot Nothing Then ShowSelector()
             Try
+                ' A refill of the source drops the record being added with it: the new-row line starts empty again.
+                If m_newRow IsNot Nothing AndAlso TypeOf m_newRow.Data Is DataRowView AndAlso Not DirectCast(m_newRow.Data, DataRowView).IsNew Then m_newRow = Nothing
                 Dim recs As New List(Of GridEXRow)
                 If m_list IsNot Nothing Then
                     Dim seen As New Dictionary(Of Object, GridEXRow)
