@@ -499,7 +499,7 @@ Public Class frmJCRptPhase
         End Select
 
         'Now that we have the default SQL, add the project criteria
-        If txtProjNo.Text <> 0 Then
+        If Val(txtProjNo.Text) <> 0 Then
             ' The project number is appended as a bare number, with no quotes. This runs only for
             ' a nonzero project, so a zero project reports all projects.
             frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCJPH.JPhPrNo} =  " & txtProjNo.Text & ""
