@@ -283,8 +283,6 @@ Public Class frmAPChks
             frmAPChksSelInv.bRecurringSelected = False
             frmAPChksSelInv.bVendorsSelected = True
             ShowInvoices()
-            SummarizeInvoicesToPay()
-            grdEX1.Visible = True
         End If
         frmAPChksSelVen.Dispose()
         Me.Cursor = Cursors.Default
@@ -481,9 +479,9 @@ Public Class frmAPChks
         Dim rowHeader As Janus.Windows.GridEX.GridEXRow
         Dim rowInvDetail As CometDatabaseDataSet.JCJTDRow
 
-        ' A CheckState of 0 in the event selects every child of the current row; any other value
-        ' clears them. GetRow is the current row, so the changed group must be the current one.
-        If e.CheckState = 0 Then
+        ' A CheckState of 0 in the event clears every child of the current row; any other value
+        ' selects them. GetRow is the current row, so the changed group must be the current one.
+        If e.CheckState <> 0 Then
             For Each rowHeader In grdEX1.GetRow.GetChildRows
                 rowHeader.BeginEdit()
                 rowHeader.Cells("Select").Value = True
@@ -681,6 +679,7 @@ Public Class frmAPChks
                 Me.bPrintingOverflow = False
             End If
         End If
+        ppdPrintDialog.Dispose()
 
         Dim msgPostChecks As String = "Did your checks print correctly?" & vbNewLine & _
                                          "Do you want to update the data files now?"
