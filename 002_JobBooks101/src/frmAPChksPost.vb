@@ -40,6 +40,7 @@ Public Class frmAPChksPost
                         MsgBox("Error:  Duplicate check number used.  Please correct before continuing.", MsgBoxStyle.Critical, "Validation Error")
                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
+                        Exit Sub
                     End If
                 End If
             Next
@@ -47,7 +48,7 @@ Public Class frmAPChksPost
             'Add-on code for validating entry of multiple checks number for
             'overflow situation
 
-            Do While Not CheckNo = grdExRow.Cells("CheckNo").Value
+            Do While CheckNo < grdExRow.Cells("CheckNo").Value
                 ' Numbers skipped between consecutive rows belong to overflow checks, so each is
                 ' looked up in the register for this account. For example, rows 1001 then 1004
                 ' test 1002 and 1003.
@@ -58,6 +59,7 @@ Public Class frmAPChksPost
                               MsgBoxStyle.YesNo, "Validation Question") = MsgBoxResult.No Then
                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
+                        Exit Sub
                     Else
                         ' Yes keeps validating, but Cancel stays set so posting is still
                         ' cancelled.
@@ -76,6 +78,7 @@ Public Class frmAPChksPost
                           MsgBoxStyle.YesNo, "Validation Question") = MsgBoxResult.No Then
                     Me.DialogResult = Windows.Forms.DialogResult.Cancel
                     Me.Close()
+                    Exit Sub
                 Else
                     Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 End If
