@@ -290,11 +290,13 @@ Public Class frmAPChksSelInv
 
     Try
       ' Selections are written to the database before the dialog closes. A failed save is
-      ' reported, but the dialog still returns OK.
+      ' reported and the dialog stays open.
       modGNTableAdapters.daJCJTDAdapter.Update(frmMain.CometDataSet.JCJTD)
       frmMain.CometDataSet.JCJTD.AcceptChanges()
     Catch ex As Exception
       MsgBox("Invoice Table failed to update with error '" & ex.Message & "'", MsgBoxStyle.Critical, "Update Error")
+      Me.Cursor = Cursors.Default
+      Exit Sub
     End Try
 
     Me.DialogResult = System.Windows.Forms.DialogResult.OK
