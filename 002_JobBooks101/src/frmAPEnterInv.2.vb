@@ -419,7 +419,7 @@ Partial Public Class frmAPEnterInv
                     cboInvType.Focus()
                 Else
                     ErrorProvider1.SetError(cboVendor, "Invalid Vendor.")
-                    cboVendor.ForeColor = Color.Black
+                    cboVendor.ForeColor = Color.Red
                     txtAddr1.Text = String.Empty
                     txtAddr2.Text = String.Empty
                     txtCSZ.Text = String.Empty
