@@ -31,6 +31,7 @@ Partial Public Class frmAPEnterInv
         For Each gridrow As Janus.Windows.GridEX.GridEXRow In Me.grdEX1.GetRows()
 
             If IsDBNull(gridrow.Cells("DatAmnt").Value) = True Then
+                TmpGross = 0
             Else
                 TmpGross = Math.Round(gridrow.Cells("DatAmnt").Value, 2)
             End If
@@ -38,7 +39,7 @@ Partial Public Class frmAPEnterInv
             If Not IsDBNull(gridrow.Cells("DatDisc").Value) And Not IsDBNull(gridrow.Cells("DatTerm").Value) Then
                 ' A term of 50 or more books the row's DatDisc amount as workers' comp; any lower
                 ' term books it as a discount. A row only ever adds to one of the two totals. Both
-                ' DatDisc and DatTerm must be non-null for either to change.
+                ' DatDisc and DatTerm must be non-null for the row to add to either.
                 If gridrow.Cells("DatTerm").Value >= 50 Then
                     TmpWC = Convert.ToDouble(Math.Round(CDec(gridrow.Cells("DatDisc").Text), 2))
                     TmpDisc = 0
@@ -47,14 +48,19 @@ Partial Public Class frmAPEnterInv
                     TmpDisc = Convert.ToDouble(Math.Round(CDec(gridrow.Cells("DatDisc").Text), 2))
                     TmpWC = 0
                 End If
+            Else
+                TmpDisc = 0
+                TmpWC = 0
             End If
 
-            If IsDBNull(gridrow.Cells("DatGenLiability").Text) Then
+            If gridrow.Cells("DatGenLiability").Text = String.Empty Then
+                TmpGenLiab = 0
             Else
                 TmpGenLiab = Math.Round(CDec(gridrow.Cells("DatGenLiability").Text), 2)
             End If
 
-            If IsDBNull(gridrow.Cells("DatAPRetainage").Text) Then
+            If gridrow.Cells("DatAPRetainage").Text = String.Empty Then
+                TmpRet = 0
             Else
                 ' Decimal Math.Round already rounds half to even, so this matches the other
                 ' rounds: 2.345 becomes 2.34, and 2.355 becomes 2.36.
