@@ -155,6 +155,10 @@ Partial Public Class frmAPEnterInv
             If grdEX1.CurrentRow.Cells("DatPhNo").Value Is DBNull.Value Or grdEX1.CurrentRow.Cells("DatPhNo").Text = "" Then
                grdEX1.CurrentRow.Cells("DatPhNo").Value = DBNull.Value
                grdEX1.CurrentRow.Cells("DatPhNo").Text = ""
+            ElseIf grdEX1.CurrentRow.Cells("DatPrno").Value Is DBNull.Value Or grdEX1.CurrentRow.Cells("DatPrno").Text = "" Or grdEX1.CurrentRow.Cells("DatJbNo").Value Is DBNull.Value Or grdEX1.CurrentRow.Cells("DatJbNo").Text = "" Then
+               MsgBox("Project and Job are required in order to enter a Cost Phase.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Cost Phase")
+               grdEX1.CurrentRow.Cells("DatPhNo").Value = DBNull.Value
+               grdEX1.CurrentRow.Cells("DatPhNo").Text = ""
             Else
                ' Phase names are keyed by project, job and phase, taken straight from the row's
                ' cells.
@@ -176,7 +180,7 @@ Partial Public Class frmAPEnterInv
          Case "DatGlNo"
             ' There is no blank check for the account. If no account is found, the label keeps its
             ' previous text.
-            Dim GLRow As CometDatabaseDataSet.SHACTRow = frmMain.CometDataSet.SHACT.FindByActAcct(CStr(grdEX1.CurrentRow.Cells("DatGlNo").Value))
+            Dim GLRow As CometDatabaseDataSet.SHACTRow = frmMain.CometDataSet.SHACT.FindByActAcct(Convert.ToString(grdEX1.CurrentRow.Cells("DatGlNo").Value))
             If Not GLRow Is Nothing Then
                txtDesc.Text = GLRow.ActDesc
                r = grdEX1.GetCellBounds(grdEX1.Row, grdEX1.Col)
@@ -318,12 +322,14 @@ Partial Public Class frmAPEnterInv
       ' The invoice date cell must already hold a date, because the due date is that date plus
       ' TermDueDays.
       grdEX1.CurrentRow.Cells("DatDDat").Value = DateAdd(DateInterval.Day, TermDueDays, CDate(grdEX1.CurrentRow.Cells("DatIDat").Value))
-      ' The total row sums every line, including this one, and this line takes the gap to the
-      ' invoice amount. For example, an invoice of 1000 with other lines of 600 and this line
-      ' empty sets this line to 400.
+      ' The total row sums every saved line, so a saved line's own amount is taken out (the new
+      ' line is not in it) and this line takes the gap to the invoice amount. For example, an
+      ' invoice of 1000 with other lines of 600 and this line empty sets this line to 400.
       tmpTotalDisc = CDec(grdEX1.GetTotalRow.Cells("DatAmnt").Value)
+      Dim tmpLineAmt As Decimal = 0
+      If grdEX1.CurrentRow.RowType = RowType.Record AndAlso IsNumeric(grdEX1.CurrentRow.Cells("DatAmnt").Value) Then tmpLineAmt = CDec(grdEX1.CurrentRow.Cells("DatAmnt").Value)
       If tmpTotalDisc <> txtAmount.Value Then
-         grdEX1.CurrentRow.Cells("DatAmnt").Value = (txtAmount.Value - tmpTotalDisc) 'If db value is different than total of line items
+         grdEX1.CurrentRow.Cells("DatAmnt").Value = (txtAmount.Value - (tmpTotalDisc - tmpLineAmt)) 'If db value is different than total of line items
       End If
       If TermDiscPct > 0 Then
          If grdEX1.CurrentRow.Cells("DatTerm").Value >= 50 Then
