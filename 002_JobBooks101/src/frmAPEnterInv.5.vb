@@ -102,12 +102,12 @@ Partial Public Class frmAPEnterInv
                 If ((Len(e.Value) = 8) And IsNumeric(e.Value)) Then
                     ' Eight digits are split 2-2-4 and joined with slashes as MM/DD/YYYY. Any
                     ' other entry is left for the grid to parse as typed.
-                    e.Row.Cells("DatIDat").Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
+                    e.Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
                 End If
             Case "DatDDat"
                 'parse discount date if no punctuation is entered MMDDYYYY
                 If ((Len(e.Value) = 8) And IsNumeric(e.Value)) Then
-                    e.Row.Cells("DatDDat").Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
+                    e.Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
                 End If
         End Select
 
@@ -209,8 +209,8 @@ Partial Public Class frmAPEnterInv
                     If tmpPrj <> "" Then
                         Dim foundrow As CometDatabaseDataSet.JCPRJRow
                         ' Project numbers are converted to Byte, so only 0 to 255 can be looked
-                        ' up. A larger or non-numeric entry throws, and the Catch below clears the
-                        ' project, job and phase.
+                        ' up. A larger or non-numeric entry throws, and the Catch below rejects the
+                        ' entry.
                         foundrow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CType(tmpPrj, Byte))
                         If foundrow Is Nothing Then
                             MsgBox("This is not a valid project number.  Please re-enter the project number or use the lookup option.", MsgBoxStyle.Exclamation, "Project Validation Error")
@@ -241,15 +241,9 @@ Partial Public Class frmAPEnterInv
                     End If
                 Catch ex As Exception
                     ' Any failure in the project lookup, including a number outside Byte range,
-                    ' leaves the line with no project, job or phase. The edit is not cancelled.
-                    tmpProj = ""
-                    tmpJob = ""
-                    grdEX1.CurrentRow.Cells("DatPrno").Value = DBNull.Value
-                    grdEX1.CurrentRow.Cells("DatPrno").Text = ""
-                    grdEX1.CurrentRow.Cells("DatJbNo").Value = DBNull.Value
-                    grdEX1.CurrentRow.Cells("DatJbNo").Text = ""
-                    grdEX1.CurrentRow.Cells("DatPhNo").Value = DBNull.Value
-                    grdEX1.CurrentRow.Cells("DatPhNo").Text = ""
+                    ' rejects the entry and leaves the line as it was.
+                    MsgBox("This is not a valid project number.  Please re-enter the project number or use the lookup option.", MsgBoxStyle.Exclamation, "Project Validation Error")
+                    e.Cancel = True
                 End Try
             Case "DatJbNo"
                 Dim gHilightedRow As Janus.Windows.GridEX.GridEXRow
@@ -267,9 +261,7 @@ Partial Public Class frmAPEnterInv
                     daJCDESAdapter.Fill(frmMain.CometDataSet.JCDES)
                 End If
 
-                ' Validation runs only when the row's job cell already holds a value and the new
-                ' value is not DBNull.
-                If Not IsDBNull(gHilightedRow.Cells("DatJbNo").Value) Then
+                ' Validation runs only when the new value is not DBNull.
                     If Not IsDBNull(e.Value) Then
 
                         If e.Value Is Nothing Then
@@ -382,7 +374,6 @@ Partial Public Class frmAPEnterInv
                             grdEX1.CurrentRow.Cells("DatGlNo").Value = String.Empty
                         End If
                     End If
-                End If
 
 
             Case "DatPhNo" '6 cost phase selection
