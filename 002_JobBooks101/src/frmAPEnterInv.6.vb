@@ -160,12 +160,13 @@ Partial Public Class frmAPEnterInv
                 addInvoiceRow("apdatinv") = txtInvNo.Text
                 Try
                     frmMain.CometDataSet.ApDatInv.Rows.Add(addInvoiceRow)
-                    ' If this write fails, the message is shown and the routine still goes on to
-                    ' write the detail rows below.
+                    ' If this write fails, the message is shown and the routine stops before the
+                    ' detail rows below are written.
                     daAPDATInvAdapter.Update(frmMain.CometDataSet.ApDatInv)
                     frmMain.CometDataSet.ApDatInv.AcceptChanges()
                 Catch ex As Exception
                     MsgBox("Accept Invoice failed with error(1): " & ex.Message, MsgBoxStyle.OkOnly, "Accept Invoice")
+                    Exit Sub
                 End Try
 
             End If
@@ -273,7 +274,7 @@ Partial Public Class frmAPEnterInv
                 'If the APRetainage cell has a value other than 0 the db retention flag is set.
                 'The db retention field equals 0 if the Retainage cell is 0, so I just reversed the logic here.
                 'I am unloading the cell contents into the db boolean field here.
-                If Not grdRow.Cells("DatAPRetainage").Value = 0 Then
+                If Not .Item("DatAPRetainage") = 0 Then
                     ' The flag is stored as -1 or 0 and follows whether the retainage cell is
                     ' non-zero. For example, retainage 125.00 stores -1 and 0 stores 0.
                     .Item("DatAPRetn") = -1 'true
@@ -291,12 +292,13 @@ Partial Public Class frmAPEnterInv
         'records then you delete all records to have it reconcile and only contain enough information to save one row
 
         Try
-            ' Fill runs whether or not Update succeeded. When Update throws, AcceptChanges is
-            ' skipped.
+            ' Fill runs only when Update succeeded. When Update throws, AcceptChanges is
+            ' skipped and the screen is left as entered.
             daAPDATTEMPAdapter.Update(frmMain.CometDataSet.APDATTEMP)
             frmMain.CometDataSet.APDATTEMP.AcceptChanges()
         Catch ex As Exception
             MsgBox("Accept Invoice failed with error(2): " & ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+            Exit Sub
         End Try
         Call daAPDATTEMPAdapter.Fill(frmMain.CometDataSet.APDATTEMP)
 
@@ -447,7 +449,7 @@ Partial Public Class frmAPEnterInv
             ' If the lookup is cancelled, the current number is used. The description is filled
             ' only when the account exists in the in-memory APCHK table. Otherwise the old
             ' description stays.
-            If Not txtChkAcctNo.Text = 0 Then
+            If Not txtChkAcctNo.Text = "" AndAlso Not txtChkAcctNo.Text = 0 Then
                 Dim newPCHKRow As CometDatabaseDataSet.APCHKRow
                 newPCHKRow = frmMain.CometDataSet.APCHK.FindByChkActNo(txtChkAcctNo.Value)
                 If Not newPCHKRow Is Nothing Then
@@ -518,7 +520,7 @@ Partial Public Class frmAPEnterInv
         If frmGNChkAcctLookup.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtChkAcctNo.Value = frmGNChkAcctLookup.SelectedAccount
         End If
-        If Not txtChkAcctNo.Text = 0 Then
+        If Not txtChkAcctNo.Text = "" AndAlso Not txtChkAcctNo.Text = 0 Then
             Dim newPCHKRow As CometDatabaseDataSet.APCHKRow
             newPCHKRow = frmMain.CometDataSet.APCHK.FindByChkActNo(txtChkAcctNo.Value)
             If Not newPCHKRow Is Nothing Then
