@@ -345,9 +345,12 @@ Partial Public Class frmAPEnterInv
                 frmMain.CometDataSet.APCHKREG.AcceptChanges()
             Catch ex As Exception
                 MsgBox("Error adding new row to APChkReg: " & ex.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "APChkReg")
+                ' The unsaved row is dropped and ManChkFailed stops the posting run.
+                frmMain.CometDataSet.APCHKREG.RejectChanges()
+                ManChkFailed = True
             End Try
 
-            ' The flag is reset even when the insert fails and its error is only shown.
+            ' The flag is reset even when the insert fails, since the stopped run is posted again.
             bLastRowManChk = False
         End If
 
