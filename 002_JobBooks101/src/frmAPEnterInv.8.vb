@@ -45,6 +45,7 @@ Partial Public Class frmAPEnterInv
         VendNo = ""
         ' Reset per run, so the posted count covers this run only.
         numSuccessful = 0
+        ManChkFailed = False
 
         'Grab respective G/L Account numbers
         GrossAccount = frmMain.g_CmpAP
@@ -125,6 +126,11 @@ Partial Public Class frmAPEnterInv
                     End If
                 End If
                 JCJTDDatId = 0
+            End If
+            ' A check register row that failed to save stops the run, as below.
+            If ManChkFailed Then
+                RejectPostChanges()
+                Exit Sub
             End If
 
             If ManChk Then
@@ -253,6 +259,7 @@ Partial Public Class frmAPEnterInv
                         ' A missing account stops the whole run here. The adapter updates at the
                         ' end are not reached, so nothing from this run is written to the
                         ' database.
+                        RejectPostChanges()
                         MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                             "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                             "Error:  G/L Account '" & DT & "' Not Found." & vbCrLf & _
@@ -331,6 +338,7 @@ Partial Public Class frmAPEnterInv
                     Else
                         ' Same early return when the payables account from the company settings is
                         ' not in SHACT.
+                        RejectPostChanges()
                         MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                             "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                             "Error:  Accts Payable G/L Account '" & GrossAccount & "' Not Found." & vbCrLf & _
@@ -417,6 +425,7 @@ Partial Public Class frmAPEnterInv
                         Else
                             ' Same early return when the retainage account is missing. This check
                             ' runs only for rows flagged DatAPRetn.
+                            RejectPostChanges()
                             MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                                 "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                                 "Error:  Retainage G/L Account '" & RetnAccount & "' Not Found." & vbCrLf & _
@@ -555,6 +564,7 @@ Partial Public Class frmAPEnterInv
                     ' the general-liability totals move, and only when DatGenLiability is
                     ' non-zero. In Case 0 the type is 0, so the subtracting branches here are not
                     ' taken.
+                    If Not myVendor Is Nothing Then
                     If MyUsrRow.DatTerm >= 50 Then
                         If MyUsrRow.DatType = 0 Or MyUsrRow.DatType = 1 Then
                             myVendor!VenWithMTD += MyUsrRow.DatDisc
@@ -603,6 +613,7 @@ Partial Public Class frmAPEnterInv
                     ElseIf MyUsrRow.DatType = 2 Then
                         myVendor!VenPurYTD -= MyUsrRow.DatAmnt
                     End If
+                    End If
                     numSuccessful += 1
                     tmpInvNo = MyUsrRow.DatInNo
                     tmpVenNo = CStr(MyUsrRow.DatVnNo)
@@ -619,10 +630,13 @@ Partial Public Class frmAPEnterInv
                     If Not MyUsrRow.DatPaidFlag Then
                         APPostManChks(VoidReckID, TempReckID)
                     End If
-                    ' ManChkFailed returns before any save. ManChkPostedAll ends the loop early,
-                    ' and the remaining rows are not visited, but the check-register call and the
-                    ' save below still run.
-                    If ManChkFailed Then Exit Sub
+                    ' ManChkFailed discards the run's changes and returns before any save.
+                    ' ManChkPostedAll ends the loop early, and the remaining rows are not visited,
+                    ' but the check-register call and the save below still run.
+                    If ManChkFailed Then
+                        RejectPostChanges()
+                        Exit Sub
+                    End If
                     If ManChkPostedAll Then
                         Exit For
                     End If
@@ -680,6 +694,7 @@ Partial Public Class frmAPEnterInv
                         End With
                         frmMain.CometDataSet.BRDeposits.AddBRDepositsRow(BookRowExp)
                     Else
+                        RejectPostChanges()
                         MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                             "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                             "Error:  G/L Account '" & DT & "' Not Found." & vbCrLf & _
@@ -767,6 +782,7 @@ Partial Public Class frmAPEnterInv
                         End With
                         frmMain.CometDataSet.BRDeposits.AddBRDepositsRow(BookRowVen)
                     Else
+                        RejectPostChanges()
                         MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                             "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                             "Error:  Accounts Payable G/L Account '" & GrossAccount & "' Not Found." & vbCrLf & _
@@ -850,6 +866,7 @@ Partial Public Class frmAPEnterInv
                             End With
                             frmMain.CometDataSet.BRDeposits.AddBRDepositsRow(BookRowRet)
                         Else
+                            RejectPostChanges()
                             MsgBox("Vendor: " & CStr(MyUsrRow.DatVnNo) & "   " & tmpVendorName & vbCrLf & _
                                 "Invoice: " & MyUsrRow.DatInNo & vbCrLf & _
                                 "Error:  Retainage G/L Account '" & RetnAccount & "' Not Found." & vbCrLf & _
@@ -979,6 +996,7 @@ Partial Public Class frmAPEnterInv
 
                     ' Same term rule for debit memos. Here the type is 2, so the vendor totals are
                     ' reduced.
+                    If Not myVendor Is Nothing Then
                     If MyUsrRow.DatTerm >= 50 Then
                         If MyUsrRow.DatType = 0 Or MyUsrRow.DatType = 1 Then
                             myVendor!VenWithMTD += MyUsrRow.DatDisc
@@ -1025,6 +1043,7 @@ Partial Public Class frmAPEnterInv
                     ElseIf MyUsrRow.DatType = 2 Then
                         myVendor!VenPurYTD -= MyUsrRow.DatAmnt
                     End If
+                    End If
                     numSuccessful += 1
 
                     tmpInvNo = MyUsrRow.DatInNo
@@ -1041,6 +1060,10 @@ Partial Public Class frmAPEnterInv
             LastRowDiscount = 0.0
             LastRowGenLiabil = 0.0
         End If
+        If ManChkFailed Then
+            RejectPostChanges()
+            Exit Sub
+        End If
 
         'Commit transaction, update DB and inform user of results
         Try
@@ -1048,13 +1071,13 @@ Partial Public Class frmAPEnterInv
             ' this list are already saved and those after it are not. The result message below is
             ' shown either way, using the in-memory counts.
             modGNTableAdapters.daAPVenAdapter.Update(frmMain.CometDataSet.APVEN)
-            modGNTableAdapters.daAPDATTEMPAdapter.Update(frmMain.CometDataSet.APDATTEMP)
             modGNTableAdapters.daSHACTAdapter.Update(frmMain.CometDataSet.SHACT)
             modGNTableAdapters.daSHDATAdapter.Update(frmMain.CometDataSet.SHDAT)
             modGNTableAdapters.daBRDepositsAdapter.Update(frmMain.CometDataSet.BRDeposits)
             modGNTableAdapters.daJCJTDAdapter.Update(frmMain.CometDataSet.JCJTD)
             modGNTableAdapters.daJCJPHAdapter.Update(frmMain.CometDataSet.JCJPH)
             modGNTableAdapters.daJCDESAdapter.Update(frmMain.CometDataSet.JCDES)
+            modGNTableAdapters.daAPDATTEMPAdapter.Update(frmMain.CometDataSet.APDATTEMP)
             ' Marks the in-memory rows unchanged so a later save in the same session does not
             ' resend them. Deleted APDATTEMP rows leave the table here.
             frmMain.CometDataSet.APVEN.AcceptChanges()
@@ -1076,6 +1099,20 @@ Partial Public Class frmAPEnterInv
             Msg &= vbCrLf & String.Format("{0} record(s) held because Date is out of Fiscal Year.", numOutsideFY.ToString)
         End If
         MsgBox(Msg, MsgBoxStyle.Information, "Post Results")
+    End Sub
+
+    ' Discards the in-memory changes to the tables this routine saves, and the check still
+    ' waiting for its register row.
+    Private Sub RejectPostChanges()
+        bLastRowManChk = False
+        frmMain.CometDataSet.APVEN.RejectChanges()
+        frmMain.CometDataSet.APDATTEMP.RejectChanges()
+        frmMain.CometDataSet.SHACT.RejectChanges()
+        frmMain.CometDataSet.SHDAT.RejectChanges()
+        frmMain.CometDataSet.BRDeposits.RejectChanges()
+        frmMain.CometDataSet.JCJTD.RejectChanges()
+        frmMain.CometDataSet.JCJPH.RejectChanges()
+        frmMain.CometDataSet.JCDES.RejectChanges()
     End Sub
 
 End Class
