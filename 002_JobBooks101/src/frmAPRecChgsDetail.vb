@@ -57,6 +57,9 @@ Public Class frmAPRecChgsDetail
             txtChargeNo.Text = GetDBValue(drv, "RecNo")
             txtDesc.Text = GetDBValue(drv, "RecDesc")
             Dim drvVen As CometDatabaseDataSet.APVENRow
+            If frmMain.CometDataSet.APVEN.Rows.Count = 0 Then
+                daAPVenAdapter.Fill(frmMain.CometDataSet.APVEN)
+            End If
             drvVen = frmMain.CometDataSet.APVEN.FindByVenNo(GetDBValue(drv, "RecVend"))
             If Not drvVen Is Nothing Then
                 txtVenNo.Text = GetDBValue(drv, "RecVend")
@@ -171,9 +174,14 @@ Public Class frmAPRecChgsDetail
             ' This marks the rows unchanged so a later Update does not send them again.
             frmMain.CometDataSet.APREC.AcceptChanges()
         Catch ex As Exception
-            ' The message box is the only failure signal. The dialog still returns OK and closes
-            ' after it.
+            ' The message box shows the failure. The new row is dropped and the dialog stays
+            ' open.
             MsgBox("Add recurring charge failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Recurring Charge")
+            If newRow.RowState = DataRowState.Added Then
+                newRow.RejectChanges()
+            End If
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -224,6 +232,9 @@ Public Class frmAPRecChgsDetail
             frmMain.CometDataSet.APREC.AcceptChanges()
         Catch ex As Exception
             MsgBox("Edit recurring charge failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Recurring Charge")
+            drv.RejectChanges()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -249,7 +260,7 @@ Public Class frmAPRecChgsDetail
             'ensure unique
             Dim drv As CometDatabaseDataSet.APRECRow
             ' Uniqueness is checked only against the rows loaded in the dataset.
-            drv = frmMain.CometDataSet.APREC.FindByRecNo(txtChargeNo.Text)
+            If Not IsBlank(txtChargeNo.Text) Then drv = frmMain.CometDataSet.APREC.FindByRecNo(txtChargeNo.Text)
             If Not drv Is Nothing Then
                 ValidateForm = False
                 ErrorProvider1.SetError(txtChargeNo, "Charge Number already exists")
