@@ -129,6 +129,8 @@ Public Class frmAPRpt1099
                 PrintPreviewDialog.WindowState = FormWindowState.Maximized
                 PrintPreviewDialog.PrintPreviewControl.Zoom = 1
                 PrintPreviewDialog.ShowDialog()
+                PrintPreviewDialog.Dispose()
+                PrintDoc.Dispose()
             End If
         End If
         Me.Cursor = Cursors.Default
