@@ -300,12 +300,11 @@ Public Class frmAPRptAging
                         'Populate future Cleared Open items but use their original invoice date 
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCJTD.DatIDat} <= " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
 
-                        ' The parenthesis opened here is closed only by the term appended on the
-                        ' next line. These two appends must stay together, or the formula will not
-                        ' parse.
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and ((IsNull({JCJTD.DatCDat}))) or ({JCJTD.DatCDat} > " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
+                        ' The cleared-date terms are grouped in their own parentheses, so the OR
+                        ' applies only to them and not to the terms before or after.
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and ((IsNull({JCJTD.DatCDat})) or ({JCJTD.DatCDat} > " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)))"
 
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and Not(IsNull({JCJTD.DatInNo})) and {JCJTD.DatType}<>1)"
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and Not(IsNull({JCJTD.DatInNo})) and {JCJTD.DatType}<>1"
                     Else
                         'Populate future Cleared Open items but use their original invoice date 
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " {JCJTD.DatIDat} <= " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
@@ -344,11 +343,11 @@ Public Class frmAPRptAging
                         'Populate future Cleared Open items but use their original invoice date 
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {JCJTD.DatIDat} <= " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
 
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and ((IsNull({JCJTD.DatCDat}))) or ({JCJTD.DatCDat} > " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and ((IsNull({JCJTD.DatCDat})) or ({JCJTD.DatCDat} > " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)))"
 
                         ' Unlike Detail - Historical, the summary version also leaves out
                         ' retainage items.
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and Not(IsNull({JCJTD.DatInNo})) and {JCJTD.DatAPRetn}=False and {JCJTD.DatType}<>1)"
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and Not(IsNull({JCJTD.DatInNo})) and {JCJTD.DatAPRetn}=False and {JCJTD.DatType}<>1"
                     Else
                         'Populate future Cleared Open items but use their original invoice date 
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " {JCJTD.DatIDat} <= " & "DateTime (" & aYear & ", " & aMonth & ", " & aDay & ", " & "0, 0, 0)"
@@ -374,7 +373,7 @@ Public Class frmAPRptAging
 
         ' Each check stops at the first failure and leaves focus on the bad field. Clear removes
         ' every error on the form, so only one error shows at a time.
-        If CDbl(txtMonthFrom.Text) > 12 Then
+        If Val(txtMonthFrom.Text) > 12 Then
             ErrorProvider1.SetError(txtMonthFrom, "Invalid Date")
             txtMonthFrom.Focus()
             txtMonthFrom.SelectAll()
@@ -385,7 +384,7 @@ Public Class frmAPRptAging
             ErrorProvider1.Clear()
         End If
 
-        If CDbl(txtMonthTo.Text) > 12 Then
+        If Val(txtMonthTo.Text) > 12 Then
             ErrorProvider1.SetError(txtMonthTo, "Invalid Date")
             txtMonthTo.Focus()
             txtMonthTo.SelectAll()
@@ -396,7 +395,7 @@ Public Class frmAPRptAging
             ErrorProvider1.Clear()
 
             ' Both months must already be 12 or less before they are compared here.
-            If txtMonthTo.Value < txtMonthFrom.Value Then
+            If txtMonthTo.Value <> 0 AndAlso txtMonthTo.Value < txtMonthFrom.Value Then
                 ErrorProvider1.SetError(txtMonthTo, "To Date must be greater than From date")
                 txtMonthTo.Focus()
                 txtMonthTo.SelectAll()
