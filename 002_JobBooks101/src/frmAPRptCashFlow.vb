@@ -33,7 +33,7 @@ Public Class frmAPRptCashFlow
 
         If rsViewData.Rows.Count > 0 Then
             For I = 1 To rsViewData.Rows.Count
-                TotalRecChargesAmount = TotalRecChargesAmount + CLng(rsViewData.Rows(I - 1).Item("RecAmt1").ToString) + CLng(rsViewData.Rows(I - 1).Item("RecAmt2").ToString) + CLng(rsViewData.Rows(I - 1).Item("RecAmt3").ToString)
+                TotalRecChargesAmount = TotalRecChargesAmount + CDbl(rsViewData.Rows(I - 1).Item("RecAmt1").ToString) + CDbl(rsViewData.Rows(I - 1).Item("RecAmt2").ToString) + CDbl(rsViewData.Rows(I - 1).Item("RecAmt3").ToString)
             Next I
         End If
 
@@ -57,7 +57,7 @@ Public Class frmAPRptCashFlow
         If rsViewData.Rows.Count > 0 Then
             For I = 1 To rsViewData.Rows.Count
                 ' The discount is subtracted from each manual check amount.
-                TotalManualChecksAmount += CLng(rsViewData.Rows(I - 1).Item("DatAmnt").ToString) - CLng(rsViewData.Rows(I - 1).Item("DatDisc").ToString)
+                TotalManualChecksAmount += CDbl(rsViewData.Rows(I - 1).Item("DatAmnt").ToString) - CDbl(rsViewData.Rows(I - 1).Item("DatDisc").ToString)
             Next I
         End If
 
@@ -97,10 +97,10 @@ Public Class frmAPRptCashFlow
                 ' arrive, because the query filters on them.
                 Select Case rsViewData.Rows(I - 1).Item("DatType").ToString
                     Case 0 'Open item invoices or customer credits
-                        TotalInvoiceAmount += CLng(rsViewData.Rows(I - 1).Item("DatAmnt").ToString) - CLng(rsViewData.Rows(I - 1).Item("DatDisc").ToString)
+                        TotalInvoiceAmount += CDbl(rsViewData.Rows(I - 1).Item("DatAmnt").ToString) - CDbl(rsViewData.Rows(I - 1).Item("DatDisc").ToString)
                     Case 2 'Job Costs
                         ' Job costs are added at full amount, with no discount taken off.
-                        TotalInvoiceAmount = TotalInvoiceAmount + CLng(rsViewData.Rows(I - 1).Item("DatAmnt").ToString)
+                        TotalInvoiceAmount = TotalInvoiceAmount + CDbl(rsViewData.Rows(I - 1).Item("DatAmnt").ToString)
                 End Select
             Next I
         End If
