@@ -298,7 +298,7 @@ Public Class frmAPRptChkReg
         ' These rows carry the APRECPAY document number in regInNo, the account number in regGlNo
         ' and the amount in regGross. The job, phase, discount and retainage columns get no value
         ' from this insert.
-        tempSQL1 = tempSQL1 & " SELECT APCHKREG.regChkAccNo, APCHKREG.regCheckNo, APCHKREG.regVenNo, APRECPAY.recNo, APRECPAY.recActNo, APRECPAY.recAmt, APCHKREG.RecDate, APCHKREG.RegType, APRECPAY.recDate"
+        tempSQL1 = tempSQL1 & " SELECT APCHKREG.regChkAccNo, APCHKREG.regCheckNo, APCHKREG.regVenNo, APRECPAY.recNo, APRECPAY.recActNo, APRECPAY.recAmt, APCHKREG.regDate, APCHKREG.RegType, APRECPAY.recDate"
         tempSQL1 = tempSQL1 & " FROM (APCHKREG INNER JOIN APRECPAY ON (APCHKREG.regVenNo = APRECPAY.recVend) AND (APCHKREG.regCheckNo = APRECPAY.recChkNo) AND (APCHKREG.regChkAccNo = APRECPAY.recChkAccNo)) INNER JOIN APVEN ON APCHKREG.regVenNo = APVEN.VenNo"
         tempSQL1 = tempSQL1 & " WHERE("
 
@@ -320,8 +320,14 @@ Public Class frmAPRptChkReg
         Else
             ' With no check number given, this clause still opens the WHERE group, so every later
             ' clause can start with "and". It also leaves out rows whose check number is 0.
-            tempSQL = tempSQL & " ((APCHKREG.regCheckNo) <>0) "
-            tempSQL1 = tempSQL1 & " ((APCHKREG.regCheckNo) <>0) "
+            If txtChkTo.Text <> "" Then
+                tempSQL = tempSQL & " ((APCHKREG.regCheckNo) <=?)"
+                tempSQL1 = tempSQL1 & " ((APCHKREG.regCheckNo) <=?)"
+                sqlParams.Add(CLng(txtChkTo.Text))
+            Else
+                tempSQL = tempSQL & " ((APCHKREG.regCheckNo) <>0) "
+                tempSQL1 = tempSQL1 & " ((APCHKREG.regCheckNo) <>0) "
+            End If
         End If
 
         'Checking Account
