@@ -114,7 +114,7 @@ Public Class frmAPTermsDetail
 
         Cursor = Cursors.WaitCursor
 
-        ' The cursor is reset only when validation fails; on success the form closes.
+        ' The cursor is reset when validation or the save fails; otherwise the form closes.
         If ValidateForm() Then
             If FormMode = "Add" Then
                 AddRecord()
@@ -135,9 +135,9 @@ Public Class frmAPTermsDetail
 
         aptrmrow("TrmNo") = txtTermNo.Text
         aptrmrow("TrmDesc") = txtDesc.Text
-        aptrmrow("TrmDDay") = txtDueDays.Text
-        aptrmrow("TrmDays") = txtDiscDays.Text
-        aptrmrow("TrmDis") = txtDiscPct.Text
+        aptrmrow("TrmDDay") = NumOrZero(txtDueDays.Text)
+        aptrmrow("TrmDays") = NumOrZero(txtDiscDays.Text)
+        aptrmrow("TrmDis") = NumOrZero(txtDiscPct.Text)
         aptrmrow("TrmDate") = txtDiscDate.Text
         If chkAlwaysTake.Checked = True Then
             aptrmrow("TrmDisc") = 1
@@ -152,8 +152,13 @@ Public Class frmAPTermsDetail
             daAPTRMAdapter.Update(frmMain.CometDataSet.APTRM)
             frmMain.CometDataSet.APTRM.AcceptChanges()
         Catch ex As Exception
-            ' A failed save is only reported. The dialog still closes with OK below.
+            ' A failed save is reported, the unsaved row is removed and the dialog stays open.
+            If aptrmrow.RowState <> DataRowState.Detached Then
+                frmMain.CometDataSet.APTRM.Rows.Remove(aptrmrow)
+            End If
             MsgBox("Add term failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Term")
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
 
 
@@ -168,9 +173,9 @@ Public Class frmAPTermsDetail
         aptrmrow = frmMain.CometDataSet.APTRM.FindByTrmNo(txtTermNo.Text)
 
         aptrmrow.TrmDesc = txtDesc.Text
-        aptrmrow.TrmDDay = txtDueDays.Text
-        aptrmrow.TrmDays = txtDiscDays.Text
-        aptrmrow.TrmDis = txtDiscPct.Text
+        aptrmrow.TrmDDay = NumOrZero(txtDueDays.Text)
+        aptrmrow.TrmDays = NumOrZero(txtDiscDays.Text)
+        aptrmrow.TrmDis = NumOrZero(txtDiscPct.Text)
         aptrmrow.TrmDate = txtDiscDate.Text
         If chkAlwaysTake.Checked = True Then
             aptrmrow.Trmdisc = 1
@@ -182,7 +187,10 @@ Public Class frmAPTermsDetail
             daAPTRMAdapter.Update(frmMain.CometDataSet.APTRM)
             frmMain.CometDataSet.APTRM.AcceptChanges()
         Catch ex As Exception
+            aptrmrow.RejectChanges()
             MsgBox("Edit term failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Term")
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -198,6 +206,8 @@ Public Class frmAPTermsDetail
         Dim blnvalid As Boolean = True
         Dim aptrmrow As CometDatabaseDataSet.APTRMRow
 
+        ErrorProvider1.Clear()
+
         'Term Number Required
         If FormMode = "Add" Then
             If IsBlank(txtTermNo.Text) Or txtTermNo.Text = "" Then
@@ -206,7 +216,7 @@ Public Class frmAPTermsDetail
                 txtTermNo.Select()
             End If
             'Make sure Term Number doesn't already exist
-            aptrmrow = frmMain.CometDataSet.APTRM.FindByTrmNo(txtTermNo.Text)
+            If Not IsBlank(txtTermNo.Text) Then aptrmrow = frmMain.CometDataSet.APTRM.FindByTrmNo(txtTermNo.Text)
             If Not aptrmrow Is Nothing Then
                 blnvalid = False
                 ErrorProvider1.SetError(txtTermNo, "Term Number already exists")
@@ -222,7 +232,7 @@ Public Class frmAPTermsDetail
         End If
 
         'Either due days or discount date requried
-        If CDbl(txtDueDays.Text) = 0 And CDbl(txtDiscDate.Text) = 0 Then
+        If NumOrZero(txtDueDays.Text) = 0 And NumOrZero(txtDiscDate.Text) = 0 Then
             blnvalid = False
             ErrorProvider1.SetError(txtDueDays, "Either Due Days or Discount Date Required.")
             ErrorProvider1.SetError(txtDiscDate, "Either Due Days or Discount Date Required.")
@@ -230,7 +240,7 @@ Public Class frmAPTermsDetail
         End If
 
         'Discount days and discount date cannot both have values
-        If CDbl(txtDiscDays.Text) <> 0 And CDbl(txtDiscDate.Text) <> 0 Then
+        If NumOrZero(txtDiscDays.Text) <> 0 And NumOrZero(txtDiscDate.Text) <> 0 Then
             blnvalid = False
             MsgBox("Both Discount Days and Discount Date cannot have values." & _
                    vbCrLf & "Enter either Discount Days or Discount Date, not both.", MsgBoxStyle.OkOnly, "Validate Term")
@@ -241,5 +251,10 @@ Public Class frmAPTermsDetail
 
         Return blnvalid
 
+    End Function
+
+    Private Function NumOrZero(ByVal s As String) As Double
+        If s Is Nothing OrElse s.Trim() = "" Then Return 0
+        Return CDbl(s)
     End Function
 End Class
