@@ -57,7 +57,7 @@ Public Class frmAPUtilChgChkNum
             Case "regVoid"
                 mFound = grdEX1.Find(grdEX1.RootTable.Columns("regVoid"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
-        If mFound = False Then
+        If mFound = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
@@ -88,6 +88,7 @@ Public Class frmAPUtilChgChkNum
                 Else
                     mDt.Dispose()
                     UpdateCheckNo()
+                    OldChkNo = NewChkNo
                 End If
                 Exit Sub
             End If
