@@ -13,7 +13,7 @@ Public Class frmAPUtilDelVoidChk
         Dim fc1 As New GridEXFilterCondition(col, ConditionOperator.Equal, True)
         grdEX1.RootTable.FilterCondition = fc1
 
-        If grdEX1.RowCount > 1 Then grdEX1.Row = 0
+        If grdEX1.RowCount > 0 Then grdEX1.Row = 0
 
     End Sub
 
@@ -29,19 +29,25 @@ Public Class frmAPUtilDelVoidChk
             If response = DialogResult.Yes Then
 
                 Dim r As GridEXRow
+                Dim delRows As New List(Of DataRow)
                 For Each r In aryChecked
                     ' Delete only marks the row Deleted in APCHKREG; the database row goes when
                     ' the adapter's Update runs below.
-                    DirectCast(r.DataRow, DataRowView).Delete()
+                    Dim drv As DataRowView = DirectCast(r.DataRow, DataRowView)
+                    delRows.Add(drv.Row)
+                    drv.Delete()
                 Next
 
                 Try
-                    ' If Update throws, AcceptChanges is skipped, so the rows stay marked Deleted
-                    ' in the dataset held by frmMain.
+                    ' If Update throws, AcceptChanges is skipped and rows still marked Deleted
+                    ' in the dataset held by frmMain are restored below.
                     modGNTableAdapters.daAPCHKREGAdapter.Update(frmMain.CometDataSet.APCHKREG)
                     'change status to unmodified
                     frmMain.CometDataSet.APCHKREG.AcceptChanges()
                 Catch ex As Exception
+                    For Each dr As DataRow In delRows
+                        If dr.RowState = DataRowState.Deleted Then dr.RejectChanges()
+                    Next
                     MsgBox("Database update failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Delete Voided Checks")
                 End Try
 
@@ -74,7 +80,7 @@ Public Class frmAPUtilDelVoidChk
                 found = grdEX1.Find(grdEX1.RootTable.Columns("regVoid"), ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
         ' No match, or no sortable column, moves the grid back to the first row.
-        If Not found Then grdEX1.Row = 0
+        If Not found AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
 
 
     End Sub
