@@ -229,6 +229,10 @@ End Sub
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
 
         Me.Cursor = Cursors.WaitCursor
+        If grdEx1.RowCount = 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         tmpVendor = (grdEx1.GetValue("VenNo")).ToString
 
