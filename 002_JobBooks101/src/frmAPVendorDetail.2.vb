@@ -9,7 +9,7 @@ Partial Public Class frmAPVendorDetail
 
         gfn_EnterTab(Me)
 
-        cboVenType.SelectedIndex = 0
+        If FormMode = "Add" Then cboVenType.SelectedIndex = 0
 
         If FormMode = "Add" Then
             txtVenName.Focus()
@@ -79,13 +79,14 @@ Partial Public Class frmAPVendorDetail
         cmd.CommandText = "SELECT Max(VenNo) FROM APVen"
 
         If IsDBNull(cmd.ExecuteScalar) = True Then
-            NewVendorNo = 1
+            NewVendorNo = 0
         Else
             ' The scalar goes through Decimal before Long because the provider's numeric type for
             ' Max may not convert straight to Long. For example, a highest VenNo of 57 gives 58
             ' after the increment below.
             NewVendorNo = CLng(CDec(cmd.ExecuteScalar))
         End If
+        cn.Close()
 
         ' The next number is one past the highest existing VenNo. Gaps left by removed vendors are
         ' not reused.
