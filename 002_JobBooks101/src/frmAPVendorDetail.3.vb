@@ -119,6 +119,9 @@ Partial Public Class frmAPVendorDetail
             frmMain.CometDataSet.APVEN.AcceptChanges()
         Catch ex As Exception
             MsgBox("Add record failed with error: " & ex.Message, , "Add Vendor")
+            If drNew.RowState <> DataRowState.Detached Then drNew.RejectChanges()
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
@@ -132,6 +135,8 @@ Partial Public Class frmAPVendorDetail
         'find record to be edited
         Dim drEdit As CometDatabaseDataSet.APVENRow = frmMain.CometDataSet.APVEN.FindByVenNo(CShort(txtVenNo.Text))
         'update record
+        drEdit.BeginEdit()
+        Try
         With drEdit
             ' VenNo is the key and is never rewritten. The vendor must already be in APVEN, and
             ' its number must parse as a Short (for example, 40000 makes CShort throw).
@@ -229,6 +234,11 @@ Partial Public Class frmAPVendorDetail
             .VenIntComt = txtConfCmnts.Text
             .VenPOComt = txtPOComments.Text
         End With
+        Catch
+            drEdit.CancelEdit()
+            Throw
+        End Try
+        drEdit.EndEdit()
         'submit record to table
         Try
             'save changes to disk
@@ -237,6 +247,8 @@ Partial Public Class frmAPVendorDetail
             frmMain.CometDataSet.APVEN.AcceptChanges()
         Catch ex As Exception
             MsgBox("Edit record failed with error: " & ex.Message, , "Edit Vendor")
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
