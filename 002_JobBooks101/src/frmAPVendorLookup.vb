@@ -62,6 +62,7 @@ Public Class frmAPVendorLookup
     End Sub
 
     Private Sub grdEX1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+        If grdEX1.RowCount = 0 Then Exit Sub
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         SetDestinationField()
         Me.Close()
@@ -71,6 +72,7 @@ Public Class frmAPVendorLookup
 
         Select Case e.KeyCode
             Case Keys.Enter
+                If grdEX1.RowCount = 0 Then Exit Sub
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 SetDestinationField()
                 Me.Close()
@@ -100,7 +102,7 @@ Public Class frmAPVendorLookup
 
         ' With no match the grid goes back to the first row rather than keeping the previous
         ' position.
-        If result = False Then
+        If result = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
             Exit Sub
         End If
