@@ -58,6 +58,7 @@ Public Class frmAPVoidUnpaidRec
         ' Nothing is deleted unless the user answers Yes. The cursor is reset below either way.
         If MsgBox("Are you sure you want to void the recurring charge entry?", MsgBoxStyle.YesNo, "Void Recurring") = MsgBoxResult.Yes Then
             Try
+                Dim iRows As Integer = 0
                 Using ConnCompany As New OleDb.OleDbConnection(frmMain.g_CompanyConnection)
                     ' OLE DB parameters are positional, so they must be added in the same order as
                     ' the ? marks: vendor number, then invoice number. Every unpaid AP row for
@@ -68,11 +69,16 @@ Public Class frmAPVoidUnpaidRec
                     cmdResetCustForm.Parameters.AddWithValue("?", cboInvoice.Text)
                     ConnCompany.Open()
                     cmdResetCustForm.CommandType = CommandType.Text
-                    cmdResetCustForm.ExecuteNonQuery()
+                    iRows = cmdResetCustForm.ExecuteNonQuery()
                     ConnCompany.Close()
                     ConnCompany.Dispose()
                 End Using
-                MsgBox("Unpaid recurring charges voided successfully.", MsgBoxStyle.Information, "Void Recurring")
+                If iRows > 0 Then
+                    MsgBox("Unpaid recurring charges voided successfully.", MsgBoxStyle.Information, "Void Recurring")
+                    GetListOfUnpaidRecurring()
+                Else
+                    MsgBox("No unpaid recurring charges were found to void.", MsgBoxStyle.Exclamation, "Void Recurring")
+                End If
             Catch ex As Exception
                 MsgBox("Error: " & ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Void Recurring")
             End Try
@@ -99,7 +105,7 @@ Public Class frmAPVoidUnpaidRec
                     ' checked against APVEN directly.
                     If Not IsNumeric(cboVendor.Value) Then
                         Dim sSQL As String
-                        sSQL = "SELECT DISTINCT VenName FROM APVEN WHERE VenName=?"
+                        sSQL = "SELECT VenNo FROM APVEN WHERE VenName=?"
                         Dim Da1 As New OleDbDataAdapter(sSQL, frmMain.g_CompanyConnection)
                         Da1.SelectCommand.Parameters.AddWithValue("?", cboVendor.Text)
                         Dim Dt1 As New DataTable
@@ -108,7 +114,17 @@ Public Class frmAPVoidUnpaidRec
                             ErrorProvider1.SetError(cboVendor, "Invalid Vendor name entered.")
                             bErrSet = True
                             cboVendor.Focus()
+                        ElseIf Dt1.Rows.Count > 1 Then
+                            MsgBox("Multiple vendor records exist with this Vendor Name.  " & vbLf & _
+                                "Please enter the Vendor No. or use the lookup options " & vbLf & _
+                                "to select the specific Vendor that you want.", MsgBoxStyle.Exclamation, "Vendor Selection")
+                            cboVendor.Text = "Select Vendor"
+                            txtVenNo.Value = 0
+                            txtVenNo.Text = 0
+                            txtVenNo.Select()
                         Else
+                            txtVenNo.Value = Dt1.Rows(0)("VenNo")
+                            txtVenNo.Text = Dt1.Rows(0)("VenNo")
                             ErrorProvider1.Clear()
                             bErrSet = False
                             GetListOfUnpaidRecurring()
