@@ -16,6 +16,7 @@ Public Class frmAPWCClassDetail
     ''' A mode other than "Add" or "Edit" leaves FormMode unset, and OK then takes the edit path.
     ''' </summary>
     Overloads Function ShowDialog(ByRef FormMode As String) As System.Windows.Forms.DialogResult
+        ErrorProvider1.Clear()
         If FormMode = "Add" Then
             ProcessAddLoad()
         ElseIf FormMode = "Edit" Then
@@ -83,7 +84,10 @@ Public Class frmAPWCClassDetail
             ' it again.
             My.Forms.frmMain.CometDataSet.APWCL.AcceptChanges()
         Catch ex As Exception
+            If drWCClass.RowState = DataRowState.Added Then drWCClass.RejectChanges()
             MsgBox("Add class failed with error: " & ex.Message, , "Add Class")
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
         DialogResult = DialogResult.OK
         Me.Close()
@@ -96,7 +100,10 @@ Public Class frmAPWCClassDetail
             daAPWCLAdapter.Update(My.Forms.frmMain.CometDataSet.APWCL)
             My.Forms.frmMain.CometDataSet.APWCL.AcceptChanges()
         Catch ex As Exception
+            drWCClass.RejectChanges()
             MsgBox("Edit class failed with error: " & ex.Message, , "Edit Class")
+            Cursor = Cursors.Default
+            Exit Sub
         End Try
         DialogResult = DialogResult.OK
         Me.Close()
@@ -108,18 +115,21 @@ Public Class frmAPWCClassDetail
     ''' </summary>
     Private Function ValidateForm()
         Dim OK As Boolean = True
+        ErrorProvider1.Clear()
 
         If FormMode = "Add" Then
             ' A blank or zero class number counts as missing. With MaxLength 2 and no decimals,
             ' the usable range is 1 to 99.
-            If IsBlank(txtClassNo.Text) Or txtClassNo.Text = 0 Then
+            If IsBlank(txtClassNo.Text) OrElse txtClassNo.Text = 0 Then
                 OK = False
                 ErrorProvider1.SetError(txtClassNo, "Class Number is required.")
                 txtClassNo.Select()
             End If
 
-            ' The duplicate check runs only against the rows already loaded in CometDataSet.
-            Dim drClass As CometDatabaseDataSet.APWCLRow = My.Forms.frmMain.CometDataSet.APWCL.FindByWclClas(txtClassNo.Text)
+            ' The duplicate check runs only against the rows already loaded in CometDataSet, and
+            ' only for a class number that was entered.
+            Dim drClass As CometDatabaseDataSet.APWCLRow = Nothing
+            If Not IsBlank(txtClassNo.Text) Then drClass = My.Forms.frmMain.CometDataSet.APWCL.FindByWclClas(txtClassNo.Text)
             If Not drClass Is Nothing Then
                 OK = False
                 ErrorProvider1.SetError(txtClassNo, "Class Number already exists")
