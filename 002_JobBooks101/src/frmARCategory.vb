@@ -65,7 +65,7 @@ Public Class frmARCategory
 
         ' Any miss, including an unsorted or unlisted column, moves the selection back to the
         ' first row rather than leaving it on the last match.
-        If Not found Then
+        If Not found AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
@@ -110,6 +110,8 @@ Public Class frmARCategory
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
         Dim result As DialogResult
         Dim found As Boolean
+
+        If grdEX1.RowCount = 0 Then Exit Sub
 
         Cursor = Cursors.WaitCursor
 
