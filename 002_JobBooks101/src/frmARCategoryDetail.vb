@@ -272,7 +272,7 @@ Public Class frmARCategoryDetail
 
             Dim newCategoryRow As DataRow = frmMain.CometDataSet.ArBillCod.NewRow
 
-            newCategoryRow.Item("BillCodNo") = txtCatgNo.Value
+            newCategoryRow.Item("BillCodNo") = CatgNo
             newCategoryRow.Item("BillCodDesc") = txtDesc.Text
             newCategoryRow.Item("BillCodPrice") = txtPrice.Value
             ' chkPayment_CheckStateChanged always selects an option when the box is turned on, so
@@ -320,6 +320,11 @@ Public Class frmARCategoryDetail
                 frmMain.CometDataSet.ArBillCod.AcceptChanges()
             Catch ex As Exception
                 MsgBox("Add Category failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Category")
+                If newCategoryRow.RowState = DataRowState.Added Then
+                    frmMain.CometDataSet.ArBillCod.Rows.Remove(newCategoryRow)
+                End If
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
 
 
@@ -356,9 +361,9 @@ Public Class frmARCategoryDetail
             Else
                 catgRecord.BillCodClass = 0 ' regular non-paying category (default)
             End If
-            ' Saving an edit also sets the MTD and YTD totals to zero.
-            catgRecord.BillCodMtdAmt = 0
-            catgRecord.BillCodYtdAmt = 0
+            ' Saving an edit keeps the MTD and YTD totals shown on the form.
+            catgRecord.BillCodMtdAmt = CDec(txtMTD.Value)
+            catgRecord.BillCodYtdAmt = CDec(txtYTD.Value)
             catgRecord.BillCodPostAcc = txtDebitAcct.Text
             catgRecord.BillCodOffsetAct = txtCreditAcct.Text
 
@@ -387,6 +392,9 @@ Public Class frmARCategoryDetail
                 frmMain.CometDataSet.ArBillCod.AcceptChanges()
             Catch ex As Exception
                 MsgBox("Edit Category failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Category")
+                catgRecord.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
 
 
