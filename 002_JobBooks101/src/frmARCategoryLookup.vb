@@ -78,6 +78,8 @@ Public Class frmARCategoryLookup
     ''' </summary>
     Private Sub SetDestinationField()
 
+        If grdEX1.CurrentRow Is Nothing Then Exit Sub
+
         'Set destination field
         If Not DestinationField Is Nothing Then
             DestinationField.Text = grdEX1.CurrentRow.Cells("BillCodNo").Value.ToString
@@ -160,7 +162,7 @@ Public Class frmARCategoryLookup
         End Select
 
         'Setting the current position of the grid to the 1st row.
-        If FindResult = False Then grdEX1.Row = 0
+        If FindResult = False AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
 
     End Sub
     ''' <summary>
