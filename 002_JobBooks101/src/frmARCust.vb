@@ -60,7 +60,7 @@ Public Class frmARCust
                 Found = grdEX1.Find(grdEX1.RootTable.Columns("CusEmal"), ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
         ' A failed match, or a sort column with no search case, moves back to the first row.
-        If Found = False Then
+        If Found = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
