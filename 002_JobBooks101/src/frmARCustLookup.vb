@@ -65,6 +65,7 @@ Public Class frmARCustLookup
     End Sub
 
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+        If grdEX1.RowCount = 0 Then Exit Sub
         Me.DialogResult = DialogResult.OK
         SetDestinationField()
         Me.Close()
@@ -74,6 +75,7 @@ Public Class frmARCustLookup
     Private Sub txtSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
+                If grdEX1.RowCount = 0 Then Exit Sub
                 Me.DialogResult = DialogResult.OK
                 SetDestinationField()
                 Me.Close()
@@ -99,7 +101,7 @@ Public Class frmARCustLookup
                 RowFound = grdEX1.Find(grdEX1.RootTable.Columns("CusName"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
 
-        If RowFound = False Then grdEX1.Row = 0
+        If RowFound = False AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
 
     End Sub
 
