@@ -113,7 +113,7 @@ Public Class frmARRptAging
         End If
 
         If txtProjNo.Value = 0 Then
-            txtProjNo.Text = String.Empty
+            txtProjectName.Text = String.Empty
         End If
 
         If txtJobNo.Value = 0 Then
