@@ -64,7 +64,7 @@ Public Class frmARTerms
         End Select
 
         'MOVE TO FIRST LINE IN NOTHING FOUND
-        If status = False Then
+        If status = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
@@ -114,6 +114,8 @@ Public Class frmARTerms
     End Sub
 
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+        ' GetValue needs a current row, so an empty grid is ignored here.
+        If grdEX1.RowCount = 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
 
         Dim x As Boolean
