@@ -139,7 +139,7 @@ Public Class frmARTermsDetail
 
             drArTermRow = frmMain.CometDataSet.ArTerm.NewRow
 
-            drArTermRow.Item("ARTrmNo") = txtTermNo.Value
+            drArTermRow.Item("ARTrmNo") = tmpTermNo
             drArTermRow.Item("ARTrmDesc") = txtDesc.Text
             drArTermRow.Item("ARTrmDDay") = txtDueDays.Value
             ' The form has no entry for these columns, so new terms start them at 0.
@@ -156,6 +156,9 @@ Public Class frmARTermsDetail
                 frmMain.CometDataSet.ArTerm.AcceptChanges()
             Catch ex As Exception
                 MsgBox("Add Term failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Term")
+                drArTermRow.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
 
             Me.DialogResult = DialogResult.OK
@@ -184,6 +187,9 @@ Public Class frmARTermsDetail
                 frmMain.CometDataSet.ArTerm.AcceptChanges()
             Catch ex As Exception
                 MsgBox("Edit Term failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Term")
+                drArTermRow.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
 
             Me.DialogResult = DialogResult.OK
