@@ -57,7 +57,7 @@ Public Class frmARUtilClearCatg
             ' clear mtd
             Dim rowArbillcod As CometDatabaseDataSet.ArBillCodRow
             ' Rows are zeroed in the shared table on frmMain before the save, so if the update
-            ' fails they stay zeroed there as unsaved changes.
+            ' fails the table's unsaved changes are rejected.
             For Each rowArbillcod In frmMain.CometDataSet.ArBillCod
                 rowArbillcod.BillCodMtdAmt = 0
             Next
@@ -92,6 +92,8 @@ Public Class frmARUtilClearCatg
             End If
 
         Catch ex As Exception
+            ' discard unsaved changes
+            frmMain.CometDataSet.ArBillCod.RejectChanges()
             ' display error message
             Dim msgButton As Integer = MsgBox("Update to database failed with error: " & ex.Message, , "Clear Category Balances")
         End Try
