@@ -348,7 +348,7 @@ Public Class frmARRptHistory
                     End If
                 End If
 
-                frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and {ARJCJTD.ARSource}='D' and {ARJCJTD.DatTaxble}=True"
+                frmMain.g_ReportSQL = frmMain.g_ReportSQL & If(frmMain.g_ReportSQL <> String.Empty, " and ", String.Empty) & "{ARJCJTD.ARSource}='D' and {ARJCJTD.DatTaxble}=True"
             ' This branch serves Customer Activity, Invoice Register and Billing History by Job,
             ' the remaining titles listed in SetupReportTypeCombo.
             Case Else
