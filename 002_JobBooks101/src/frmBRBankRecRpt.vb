@@ -53,7 +53,7 @@ Public Class frmBRBankRecRpt
         ' before it.
         sq = sq & " And IsNull(RecDate) "
 
-        sq = sq & "UNION SELECT Sum(DatCrdt) AS TotChecks FROM SHDAT " & _
+        sq = sq & "UNION ALL SELECT Sum(DatCrdt) AS TotChecks FROM SHDAT " & _
                 "Where DatCrdt <> 0 " & _
                 " and DatAcct = ? " & _
                 "and SHDAT!DatSor <> 'AP' "
@@ -204,7 +204,7 @@ Public Class frmBRBankRecRpt
         chkNumber = ""
         myBRDRows = frmBRBankRec.grdEXChecks.GetCheckedRows()
         If myBRDRows.Length > 0 Then
-            ' The parenthesis opened here is closed by the "])" added in the deposits block.
+            ' The parenthesis opened here is closed in the deposits block.
             frmMain.g_ReportSQL += " AND ({BRDeposits.BRRefr} in ["
             For Each arow In myBRDRows
                 chkNumber = chkNumber + "'" & (arow.Cells.Item("regCheckNo").Text) & "',"
@@ -276,10 +276,13 @@ Public Class frmBRBankRecRpt
                 frmMain.g_ReportSQL += "]"
 
             End If
+            If myBRDRows.Length > 0 Then
+                frmMain.g_ReportSQL += ")"
+            End If
         End If
 
         'If no items are selected, do not produce report.
-        If BRDRcounter.Length = 0 AndAlso BROTRcounterJE.Length = 0 AndAlso BRDRcounter.Length = 0 Then
+        If BRDRcounter.Length = 0 AndAlso BROTRcounterJE.Length = 0 AndAlso chkNumber.Length = 0 Then
             frmMain.g_ReportSQL = "{BRDeposits.BRAcct}='99'"
         End If
 
