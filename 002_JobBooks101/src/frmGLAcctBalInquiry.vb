@@ -173,7 +173,16 @@ Public Class frmGLAcctBalInquiry
                 grdEX1.RootTable.FilterCondition = myexpression
                 ' SHDAT is filled after the filter is set, and SetBalances runs only after the
                 ' fill, because it sums the grid totals.
-                daSHDATAdapter.Fill(frmMain.CometDataSet.SHDAT)
+                Select Case cboPeriod.SelectedValue
+                    Case "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12"
+                        daSHDATAdapter.FillByMonth(frmMain.CometDataSet.SHDAT, cboPeriod.SelectedValue)
+                    Case "13"
+                        daSHDATAdapter.FillByFiscalYear(frmMain.CometDataSet.SHDAT, frmMain.g_CmpFYEnd)
+                    Case "14"
+                        daSHDATAdapter.FillByPeriod13(frmMain.CometDataSet.SHDAT, frmMain.g_CmpFYEnd)
+                    Case Else
+                        daSHDATAdapter.Fill(frmMain.CometDataSet.SHDAT)
+                End Select
                 SetBalances()
             Else
                 ErrorProvider1.SetError(picAcctLookup, "Account Number not found.")
@@ -365,6 +374,7 @@ Public Class frmGLAcctBalInquiry
             Case "13"
                 frmMain.g_ReportSQL += " and {SHDAT.DatDate} > DateTime (" & FYEndYear & ", " & FYEndMonth & ", " & FYEndDay & ", 0, 0, 0)"
         End Select
+        If frmMain.g_ReportSQL.StartsWith(" and ") Then frmMain.g_ReportSQL = frmMain.g_ReportSQL.Substring(5)
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
