@@ -37,7 +37,12 @@ Public Class frmGLAcctLookup
         If bYearEndJournalMode = True Then
             ' Cloning keeps the filter that ShowDialog set before the form loaded, so the year-end
             ' exclusions are added to it instead of replacing it.
-            Dim afc As GridEXFilterCondition = grdEX1.RootTable.FilterCondition.FilterCondition.Clone
+            Dim afc As GridEXFilterCondition
+            If grdEX1.RootTable.FilterCondition Is Nothing Then
+                afc = New GridEXFilterCondition
+            Else
+                afc = grdEX1.RootTable.FilterCondition.FilterCondition.Clone
+            End If
             For Each row As GridEXRow In grdEX1.GetRows
                 Dim tmpActRow As CometDatabaseDataSet.SHACTRow
                 ' Any listed account not found in the journal entry's current-year SHACT table
@@ -239,6 +244,8 @@ Public Class frmGLAcctLookup
     Private Sub SetDestinationField()
         'This will be called anytime a selection is made.
 
+        If grdEX1.CurrentRow Is Nothing Then Exit Sub
+
         If DestinationField Is Nothing Then
             SelectedAccount = grdEX1.CurrentRow.Cells("ActAcct").Value.ToString
         Else
@@ -318,7 +325,7 @@ Public Class frmGLAcctLookup
                 bFoundOne = grdEX1.Find(grdEX1.RootTable.Columns("ActGroup"), ConditionOperator.Like, txtSearch.Text, -1, 1)
         End Select
         ' When no match is found, the selection goes back to the first row.
-        If bFoundOne = False Then grdEX1.Row = 0
+        If bFoundOne = False AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
     End Sub
 
     Private Sub grdEX1_SortKeysChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.SortKeysChanged
