@@ -54,7 +54,7 @@ Public Class frmGLChartOfAccts
 
         ' The grid jumps back to the first row when nothing matches or when the grid is sorted on
         ' a column other than these three.
-        If bFound = False Then
+        If bFound = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
@@ -67,9 +67,9 @@ Public Class frmGLChartOfAccts
 
         Balance = GetGLAcctBalance(Account)
 
-        ' Only a balance above zero blocks the delete. A zero or negative balance lets the account
-        ' be deleted.
-        If CDbl(Balance) > 0.0 Then
+        ' Any nonzero balance, debit or credit, blocks the delete. Only a zero balance lets the
+        ' account be deleted.
+        If CDbl(Balance) <> 0.0 Then
             bValid = False
             MsgBox("Account " & Account & " has a balance so it can't be deleted until after fiscal year-end.", MsgBoxStyle.Exclamation, "Delete Account")
         End If
@@ -135,10 +135,10 @@ Public Class frmGLChartOfAccts
             If .ShowDialog("Edit") = DialogResult.OK Then
                 Dim bFound As Boolean
                 bFound = grdEX1.Find(grdEX1.RootTable.Columns("ActAcct"), ConditionOperator.BeginsWith, TempGLAcct, -1, 1)
-
-                'Dispose of the child window so controls will be reinitialized the next time it's invoked
-                frmGLChartOfAcctsDetail.Dispose()
             End If
+
+            'Dispose of the child window so controls will be reinitialized the next time it's invoked
+            frmGLChartOfAcctsDetail.Dispose()
         End With
 
         Me.Cursor = Cursors.Default
