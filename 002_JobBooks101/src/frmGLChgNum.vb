@@ -207,6 +207,7 @@ Public Class frmGLChgNum
                 Exit Sub
             End If
 
+            Try
             'Go update all of the tables & fields
             Using cn As New OleDbConnection(frmMain.g_CompanyConnection)
                 ' OLE DB binds parameters by position, not by name. The two AddWithValue calls
@@ -357,18 +358,6 @@ Public Class frmGLChgNum
             End Using
             Using cn As New OleDbConnection(frmMain.g_CompanyConnection)
                 Dim cmd As New OleDbCommand("Update(JCJTD)SET  DatGlNo = @NewGLAcct WHERE (DatGlNo =@ChkGlNo )", cn)
-                cn.Open()
-                cmd.CommandType = CommandType.Text
-                cmd.Parameters.AddWithValue("@NewGLAcct", NewGLAcct)
-                cmd.Parameters.AddWithValue("@ChkGlNo", CurrentGLAcct)
-                rowsAffected = rowsAffected + cmd.ExecuteNonQuery()
-                cn.Close()
-            End Using
-            Using cn As New OleDbConnection(frmMain.g_CompanyConnection)
-                ' This is the chart row itself. After it runs, the new number exists in SHAct and
-                ' the old one no longer does, which is what the two checks above guaranteed would
-                ' be possible.
-                Dim cmd As New OleDbCommand("Update(SHAct)SET  ActAcct = @NewGLAcct WHERE (ActAcct =@ChkGlNo )", cn)
                 cn.Open()
                 cmd.CommandType = CommandType.Text
                 cmd.Parameters.AddWithValue("@NewGLAcct", NewGLAcct)
@@ -836,10 +825,26 @@ Public Class frmGLChgNum
                 cn.Close()
             End Using
 
+            Using cn As New OleDbConnection(frmMain.g_CompanyConnection)
+                ' This is the chart row itself. It is renamed last, so if an earlier update fails
+                ' the old number is still in SHAct and the change can be run again. After it runs,
+                ' the new number exists in SHAct and the old one no longer does, which is what the
+                ' two checks above guaranteed would be possible.
+                Dim cmd As New OleDbCommand("Update(SHAct)SET  ActAcct = @NewGLAcct WHERE (ActAcct =@ChkGlNo )", cn)
+                cn.Open()
+                cmd.CommandType = CommandType.Text
+                cmd.Parameters.AddWithValue("@NewGLAcct", NewGLAcct)
+                cmd.Parameters.AddWithValue("@ChkGlNo", CurrentGLAcct)
+                rowsAffected = rowsAffected + cmd.ExecuteNonQuery()
+                cn.Close()
+            End Using
+
             ' Reached only after every update ran without throwing. The figure is the sum over all
             ' three databases, with rows counted once per matching column.
             lblProcess.Text = String.Format("{0} records affected", rowsAffected.ToString)
-            Me.Cursor = Cursors.Default
+            Finally
+                Me.Cursor = Cursors.Default
+            End Try
 
         Else
             ' The label is still hidden at this point, so this message is the only feedback for an
