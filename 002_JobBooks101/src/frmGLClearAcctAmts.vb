@@ -61,6 +61,9 @@ Public Class frmGLClearAcctAmts
                             ' to ActPrior13 are listed.
                             sCMAcctAmts = "Update SHACT Set ActPrior1=0,ActPrior2=0,ActPrior3=0,ActPrior4=0,ActPrior5=0,ActPrior6=0,ActPrior7=0,ActPrior8=0,ActPrior9=0,ActPrior10=0,ActPrior11=0,ActPrior12=0,ActPrior13=0"
                         Case 1
+                            MsgBox("Prior year amounts have no beginning balance to clear.", MsgBoxStyle.OkOnly, "Clear Account Amounts")
+                            Me.Cursor = Cursors.Default
+                            Exit Sub
                         Case Else
                             sCMAcctAmts = "Update SHACT Set ActPrior" & cboPeriod.SelectedIndex - 1 & " = 0"
                     End Select
@@ -82,6 +85,9 @@ Public Class frmGLClearAcctAmts
                         Case 0
                             sCMAcctAmts = "Update SHACT Set ActBugt1=0,ActBugt2=0,ActBugt3=0,ActBugt4=0,ActBugt5=0,ActBugt6=0,ActBugt7=0,ActBugt8=0,ActBugt9=0,ActBugt10=0,ActBugt11=0,ActBugt12=0,ActBugt13=0"
                         Case 1
+                            MsgBox("Budget amounts have no beginning balance to clear.", MsgBoxStyle.OkOnly, "Clear Account Amounts")
+                            Me.Cursor = Cursors.Default
+                            Exit Sub
                         Case Else
                             ' Same index mapping as the current balances: December at index 13
                             ' clears ActBugt12.
