@@ -13,8 +13,8 @@ Public Class frmGLClearTrans
         ' filter.
         Dim G_ItemFilter As String = ""
         Dim G_ItemFilterBR As String = ""
-        ' Confirmation is asked only when no month is selected and the source is blank.
-        If cboMonth.SelectedIndex < 0 And Trim(txtSource.Text) = "" Then
+        ' Confirmation is asked only when no month or "All" is selected and the source is blank.
+        If cboMonth.SelectedIndex <= 0 And Trim(txtSource.Text) = "" Then
             If MessageBox.Show("Are you sure you want to clear all Tranactions?", "Clear Transactions", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> Windows.Forms.DialogResult.Yes Then
                 Exit Sub
             End If
@@ -52,6 +52,7 @@ Public Class frmGLClearTrans
 
             Catch ex As Exception
                 MsgBox("SHDAT update ennded with error: " & ex.Message, MsgBoxStyle.Critical, "SHDAT Update - All Transactions")
+                Exit Sub
             End Try
 
 
@@ -70,6 +71,7 @@ Public Class frmGLClearTrans
 
             Catch ex As Exception
                 MsgBox("BRDeposits update ennded with error: " & ex.Message, MsgBoxStyle.Critical, "BRDeposits Update - All Transactions")
+                Exit Sub
             End Try
         Else
 
@@ -89,6 +91,7 @@ Public Class frmGLClearTrans
 
             Catch ex As Exception
                 MsgBox("SHDAT update ennded with error: " & ex.Message, MsgBoxStyle.Critical, "SHDAT Update")
+                Exit Sub
             End Try
 
 
@@ -106,6 +109,7 @@ Public Class frmGLClearTrans
 
             Catch ex As Exception
                 MsgBox("BRDeposits update ennded with error: " & ex.Message, MsgBoxStyle.Critical, "BRDeposits Update")
+                Exit Sub
             End Try
         End If
 
