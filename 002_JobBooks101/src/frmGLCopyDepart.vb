@@ -122,6 +122,7 @@ Public Class frmGLCopyDepart
                 ' connection.
                 Dim reader As OleDb.OleDbDataReader = selectCmd.ExecuteReader()
 
+                Try
                 '   Insert into new dept
                 While reader.Read()
                     Dim strNewAcct As String = reader("ActAcct")
@@ -144,6 +145,7 @@ Public Class frmGLCopyDepart
 
                     insertCn.Open()
 
+                    Try
                     Dim rows As Integer = insertCmd.ExecuteNonQuery()
 
                     If rows < 1 Then
@@ -151,7 +153,9 @@ Public Class frmGLCopyDepart
                         bSuccess = False
                     End If
 
+                    Finally
                     insertCn.Close()
+                    End Try
                     insertCn = Nothing
                     insertCmd = Nothing
 
@@ -166,6 +170,7 @@ Public Class frmGLCopyDepart
                 insertCmd2.Parameters.Add("@DeptNo", OleDb.OleDbType.VarChar).Value = txtNewGL.Text.ToString
                 insertCmd2.Parameters.Add("@DeptName", OleDb.OleDbType.VarChar).Value = txtNewGLName.Text.ToString
                 insertCn2.Open()
+                Try
                 Dim rows2 As Integer = insertCmd2.ExecuteNonQuery()
                 If rows2 < 1 Then
                     MessageBox.Show("No records inserted. Problem insterting into GLDept.")
@@ -173,9 +178,25 @@ Public Class frmGLCopyDepart
                 Else
                     bSuccess = True
                 End If
+                Finally
                 insertCn2.Close()
+                End Try
                 insertCn2 = Nothing
                 insertCmd2 = Nothing
+                Catch
+                    reader.Close()
+                    '   Remove accounts already copied so the department can be copied again
+                    Using cnUndo As New OleDb.OleDbConnection(strconnection)
+                        Dim cmdUndo As New OleDb.OleDbCommand("DELETE FROM [SHACT] WHERE (ActAcct) Like @NewDepart", cnUndo)
+                        cmdUndo.Parameters.Add("@NewDepart", OleDb.OleDbType.VarChar).Value = txtNewGL.Text & "%"
+                        cnUndo.Open()
+                        cmdUndo.ExecuteNonQuery()
+                    End Using
+                    Throw
+                Finally
+                    reader.Close()
+                    selectCn.Close()
+                End Try
 
                 If bSuccess Then
                     MessageBox.Show("Department copied successfully.", "Copy Department", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -208,7 +229,7 @@ Public Class frmGLCopyDepart
     '   ValidateForm
     '===================================================================
     Private Function ValidateForm() As Boolean
-        ' Returns True only when both fields are filled and the number is not found in GLDept.
+        ' Returns True only when both fields are filled and the number is numeric and not found in GLDept.
         ' Every other path ends without a Return and so yields False.
         Dim blnValid As Boolean = True
         Dim drTest As CometDatabaseDataSet.GLDeptRow
@@ -216,11 +237,15 @@ Public Class frmGLCopyDepart
         '   New Dept#
         If IsBlank(txtNewGL.Text) Then
             blnValid = False
-            ErrorProvider1.SetError(txtNewGLName, "New Department No. is required.")
+            ErrorProvider1.SetError(txtNewGL, "New Department No. is required.")
 
         ElseIf IsBlank(txtNewGLName.Text) Then
             blnValid = False
             ErrorProvider1.SetError(txtNewGLName, "Department Name is required.")
+
+        ElseIf Not IsNumeric(txtNewGL.Text) Then
+            blnValid = False
+            ErrorProvider1.SetError(txtNewGL, "New Department No. must be numeric.")
 
         Else
             '   Validate GLDEPT no duplicate department#
@@ -242,7 +267,7 @@ Public Class frmGLCopyDepart
     Private Sub txtNewGL_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNewGL.LostFocus
 
         '   Format Department: 0 --> 000
-        If Len(txtNewGL.Text) < 3 And Not txtNewGL.Text = "" Then
+        If Len(txtNewGL.Text) < 3 And IsNumeric(txtNewGL.Text) Then
             Dim sText As String
             ' Pads short entries to three digits, e.g. "5" becomes "005" and "42" becomes "042".
             sText = Format(CDbl(txtNewGL.Text), "000")
