@@ -75,6 +75,8 @@ Public Class frmGLDelDepart
 
                     Catch ex As Exception
                         MessageBox.Show("Delete Department function failed", "Delete Department", MessageBoxButtons.OK)
+                        goConnectionDelete.Close()
+                        goConnectionDelete.Dispose()
                         Me.Cursor = Cursors.Default
                         Exit Sub
                     End Try
