@@ -116,10 +116,11 @@ Public Class frmGLDept
             If MessageBox.Show(strDelete, "Delete Department", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 
 
-                ' Only the current row's number and name are captured; the account cleanup below
-                ' keys on this one number, not on each checked row.
+                ' The current row's number and name are captured here; the account cleanup below
+                ' keys on the number of each checked row.
                 TempDeptNo = grdEX1.GetValue("DeptNo").ToString
                 TempDeptName = grdEX1.GetValue("DeptName").ToString
+                Dim DeptNos As New System.Collections.Generic.List(Of String)
 
                 Dim GrdRow As Janus.Windows.GridEX.GridEXRow
                 ' Rows are only marked deleted in the dataset; nothing reaches the database until
@@ -128,17 +129,25 @@ Public Class frmGLDept
 
                     'the user wants to delete
                     'now to delete the Department from the data table
+                    Dim RowDeptNo As String = CType(GrdRow.DataRow, DataRowView)("DeptNo").ToString
+                    If Len(Trim(RowDeptNo)) < 3 Then
+                        RowDeptNo = Microsoft.VisualBasic.Strings.Format(CInt(RowDeptNo), "000")
+                    End If
+                    DeptNos.Add(RowDeptNo)
                     CType(GrdRow.DataRow, DataRowView).Delete()
 
                 Next
 
-                ' A failed update is only reported; execution still goes on to the account
-                ' cleanup.
+                ' A failed update is reported, the rows not deleted come back, and the delete stops
+                ' before the account cleanup.
                 Try
                     'update the data table and see what happens
                     daGLDeptAdapter.Update(frmMain.CometDataSet.GLDept)
                 Catch ex As Exception
                     MsgBox("Database update failed with error: " & ex.Message, Nothing, "Delete Departments")
+                    frmMain.CometDataSet.GLDept.RejectChanges()
+                    Me.Cursor = Cursors.Default
+                    Return
                 End Try
 
 
@@ -164,21 +173,25 @@ Public Class frmGLDept
                     Try
 
                         scnSQL.Open()
-                        Dim scmSQL As New OleDbCommand(strSQL, scnSQL)
-                        ' OLE DB binds "?" by position, so the parameter name is ignored; "%"
-                        ' makes this a prefix match, e.g. "007%" matches every account starting
-                        ' with 007.
-                        scmSQL.Parameters.AddWithValue("@ActAcct", TempDeptNo & "%")
-                        Dim Value As Integer = scmSQL.ExecuteNonQuery()
+                        Using scmSQL As New OleDbCommand(strSQL, scnSQL)
+                            ' OLE DB binds "?" by position, so the parameter name is ignored; "%"
+                            ' makes this a prefix match, e.g. "007%" matches every account starting
+                            ' with 007.
+                            scmSQL.Parameters.AddWithValue("@ActAcct", TempDeptNo & "%")
+                            For Each RowDeptNo As String In DeptNos
+                                scmSQL.Parameters(0).Value = RowDeptNo & "%"
+                                Dim Value As Integer = scmSQL.ExecuteNonQuery()
+                            Next
+                        End Using
                         MessageBox.Show("Department(s) deleted successfully.", "Delete Department", MessageBoxButtons.OK)
                     Catch ex As Exception
                         MessageBox.Show("Delete Department function failed", "Delete Department", MessageBoxButtons.OK)
                         Me.Cursor = Cursors.Default
                         Return
+                    Finally
+                        scnSQL.Close()
+                        scnSQL.Dispose()
                     End Try
-
-                    scnSQL.Close()
-                    scnSQL.Dispose()
                 End If
 
 
@@ -195,6 +208,11 @@ Public Class frmGLDept
 
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
         Me.Cursor = Cursors.WaitCursor
+
+        If Me.grdEX1.RowCount = 0 Then
+            Me.Cursor = Cursors.Default
+            Return
+        End If
 
         TempDeptNo = grdEX1.GetValue("DeptNo").ToString
 
@@ -230,7 +248,7 @@ Public Class frmGLDept
                 blnSearch = grdEX1.Find(grdEX1.RootTable.Columns("DeptName"), Janus.Windows.GridEX.ConditionOperator.Equal, txtSearch.Text, -1, 1)
 
         End Select
-        If blnSearch = False Then
+        If blnSearch = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
