@@ -127,8 +127,8 @@ Public Class frmGLDeptDetail
         drGLDept("DeptName") = Me.txtName.Text
         Try
             ' The row must be in the table before Update so the adapter sends it as an insert.
-            ' AcceptChanges runs only after Update succeeds. If Update throws, the row stays in
-            ' the table with its Added state.
+            ' AcceptChanges runs only after Update succeeds. If Update throws, the row is taken
+            ' back out of the table while it is still in its Added state.
             frmMain.CometDataSet.GLDept.Rows.Add(drGLDept)
 
             'Update the database table
@@ -140,6 +140,7 @@ Public Class frmGLDeptDetail
             'Commit changes to dataset
             frmMain.CometDataSet.GLDept.AcceptChanges()
         Catch ex As Exception
+            If drGLDept.RowState = DataRowState.Added Then drGLDept.RejectChanges()
             MsgBox("Add department failed with error: " & ex.Message, , "Add Department")
             Me.Cursor = Cursors.Default
             Exit Sub
@@ -181,6 +182,7 @@ Public Class frmGLDeptDetail
             'Commit changes to dataset
             frmMain.CometDataSet.GLDept.AcceptChanges()
         Catch ex As Exception
+            drGLDept.RejectChanges()
             MsgBox("Edit department failed with error: " & ex.Message, , "Edit Department")
             Me.Cursor = Cursors.Default
             Exit Sub
