@@ -11,6 +11,11 @@ Public Class frmGLRecalc
     Public UnattendedMode As Boolean
     Private strMessage As String
     Private strSQL As String
+    ''' <summary>
+    ''' True when the last run could not save SHACT. Shared, so the year-end can still read it
+    ''' after the unattended form has closed itself.
+    ''' </summary>
+    Public Shared bSaveFailed As Boolean
     Private objConnection As OleDbConnection
     Private objCommand As OleDbCommand
     Private Period As Long
@@ -43,6 +48,7 @@ Public Class frmGLRecalc
     Private Sub GLRecalculate()
         Dim RecCnt As Long
         RecCnt = frmMain.CometDataSet.SHDAT.Rows.Count
+        bSaveFailed = False
         recalcProgress.Value = 0
         ' One step per SHDAT row, whether or not the row is posted, so the bar ends exactly at
         ' Maximum.
@@ -63,11 +69,14 @@ Public Class frmGLRecalc
         ' Zeroes all 13 balances of every account in the database, so an account with no
         ' transactions in range ends at zero. This is committed at once, before any new totals are
         ' computed.
-        objCommand.ExecuteNonQuery()
-        'dispose of the command object
-        objCommand = Nothing
-        objConnection.Close()
-        objConnection = Nothing
+        Try
+            objCommand.ExecuteNonQuery()
+        Finally
+            'dispose of the command object
+            objCommand = Nothing
+            objConnection.Close()
+            objConnection = Nothing
+        End Try
         ' Must follow the zeroing. The loop adds onto the in-memory rows, so reloading them here
         ' makes the totals start from zero rather than from the old balances.
         modGNTableAdapters.daSHACTAdapter.Fill(frmMain.CometDataSet.SHACT)
@@ -216,6 +225,7 @@ Public Class frmGLRecalc
             frmMain.CometDataSet.SHACT.AcceptChanges()
         Catch ex As Exception
             MsgBox("Update of SHACT ended with error: " & ex.Message, MsgBoxStyle.Critical, "SHACT Update")
+            bSaveFailed = True
         End Try
         If UnattendedMode = True Then
             ' Closes the hidden form once the save has been attempted, even after an error.
@@ -333,7 +343,9 @@ Public Class frmGLRecalc
         Me.Cursor = Cursors.WaitCursor
         If MessageBox.Show("Are you sure?", "Recalculate", MessageBoxButtons.YesNo) = DialogResult.Yes Then
             GLRecalculate()
-            MsgBox("Financials Successfully Updated", MsgBoxStyle.Information, "Recalculate Financials")
+            If Not bSaveFailed Then
+                MsgBox("Financials Successfully Updated", MsgBoxStyle.Information, "Recalculate Financials")
+            End If
         End If
         ' Runs whatever the answer, so the dialog allows at most one recalculation per opening.
         ' After No, only Close remains.
