@@ -168,6 +168,7 @@ Public Class frmGLRptFinancials
 
             'Set condition that this is a financial statement report
             frmMain.g_FinancialReport = True
+            frmMain.g_ReportWithP13 = False
 
             ' Three reports run one after another, each followed by a one-second pause with
             ' DoEvents on both sides, before the shared fields are overwritten for the next.
@@ -286,6 +287,7 @@ Public Class frmGLRptFinancials
                 End Select
 
             ElseIf btnSchedule.Checked Then
+                frmMain.g_ReportSQL = ""
                 Select Case cboRptOption.SelectedValue
                     Case 0     'Standard Supporting Schedule Report
                         frmMain.g_ReportName = "GLSchedYTDStd.rpt"
@@ -515,7 +517,7 @@ Public Class frmGLRptFinancials
         ' MidAcct is the text between the first and second hyphen of ActAcct. For 100-2000-01, the
         ' hyphens are at 4 and 9, so Mid starts at 5 and takes 9-1-4 = 4 characters: 2000. Every
         ' row of this user also carries the fiscal-year dates.
-        sqlCmd = sqlCmd & ", qrySHACTRpt.FYStart = #" & frmMain.g_CmpFYStart.ToShortDateString & "#, qrySHACTRpt.FYEnd = #" & frmMain.g_CmpFYEnd.ToShortDateString & "#, qrySHACTRpt.FYP13CO = #" & frmMain.g_CmpPeriod13Cutoff.ToShortDateString & "#, qrySHACTRpt.MidAcct = Mid([SHACT].[ActAcct],InStr(1,[SHACT].[ActAcct],'-')+1,InStr(InStr(1,[SHACT].[ActAcct],'-')+1,[SHACT].[ActAcct],'-')-1-InStr(1,[SHACT].[ActAcct],'-'))"
+        sqlCmd = sqlCmd & ", qrySHACTRpt.FYStart = #" & frmMain.g_CmpFYStart.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, qrySHACTRpt.FYEnd = #" & frmMain.g_CmpFYEnd.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, qrySHACTRpt.FYP13CO = #" & frmMain.g_CmpPeriod13Cutoff.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, qrySHACTRpt.MidAcct = Mid([SHACT].[ActAcct],InStr(1,[SHACT].[ActAcct],'-')+1,InStr(InStr(1,[SHACT].[ActAcct],'-')+1,[SHACT].[ActAcct],'-')-1-InStr(1,[SHACT].[ActAcct],'-'))"
 
         ' The join is on ActAcct alone, so this user filter is what leaves other users' rows
         ' untouched.
@@ -533,16 +535,15 @@ Public Class frmGLRptFinancials
         oConnection.Open()
 
         'First I need to get the count to determine the progressbar value
-        sqlCmd = "SELECT Count(*) "
+        sqlCmd = "SELECT Count(*) FROM (SELECT qrySHACTRpt.ActAcct "
         sqlCmd = sqlCmd & " From qrySHACTRpt, SHACT"
         ' This filter must stay identical to the WHERE of the summary query below, or the
         ' denominator counts different rows.
         sqlCmd = sqlCmd & " Where (((qrySHACTRpt.UserFilter) = '" & sUserFilter & "') And ((qrySHACTRpt.RptDate) = DateAdd('d',-1,Format(Month(DateAdd('m',1,Date())) & '/01/' & Year(DateAdd('m',1,Date())),'mm/dd/yyyy'))) And ((qrySHACTRpt.SchedMin) Is Not Null And (qrySHACTRpt.SchedMin) <> '') And ((qrySHACTRpt.SchedMax) Is Not Null And (qrySHACTRpt.SchedMax) <> '') And ((SHACT.ActAcct) <= [qrySHACTRpt].[SchedMax] And (SHACT.ActAcct) >= [qrySHACTRpt].[SchedMin]))"
-        sqlCmd = sqlCmd & " GROUP BY qrySHACTRpt.UserFilter, qrySHACTRpt.RptDate, qrySHACTRpt.ActAcct, qrySHACTRpt.SchedMin, qrySHACTRpt.SchedMax "
+        sqlCmd = sqlCmd & " GROUP BY qrySHACTRpt.UserFilter, qrySHACTRpt.RptDate, qrySHACTRpt.ActAcct, qrySHACTRpt.SchedMin, qrySHACTRpt.SchedMax )"
         oCommand.CommandText = sqlCmd
-        ' Because of the GROUP BY, the query returns one count per schedule row, and ExecuteScalar
-        ' reads only the first row's count as the progress denominator. With no match it returns
-        ' Nothing, iData becomes 0, and the loop below gets no rows to divide by.
+        ' The outer count returns the number of schedule rows, which is the progress denominator.
+        ' With no match it returns 0, and the loop below gets no rows to divide by.
         iData = oCommand.ExecuteScalar
 
 
@@ -699,6 +700,7 @@ Public Class frmGLRptFinancials
         cn = New OleDb.OleDbConnection(frmMain.g_CompanyConnection)
         cn.Open()
         dtTable = cn.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "qrySHACTRpt"})
+        cn.Close()
 
         If dtTable.Rows.Count = 0 Then
             Return False
@@ -725,7 +727,7 @@ Public Class frmGLRptFinancials
         ' CCur(0) gives currency columns for the schedule sums, and '' gives text columns for
         ' SchedMin and SchedMax. TOP 10 copies up to 10 SHACT accounts as rows tagged with the
         ' current user; SetupReportTable deletes them straight after.
-        sqlCmd = "SELECT Top 10 Date() AS RptDate, #" & frmMain.g_CmpFYStart.ToShortDateString & "# AS FYStart, #" & frmMain.g_CmpFYEnd.ToShortDateString & "# AS FYEnd, #" & frmMain.g_CmpPeriod13Cutoff.ToShortDateString & "# AS FYP13CO, SHACT.ActAcct, Mid([ActAcct],InStr(1,[ActAcct],'-')+1,InStr(InStr(1,[ActAcct],'-')+1,[ActAcct],'-')-1-InStr(1,[ActAcct],'-')) AS MidAcct, SHACT.ActType, SHACT.ActGroup, SHACT.ActOpt, SHACT.ActDesc"
+        sqlCmd = "SELECT Top 10 Date() AS RptDate, #" & frmMain.g_CmpFYStart.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AS FYStart, #" & frmMain.g_CmpFYEnd.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AS FYEnd, #" & frmMain.g_CmpPeriod13Cutoff.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AS FYP13CO, SHACT.ActAcct, Mid([ActAcct],InStr(1,[ActAcct],'-')+1,InStr(InStr(1,[ActAcct],'-')+1,[ActAcct],'-')-1-InStr(1,[ActAcct],'-')) AS MidAcct, SHACT.ActType, SHACT.ActGroup, SHACT.ActOpt, SHACT.ActDesc"
         sqlCmd = sqlCmd & ", SHACT.ActBeg, SHACT.ActBaln1 AS ActBaln01, SHACT.ActBaln2 AS ActBaln02, SHACT.ActBaln3 AS ActBaln03, SHACT.ActBaln4 AS ActBaln04, SHACT.ActBaln5 AS ActBaln05, SHACT.ActBaln6 AS ActBaln06, SHACT.ActBaln7 AS ActBaln07, SHACT.ActBaln8 AS ActBaln08, SHACT.ActBaln9 AS ActBaln09, SHACT.ActBaln10, SHACT.ActBaln11, SHACT.ActBaln12, SHACT.ActBaln13"
         sqlCmd = sqlCmd & ", [ActBaln1]+[ActBaln2]+[ActBaln3] AS ActBalnQtr1, [ActBaln4]+[ActBaln5]+[ActBaln6] AS ActBalnQtr2, [ActBaln7]+[ActBaln8]+[ActBaln9] AS ActBalnQtr3, [ActBaln10]+[ActBaln11]+[ActBaln12] AS ActBalnQtr4, SHACT.ActBaln13 AS ActBalnQtr5, '' AS SchedMin, '' AS SchedMax"
         sqlCmd = sqlCmd & ", CCur(0) AS SchedActBegSum"
