@@ -1,3 +1,5 @@
+Imports System.Linq
+
 Public Class frmGLRptGenLedger
 
     Private Sub frmGLRptGenLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -310,9 +312,9 @@ Public Class frmGLRptGenLedger
     End Sub
 
     Private Sub txtGLAcctFrom_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGLAcctFrom.LostFocus
-        ' Any non-empty value shorter than 13 characters is reformatted, so the range bounds reach
-        ' the formula in FormatAccountNumber's format.
-        If Len(txtGLAcctFrom.Text) < 13 And txtGLAcctFrom.Text <> "" Then
+        ' Any non-empty value shorter than 13 characters, or made only of digits, is reformatted,
+        ' so the range bounds reach the formula in FormatAccountNumber's format.
+        If txtGLAcctFrom.Text <> "" And (Len(txtGLAcctFrom.Text) < 13 Or txtGLAcctFrom.Text.All(AddressOf Char.IsDigit)) Then
             txtGLAcctFrom.Text = FormatAccountNumber(txtGLAcctFrom.Text.ToString)
         End If
     End Sub
@@ -342,7 +344,7 @@ Public Class frmGLRptGenLedger
     End Sub
 
     Private Sub txtGLAcctTo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGLAcctTo.LostFocus
-        If Len(txtGLAcctTo.Text) < 13 And txtGLAcctTo.Text <> "" Then
+        If txtGLAcctTo.Text <> "" And (Len(txtGLAcctTo.Text) < 13 Or txtGLAcctTo.Text.All(AddressOf Char.IsDigit)) Then
             txtGLAcctTo.Text = FormatAccountNumber(txtGLAcctTo.Text.ToString)
         End If
     End Sub
