@@ -71,6 +71,7 @@ Public Class frmGLSrcDescrip
             Catch ex As Exception
                 ' A failed update is reported here and not rethrown.
                 MsgBox("Database update failed with error: " & ex.Message, , "Delete G/L Source(s)")
+                frmMain.CometDataSet.GLSOR.RejectChanges()
             End Try
         End If
 
@@ -89,6 +90,10 @@ FormExit:
     Private Sub grdEX1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
         Me.Cursor = Cursors.WaitCursor
         Dim sResult As Boolean
+        If grdEX1.RowCount = 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         ' The code is saved before the dialog opens so the grid can return to that record
         ' afterwards.
         TempSrcCode = grdEX1.GetValue("SorCode").ToString()
@@ -120,7 +125,7 @@ FormExit:
         End Select
 
         ' When no match is found, including for empty text, the grid goes back to the first row.
-        If Not sResult = True Then
+        If Not sResult = True AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
@@ -133,6 +138,10 @@ FormExit:
         If frmGLSrcDescripDetail.ShowDialog("Add") = Windows.Forms.DialogResult.OK Then
             'redraw grid to pickup new record 
             grdEX1.Refresh()
+            If grdEX1.RowCount <> 0 Then
+                btnDelete.Enabled = True
+                btnEdit.Enabled = True
+            End If
             'locate records using primary key
             sResult = grdEX1.Find(grdEX1.RootTable.Columns("SorCode"), ConditionOperator.Equal, frmGLSrcDescripDetail.txtSrcCode.Text)
             'remove form from memory
