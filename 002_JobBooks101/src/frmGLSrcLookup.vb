@@ -63,6 +63,7 @@ Public Class frmGLSrcLookup
 
             Case Keys.Enter
 
+                If grdEX1.CurrentRow Is Nothing Then Exit Sub
                 DialogResult = Windows.Forms.DialogResult.OK
                 SetDestinationField()
                 Close()
@@ -92,13 +93,15 @@ Public Class frmGLSrcLookup
         End Select
 
         ' When nothing matches, the selection returns to the first row.
-        If Not bSearch Then
+        If Not bSearch AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
     End Sub
 
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+
+        If grdEX1.CurrentRow Is Nothing Then Exit Sub
 
         DialogResult = Windows.Forms.DialogResult.OK
         SetDestinationField()
