@@ -51,8 +51,8 @@ Public Class frmGNBackupRestore
 
     ''' <summary>
     ''' Builds MainBackup.mdb next to main.mdb and cuts it down to the checked companies; main.mdb
-    ''' itself is only read by the copy. Errors are shown and swallowed, so the caller goes on to
-    ''' build the archive either way.
+    ''' itself is only read by the copy. Errors are shown and then thrown again, so the caller does
+    ''' not build the archive.
     ''' </summary>
     Private Sub GetMainCopy()
         Try
@@ -77,7 +77,7 @@ Public Class frmGNBackupRestore
             'Open a copy of the Main.MDB and keep only the Selected Company numbers in SHADM and SHCMP
             Dim sMainBackupDB As String = Replace(frmMain.g_MainConnection, "main.mdb", "MainBackup.mdb", 1, -1, CompareMethod.Text)
             'Open the file and delete all non-selected companies
-            Dim CoCon As OleDbConnection = New OleDbConnection(sMainBackupDB)
+            Using CoCon As OleDbConnection = New OleDbConnection(sMainBackupDB)
             ' The connection string comes from the main one by a case-insensitive swap of every
             ' "main.mdb", so it only points at the copy if the main connection string names
             ' main.mdb.
@@ -107,9 +107,11 @@ Public Class frmGNBackupRestore
             CoCom.ExecuteNonQuery()
 
             CoCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Exception Error")
+            Throw
         End Try
 
     End Sub
@@ -226,23 +228,25 @@ Public Class frmGNBackupRestore
                             End If
                         End If
 
-                        'Copy file from the Restore folder to company Data Path
-                        File.Copy(sDBPath & "Restore\" & sFileName, sDBPath & sFileName, True)
-
                         'Copy the CMP and ADM record or update the CMP and ADM record in main (careful with existing log ins for secondary users)
                         Try
+                            'Copy file from the Restore folder to company Data Path
+                            File.Copy(sDBPath & "Restore\" & sFileName, sDBPath & sFileName, True)
+
                             Dim sMainBackupDB As String = Replace(frmMain.g_MainConnection, "main.mdb", "Restore\MainBackup.mdb", 1, -1, CompareMethod.Text)
                             'Open the file 
-                            Dim MainCon As New OleDbConnection(sMainBackupDB)
+                            Using MainCon As New OleDbConnection(sMainBackupDB)
                             MainCon.Open()
 
                             'Create a command object to access the file we just opened
                             Dim MainBackupcom As New OleDbCommand
-                            Dim sSQL As String = "SELECT * FROM SHCMP"
+                            Dim sSQL As String = "SELECT * FROM SHCMP WHERE CmpNo = ?"
                             With MainBackupcom
                                 .CommandText = sSQL
                                 .CommandType = CommandType.Text
                                 .Connection = MainCon
+                                ' The checked company's number, kept for the SHADM query below too.
+                                .Parameters.AddWithValue("CmpNo", CInt(grow.Cells("CmpNo").Value))
                             End With
 
                             'Create a Datareader
@@ -287,7 +291,7 @@ Public Class frmGNBackupRestore
 
                             dr.Close()
 
-                            sSQL = "SELECT * FROM SHADM"
+                            sSQL = "SELECT * FROM SHADM WHERE UsrCmpNo = ?"
                             With MainBackupcom
                                 .CommandText = sSQL
                                 .CommandType = CommandType.Text
@@ -327,6 +331,7 @@ Public Class frmGNBackupRestore
                             ' AcceptChanges clears the row states, Update would find nothing to
                             ' write.
                             MainCon.Close()
+                            End Using
 
                             'Write the changes from the selected records to MAIN SHCMP table back to the database.
                             daCompanies.Update(frmMain.MainDataSet.SHCMP)
@@ -422,6 +427,7 @@ LeaveNow:
             ' normalizes it through GetFullPath.
             dirToExtractTo = sDBPath & "\Restore"
 
+            Try
             Using zip As ZipFile = ZipFile.Read(inFile)
                 For Each ze As ZipEntry In zip
                     ' Entries whose names resolve outside the Restore folder, for example one
@@ -434,6 +440,10 @@ LeaveNow:
                     ze.Extract(dirToExtractTo, True)
                 Next
             End Using
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Exception Error")
+                Exit Sub
+            End Try
 
             ' The list is cleared only after extraction succeeded. An exception while reading the
             ' zip leaves the previous list in place.
@@ -443,7 +453,7 @@ LeaveNow:
             If File.Exists(dirToExtractTo & "\MainBackup.mdb") Then
                 Dim dr As OleDbDataReader
                 Dim com As OleDbCommand
-                Dim Con As OleDbConnection
+                Dim Con As OleDbConnection = Nothing
                 Dim SQL As String
                 Dim newRow As Janus.Windows.GridEX.GridEXRow
                 Try
@@ -478,6 +488,7 @@ LeaveNow:
                     ' Disposing the connection also ends the reader opened on it.
                     Con.Dispose()
                 Catch ex As Exception
+                    If Con IsNot Nothing Then Con.Dispose()
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Exception Error")
                 End Try
 
