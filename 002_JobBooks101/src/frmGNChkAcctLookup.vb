@@ -28,6 +28,7 @@ Public Class frmGNChkAcctLookup
     End Sub
 
     Private Sub SetDestinationField()
+        If Me.grdEX1.CurrentRow Is Nothing Then Exit Sub
         ' Only "GLAcct" returns ChkGLNo; any other value, including Nothing, returns ChkActNo.
         If Me.ReturnValue = "GLAcct" Then
             ' A destination control takes precedence, and SelectedAccount then keeps the empty
@@ -74,7 +75,7 @@ Public Class frmGNChkAcctLookup
     End Sub
 
     Private Sub txtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearch.TextChanged
-        Dim strSearchBy As String = ""
+        Dim strSearchBy As String = "ChkDesc"
         Dim findResult As Boolean
 
         Select Case strSearchBy
