@@ -28,6 +28,7 @@ Partial Public Class frmGNCompany
             ' FindByCmpNo. A missing row shows an error and closes the form.
             daCompanies.Fill(frmMain.MainDataSet.SHCMP)
             LoadEditMode()
+            If Me.IsDisposed Then Exit Sub
             ' This fill runs after LoadEditMode, by which point GetEditData has switched the
             ' connection and initialized the company adapters.
             daSHACTAdapter.Fill(frmMain.CometDataSet.SHACT)
@@ -123,6 +124,7 @@ Partial Public Class frmGNCompany
         '
         ClearFormControls(Me)
         GetEditData()
+        If Me.IsDisposed Then Exit Sub
 
 
         '
