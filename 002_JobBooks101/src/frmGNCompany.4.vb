@@ -294,12 +294,12 @@ Partial Public Class frmGNCompany
         Dim lastdayFY As Date
         If FormMode = "Edit" Then
             'back end validation for non-date fields that need to be date fields:
-            If Not IsDate(cboFYStartMonth.SelectedItem.Value.ToString & "/01/" & txtFYStartYear.Text.ToString) Then
+            If cboFYStartMonth.SelectedItem Is Nothing OrElse Not IsDate(cboFYStartMonth.SelectedItem.Value.ToString & "/01/" & txtFYStartYear.Text.ToString) Then
                 bFormValid = False
                 ErrorProvider1.SetError(txtFYStartYear, "FYStart must be a valid month and year.")
                 UiTabPage4.Selected = True
             End If
-            If Not IsDate(cboFYEndMonth.SelectedItem.Value.ToString & "/01/" & txtFYEndYear.Text.ToString) Then
+            If cboFYEndMonth.SelectedItem Is Nothing OrElse Not IsDate(cboFYEndMonth.SelectedItem.Value.ToString & "/01/" & txtFYEndYear.Text.ToString) Then
                 bFormValid = False
                 ErrorProvider1.SetError(txtFYEndYear, "FYEnd must be a valid month and year.")
                 UiTabPage4.Selected = True
@@ -311,7 +311,7 @@ Partial Public Class frmGNCompany
             End If
 
             'Make sure period13cutoff is greater than or equal to FYEnd
-            If IsDate(cboFYEndMonth.SelectedItem.Value.ToString & "/01/" & txtFYEndYear.Text.ToString) And IsDate(txtPeriod13Cutoff.Text) Then
+            If cboFYEndMonth.SelectedItem IsNot Nothing AndAlso IsDate(cboFYEndMonth.SelectedItem.Value.ToString & "/01/" & txtFYEndYear.Text.ToString) AndAlso IsDate(txtPeriod13Cutoff.Text) Then
                 ' Despite its name, this holds the last day of the fiscal-year end month, built
                 ' with DaysInMonth. It is the lower bound for the period 13 cutoff.
                 firstdayFY = CDate(cboFYEndMonth.SelectedItem.Value.ToString & "/" & Date.DaysInMonth(CInt(txtFYEndYear.Text), CInt(cboFYEndMonth.SelectedValue.ToString)).ToString & "/" & txtFYEndYear.Text.ToString)
@@ -324,7 +324,7 @@ Partial Public Class frmGNCompany
 
             ' The Text check and IsDate guard the CDate below, which would throw on an empty month
             ' or a bad year.
-            If cboFYEndMonth.Text <> String.Empty And IsDate(cboFYEndMonth.SelectedValue.ToString & "/1" & "/" & txtFYEndYear.Text.ToString) _
+            If cboFYEndMonth.SelectedValue IsNot Nothing AndAlso cboFYEndMonth.Text <> String.Empty AndAlso IsDate(cboFYEndMonth.SelectedValue.ToString & "/1" & "/" & txtFYEndYear.Text.ToString) _
                 And IsDate(txtPeriod13Cutoff.Text) Then
                 ' Taking the first of the month, adding a month and stepping back a day gives that
                 ' month's last day. It is the same day the lower-bound check builds with
