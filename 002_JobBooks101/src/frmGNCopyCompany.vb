@@ -36,10 +36,10 @@ Public Class frmGNCopyCompany
         If (Not objCompanies Is Nothing) Then
             txtCompanyNo.Text = objCompanies.CmpDBName.ToString
             txtCompanyName.Text = objCompanies.CmpName.ToString
-            ' CmpNo holds the company number followed by the year, so taking out the number's
-            ' digits leaves the year. CInt drops a leading zero first: CmpDBName "05" becomes "5"
+            ' CmpNo holds the company number followed by the year, so taking off the leading
+            ' number leaves the year. CInt drops a leading zero first: CmpDBName "05" becomes "5"
             ' to match the start of CmpNo.
-            txtCompanyYear.Text = Replace(objCompanies.CmpNo.ToString, CInt(objCompanies.CmpDBName).ToString, "")
+            txtCompanyYear.Text = Mid(objCompanies.CmpNo.ToString, Len(CInt(objCompanies.CmpDBName).ToString) + 1)
 
             ' The year field cannot be edited, so the copy keeps the source year.
             txtCompanyYear_New.Text = txtCompanyYear.Text
@@ -145,7 +145,12 @@ Public Class frmGNCopyCompany
     Private Sub ClearBalances()
         ' Change company connection since we are not going to clear balances on the CURRENT company but on the the newly company.
         modGlobal.ChangeCompanyConnection(modGlobal.GetCompanyDB(txtCompanyNo_New.Text + txtCompanyYear_New.Text))
-        ExecuteSQLFile(Application.StartupPath & "\DBScripts\ClearBalances.sql", frmMain.g_CompanyConnection)
+        Try
+            ExecuteSQLFile(Application.StartupPath & "\DBScripts\ClearBalances.sql", frmMain.g_CompanyConnection)
+        Finally
+            ' Point the connection back at the current company, which is the one copied from.
+            modGlobal.ChangeCompanyConnection(modGlobal.GetCompanyDB(txtCompanyNo.Text + txtCompanyYear.Text))
+        End Try
     End Sub
 
     Private Function ValidateForm() As Boolean
