@@ -112,7 +112,7 @@ Public Class frmGNCountyTax
     End Select
 
     ' A failed search, or a first sort column other than these three, returns to the first row.
-    If rtn = False Then
+    If rtn = False AndAlso grdEX1.RowCount <> 0 Then
       grdEX1.Row = 0
     End If
 
@@ -157,6 +157,7 @@ Public Class frmGNCountyTax
           ' Commit all changes to the database.
           daArCountyTaxAdapter.Update(frmMain.CometDataSet.ArCountytax)
         Catch ex As Exception
+          frmMain.CometDataSet.ArCountytax.RejectChanges()
           MsgBox("Database update failed with error: " & ex.Message, , "Delete County")
         End Try
 
