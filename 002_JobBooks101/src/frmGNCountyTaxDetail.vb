@@ -87,8 +87,10 @@ Public Class frmGNCountyTaxDetail
         FormMode = "Add"
         Me.Text = "Add County"
         cboStateNo.Enabled = True
+        cboStateNo.ReadOnly = False
         cboStateNo.BackColor = Color.White
         txtCntyNo.Enabled = True
+        txtCntyNo.ReadOnly = False
         txtCntyNo.BackColor = Color.White
         ' Both the selection and the text are cleared because ValidateForm tests the combo's Text
         ' for a blank state.
@@ -175,6 +177,9 @@ Public Class frmGNCountyTaxDetail
 
             Catch ex As Exception
                 MsgBox("Add County failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add County")
+                If NewCountyRow.RowState <> DataRowState.Detached Then NewCountyRow.RejectChanges()
+                Cursor = Cursors.Default
+                Exit Sub
 
             End Try
 
@@ -229,6 +234,9 @@ Public Class frmGNCountyTaxDetail
 
             Catch ex As Exception
                 MsgBox("Edit County Tax failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit County Tax")
+                CountyRow.RejectChanges()
+                Cursor = Cursors.Default
+                Exit Sub
 
             End Try
 
@@ -325,7 +333,12 @@ Public Class frmGNCountyTaxDetail
                 txtCntyNo.Text <> "" Then
                 ' The sign is dropped before the lookup. The same CountyNo is what AddRecord
                 ' saves, e.g. -12 is checked and saved as 12.
-                If txtCntyNo.Text < 0 Then
+                Dim CntyValue As Double
+                If Not Double.TryParse(txtCntyNo.Text, CntyValue) Then
+                    ValidateForm = False
+                    ErrorProvider1.SetError(txtCntyNo, "County number must be numeric.")
+                    Exit Function
+                ElseIf txtCntyNo.Text < 0 Then
                     CountyNo = txtCntyNo.Text * -1
                 Else
                     CountyNo = CInt(txtCntyNo.Text)
