@@ -112,6 +112,9 @@ Public Class frmGNSetupUsers
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
         DialogResult = Windows.Forms.DialogResult.Cancel
+        frmMain.CometDataSet.SHUSR.RejectChanges()
+        frmMain.CometDataSet.SHACC.RejectChanges()
+        frmMain.MainDataSet.SHADM.RejectChanges()
         Me.Dispose()
 
     End Sub
@@ -144,6 +147,8 @@ Public Class frmGNSetupUsers
 
             Catch ex As Exception
                 MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                Me.Cursor = Cursors.Default
+                Exit Sub
 
             End Try
 
@@ -299,10 +304,11 @@ Public Class frmGNSetupUsers
                     'add new SHACC access rows to SHACC.
                     frmMain.CometDataSet.SHACC.Rows.Add(rowNew)
 
-                    'update user accessrights in shacc
-                    daSHACCAdapter.Update(frmMain.CometDataSet.SHACC)
+                    'update only the new user accessrights in shacc (the access form reads them from the database);
+                    'other pending changes, such as deletions, wait for the OK button.
+                    daSHACCAdapter.Update(CType(frmMain.CometDataSet.SHACC.GetChanges(DataRowState.Added), CometDatabaseDataSet.SHACCDataTable))
 
-                    frmMain.CometDataSet.SHACC.AcceptChanges()
+                    rowNew.AcceptChanges()
 
                 Catch ex As Exception
                     MsgBox("Add user access rights record failed with error: " & ex.Message, , "User Access Rights")
