@@ -34,8 +34,11 @@ Public Class frmGNSetupUsersAccess
             Try
                 modGNTableAdapters.daSHACCAdapter.Update(My.Forms.frmMain.CometDataSet.SHACC)
             Catch ex As Exception
-                ' The dialog still closes with OK after this message.
-                MessageBox.Show("Database update failed.", "User Access Rights", MessageBoxButtons.OK)
+                ' The dialog stays open after this message so the user can retry or cancel.
+                MessageBox.Show("Database update failed." & Environment.NewLine & ex.Message, "User Access Rights", MessageBoxButtons.OK)
+                Me.Cursor = Cursors.Default
+                Me.DialogResult = Windows.Forms.DialogResult.None
+                Exit Sub
             End Try
         End If
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -43,6 +46,7 @@ Public Class frmGNSetupUsersAccess
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        My.Forms.frmMain.CometDataSet.SHACC.RejectChanges()
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
