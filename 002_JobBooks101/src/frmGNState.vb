@@ -68,7 +68,7 @@ Public Class frmGNState
 		End Select
 
 		' A failed match, or a sort on any other column, moves the cursor to the first row.
-		If found = False Then
+		If found = False AndAlso grdEX1.RowCount <> 0 Then
 			grdEX1.Row = 0
 		End If
 
@@ -97,6 +97,7 @@ Public Class frmGNState
 
 	            Catch ex As Exception
 	                MsgBox("Database update failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Delete State Tax")
+	                frmMain.CometDataSet.ArStateTax.RejectChanges()
 
 	            End Try
             End If
@@ -128,8 +129,8 @@ Public Class frmGNState
 
 		If frmGNStateDetail.ShowDialog("Edit") = System.Windows.Forms.DialogResult.OK Then
 			Dim found As Boolean = grdEX1.Find(grdEX1.RootTable.Columns("StateNo"), ConditionOperator.BeginsWith, TempStNo, -1, 1)
-			frmGNStateDetail.Dispose()
 		End If
+		frmGNStateDetail.Dispose()
 
 		Me.Cursor = Cursors.Default
 
