@@ -75,6 +75,7 @@ Public Class frmGNStateDetail
         FormMode = "Add"
         Me.Text = "Add State"
         txtStNo.Enabled = True
+        txtStNo.ReadOnly = False
         txtStNo.BackColor = Color.White
         txtStNo.Text = String.Empty
         txtDesc.Text = String.Empty
@@ -130,6 +131,10 @@ Public Class frmGNStateDetail
             Catch ex As Exception
                 MsgBox("Add State failed with error: " & ex.Message, _
                     MsgBoxStyle.OkOnly, "Add State")
+                ' Removes the unsaved row from the dataset and keeps the dialog open.
+                mDR.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
             'Set the Dialog Result to OK
             Me.DialogResult = DialogResult.OK
@@ -166,6 +171,10 @@ Public Class frmGNStateDetail
             Catch ex As Exception
                 MsgBox("Edit State Description failed with error: " & ex.Message, _
                     MsgBoxStyle.OkOnly, "Edit State")
+                ' Restores the previous description in the dataset and keeps the dialog open.
+                mDR.RejectChanges()
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
             'Set Dialog Result to OK
             Me.DialogResult = DialogResult.OK
@@ -224,6 +233,8 @@ Public Class frmGNStateDetail
         ' stopping at the first.
         Dim mflag As Boolean = True
 
+        ErrorProvider1.Clear()
+
         'Check for State Number.
         If FormMode = "Add" Then
             'Checking the emptyness
@@ -237,7 +248,14 @@ Public Class frmGNStateDetail
             End If
 
             'Check whether record already exists
-            If txtStNo.Text <> "" Then
+            If txtStNo.Text <> "" AndAlso Not IsNumeric(txtStNo.Text) Then
+                mflag = False
+                ErrorProvider1.SetError(txtStNo, "State number must be a number.")
+            ElseIf txtStNo.Text <> "" AndAlso _
+                Math.Abs(CType(txtStNo.Text, Double)) > Short.MaxValue Then
+                mflag = False
+                ErrorProvider1.SetError(txtStNo, "State number is too large.")
+            ElseIf txtStNo.Text <> "" Then
                 'Get the state number
                 If CType(txtStNo.Text, Double) < 0 Then
                     ' A negative entry is stored as its positive value, for example -12 becomes
