@@ -961,8 +961,12 @@ Public Class frmGNSystemAdmin
 
         ' Also reached with the Escape key, because the designer sets this button as the form's
         ' CancelButton. There is no UpdateDatabase call here, so edits made since the last table
-        ' switch are not written to the database. They are not rejected either, and stay pending
-        ' in frmMain.CometDataSet.
+        ' switch are not written to the database. They are rejected in frmMain.CometDataSet so
+        ' they are not saved later.
+        Dim objTable As DataTable = frmMain.CometDataSet.Tables(strPrevTable)
+        If Not (objTable Is Nothing) Then
+            objTable.RejectChanges()
+        End If
         Me.Dispose()
 
     End Sub
