@@ -152,11 +152,13 @@ Public Class frmGNUpgrade
 
         ' The source must hold main.mdb; the destination is only checked for being non-empty.
         If Not IO.File.Exists(txtSourcePath.Text & "\main.mdb") Then
+            ResetProgress()
             MsgBox("Please choose a valid path to previous databases before continuing.", MsgBoxStyle.Critical, "Validation Error")
             Exit Sub
 
             'Ensure the new destination is set!
         ElseIf txtDestinationPath.Text = String.Empty Then
+            ResetProgress()
             MsgBox("Please choose a valid destination path before continuing.", MsgBoxStyle.Critical, "Validation Error")
             Exit Sub
 
@@ -185,6 +187,12 @@ Public Class frmGNUpgrade
 #End Region
 
 #Region "Methods"
+
+    Private Sub ResetProgress()
+        Cursor = Cursors.Default
+        prgBar.Visible = False
+        lblProgres.Visible = False
+    End Sub
 
     Private Sub RunUpgrade()
 
@@ -302,6 +310,7 @@ Public Class frmGNUpgrade
         Catch ex As Exception
             ' An exception stops the run where it is. Copied files and the DBPath change stay, row
             ' deletions are not saved, and the form stays open.
+            ResetProgress()
             MsgBox("Error occurred while upgrading prior databases." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
