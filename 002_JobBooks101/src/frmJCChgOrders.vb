@@ -97,6 +97,7 @@ Public Class frmJCChgOrders
         Try
             modGNTableAdapters.daCODATAdapter.Update(frmMain.CometDataSet.CODAT)
         Catch ex As Exception
+            frmMain.CometDataSet.CODAT.RejectChanges()
             MsgBox("Database update failed with error: " & ex.Message, , "Delete Change Orders")
         End Try
 
@@ -135,7 +136,7 @@ Public Class frmJCChgOrders
         End Select
 
         ' When nothing matches, including an empty search box, the first row becomes current.
-        If bFound = False Then
+        If bFound = False AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
@@ -167,6 +168,7 @@ Public Class frmJCChgOrders
     End Sub
 
     Private Sub ProcessEditButton()
+        If grdEX1.RowCount = 0 Then Exit Sub
         TempCONumber = grdEX1.GetValue("CONo").ToString
         ' CByte throws an OverflowException if PrNo is outside 0 to 255.
         TempProjectID = CByte(grdEX1.GetValue("PrNo").ToString)
