@@ -89,8 +89,8 @@ Public Class frmJCChgOrdersDetail
         cmd = "SELECT Max(CONo) as MaxCoNo FROM CODAT WHERE PrNo = ? AND JbNo = ? AND PhNo = ?"
 
         Dim data01 As New OleDbDataAdapter(cmd, frmMain.g_CompanyConnection)
-        data01.SelectCommand.Parameters.AddWithValue("@PrNo", frmJCJobs.TempProjectID)
-        data01.SelectCommand.Parameters.AddWithValue("@JbNo", frmJCJobs.TempJobID)
+        data01.SelectCommand.Parameters.AddWithValue("@PrNo", frmJCChgOrders.TempProjectID)
+        data01.SelectCommand.Parameters.AddWithValue("@JbNo", frmJCChgOrders.TempJobID)
         data01.SelectCommand.Parameters.AddWithValue("@PhNo", CInt(txtCostPhase.Text))
 
         Dim dt01 As New DataTable
@@ -264,7 +264,7 @@ Public Class frmJCChgOrdersDetail
 
     Private Sub txtCostPhase_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCostPhase.LostFocus
         'This event only applies to ADD mode.
-        If FormMode = "Add" AndAlso (txtCostPhase.Text <> "" And txtCostPhase.Text <> 0) Then
+        If FormMode = "Add" AndAlso (txtCostPhase.Text <> "" AndAlso txtCostPhase.Text <> 0) Then
             GetPhaseRow()
 
             If Not PhaseRow Is Nothing Then
@@ -275,7 +275,7 @@ Public Class frmJCChgOrdersDetail
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If ValidateForm() Then
-            Dim ChgOrderRow As CometDatabaseDataSet.CODATRow
+            Dim ChgOrderRow As CometDatabaseDataSet.CODATRow = Nothing
 
             If FormMode = "Add" Then
                 'Create New record
@@ -292,6 +292,9 @@ Public Class frmJCChgOrdersDetail
                 Catch ex As Exception
                     ' On failure the dialog stays open, keeping the entered values for another
                     ' try.
+                    If ChgOrderRow IsNot Nothing AndAlso ChgOrderRow.RowState = DataRowState.Added Then
+                        ChgOrderRow.RejectChanges()
+                    End If
                     MsgBox("Adding record failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Change Order")
                     Me.Cursor = Cursors.Default
                     Return
@@ -402,13 +405,14 @@ Public Class frmJCChgOrdersDetail
 
         'Valid Cost Phase is required.
         If FormMode = "Add" Then
-            If IsBlank(txtCostPhase.Text) Or CDbl(txtCostPhase.Text) = 0 Then
+            If IsBlank(txtCostPhase.Text) OrElse CDbl(txtCostPhase.Text) = 0 Then
                 Valid = False
                 ErrorProvider1.SetError(txtCostPhase, "Valid Cost Phase is required.")
                 txtCostPhase.SelectAll()
+                PhaseRow = Nothing
+            Else
+                PhaseRow = frmMain.CometDataSet.JCJPH.FindByJPhPrNoJPhJbNoJPhPhNo(frmJCChgOrders.TempProjectID, frmJCChgOrders.TempJobID, CInt(txtCostPhase.Text))
             End If
-
-            PhaseRow = frmMain.CometDataSet.JCJPH.FindByJPhPrNoJPhJbNoJPhPhNo(frmJCChgOrders.TempProjectID, frmJCChgOrders.TempJobID, CInt(txtCostPhase.Text))
             If PhaseRow Is Nothing Then
                 Valid = False
                 ErrorProvider1.SetError(Me.txtCostPhase, "Valid Cost Phase is required.")
