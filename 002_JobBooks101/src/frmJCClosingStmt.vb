@@ -209,7 +209,7 @@ Public Class frmJCClosingStmt
     End Sub
 
     Private Sub txtJobNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtJobNo.LostFocus
-        If txtProjNo.Text <> 0 And txtJobNo.Value <> 0 Then
+        If txtProjNo.Text <> "" AndAlso txtProjNo.Text <> 0 AndAlso txtJobNo.Value <> 0 Then
             Dim rowJCDES As CometDatabaseDataSet.JCDESRow
             Dim sLoanAcct As String = String.Empty
             Dim sWIPAcctPrefix As String
@@ -607,8 +607,7 @@ Public Class frmJCClosingStmt
                 ' Eight digits are split 2-2-4 with slashes. How that text is read as a date then
                 ' depends on the current culture.
                 If Len(e.Value) = 8 And IsNumeric(e.Value) Then
-                    Dim c As GridEXCell = e.Row.Cells("DatDate")
-                    c.Value = Mid(e.Value, 1, 2) & _
+                    e.Value = Mid(e.Value, 1, 2) & _
                               "/" & _
                               Mid(e.Value, 3, 2) & _
                               "/" & _
@@ -812,7 +811,10 @@ Public Class frmJCClosingStmt
         Else
             AcceptRoutine()
         End If
-        bAccepted = True
+        If Not bAccepted Then
+            Me.Cursor = Cursors.Default
+            Return False
+        End If
         Me.Cursor = Cursors.Default
         Return True
     End Function
@@ -835,12 +837,15 @@ Public Class frmJCClosingStmt
             ''Update the Database
             daJCCSTEMPAdapter.Update(frmMain.CometDataSet.JCCSTEMP)
             frmMain.CometDataSet.JCCSTEMP.AcceptChanges()
+            bAccepted = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+            bAccepted = False
+            Return
         End Try
 
         ' Once saved, the grid is unbound and the header cleared, so the next batch needs a
-        ' project and job entered again. This happens even when the update failed.
+        ' project and job entered again. A failed update leaves the grid as it is.
         grdEX1.DataBindings.Clear()
         grdEX1.BoundMode = Janus.Windows.GridEX.BoundMode.Unbound
         grdEX1.ClearItems()
@@ -895,9 +900,9 @@ Public Class frmJCClosingStmt
 
         If grdEX1.RowCount > 1 Then
             ' Unaccepted lines are accepted before printing so the report reads saved data.
-            If ((grdEX1.GetRow(0).Cells("DatAcct").Text <> String.Empty And _
-                (grdEX1.GetRow(0).Cells("DatDebit").Value <> 0 Or _
-                grdEX1.GetRow(0).Cells("DatCredit").Value <> 0))) Then
+            If ((grdEX1.GetRow(0).Cells("DatAmnt").Text <> String.Empty And _
+                (grdEX1.GetRow(0).Cells("DatDebit").Text <> String.Empty Or _
+                grdEX1.GetRow(0).Cells("DatCredit").Text <> String.Empty))) Then
 
                 AcceptEntries()
             End If
@@ -1033,7 +1038,7 @@ Public Class frmJCClosingStmt
                 ' TheCredit is the signed change to the account's period balance. On ActGroup 0 or
                 ' 4 a credit lowers it and a debit raises it. On groups 1 to 3 the signs are
                 ' reversed. For example, a debit of 500.00 to a group 2 account subtracts 500.00.
-                If Not rec.IsDatCreditNull Then
+                If Not rec.IsDatCreditNull AndAlso rec.DatCredit <> "" Then
                     Select Case rowACCT.ActGroup
                         Case 0, 4
                             TheCredit -= rec.DatAmnt
@@ -1041,7 +1046,7 @@ Public Class frmJCClosingStmt
                             TheCredit += rec.DatAmnt
                     End Select
                 End If
-                If Not rec.IsDatDebitNull Then
+                If Not rec.IsDatDebitNull AndAlso rec.DatDebit <> "" Then
                     Select Case rowACCT.ActGroup
                         Case 0, 4
                             TheCredit += rec.DatAmnt
@@ -1058,7 +1063,7 @@ Public Class frmJCClosingStmt
                     If Not rec.IsDatCreditNull Then
                         UpdateYTDProfit(rec.DatCredit, rec.DatAmnt, False, rec.DatDate)
                     End If
-                    If Not rec.IsDatDebitNull Then
+                    If Not rec.IsDatDebitNull AndAlso rec.DatDebit <> "" Then
                         UpdateYTDProfit(rec.DatDebit, rec.DatAmnt, True, rec.DatDate)
                     End If
 
@@ -1075,6 +1080,7 @@ Public Class frmJCClosingStmt
                 Else
                     MsgBox(String.Concat("Error: Account '", rec.DatCredit, "' Not Found."), MsgBoxStyle.Critical, "Validation Error")
                 End If
+                Continue For
             End If
 
             ''Write to SHDAT
@@ -1138,7 +1144,7 @@ Public Class frmJCClosingStmt
             ' Phase 0, the default set when adding a row, means a pure G/L line. Only lines with a
             ' phase also write a job-cost detail and update the job and phase cost totals.
             If rec.DatPhNo <> 0 Then
-                If Not rec.IsDatCreditNull Then
+                If Not rec.IsDatCreditNull AndAlso rec.DatCredit <> "" Then
                     ' Credit lines reduce job cost, so they enter with a negative amount. For
                     ' example, a credit of 200.00 becomes -200.00.
                     NewCredit = rec.DatAmnt * -1
@@ -1218,6 +1224,7 @@ Public Class frmJCClosingStmt
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+            AcptItms = 0
         End Try
 
         ' The job is closed only if at least one line posted. Lines held for date do not count.
@@ -1388,6 +1395,7 @@ Public Class frmJCClosingStmt
                 WriteJournalEntryForJob(sCOCAcct, "Debit")
                 bWIPJournalEntryMade = True
             Else
+                bWIPJournalEntryMade = False
                 MsgBox("Either the WIP Account or COC Account is missing." & vbCrLf & "Final Journal Entry for the job was not made.", MsgBoxStyle.Critical, "Close Job")
             End If
 
