@@ -63,16 +63,15 @@ Public Class frmJCDataEntry
         grdEX1.Width = Me.Width - 32
     End Sub
     ''' <summary>
-    ''' Asks to accept when there is more than one grid row and the first row has an amount but
-    ''' lacks its debit or credit text. If the user says yes and acceptance fails, the close is
+    ''' Asks to accept when there is more than one grid row and the first row has an amount. If
+    ''' the user says yes and acceptance fails, the close is
     ''' cancelled. If the user says no, every row with a DatSqNo is deleted and the deletions are
     ''' saved. The navigator is shown again even when the close is cancelled.
     ''' </summary>
     Private Sub frmJCDataEntry_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim recordMarkedForDeletion As Boolean = False
         Dim row As Janus.Windows.GridEX.GridEXRow
-        If grdEX1.RowCount > 1 AndAlso (Not IsDBNull(grdEX1.GetRow(0).Cells("DatAmnt").Value) And _
-        (grdEX1.GetRow(0).Cells("DatDebit").Text = String.Empty Or grdEX1.GetRow(0).Cells("DatCredit").Text = String.Empty)) Then
+        If grdEX1.RowCount > 1 AndAlso Not IsDBNull(grdEX1.GetRow(0).Cells("DatAmnt").Value) Then
             If MsgBox("Do you want to accept current entries?", MsgBoxStyle.YesNo, "Accept Entries Confirmation") = MsgBoxResult.Yes Then
                 If Not AcceptEntries() Then
                     e.Cancel = True
@@ -126,7 +125,7 @@ Public Class frmJCDataEntry
                     CType(row.DataRow, DataRowView).Delete()
                 Next
                 If AddedRowSelected IsNot Nothing Then
-                    grdEX1.CurrentRow.Delete()
+                    AddedRowSelected.Delete()
                 End If
                 ' After saving, the table is refilled from the database so the grid reflects what
                 ' is actually stored.
@@ -693,7 +692,7 @@ Public Class frmJCDataEntry
                 ' and rejoined with slashes. Example: "ABCDEFGH" becomes "AB/CD/EFGH". The column
                 ' then parses the result using the current culture.
                 If Len(e.Value) = 8 And IsNumeric(e.Value) Then
-                    e.Row.Cells("DatDate").Value = Mid(e.Value, 1, 2) & "/" & _
+                    e.Value = Mid(e.Value, 1, 2) & "/" & _
                     Mid(e.Value, 3, 2) & "/" & _
                     Mid(e.Value, 5, 4)
                 End If
@@ -976,6 +975,7 @@ Public Class frmJCDataEntry
                     ' When ADMN3 saves out of balance, the totals and carry-forward values are not
                     ' cleared, unlike the balanced branch below.
                     AcceptRoutine()
+                    If frmMain.CometDataSet.JCDATTEMP.GetChanges() IsNot Nothing Then Return False
                 Else
                     grdEX1.Row = 0
                     grdEX1.Col = 1
@@ -990,6 +990,7 @@ Public Class frmJCDataEntry
             End If
         Else
             AcceptRoutine()
+            If frmMain.CometDataSet.JCDATTEMP.GetChanges() IsNot Nothing Then Return False
             txtTotalAmount.Text = ""
             txtTotalDebit.Text = ""
             txtTotalCredit.Text = ""
@@ -1087,12 +1088,13 @@ Public Class frmJCDataEntry
         'Update Table
         Try
             ' This one Update writes the split rows, the edited rows and any deletes still pending
-            ' from the Delete button. If it throws, only the message is shown, and the grid is
-            ' reset below anyway.
+            ' from the Delete button. If it throws, the message is shown and the grid is left
+            ' as it is.
             daJCDATTEMPAdapter.Update(frmMain.CometDataSet.JCDATTEMP)
             frmMain.CometDataSet.JCDATTEMP.AcceptChanges()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+            Exit Sub
         End Try
 
         'Reset grid
@@ -1158,11 +1160,12 @@ Public Class frmJCDataEntry
             Amt += Cr + Dr
         Next
 
+        ' GetRows leaves out the new row being typed, so only that row is added here.
         If ((grdEX1.RowCount > 0) And (grdEX1.CurrentRow.Position <> 0)) Then
             row = grdEX1.CurrentRow
             With row
                 If row IsNot Nothing Then
-                    If Not (.Cells("DatSqNo").Text = String.Empty) Then
+                    If .RowType = RowType.NewRecord AndAlso Not (.Cells("DatSqNo").Text = String.Empty) Then
                         If Not (IsDBNull(.Cells("DatAmnt").Value)) Then
                             If IsDBNull(.Cells("DatDebit").Value) And IsDBNull(.Cells("DatCredit").Value) Then
                                 Amt += .Cells("DatAmnt").Value
@@ -1191,7 +1194,7 @@ Public Class frmJCDataEntry
             row = grdEX1.CurrentRow
             With row
                 If row IsNot Nothing Then
-                    If Not (.Cells("DatSqNo").Text = String.Empty) Then
+                    If .RowType = RowType.NewRecord AndAlso Not (.Cells("DatSqNo").Text = String.Empty) Then
                         If Not (IsDBNull(.Cells("DatAmnt").Value)) Then
                             If IsDBNull(.Cells("DatDebit").Value) And IsDBNull(.Cells("DatCredit").Value) Then
                                 Amt += .Cells("DatAmnt").Value
