@@ -111,7 +111,7 @@ Public Class frmJCDrwSch
                 i = grdEX1.Find(grdEX1.RootTable.Columns("HdrLoanNo"), ConditionOperator.BeginsWith, Me.txtSearch.Text, -1, 1)
         End Select
 
-        If Not i Then
+        If Not i AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
@@ -124,7 +124,7 @@ Public Class frmJCDrwSch
             ' The grid is refetched before the search so the new schedule is there to be found.
             ' Its job number is used to select it, and the buttons are enabled because at least
             ' one row now exists.
-            Dim i As Boolean = grdEX1.Find(grdEX1.RootTable.Columns("HdrJobNo"), ConditionOperator.Equal, frmJCDrwSchAdd.txtJob, -1, 1)
+            Dim i As Boolean = grdEX1.Find(grdEX1.RootTable.Columns("HdrJobNo"), ConditionOperator.Equal, frmJCDrwSchAdd.txtJob.Text, -1, 1)
             btnEdit.Enabled = True
             btnDelete.Enabled = True
             btnPrint.Enabled = True
@@ -200,11 +200,12 @@ Public Class frmJCDrwSch
                 modGNTableAdapters.daJCDrwDetailAdapter.Fill(frmMain.CometDataSet.JCDrwDetail)
 
                 Try
-                    ' AcceptChanges is called only after Update succeeds, so a failed update
-                    ' leaves the deletions pending in the dataset.
+                    ' AcceptChanges is called only after Update succeeds; a failed update takes
+                    ' the deletions back, so the grid keeps the schedules the database still holds.
                     modGNTableAdapters.daJCDrwHeaderAdapter.Update(frmMain.CometDataSet.JCDrwHeader)
                     frmMain.CometDataSet.JCDrwHeader.AcceptChanges()
                 Catch ex As Exception
+                    frmMain.CometDataSet.JCDrwHeader.RejectChanges()
                     MsgBox("Database update failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Delete Draw Schedules")
                 End Try
             End If
@@ -234,14 +235,17 @@ Public Class frmJCDrwSch
         strSQL = "DELETE * FROM JCDrwDetail WHERE DtlPrjNo=? and DtlJobNo=?"
         Try
             sqlConnection.Open()
-            Dim DeleteCommand As New OleDb.OleDbCommand(strSQL, sqlConnection)
-            ' OleDb matches parameters to the ? placeholders by position and ignores their names,
-            ' so these must stay in the same order as in the SQL.
-            DeleteCommand.Parameters.AddWithValue("@DtlPrjNo", CLng(Project))
-            DeleteCommand.Parameters.AddWithValue("@DtlJobNo", CLng(Job))
-            DeleteCommand.ExecuteNonQuery()
+            Using DeleteCommand As New OleDb.OleDbCommand(strSQL, sqlConnection)
+                ' OleDb matches parameters to the ? placeholders by position and ignores their names,
+                ' so these must stay in the same order as in the SQL.
+                DeleteCommand.Parameters.AddWithValue("@DtlPrjNo", CLng(Project))
+                DeleteCommand.Parameters.AddWithValue("@DtlJobNo", CLng(Job))
+                DeleteCommand.ExecuteNonQuery()
+            End Using
         Catch ex As Exception
             MessageBox.Show("Delete Draw Detail function failed", "Delete Draw Detail", MessageBoxButtons.OK)
+            sqlConnection.Close()
+            sqlConnection.Dispose()
             Exit Sub
         End Try
         sqlConnection.Close()
