@@ -9,6 +9,7 @@ Public Class frmJCDrwSchAdd
 
     Private PhaseTemplatesDataTable As New DataTable
     Private DrawTemplatePhasesDataTable As New DataTable
+    Private m_blnSaveFailed As Boolean
 
     Private Sub frmJCDrwSchAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -18,9 +19,10 @@ Public Class frmJCDrwSchAdd
 
         Call GetListOfPhaseTemplates()
 
-        If PhaseTemplatesDataTable Is Nothing Then
+        If PhaseTemplatesDataTable.Rows.Count = 0 Then
             MsgBox("There are no Draw Schedule Templates.  Cannot add a schedule.", MsgBoxStyle.DefaultButton1 + MsgBoxStyle.Information, "Phase Templates")
-            Me.Dispose()
+            Me.Close()
+            Exit Sub
         End If
 
         Call ClearFormControls(Me)
@@ -179,7 +181,7 @@ Public Class frmJCDrwSchAdd
             ' Launch job lookup and set destination field
             ' --------------------------------------------------------------------------------
 
-            If IsBlank(txtProject.Text) Or txtProject.Text = 0 Then
+            If IsBlank(txtProject.Text) OrElse txtProject.Text = 0 Then
                 ErrorProvider1.SetError(txtProjectName, "Project Number is required for job lookup.")
                 txtProject.Focus()
 
@@ -214,7 +216,7 @@ Public Class frmJCDrwSchAdd
         ' Launch job lookup and set destination field
         ' --------------------------------------------------------------------------------
 
-        If IsBlank(txtProject.Text) Or txtProject.Text = 0 Then
+        If IsBlank(txtProject.Text) OrElse txtProject.Text = 0 Then
             ErrorProvider1.SetError(txtProjectName, "Project Number is required for job lookup.")
             txtProject.Focus()
 
@@ -271,9 +273,13 @@ Public Class frmJCDrwSchAdd
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         If ValidateForm() = True Then
+            m_blnSaveFailed = False
+            DrawTemplatePhasesDataTable.Clear()
             GetDrawTemplatePhases()
             AddDrawHeaderRecord()
+            If m_blnSaveFailed Then Exit Sub
             AddDrawDetailRecords()
+            If m_blnSaveFailed Then Exit Sub
 
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
@@ -379,6 +385,7 @@ Public Class frmJCDrwSchAdd
 
         Catch ex As Exception
             MsgBox("Add draw header record failed with error: " & ex.Message, MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly, "Add Draw Schedule")
+            m_blnSaveFailed = True
             Exit Sub
         End Try
 
@@ -390,6 +397,8 @@ Public Class frmJCDrwSchAdd
 
         Catch ex As Exception
             MsgBox("Add draw header record failed with error: " & ex.Message, MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly, "Add Draw Schedule")
+            drDrwHeaderRow.RejectChanges()
+            m_blnSaveFailed = True
 
         End Try
 
@@ -433,8 +442,10 @@ Public Class frmJCDrwSchAdd
 
             Catch ex As Exception
                 MsgBox("Add draw details record failed with error: " & ex.Message, MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly, "Add Draw Schedule")
-                ' Leaving here skips Update. Detail rows added before the failure stay in the
-                ' table unsaved.
+                ' Leaving here skips Update, so the detail rows added before the failure are
+                ' taken back out of the table.
+                frmMain.CometDataSet.JCDrwDetail.RejectChanges()
+                m_blnSaveFailed = True
                 Exit Sub
             End Try
         Next
@@ -447,6 +458,8 @@ Public Class frmJCDrwSchAdd
 
         Catch ex As Exception
             MsgBox("Add draw details record failed with error: " & ex.Message, MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly, "Add Draw Schedule")
+            frmMain.CometDataSet.JCDrwDetail.RejectChanges()
+            m_blnSaveFailed = True
 
         End Try
 
