@@ -6,7 +6,7 @@ Imports Janus.Windows.GridEX
 Public Class frmJCDrwSchEdit
 
     ''' <summary>
-    ''' Set from the current grid row just before the Add and Change Lender dialogs are shown.
+    ''' Set from the project and job chosen on frmJCDrwSch just before the Add and Change Lender dialogs are shown.
     ''' </summary>
     Public tmpProject As Byte
     Public tmpJob As Long
@@ -235,14 +235,14 @@ CleanUpAndExit:
         Me.Cursor = Cursors.WaitCursor
 
         ' Get current Project and Job numbers
-        tmpProject = CByte(grdEX1.GetValue("DtlPrjNo").ToString)
-        ' Both values come from the grid's current row.
-        tmpJob = CLng(grdEX1.GetValue("DtlJobNo").ToString)
+        tmpProject = CByte(frmJCDrwSch.TempProjectID)
+        ' Both values come from the project and job chosen on frmJCDrwSch.
+        tmpJob = CLng(frmJCDrwSch.TempJobID)
 
         If frmJCDrwSchEditAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Refetch so rows added by the dialog appear.
             grdEX1.Refetch()
-            Dim foundRow As Boolean = grdEX1.Find(grdEX1.RootTable.Columns("DtlPhase"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, frmJCDrwSchEditAdd.txtPhase, -1, 1)
+            Dim foundRow As Boolean = grdEX1.Find(grdEX1.RootTable.Columns("DtlPhase"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, frmJCDrwSchEditAdd.txtPhase.Text, -1, 1)
             Me.BringToFront()
         End If
 
@@ -263,12 +263,14 @@ CleanUpAndExit:
         Row = grdEX1.CurrentRow
 
         ' Get current Project and Job numbers
-        tmpProject = CByte(grdEX1.GetValue("DtlPrjNo").ToString)
-        tmpJob = CLng(grdEX1.GetValue("DtlJobNo").ToString)
+        tmpProject = CByte(frmJCDrwSch.TempProjectID)
+        tmpJob = CLng(frmJCDrwSch.TempJobID)
 
         If frmJCDrwSchEditLndr.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Returns to the row that was current before the dialog opened.
-            grdEX1.Row = Row.Position
+            If Not Row Is Nothing Then
+                grdEX1.Row = Row.Position
+            End If
         Else
             Me.BringToFront()
         End If
