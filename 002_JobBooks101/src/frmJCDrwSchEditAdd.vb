@@ -23,9 +23,10 @@ Public Class frmJCDrwSchEditAdd
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' On failure the dialog stays open with the errors shown.
         If Not Me.ValidateForm Then Exit Sub
+        Dim NewJCDrwDetailR As CometDatabaseDataSet.JCDrwDetailRow = Nothing
         Try
             'Declare and set row to new row
-            Dim NewJCDrwDetailR As CometDatabaseDataSet.JCDrwDetailRow = frmMain.CometDataSet.JCDrwDetail.NewJCDrwDetailRow
+            NewJCDrwDetailR = frmMain.CometDataSet.JCDrwDetail.NewJCDrwDetailRow
             'Update the draw detail row object & add it to the draw detail table
             NewJCDrwDetailR = SetJCDrwDetailRow(NewJCDrwDetailR)
             ' The row must be in the table before Update so the adapter sends it as an insert.
@@ -35,6 +36,10 @@ Public Class frmJCDrwSchEditAdd
             ' After the save, mark the rows unchanged so a later Update does not send them again.
             frmMain.CometDataSet.JCDrwDetail.AcceptChanges()
         Catch ex As Exception
+            ' Take the unsaved row back out of the shared table so it is not sent again later.
+            If NewJCDrwDetailR IsNot Nothing AndAlso NewJCDrwDetailR.RowState = System.Data.DataRowState.Added Then
+                NewJCDrwDetailR.RejectChanges()
+            End If
             MsgBox("Adding draw detail record failed with error: " & ex.Message, , "Draw Detail")
             Me.Cursor = Cursors.Default
             Exit Sub
