@@ -1,5 +1,7 @@
 Public Class frmJCDrwSchEditLndr
 
+    Private blnUpdateFailed As Boolean
+
     Private Sub frmJCDrwSchEditLndr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Cursor = Cursors.WaitCursor
@@ -61,9 +63,12 @@ Public Class frmJCDrwSchEditLndr
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         If ValidateForm() Then
+            blnUpdateFailed = False
             UpdateHeaderRecord()
-            Me.DialogResult = Windows.Forms.DialogResult.OK
-            Me.Close()
+            If Not blnUpdateFailed Then
+                Me.DialogResult = Windows.Forms.DialogResult.OK
+                Me.Close()
+            End If
         End If
 
     End Sub
@@ -109,6 +114,8 @@ Public Class frmJCDrwSchEditLndr
             frmMain.CometDataSet.JCDrwHeader.AcceptChanges()
         Catch ex As Exception
             MsgBox("Add draw header record failed with error: " & ex.Message, , "Add Draw Schedule")
+            MyRow.RejectChanges()
+            blnUpdateFailed = True
         End Try
 
     End Sub
