@@ -97,6 +97,7 @@ Public Class frmJCDrwSchLookup
 
 #Region "Grid Events"
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+        If grdEX1.RowCount = 0 Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         SetDestinationField()
         Me.Close()
@@ -108,6 +109,7 @@ Public Class frmJCDrwSchLookup
         Select Case e.KeyCode
             ' Enter accepts the current row, the same as OK or a double-click.
             Case Keys.Enter
+                If grdEX1.RowCount = 0 Then Exit Sub
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 SetDestinationField()
                 Me.Close()
@@ -138,7 +140,7 @@ Public Class frmJCDrwSchLookup
 
         ' A failed search moves back to the first row instead of leaving the previous match
         ' selected.
-        If Not SearchOK Then
+        If Not SearchOK AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0       'Not found Set Back to the first record.
         End If
     End Sub
