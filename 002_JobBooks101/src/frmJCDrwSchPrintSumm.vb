@@ -215,7 +215,7 @@ Public Class frmJCDrwSchPrintSumm
                 Exit Function
             End If
             ErrorProvider1.Clear()
-        Else
+        End If
             If txtProjNo.Text <> 0 And txtJobNo.Value <> 0 Then
                 Dim ValidJD As CometDatabaseDataSet.JCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CByte(txtProjNo.Text), CType(txtJobNo.Text, Integer))
 
@@ -228,7 +228,6 @@ Public Class frmJCDrwSchPrintSumm
                 End If
                 ErrorProvider1.Clear()
             End If
-        End If
         Me.Cursor = Cursors.Default
         Return ValidateFormReturn
     End Function
