@@ -136,6 +136,9 @@ Public Class frmJCDrwSchTmp
                         MessageBox.Show("Delete Draw Detail function failed with error: " & ex.Message, "Delete Draw Detail", MessageBoxButtons.OK)
                         ' Each row is deleted by its own command with no transaction, so rows
                         ' deleted before a failure stay deleted.
+                        jdw_CompanyConnection.Close()
+                        jdw_CompanyConnection.Dispose()
+                        Me.Cursor = Cursors.Default
                         Exit Sub
                     End Try
                 Next
