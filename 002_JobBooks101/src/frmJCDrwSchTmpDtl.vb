@@ -20,8 +20,8 @@ Public Class frmJCDrwSchTmpDtl
         'filter based on the draw template id
         Dim col As GridEXColumn
         col = grdEX1.RootTable.Columns("DrwID")
-        ' The filter is set once at load from the current template text. Later changes to
-        ' txtTemplate do not re-filter the grid.
+        ' The filter is set at load from the current template text. Later changes to
+        ' txtTemplate re-filter the grid when a phase is added.
         Dim gf As New GridEXFilterCondition(col, ConditionOperator.Equal, txtTemplate.Text)
         grdEX1.RootTable.FilterCondition = gf
 
@@ -29,7 +29,7 @@ Public Class frmJCDrwSchTmpDtl
         If grdEX1.RowCount = 0 Then
             'nothing yet set up, disable btnEdit
             btnEdit.Enabled = False
-            ' The button state is set only at load and is not refreshed after adds or deletes.
+            ' The button state is set at load and refreshed after adds, but not after deletes.
             btnDelete.Enabled = False
         Else
             btnEdit.Enabled = True
@@ -163,7 +163,7 @@ Public Class frmJCDrwSchTmpDtl
 
         End Select
 
-        If Not bFound Then
+        If Not bFound AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
@@ -192,9 +192,11 @@ Public Class frmJCDrwSchTmpDtl
             Try
                 daJCDrwTemplateAdapter.Update(frmMain.CometDataSet.JCDrwTemplate)
             Catch ex As Exception
-                ' On failure the form still closes with OK, and the unsaved changes stay pending
+                ' On failure the form stays open, and the unsaved changes stay pending
                 ' in the shared dataset.
                 MessageBox.Show("Database update failed.", "Draw Phases", MessageBoxButtons.OK)
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
         End If
 
@@ -241,6 +243,7 @@ Public Class frmJCDrwSchTmpDtl
 
         'pass the template id
         tmpDrawSchID = txtTemplate.Text
+        grdEX1.RootTable.FilterCondition = New GridEXFilterCondition(grdEX1.RootTable.Columns("DrwID"), ConditionOperator.Equal, txtTemplate.Text)
 
         If frmJCDrwSchTmpDtlDtl.ShowDialog("Add") = Windows.Forms.DialogResult.OK Then
             ' Refresh the grid
@@ -249,6 +252,8 @@ Public Class frmJCDrwSchTmpDtl
             Dim bFound As Boolean
             ' txtPhaseID is read before the child dialog is disposed below.
             bFound = grdEX1.Find(grdEX1.RootTable.Columns("DrwPhaseID"), ConditionOperator.Equal, frmJCDrwSchTmpDtlDtl.txtPhaseID.Value, -1, 1)
+            btnEdit.Enabled = grdEX1.RowCount > 0
+            btnDelete.Enabled = grdEX1.RowCount > 0
         End If
         ' Disposing the default instance means the next access creates a fresh form, so no values
         ' carry over between opens.
