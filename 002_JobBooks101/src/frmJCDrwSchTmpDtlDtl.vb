@@ -91,6 +91,9 @@ Public Class frmJCDrwSchTmpDtlDtl
 
         Catch ex As Exception
             MsgBox("Add template record failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Template Detail")
+            If drTemplate.RowState = DataRowState.Added Then drTemplate.RejectChanges()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
 
         DialogResult = Windows.Forms.DialogResult.OK
@@ -119,6 +122,9 @@ Public Class frmJCDrwSchTmpDtlDtl
 
         Catch ex As Exception
             MsgBox("Edit template record failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Edit Draw Template")
+            drTemplate.RejectChanges()
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
 
         DialogResult = Windows.Forms.DialogResult.OK
@@ -147,6 +153,7 @@ Public Class frmJCDrwSchTmpDtlDtl
                 'If the user entered a negative number convert it to a positive number
                 If txtPhaseID.Text < 0 Then
                     tmpDrawPhaseID = txtPhaseID.Value * -1
+                    txtPhaseID.Value = tmpDrawPhaseID
                 Else
                     tmpDrawPhaseID = txtPhaseID.Value
                 End If
