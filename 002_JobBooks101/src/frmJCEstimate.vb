@@ -493,9 +493,9 @@ Public Class frmJCEstimate
 
         Dim tmpCol As String = "ProjFinal"
         Dim ContrSubt As Decimal = grdEX1.GetTotal(grdEX1.RootTable.Columns(tmpCol), AggregateFunction.Sum)
-        ' Contract is rebuilt as projected cost plus that percentage of the cost. Example: 80,000
-        ' at 25 gives 100,000.
-        txtTotalContract.Text = ContrSubt + (ContrSubt * (txtGPPct.Text / 100))
+        ' Contract is rebuilt so that the percentage is G/P over contract. Example: 80,000
+        ' at 20 gives 100,000.
+        txtTotalContract.Text = ContrSubt / (1 - (txtGPPct.Text / 100))
         txtGP.Text = CType(txtTotalContract.Text, Double) - ContrSubt.ToString("c")
         If txtGP.Text < 0 Then
             txtGP.ForeColor = Color.Red
@@ -581,7 +581,7 @@ Public Class frmJCEstimate
             If frmMain.g_ReportSQL <> String.Empty Then
                 frmMain.g_ReportSQL &= " and {JCJPH.JPhJbNo} =  " & txtJob.Text & ""
             Else
-                frmMain.g_ReportSQL = "{JCJPH.JPhJbNo} >=  " & txtJob.Text & ""
+                frmMain.g_ReportSQL = "{JCJPH.JPhJbNo} =  " & txtJob.Text & ""
             End If
         End If
 
