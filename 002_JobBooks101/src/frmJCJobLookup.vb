@@ -15,8 +15,7 @@ Public Class frmJCJobLookup
         grdEX1.SetDataBinding(My.Forms.frmMain.CometDataSet, "JCDES")
         btnOK.Enabled = True
 
-        ' Only the OK button is disabled on an empty list; Enter and double-click still close with
-        ' OK.
+        ' The OK button is disabled on an empty list; Enter and double-click do not close it either.
         If grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         ElseIf grdEX1.RowCount = 0 Then
@@ -52,7 +51,7 @@ Public Class frmJCJobLookup
 
     'set the properties...
     Private Sub SetDestinationField()
-        ' With no rows, neither target is set, yet the dialog still returns OK.
+        ' With no rows, neither target is set.
         If grdEX1.RowCount = 0 Then Exit Sub
         If Not DestinationField Is Nothing Then
             DestinationField.Text = grdEX1.CurrentRow().Cells("DesJbNo").Value.ToString()
@@ -63,6 +62,7 @@ Public Class frmJCJobLookup
 
     'double and keydown event
     Private Sub grdEX1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdEX1.DoubleClick
+        If grdEX1.RowCount = 0 Then Exit Sub
         DialogResult = DialogResult.OK
         SetDestinationField()
         Me.Close()
@@ -70,6 +70,7 @@ Public Class frmJCJobLookup
     Private Sub txtSearch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearch.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
+                If grdEX1.RowCount = 0 Then Exit Sub
                 DialogResult = DialogResult.OK
                 SetDestinationField()
                 Me.Close()
@@ -101,7 +102,7 @@ Public Class frmJCJobLookup
 
         End Select
 
-        If Not Found Then
+        If Not Found AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
 
