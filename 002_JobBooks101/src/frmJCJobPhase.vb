@@ -78,8 +78,8 @@ Public Class frmJCJobPhase
             ' Reads txtJobNo before the dialog is disposed on the next line. Find moves the grid
             ' to the first phase of the job just added.
             PhaseNo = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("JPhJbNo"), Janus.Windows.GridEX.ConditionOperator.Equal, frmJCJobPhaseDetail.txtJobNo.Text)
-            frmJCJobPhaseDetail.Dispose()
         End If
+        frmJCJobPhaseDetail.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -124,6 +124,7 @@ Public Class frmJCJobPhase
                 Try
                     daJCJPHAdapter.Update(frmMain.CometDataSet.JCJPH)
                 Catch x As Exception
+                    frmMain.CometDataSet.JCJPH.RejectChanges()
                     MsgBox("Database update failed with error: " & x.Message, 0, "Delete Job Phase")
                 End Try
             End If
