@@ -253,6 +253,9 @@ Public Class frmJCJobPhaseDetail
                     daJCJPHAdapter.Update(frmMain.CometDataSet.JCJPH)
                     frmMain.CometDataSet.JCJPH.AcceptChanges()
                 Catch ex As Exception
+                    If tmpJCJPHRow IsNot Nothing AndAlso tmpJCJPHRow.RowState = System.Data.DataRowState.Added Then
+                        tmpJCJPHRow.RejectChanges()
+                    End If
                     MsgBox("Adding record failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Add Job Phase")
                     Me.Cursor = Cursors.Default
                     Exit Sub
@@ -279,6 +282,8 @@ Public Class frmJCJobPhaseDetail
             'Close form
             Me.Close()
 
+        Else
+            Me.Cursor = Cursors.Default
         End If
 
     End Sub
@@ -339,29 +344,28 @@ Public Class frmJCJobPhaseDetail
         ' are read-only. Status and type are checked in both modes.
         If Me.FormMode = "Add" Then
             'Check Project number
-            If IsBlank(txtProjectNo.Text) Or txtProjectNo.Text = 0 Then
+            If IsBlank(txtProjectNo.Text) OrElse txtProjectNo.Text = 0 Then
                 blnContinue = False
                 ErrorProvider1.SetError(txtProjectName, "Project is required.")
-            Else
-                ' ErrorProvider.Clear removes the icons on every control, not just this one. A
-                ' later passing check can remove an icon set by an earlier failing check, but
-                ' blnContinue stays False.
+            ElseIf blnContinue Then
+                ' ErrorProvider.Clear removes the icons on every control, not just this one, so it
+                ' only runs while no earlier check has failed.
                 ErrorProvider1.Clear()
             End If
 
             'Check Job Number
-            If IsBlank(txtJobNo.Text) Or txtJobNo.Text = 0 Then
+            If IsBlank(txtJobNo.Text) OrElse txtJobNo.Text = 0 Then
                 blnContinue = False
                 ErrorProvider1.SetError(txtJobName, "Job is required.")
-            Else
+            ElseIf blnContinue Then
                 ErrorProvider1.Clear()
             End If
 
             'Check Phase
-            If IsBlank(txtPhaseNo.Text) Or txtPhaseNo.Text = 0 Then
+            If IsBlank(txtPhaseNo.Text) OrElse txtPhaseNo.Text = 0 Then
                 blnContinue = False
                 ErrorProvider1.SetError(txtPhaseName, "Valid Phase and Description are required.")
-            Else
+            ElseIf blnContinue Then
                 ErrorProvider1.Clear()
             End If
 
@@ -369,7 +373,7 @@ Public Class frmJCJobPhaseDetail
             If IsBlank(txtPhaseName.Text) Then
                 blnContinue = False
                 ErrorProvider1.SetError(txtPhaseName, "Valid Phase and Description are required.")
-            Else
+            ElseIf blnContinue Then
                 ErrorProvider1.Clear()
             End If
 
@@ -462,21 +466,21 @@ Public Class frmJCJobPhaseDetail
     End Sub
 
     Private Sub txtCommitted_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCommitted.ValueChanged
-        ' Index 0 is Pending, so with Pending or no status selected, changes to Committed, JTD and
-        ' Additional leave Proj. Final as it was. Estimate changes always recompute.
-        If cboJobPhaseStatus.SelectedIndex > 0 Then
+        ' With no status selected, changes to Committed, JTD and Additional leave Proj. Final as
+        ' it was. Estimate changes always recompute.
+        If cboJobPhaseStatus.SelectedIndex > -1 Then
             UpdateProjectedFinal()
         End If
     End Sub
 
     Private Sub txtJTD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtJTD.ValueChanged
-        If cboJobPhaseStatus.SelectedIndex > 0 Then
+        If cboJobPhaseStatus.SelectedIndex > -1 Then
             UpdateProjectedFinal()
         End If
     End Sub
 
     Private Sub txtProjAdditional_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtProjAdditional.ValueChanged
-        If cboJobPhaseStatus.SelectedIndex > 0 Then
+        If cboJobPhaseStatus.SelectedIndex > -1 Then
             UpdateProjectedFinal()
         End If
     End Sub
