@@ -86,7 +86,7 @@ Public Class frmJCJobs
 
         ' No match, or a first sort column not listed above, sends the cursor back to the first
         ' row.
-        If Not mKeyStroke Then
+        If Not mKeyStroke AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
@@ -104,8 +104,8 @@ Public Class frmJCJobs
         TempJobID = grdEX1.GetValue("DesJbNo").ToString
         If frmJCJobsDetail.ShowDialog("Edit") = DialogResult.OK Then
             mFindOK = grdEX1.Find(grdEX1.RootTable.Columns("DesJbNo"), Janus.Windows.GridEX.ConditionOperator.Equal, TempJobID)
-            frmJCJobsDetail.Dispose()
         End If
+        frmJCJobsDetail.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -120,6 +120,7 @@ Public Class frmJCJobs
             'Update Grid Total Contract Amount
             e.Row.BeginEdit()
             e.Row.Cells("TotContract").Value = mTotCon
+            e.Row.EndEdit()
         End If
     End Sub
 
@@ -217,17 +218,27 @@ Public Class frmJCJobs
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
-                'Delete Associated Data from JCJTD and JCJPH Tables
+                'Mark the checked jobs for deletion
+                Dim mKeys As New List(Of String())
+                Dim mDeletedRows As New List(Of DataRow)
                 For Each selectedRow As Janus.Windows.GridEX.GridEXRow In mCheckedRows
                     ' The keys are read before Delete marks the row as deleted.
-                    Call JCDeleteJobRecsFromJCJTDandJCJPH(selectedRow.Cells("DesPrNo").Value.ToString, selectedRow.Cells("DesJbNo").Value.ToString)
+                    mKeys.Add(New String() {selectedRow.Cells("DesPrNo").Value.ToString, selectedRow.Cells("DesJbNo").Value.ToString})
+                    mDeletedRows.Add(DirectCast(selectedRow.DataRow, DataRowView).Row)
                     ' This only marks the row. The database changes at the Update below.
                     DirectCast(selectedRow.DataRow, DataRowView).Delete()
                 Next
                 Try
                     ' Sends every pending JCDES deletion in one call.
                     daJCDESAdapter.Update(frmMain.CometDataSet.JCDES)
+                    'Delete Associated Data from JCJTD and JCJPH Tables
+                    For Each mKey As String() In mKeys
+                        Call JCDeleteJobRecsFromJCJTDandJCJPH(mKey(0), mKey(1))
+                    Next
                 Catch ex As Exception
+                    For Each mRow As DataRow In mDeletedRows
+                        If mRow.RowState = DataRowState.Deleted Then mRow.RejectChanges()
+                    Next
                     MsgBox("Database update failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Delete Jobs")
                 End Try
             End If
