@@ -91,7 +91,7 @@ Partial Public Class frmJCJobsDetail
         '
         Me.txtStartInvNo.DecimalDigits = 0
         Me.txtStartInvNo.Location = New System.Drawing.Point(164, 27)
-        Me.txtStartInvNo.MaxLength = 1
+        Me.txtStartInvNo.MaxLength = 32767
         Me.txtStartInvNo.Name = "txtStartInvNo"
         Me.txtStartInvNo.Size = New System.Drawing.Size(45, 20)
         Me.txtStartInvNo.TabIndex = 0
