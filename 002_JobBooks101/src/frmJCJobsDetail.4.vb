@@ -156,9 +156,9 @@ Partial Public Class frmJCJobsDetail
             If IntoutputValues.ToString <> String.Empty Then
                 ' Proposes the highest existing job number plus one, e.g. 1234 becomes 1235.
                 txtJobNo.Value = CInt(daJCDESAdapter.GetMaxJobNo) + 1
-                ' Any proposal of 99999 or more is replaced by 0, so a highest existing number of
-                ' 99998 or above always yields 0.
-                If txtJobNo.Value > 99998 Then
+                ' Any proposal above 99999 is replaced by 0, so a highest existing number of
+                ' 99999 or above always yields 0.
+                If txtJobNo.Value > 99999 Then
                     MsgBox("Automatic job numbering has reached the maximum of 99999." & vbNewLine & "Default Job Number will be set to 0.", MsgBoxStyle.Information, "Add Job")
                     txtJobNo.Value = 0
                 End If
