@@ -389,6 +389,9 @@ Partial Public Class frmJCJobsDetail
                     ' these rows again.
                     frmMain.CometDataSet.JCDES.AcceptChanges()
                 Catch ex As Exception
+                    If myJCDESRow IsNot Nothing AndAlso myJCDESRow.RowState = System.Data.DataRowState.Added Then
+                        frmMain.CometDataSet.JCDES.RemoveJCDESRow(myJCDESRow)
+                    End If
                     MsgBox("Adding record failed with error: " & ex.Message, Constants.vbOKOnly, "Edit Job")
                     Me.Cursor = Cursors.Default
                     ' Leaves the form open, and skips the ledger and phase records, so the user
@@ -505,12 +508,15 @@ Partial Public Class frmJCJobsDetail
 
         Try
             ' Rows.Add throws if the account breaks a table constraint such as a duplicate key. If
-            ' Update fails after the add, the row stays in the table in the Added state.
+            ' Update fails after the add, the row is removed from the table again.
             frmMain.CometDataSet.SHACT.Rows.Add(myShactRow)
             daSHACTAdapter.Update(frmMain.CometDataSet.SHACT)
             frmMain.CometDataSet.SHACT.AcceptChanges()
 
         Catch ex As Exception
+            If myShactRow.RowState = System.Data.DataRowState.Added Then
+                frmMain.CometDataSet.SHACT.Rows.Remove(myShactRow)
+            End If
             MsgBox("Adding job G/L account failed with error: " & ex.Message, Constants.vbOKOnly, "Job G/L Account")
         End Try
 
@@ -567,6 +573,9 @@ Partial Public Class frmJCJobsDetail
             frmMain.CometDataSet.JCJPH.AcceptChanges()
 
         Catch ex As Exception
+            If MyJCJPHRow.RowState = System.Data.DataRowState.Added Then
+                frmMain.CometDataSet.JCJPH.Rows.Remove(MyJCJPHRow)
+            End If
             MsgBox("Adding record to JCJPH table failed with error: " & ex.Message, Constants.vbOKOnly, "Job Phase Record")
         End Try
 
