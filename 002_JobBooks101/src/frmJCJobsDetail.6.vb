@@ -23,7 +23,7 @@ Partial Public Class frmJCJobsDetail
         '' Only validate project and job numbers on Add
         If FormMode = "Add" Then
             '07/01/2008 - validate project number not blank 
-            If IsBlank(txtProjNo.Text) Or CDbl(txtProjNo.Text) = 0 Then
+            If IsBlank(txtProjNo.Text) OrElse CDbl(txtProjNo.Text) = 0 Then
                 Valid = False
                 ' The project errors are attached to the project name box, not the project number
                 ' box.
@@ -31,7 +31,7 @@ Partial Public Class frmJCJobsDetail
             End If
 
             'Validate project number
-            Dim projectNumberRow As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CByte(txtProjNo.Text))
+            Dim projectNumberRow As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CByte(txtProjNo.Value))
             ' The lookups above and below convert with CByte, so a project number outside 0 to 255
             ' throws OverflowException instead of setting an error.
             If projectNumberRow Is Nothing Then
@@ -40,13 +40,13 @@ Partial Public Class frmJCJobsDetail
             End If
 
             '07/01/2008 - validate job number not blank 
-            If IsBlank(txtJobNo.Text) Or CDbl(txtJobNo.Text) = 0 Then
+            If IsBlank(txtJobNo.Text) OrElse CDbl(txtJobNo.Text) = 0 Then
                 Valid = False
                 ErrorProvider1.SetError(txtJobNo, "Job Number is required.")
             End If
 
             'Verify no existing entry with the same Proj No:Job No
-            Dim jobNumberRow As CometDatabaseDataSet.JCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CByte(txtProjNo.Text), CInt(txtJobNo.Text))
+            Dim jobNumberRow As CometDatabaseDataSet.JCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CByte(txtProjNo.Value), CInt(txtJobNo.Value))
             ' The key is the pair project number (Byte) and job number (Integer). The same job
             ' number under a different project passes.
             If jobNumberRow IsNot Nothing Then
@@ -426,7 +426,12 @@ Partial Public Class frmJCJobsDetail
         Me.Cursor = Cursors.WaitCursor
         If Not IsBlank(txtProjNo.Text) Then
             'Verify valid Project
-            Dim projectNumberRow As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CByte(txtProjNo.Text))
+            Dim projectNumberRow As CometDatabaseDataSet.JCPRJRow = Nothing
+            Try
+                projectNumberRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CByte(txtProjNo.Text))
+            Catch ex As InvalidCastException
+            Catch ex As OverflowException
+            End Try
             If projectNumberRow IsNot Nothing Then
                 txtProjName.Text = projectNumberRow.PrjName
                 txtProjName.ForeColor = Color.Black
