@@ -103,7 +103,7 @@ Partial Public Class frmJCJobsDetail
         With newBRDepositsRow
             .BRSor = "JC"
             .BRDate = datpkrClosSoldDate.Value
-            .BRRefr = "Job- " & Format(txtProjNo.Value, "00") & "-" & Format(txtJobNo.Value, "00000")
+            .BRRefr = "Job-" & Format(txtProjNo.Value, "00") & "-" & Format(txtJobNo.Value, "00000")
             .BRAcct = Account
             Select Case DebCred
                 Case "Debit"
