@@ -80,7 +80,7 @@ Public Class frmJCLender
         End Select
         ' Find returns False when nothing begins with the typed text, so the cursor row resets to
         ' the top instead of staying on the last match.
-        If Not bFind Then grdEX1.Row = 0
+        If Not bFind AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
         Exit Sub
 
     End Sub
@@ -116,6 +116,7 @@ Public Class frmJCLender
                     ' removes them from the database.
                     daJCDrLndrAdapter.Update(frmMain.CometDataSet.JCDrLndr)
                 Catch ex As Exception
+                    frmMain.CometDataSet.JCDrLndr.RejectChanges()
                     MsgBox("Database update failed with error: " + ex.Message, _
                                     vbOKOnly, "Delete Lender")
                 End Try
@@ -136,7 +137,7 @@ Public Class frmJCLender
         With frmJCLenderDetail
             If .ShowDialog("Add") = System.Windows.Forms.DialogResult.OK Then
                 grdEX1.Refresh()
-                bFind = grdEX1.Find(grdEX1.RootTable.Columns("LenderID"), _
+                bFind = grdEX1.Find(grdEX1.RootTable.Columns("LenderName"), _
                        Janus.Windows.GridEX.ConditionOperator.BeginsWith, frmJCLenderDetail.txtName.Text, -1, 1)
                 frmJCLenderDetail.Dispose()
             End If
@@ -165,7 +166,7 @@ Public Class frmJCLender
         With frmJCLenderDetail
             If .ShowDialog("Edit") = System.Windows.Forms.DialogResult.OK Then
                 bFind = grdEX1.Find(grdEX1.RootTable.Columns("LenderID"), _
-                       Janus.Windows.GridEX.ConditionOperator.BeginsWith, TempLender, -1, 1)
+                       Janus.Windows.GridEX.ConditionOperator.Equal, TempLender, -1, 1)
                 frmJCLenderDetail.Dispose()
             End If
         End With
@@ -193,7 +194,7 @@ Public Class frmJCLender
         With frmJCLenderDetail
             If .ShowDialog("Edit") = System.Windows.Forms.DialogResult.OK Then
                 bFind = grdEX1.Find(grdEX1.RootTable.Columns("LenderID"), _
-                       Janus.Windows.GridEX.ConditionOperator.BeginsWith, TempLender, -1, 1)
+                       Janus.Windows.GridEX.ConditionOperator.Equal, TempLender, -1, 1)
                 frmJCLenderDetail.Dispose()
             End If
         End With
