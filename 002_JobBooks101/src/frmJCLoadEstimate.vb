@@ -232,6 +232,9 @@ Public Class frmJCLoadEstimate
             frmMain.CometDataSet.JCJPH.AcceptChanges()
         Catch ex As Exception
             MsgBox("Update of JCJPH records failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Load Estimates")
+            frmMain.CometDataSet.JCJPH.RejectChanges()
+            Me.prgBar.Visible = False
+            Me.Cursor = Cursors.Default
             Exit Sub
         End Try
 
@@ -243,6 +246,7 @@ Public Class frmJCLoadEstimate
                 Me.prgBar.Visible = False
             Catch Mex As Exception
                 MsgBox("Update of JCDES failed with error: " & Mex.Message, MsgBoxStyle.OkOnly, "Load Estimates")
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End Try
         Next
