@@ -54,7 +54,7 @@ Public Class frmJCPhaseLookupDict
 
     Private Sub SetDestinationField()
         ' When DestinationField is Nothing, the chosen phase is not passed anywhere.
-        If DestinationField IsNot Nothing Then
+        If DestinationField IsNot Nothing AndAlso grdEX1.CurrentRow IsNot Nothing Then
             DestinationField.Text = grdEX1.CurrentRow.Cells("SPhPhNo").Value.ToString
         End If
     End Sub
@@ -81,7 +81,7 @@ Public Class frmJCPhaseLookupDict
                 Success = grdEX1.Find(grdEX1.RootTable.Columns("SPhDesc"), ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
         ' A failed or skipped search moves back to the first row.
-        If Not Success Then
+        If Not Success AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
