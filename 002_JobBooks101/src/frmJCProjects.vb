@@ -92,6 +92,7 @@ Public Class frmJCProjects
                     'Update the changes to the database.
                     daJCPRJAdapter.Update(frmMain.CometDataSet.JCPRJ)
                 Catch ex As Exception
+                    frmMain.CometDataSet.JCPRJ.RejectChanges()
                     MsgBox("Database update failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Delete Project")
                 End Try
             End If
@@ -118,7 +119,7 @@ Public Class frmJCProjects
         Me.TempPrjNo = grdEX1.GetValue("PrjNo").ToString
 
         If frmJCProjectsDetail.ShowDialog("Edit") = Windows.Forms.DialogResult.OK Then
-            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, Me.TempPrjNo, -1, 1)
+            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.Equal, Me.TempPrjNo, -1, 1)
         End If
 
         frmJCProjectsDetail.Dispose()
@@ -132,7 +133,7 @@ Public Class frmJCProjects
             Me.grdEX1.Refresh()
             ' This reads the new project number from the dialog, so it must run before the Dispose
             ' below.
-            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, frmJCProjectsDetail.txtPrjNo.Text, -1, 1)
+            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.Equal, frmJCProjectsDetail.txtPrjNo.Text, -1, 1)
         End If
 
         ' Disposing the default instance means the next Add or Edit opens a new dialog.
@@ -153,7 +154,7 @@ Public Class frmJCProjects
         Me.TempPrjNo = grdEX1.GetValue("PrjNo").ToString
 
         If frmJCProjectsDetail.ShowDialog("Edit") = Windows.Forms.DialogResult.OK Then
-            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.BeginsWith, Me.TempPrjNo, -1, 1)
+            Dim Found As Boolean = Me.grdEX1.Find(Me.grdEX1.RootTable.Columns("PrjNo"), Janus.Windows.GridEX.ConditionOperator.Equal, Me.TempPrjNo, -1, 1)
         End If
 
         frmJCProjectsDetail.Dispose()
