@@ -105,8 +105,8 @@ Public Class frmJCRptComp
         Me.grdEX1.SetDataBinding(frmMain.CometDataSet, "JCDes")
 
         SetDefaultOutputOption()
-        Me.cboReportsDest.SelectedIndex = frmMain.g_SelectedOutputOption
         Me.cboReportsDest.SelectedIndex = 0
+        Me.cboReportsDest.SelectedIndex = frmMain.g_SelectedOutputOption
         Me.cboPhaseStatus.SelectedIndex = 3
         txtDescription.Text = ""
         rdbnJTD.Checked = True
@@ -146,6 +146,7 @@ Public Class frmJCRptComp
         ' the upper slots. ReportName and BasedOn are cleared here too, so they must be set after
         ' this call.
         ResetAllUsedValues()
+        SelectedPhase = grdRows(0).Cells("desPhase").Value
 
         Me.ReportName = Me.txtDescription.Text
 
@@ -251,9 +252,9 @@ Public Class frmJCRptComp
                         Job1 = objRow.Cells("DesName").Text
                         Proj1Clean = objRow.Cells("DesPrNo").Text
                         JobNumber1Clean = objRow.Cells("DesJbNo").Text
-                        ' DesUnit text is converted implicitly to Long. Text that is not a whole
-                        ' number, including an empty cell, raises a conversion error here.
-                        SqFt1 = objRow.Cells("DesUnit").Text
+                        ' DesUnit text is converted implicitly to Long. Text that is not
+                        ' numeric, including an empty cell, leaves the value at 0.
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt1 = objRow.Cells("DesUnit").Text
                     Case 2
                         Proj2 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber2 = "J=" & objRow.Cells("DesJbNo").Text
@@ -261,7 +262,7 @@ Public Class frmJCRptComp
                         Job2 = objRow.Cells("DesName").Text
                         Proj2Clean = objRow.Cells("DesPrNo").Text
                         JobNumber2Clean = objRow.Cells("DesJbNo").Text
-                        SqFt2 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt2 = objRow.Cells("DesUnit").Text
                     Case 3
                         Proj3 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber3 = "J=" & objRow.Cells("DesJbNo").Text
@@ -269,7 +270,7 @@ Public Class frmJCRptComp
                         Job3 = objRow.Cells("DesName").Text
                         Proj3Clean = objRow.Cells("DesPrNo").Text
                         JobNumber3Clean = objRow.Cells("DesJbNo").Text
-                        SqFt3 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt3 = objRow.Cells("DesUnit").Text
                     Case 4
                         Proj4 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber4 = "J=" & objRow.Cells("DesJbNo").Text
@@ -277,7 +278,7 @@ Public Class frmJCRptComp
                         Job4 = objRow.Cells("DesName").Text
                         Proj4Clean = objRow.Cells("DesPrNo").Text
                         JobNumber4Clean = objRow.Cells("DesJbNo").Text
-                        SqFt4 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt4 = objRow.Cells("DesUnit").Text
                     Case 5
                         Proj5 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber5 = "J=" & objRow.Cells("DesJbNo").Text
@@ -285,7 +286,7 @@ Public Class frmJCRptComp
                         Job5 = objRow.Cells("DesName").Text
                         Proj5Clean = objRow.Cells("DesPrNo").Text
                         JobNumber5Clean = objRow.Cells("DesJbNo").Text
-                        SqFt5 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt5 = objRow.Cells("DesUnit").Text
                     Case 6
                         Proj6 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber6 = "J=" & objRow.Cells("DesJbNo").Text
@@ -293,7 +294,7 @@ Public Class frmJCRptComp
                         Job6 = objRow.Cells("DesName").Text
                         Proj6Clean = objRow.Cells("DesPrNo").Text
                         JobNumber6Clean = objRow.Cells("DesJbNo").Text
-                        SqFt6 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt6 = objRow.Cells("DesUnit").Text
                     Case 7
                         Proj7 = "P=" & objRow.Cells("DesPrNo").Text
                         JobNumber7 = "J=" & objRow.Cells("DesJbNo").Text
@@ -301,7 +302,7 @@ Public Class frmJCRptComp
                         Job7 = objRow.Cells("DesName").Text
                         Proj7Clean = objRow.Cells("DesPrNo").Text
                         JobNumber7Clean = objRow.Cells("DesJbNo").Text
-                        SqFt7 = objRow.Cells("DesUnit").Text
+                        If IsNumeric(objRow.Cells("DesUnit").Text) Then SqFt7 = objRow.Cells("DesUnit").Text
                 End Select
             Next
             ' Drops the trailing comma left by the loop before closing the parenthesis.
