@@ -109,7 +109,7 @@ Public Class frmJCRptGP
 
         ' The job lookup needs a project first, because the project number is passed to it to
         ' limit the jobs shown.
-        If Me.txtProjNo.Text <> 0 Then
+        If Val(Me.txtProjNo.Text) <> 0 Then
             Dim pic As PictureBox = CType(sender, PictureBox)
             frmJCJobLookup.DestinationField = Me.Controls.Find(CStr(pic.Tag), True)(0)
             frmJCJobLookup.ShowDialog(Me.txtProjNo.Text)
@@ -170,7 +170,7 @@ Public Class frmJCRptGP
             If dtRow Is Nothing Then Exit Sub
             Me.txtProjectName.Text = GetDBValue(dtRow, "PrjName")
         Else
-            Me.txtProjectName.Text = 0
+            Me.txtProjectName.Text = ""
         End If
 
     End Sub
@@ -374,6 +374,7 @@ Public Class frmJCRptGP
             Me.ErrorProvider1.Clear()
             Me.picJobLookup.Left = Me.txtJobNo.Right + 16
             Me.ErrorProvider1.SetError(Me.txtJobNo, "Invalid Project/Job combo")
+            Me.Cursor = Cursors.Default
             Return False
         End If
 
@@ -384,12 +385,14 @@ Public Class frmJCRptGP
                 Me.picProjLookup.Left = Me.txtProjNo.Right + 16
                 Me.ErrorProvider1.SetError(Me.txtProjNo, "Invalid Project")
                 bRet = False
+                Me.Cursor = Cursors.Default
                 Exit Function
             Else
                 Me.picProjLookup.Left = Me.txtProjNo.Right + 2
                 Me.ErrorProvider1.Clear()
             End If
-        ElseIf Me.txtProjNo.Text <> 0 And Me.txtJobNo.Value <> 0 Then
+        End If
+        If Me.txtProjNo.Value <> 0 And Me.txtJobNo.Value <> 0 Then
             Dim dtRow As CometDatabaseDataSet.JCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CType(Me.txtProjNo.Text, Byte), CType(Me.txtJobNo.Text, Integer))
             If dtRow Is Nothing Then
                 Me.ErrorProvider1.Clear()
@@ -398,6 +401,7 @@ Public Class frmJCRptGP
                 Me.ErrorProvider1.SetError(Me.txtProjNo, "Invalid Project/Job combo")
                 Me.ErrorProvider1.SetError(Me.txtJobNo, "Invalid Project/Job combo")
                 bRet = False
+                Me.Cursor = Cursors.Default
                 Exit Function
             Else
                 Me.picProjLookup.Left = Me.txtProjNo.Right + 2
