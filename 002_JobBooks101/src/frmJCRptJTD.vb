@@ -207,7 +207,7 @@ Public Class frmJCRptJTD
         Else
             ' No input, so clear everything out.
             txtProjectName.Text = ""
-            picProjLookup.Left = txtJobNo.Right + 2
+            picProjLookup.Left = txtProjNo.Right + 2
             ErrorProvider1.Clear()
         End If
     End Sub
@@ -391,7 +391,7 @@ Public Class frmJCRptJTD
     Private Sub picJobLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picJobLookup.Click
 
         ' Same project-first rule as the F5 job lookup.
-        If txtProjNo.Text <> 0 Then
+        If Val(txtProjNo.Text) <> 0 Then
             Dim PictureBox As PictureBox = CType(sender, PictureBox)
             Dim DestinationFieldName As String = CType(PictureBox.Tag, String)
             frmJCJobLookup.DestinationField = Me.Controls.Find(DestinationFieldName, True)(0)
@@ -415,7 +415,7 @@ Public Class frmJCRptJTD
 
     Private Sub picPhaseLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPhaseLookup.Click
         ' Same project-and-job rule as the F5 phase lookup.
-        If (txtProjNo.Text <> 0) And (txtJobNo.Text <> 0) Then
+        If (Val(txtProjNo.Text) <> 0) And (Val(txtJobNo.Text) <> 0) Then
             Dim PictureBox As PictureBox = CType(sender, PictureBox)
             Dim DestinationFieldName As String = CType(PictureBox.Tag, String)
             frmJCPhaseLookup.DestinationField = Me.Controls.Find(DestinationFieldName, True)(0)
@@ -610,7 +610,7 @@ Public Class frmJCRptJTD
         End If
 
         ' Check SQL for Month
-        If (txtMonth.Enabled = True) And (txtMonth.Text <> 0) Then
+        If (txtMonth.Enabled = True) And (Val(txtMonth.Text) <> 0) Then
             If frmMain.g_ReportSQL <> String.Empty Then
                 frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and Month({JCJTD.DatIDat}) =" & txtMonth.Text
             Else
@@ -742,7 +742,9 @@ Public Class frmJCRptJTD
                 ErrorProvider1.Clear()
             End If
 
-        ElseIf txtProjNo.Text <> 0 And txtJobNo.Value <> CInt(0) Then       ' Project exists
+        End If
+
+        If txtProjNo.Value <> CInt(0) And txtJobNo.Value <> CInt(0) Then       ' Project exists
             ' Attempts to find Project no and Job no
             Dim JobRow As CometDatabaseDataset.JCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CByte(txtProjNo.Text), CInt(txtJobNo.Text))
 
@@ -768,7 +770,7 @@ Public Class frmJCRptJTD
     Private Sub txtMonth_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMonth.LostFocus
         ' Months above 12 are cleared and refocused. 0 or blank stays allowed and means no month
         ' filter.
-        If txtMonth.Text > 12 Then
+        If Val(txtMonth.Text) > 12 Then
             MsgBox("Invalid Date", MsgBoxStyle.Exclamation, "JTD Report")
             txtMonth.Text = ""
             txtMonth.Focus()
