@@ -270,7 +270,7 @@ Public Class frmJCRptSumm
 
         ' Do not perform update
         If txtProjNo.Text.Trim = "" Then
-            txtProjName.Text = 0
+            txtProjName.Text = ""
         Else
             ' An unknown project number leaves the name box as it was and shows no error here.
             ' ValidateForm flags it when OK is pressed.
@@ -403,7 +403,7 @@ Public Class frmJCRptSumm
 
         ' A job lookup needs a project first, because the project number is passed to the job
         ' lookup.
-        If txtProjNo.Text <> 0 Then
+        If Val(txtProjNo.Text) <> 0 Then
             Dim picLookup As PictureBox = CType(sender, PictureBox)
             ' Same Tag rule as the project lookup; here Tag must name txtJobNo.
             frmJCJobLookup.DestinationField = Me.Controls.Find(picLookup.Tag, True)(0)
@@ -631,7 +631,9 @@ Public Class frmJCRptSumm
                     ErrorProvider1.Clear()
                 End If
 
-            ElseIf Not txtProjNo.Text = 0 Then
+            End If
+
+            If txtProjNo.Value <> 0 Then
                 If txtJobNo.Value <> 0 Then
 
                     desRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(txtProjNo.Text, txtJobNo.Text)
