@@ -152,7 +152,13 @@ Public Class frmJCUtilClearEsts
         ' An empty or unknown project flags an error and returns focus to the box. The grid filter
         ' is only replaced when the project is found.
         If txtProject.Text <> String.Empty Then
-            corRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CType(txtProject.Text, Byte))
+            Try
+                corRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(CType(txtProject.Text, Byte))
+            Catch ex As InvalidCastException
+                corRow = Nothing
+            Catch ex As OverflowException
+                corRow = Nothing
+            End Try
             If corRow IsNot Nothing Then
                 txtProjName.Text = corRow.PrjName
             End If
