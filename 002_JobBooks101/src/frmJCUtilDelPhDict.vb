@@ -57,6 +57,7 @@ Public Class frmJCUtilDelPhDict
                     ' Restore the cursor set before the delete, since Exit Sub skips the reset
                     ' below.
                     Me.Cursor = System.Windows.Forms.Cursors.Default
+                    cnSelect.Dispose()
                     Exit Sub
                 End Try
 
