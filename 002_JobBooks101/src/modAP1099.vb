@@ -34,6 +34,7 @@ Module modAP1099
         e.Graphics.PageUnit = GraphicsUnit.Inch
         e.Graphics.DrawString(Info1099Block1, font, System.Drawing.Brushes.Black, 0, 0)
         e.Graphics.DrawString(Info1099Block2, font, System.Drawing.Brushes.Black, 0, CSng(e.Graphics.MeasureString(Info1099Block1, font).Height + 0.1))
+        font.Dispose()
         '
         CurrentVnIndex += 1
         ' Each page consumes two rows, so an odd count ends with a page holding one form.
@@ -104,7 +105,7 @@ Module modAP1099
                 End If
             Else
                 ' on the SSN
-                retval &= Space(4) & Mid(frmMain.g_CmpFedID, 1, 10).ToString().PadRight(20) & Mid(GetDBValue(curVenRow, "VenSoc"), 1, 10) & vbCrLf
+                retval &= Space(4) & Mid(frmMain.g_CmpFedID, 1, 10).ToString().PadRight(20) & Mid(GetDBValue(curVenRow, "VenSoc"), 1, 11) & vbCrLf
             End If
             retval &= vbCrLf
             retval &= vbCrLf
