@@ -22,7 +22,7 @@ Module modAPUtil
                 End If
 
                 'Increment purchases and work comp amounts paid to vendor if it is in the current month...
-                If DatePart(DateInterval.Month, InvDate) = DatePart(DateInterval.Month, Today) Then
+                If DatePart(DateInterval.Month, InvDate) = DatePart(DateInterval.Month, Today) AndAlso DatePart(DateInterval.Year, InvDate) = DatePart(DateInterval.Year, Today) Then
                     If InvAmt <> 0.0 Then
                         With APRow
                             ' There is no month-to-date purchases total; only withholding and
