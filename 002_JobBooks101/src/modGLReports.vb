@@ -11,7 +11,7 @@ Module modGLReports
         ' sets only the fields its report type uses.
         With frmToSetup.oRpt.DataDefinition.FormulaFields
 
-            .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+            .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
 
             ' The case is picked from the caption of the default viewer instance, not from
             ' frmToSetup, so that caption must be set before this call.
@@ -63,7 +63,7 @@ Module modGLReports
                     .Item("Profit&LossAccount").Text = "'" & frmMain.g_CmpProfitAcc & "'"
 
                 Case "Account Balance Inquiry"
-                    .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+                    .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
                     ' Balances go in as quoted strings, exactly as the inquiry form's text boxes
                     ' display them.
                     .Item("BegBalance").Text = "'" & frmGLAcctBalInquiry.txtBegBal.Text & "'"
