@@ -138,14 +138,14 @@ Module modGLUtil
                                             ' CDbl throws if the period column holds DBNull.
                                             Dim YTDProfit As Double = CDbl(CYProfitRow.Item(DBPeriod))
                                             YTDProfit = YTDProfit - Amount
-                                            RoundDouble(YTDProfit, 2)
+                                            YTDProfit = RoundDouble(YTDProfit, 2)
                                             CYProfitRow.Item(DBPeriod) = YTDProfit
                                         End If
                                     Case "4" 'positive balance
                                         If DBPeriod <> "NoMatch" Then
                                             Dim YTDProfit As Double = CDbl(CYProfitRow.Item(DBPeriod))
                                             YTDProfit = YTDProfit - Amount
-                                            RoundDouble(YTDProfit, 2)
+                                            YTDProfit = RoundDouble(YTDProfit, 2)
                                             CYProfitRow.Item(DBPeriod) = YTDProfit
                                         End If
                                 End Select
@@ -160,14 +160,14 @@ Module modGLUtil
                                         If DBPeriod <> "NoMatch" Then
                                             Dim YTDProfit As Double = CDbl(CYProfitRow.Item(DBPeriod))
                                             YTDProfit = YTDProfit + Amount
-                                            RoundDouble(YTDProfit, 2)
+                                            YTDProfit = RoundDouble(YTDProfit, 2)
                                             CYProfitRow.Item(DBPeriod) = YTDProfit
                                         End If
                                     Case "4" 'positive balance
                                         If DBPeriod <> "NoMatch" Then
                                             Dim YTDProfit As Double = CDbl(CYProfitRow.Item(DBPeriod))
                                             YTDProfit = YTDProfit + Amount
-                                            RoundDouble(YTDProfit, 2)
+                                            YTDProfit = RoundDouble(YTDProfit, 2)
                                             CYProfitRow.Item(DBPeriod) = YTDProfit
                                         End If
                                 End Select
@@ -202,13 +202,13 @@ Module modGLUtil
     End Sub
 
     ''' <summary>
-    ''' CInt rounds halves to even, so 2.5 with 0 places gives 2 and 3.5 gives 4. The result is
+    ''' Math.Round rounds halves to even, so 2.5 with 0 places gives 2 and 3.5 gives 4. The result is
     ''' returned as an Object.
     ''' </summary>
     Public Function RoundDouble(ByVal r As Double, ByVal places As UInt16)
         Dim Factor As Double
         Factor = 10 ^ places
-        Return CInt(r * Factor) / Factor
+        Return Math.Round(r * Factor) / Factor
     End Function
 
 End Module
