@@ -1,5 +1,6 @@
 Imports System.Data.OleDb
 Imports System.IO
+Imports System.Globalization
 
 Module modGLYearEnd
 
@@ -59,7 +60,7 @@ Module modGLYearEnd
         '--Increment the Old Company Number by 1 to get the new company
         '--and save the information in o_NewCompany for use later
         o_NewCompany = Mid(frmMain.g_CmpNo, 1, 2).ToString & _
-                        (CDbl(Mid(frmMain.g_CmpNo, 3, 4)) + 1).ToString
+                        (CDbl(Mid(frmMain.g_CmpNo, 3, 4)) + 1).ToString.PadLeft(Len(Mid(frmMain.g_CmpNo, 3, 4)), "0"c)
         ' When the user agrees to overwrite, the File.Copy below replaces the existing file.
         If File.Exists(frmMain.g_DatabasePath & "\" & "C" & o_NewCompany & ".mdb") = True Then
             If MsgBox("Database 'C" & o_NewCompany & ".mdb' already exists.  Do you want to continue and overwrite the existing database?", MsgBoxStyle.YesNo, "Year-End Company") = MsgBoxResult.No Then
@@ -110,9 +111,8 @@ Module modGLYearEnd
             cmp_Destination.cmpPeriod13Cutoff = cmp_Destination.cmpPeriod13Cutoff.AddYears(1)
         End If
 
-        frmMain.MainDataSet.SHCMP.AddSHCMPRow(cmp_Destination)
-
         Try
+            frmMain.MainDataSet.SHCMP.AddSHCMPRow(cmp_Destination)
             ' If this update fails, the copied database files stay on disk and nothing inside them
             ' has been changed yet.
             daCompanies.Update(frmMain.MainDataSet.SHCMP)
@@ -131,9 +131,10 @@ Module modGLYearEnd
 
         cmd_GnCmd = New OleDbCommand("", con_GnConn)
 
+        Try
         con_GnConn.Open()
 
-        cmd_GnCmd.CommandText = "DELETE * FROM SHDAT WHERE DatDate <=#" & frmMain.g_CmpFYEnd.ToString & "#"
+        cmd_GnCmd.CommandText = "DELETE * FROM SHDAT WHERE DatDate <=#" & CDate(frmMain.g_CmpFYEnd).ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
         cmd_GnCmd.ExecuteNonQuery()
 
         frmGLYearEndCompany.YECProgress.Value = 20
@@ -152,7 +153,7 @@ Module modGLYearEnd
 
         ' Jet treats a date minus a number as that many days, so this removes deposits dated 560
         ' days or more before today.
-        cmd_GnCmd.CommandText = "DELETE * from BRDeposits Where BRDate <= #" & Date.Today.ToShortDateString & "# -560"
+        cmd_GnCmd.CommandText = "DELETE * from BRDeposits Where BRDate <= #" & Date.Today.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# -560"
         cmd_GnCmd.ExecuteNonQuery()
 
         '--Remove the deposits that originated from A/P
@@ -261,7 +262,7 @@ Module modGLYearEnd
 
 
         ' This adds the profit read at step 161 to the retained earnings opening balance.
-        obj_Value = "Update SHACT Set ActBeg = ActBeg + " & g_DstAcct.ToString
+        obj_Value = "Update SHACT Set ActBeg = ActBeg + " & g_DstAcct.ToString(CultureInfo.InvariantCulture)
         obj_Value = obj_Value & " Where ActAcct = ?"
 
 
@@ -305,7 +306,10 @@ Module modGLYearEnd
 
         Application.DoEvents()
 
-        con_GnConn.Close()
+        Finally
+            If rs_FrmYear IsNot Nothing AndAlso Not rs_FrmYear.IsClosed Then rs_FrmYear.Close()
+            con_GnConn.Close()
+        End Try
 
         ' The recalculation runs against the new company. The connection is then switched back, so
         ' the user stays in the closing company.
@@ -332,7 +336,10 @@ Module modGLYearEnd
 
         frmGLYearEndCompany.Close()
 
-        MsgBox("Year-End Company process completed successfully.", MsgBoxStyle.Information, "Year-End Company")
+        ' The recalculation has already shown its own error when it could not save the balances.
+        If Not frmGLRecalc.bSaveFailed Then
+            MsgBox("Year-End Company process completed successfully.", MsgBoxStyle.Information, "Year-End Company")
+        End If
     End Sub
 
 
