@@ -20,9 +20,8 @@ Module modGNDatabaseVersioning
 
         Dim strCompanyDBPath As String
 
-        ' RunUpgradeScript reads this module-level value only when it is Nothing. Company
-        ' databases upgraded from this method are therefore judged by the main database's version,
-        ' not by their own.
+        ' RunUpgradeScript rereads this module-level value from each database it upgrades, so
+        ' company databases upgraded from this method are judged by their own version.
         CurrentDBVersion = GetDBVersion(DatabaseConnectionString)
 
         ' Version compares component by component, and a missing component ranks below 0. So
@@ -118,6 +117,7 @@ Module modGNDatabaseVersioning
         Dim dbDB, dbDBO As DAO.Database
 
         Dim Tdef As DAO.TableDef
+        Dim bCopyError As Boolean = False
 
         If File.Exists(NewDBPath) = True And OldDBPath <> NewDBPath Then
             File.Delete(NewDBPath)
@@ -149,19 +149,27 @@ Module modGNDatabaseVersioning
         For Each Tdef In dbDB.TableDefs
             'Ignore all system tables
             If InStr(Tdef.Name, "MSys", vbTextCompare) <= 0 Then
-                ' A table missing from the template, or whose insert fails, is skipped silently.
-                ' If the DELETE succeeded, that table is left empty.
+                ' A table missing from the template, or whose insert fails, is noted, and the
+                ' method returns False without stamping the version. If the DELETE succeeded,
+                ' that table is left empty.
                 Try
                     dbDBO.Execute("DELETE * FROM " & Tdef.Name)
                     ' The upgraded copy is read through Jet's [file path].[table] syntax, so both
                     ' files must be reachable from this machine.
                     dbDBO.Execute("INSERT INTO " & Tdef.Name & " SELECT * FROM [" & NewDBPath.Replace(".mdb", "_copy.mdb") & "].[" & Tdef.Name & "]")
                 Catch ex As Exception
+                    bCopyError = True
                 End Try
             End If
         Next Tdef
 
-        ' The version is stamped after the copy even if some tables failed above.
+        If bCopyError = True Then
+            dbDBO.Close()
+            dbDB.Close()
+            Return False
+        End If
+
+        ' The version is stamped only after every table has copied.
         dbDBO.Execute("UPDATE 000DBVersion SET VersionNo = '" & RequiredDBVersion.ToString & "'")
         dbDBO.Close()
         dbDB.Close()
@@ -198,10 +206,8 @@ Module modGNDatabaseVersioning
             strDBName = Path.GetFileNameWithoutExtension(DatabasePath)
         End If
 
-        If CurrentDBVersion Is Nothing Then
-            strConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabasePath
-            CurrentDBVersion = GetDBVersion(strConnectionString)
-        End If
+        strConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabasePath
+        CurrentDBVersion = GetDBVersion(strConnectionString)
 
         ' Below 6.3.1, a Main database ends the whole process at once. Any other type only returns
         ' False.
@@ -224,9 +230,9 @@ Module modGNDatabaseVersioning
                     Directory.CreateDirectory(strBackupDB)
                 End If
 
-                ' Month, day and year are joined without padding: month 1, day 5 gives "15"
+                ' Month and day are padded to two digits: month 1, day 5 gives "0105"
                 ' followed by the four-digit year.
-                strBackupDB = strBackupDB & "\" & strDBName & "_" & Today.Month.ToString & Today.Day.ToString & Today.Year.ToString & ".mdb"
+                strBackupDB = strBackupDB & "\" & strDBName & "_" & Today.Month.ToString("00") & Today.Day.ToString("00") & Today.Year.ToString & ".mdb"
 
                 ' DatabasePath here is the "_copy" file, so the backup holds the contents from
                 ' before the upgrade, under a name containing "_copy_".
@@ -262,6 +268,7 @@ Module modGNDatabaseVersioning
         Catch ex As Exception
             MsgBox("An error occured retrieving the list of available upgrade files." & ControlChars.NewLine & ex.Message, MsgBoxStyle.Critical, "JobSuper Upgrade Error")
             Application.Exit()
+            Return False
         End Try
 
         ' Sorting by Version runs scripts oldest first.
@@ -299,7 +306,13 @@ Module modGNDatabaseVersioning
             Dim scriptContents As String, sScriptPath As String, sScripts() As String
 
             sScriptPath = Application.StartupPath() & "\DBScripts\" & DatabaseType & "DBUpgrade_" + scriptVersion.ToString + ".sql"
-            scriptContents = GetFileContents(sScriptPath)
+            strErr = ""
+            scriptContents = GetFileContents(sScriptPath, strErr)
+            If strErr <> "" Then
+                stBackupScriptStreamWriter.WriteLine(Now.ToShortDateString() & vbTab & strDBName & ": " & sScriptPath & vbCrLf &
+                                                        strErr & vbCrLf & vbCrLf)
+                bScriptError = True
+            End If
             ' Statements are split on every ";", so a script may use semicolons only as statement
             ' terminators, never inside literals.
             sScripts = Split(scriptContents, ";")
@@ -337,6 +350,7 @@ Module modGNDatabaseVersioning
         Next
 
         stBackupScriptStreamWriter.Close()
+        oleConnection.Close()
 
         If bScriptError = True Then
             Return False
@@ -437,10 +451,19 @@ Module modGNDatabaseVersioning
         ' before appending index object to indexes collection.
         ' Trap object-defined properties to avoid errors with subsequent code modifications.
 
-        For ci = 0 To NewTableDef.Indexes.Count - 1
-            SourceIndex = SourceTableDef.Indexes.Item(NewTableDef.Indexes(ci).Name)
+        For ci = 0 To SourceTableDef.Indexes.Count - 1
+            SourceIndex = SourceTableDef.Indexes.Item(ci)
             If SourceIndex.Foreign = False Then
-                NewIndex = NewTableDef.Indexes(ci)
+                NewIndex = NewTableDef.CreateIndex(SourceIndex.Name)
+                NewIndex.Primary = SourceIndex.Primary
+                NewIndex.Unique = SourceIndex.Unique
+                NewIndex.Required = SourceIndex.Required
+                NewIndex.IgnoreNulls = SourceIndex.IgnoreNulls
+                For Each SourceField In SourceIndex.Fields
+                    NewField = NewIndex.CreateField(SourceField.Name)
+                    NewField.Attributes = SourceField.Attributes
+                    NewIndex.Fields.Append(NewField)
+                Next
                 For cp = NewIndex.Properties.Count To SourceIndex.Properties.Count - 1
                     SourceProp = SourceIndex.Properties.Item(cp)
                     NewProp = NewIndex.CreateProperty(SourceProp.Name, _
@@ -448,6 +471,7 @@ Module modGNDatabaseVersioning
                     NewProp.Value = SourceProp.Value
                     NewIndex.Properties.Append(NewProp)
                 Next cp
+                NewTableDef.Indexes.Append(NewIndex)
             End If
         Next ci
 

@@ -74,6 +74,11 @@ Namespace Global.DAO
         Public Property Unique As Boolean
         Public Property Primary As Boolean
         Public Property Foreign As Boolean
+        Public Property Required As Boolean
+        Public Property IgnoreNulls As Boolean
+        Public Function CreateField(Optional Name As Object = Nothing) As Field
+            Return New Field With {.Name = CStr(Name)}
+        End Function
     End Class
 
     Public Class TableDef
@@ -82,6 +87,9 @@ Namespace Global.DAO
         Public ReadOnly Property Indexes As New Coll(Of Index)
         Public Function CreateField(Optional Name As Object = Nothing, Optional Type As Object = Nothing, Optional Size As Object = Nothing) As Field
             Return New Field With {.Name = CStr(Name), .Type = CShort(If(Type, 10S)), .Size = CInt(If(Size, 0))}
+        End Function
+        Public Function CreateIndex(Optional Name As Object = Nothing) As Index
+            Return New Index With {.Name = CStr(Name)}
         End Function
     End Class
 
