@@ -29,14 +29,14 @@ Module modGNJoinTables
 
         For Each dr1 In DataTable1.Select(Filter)
             If Not JoinedTable.Rows.Contains(dr1(PrimaryKey)) Then
-                ' A child row without a parent gives Nothing, which throws when a field comes from
-                ' DataTable2.
+                ' A child row without a parent gives Nothing, so fields that come from DataTable2
+                ' are left empty.
                 dr2 = dr1.GetParentRow(DataRelation)
                 dr = JoinedTable.NewRow()
                 For Each strColumn In Split(NewFieldList, ",")
                     If DataTable1.Columns.Contains(strColumn) Then
                         dr(strColumn) = dr1(strColumn)
-                    Else
+                    ElseIf dr2 IsNot Nothing Then
                         dr(strColumn) = dr2(strColumn)
                     End If
                 Next
