@@ -414,6 +414,22 @@ Public Class APEntryTests
         Assert.Equal("500 1 7 200|300 1 7 200|200 1 7 300", Scalar(CompanyDB, "SELECT group_concat(DatAmnt || ' ' || DatPrno || ' ' || DatJbNo || ' ' || DatPhNo, '|') FROM (SELECT * FROM APDATTEMP ORDER BY DatPhNo)"))
     End Sub
 
+    <Fact>
+    Public Sub APostingStoppedByAMissingAccountPostsEachInvoiceOnceWhenRunAgain()
+        Dim m = StartWithCompany()
+        Dim f = EnterInvoice(m)
+        TypeInvoice(f, "INV-2", "300")
+        APSetup.Exec("UPDATE APDATTEMP SET DatGlNo='000-999-00000' WHERE DatInNo='INV-2'")
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHDAT WHERE DatSor='AP'")))
+        APSetup.Exec("UPDATE APDATTEMP SET DatGlNo='000-420-00000'")
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Contains("2 record(s) posted successfully.", Messages)
+        Assert.Equal("1300|INV-1,INV-2", Scalar(CompanyDB, "SELECT (SELECT VenPurYTD FROM APVEN) || '|' || group_concat(DatInNo) FROM (SELECT DatInNo FROM JCJTD ORDER BY DatInNo)"))
+    End Sub
+
 End Class
 
 ''' <summary>Check writing and bank reconciliation.</summary>
@@ -509,6 +525,19 @@ Public Class APChecksTests
         Assert.Equal("{APCHKREG.RegChkAccNo} = 1 ", rpt.RecordSelectionFormula)
         Dim ff = rpt.DataDefinition.FormulaFields
         Assert.Equal("'Bank Reconciliation - Summary'|'Test Builders Inc'|5000|980|4020", ff("Title").Text & "|" & ff("CmpName").Text & "|" & ff("OpenBal").Text & "|" & ff("Checks").Text & "|" & ff("EndBalance").Text)
+    End Sub
+
+    <Fact>
+    Public Sub AVendorsTickSelectsItsInvoicesAndItsUntickLeavesThemUnpaid()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatIDat, DatTerm, DatAmnt, DatDisc, DatGlNo) VALUES ('AP', 1, 'INV-8', '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 500, 10, '000-420-00000')")
+        Dim f = SelectInvoiceToPay(m)
+        Dim sSelected As String = "SELECT group_concat(DatSelect<>0, '|') FROM JCJTD"
+        TickRow(f.grdEX1, 0)
+        Assert.Equal("1|1", Scalar(CompanyDB, sSelected))
+        TickRow(f.grdEX1, 0)
+        Assert.Equal("0|0", Scalar(CompanyDB, sSelected))
+        Assert.Equal(0D, CDec(f.txtCashReq.Value))
     End Sub
 
 End Class
