@@ -148,6 +148,19 @@ Public Class APMaintenanceTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM APREC")))
     End Sub
 
+    <Fact>
+    Public Sub AnEditedVendorKeepsItsType()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        DoubleClickNode(m.tvwAPMaint, "Vendors")
+        OnForm(Of frmAPVendorDetail)(Sub(d)
+                                         d.txtCity.Text = "Keizer"
+                                         d.btnOK.PerformClick()
+                                     End Sub)
+        Forms.frmAPVendor.btnEdit.PerformClick()
+        Assert.Equal("Keizer|1", Scalar(CompanyDB, "SELECT VenCity || '|' || VenType FROM APVEN"))
+    End Sub
+
 End Class
 
 ''' <summary>Invoice entry and posting, and voiding entries.</summary>
@@ -540,6 +553,31 @@ Public Class APChecksTests
         Assert.Equal(0D, CDec(f.txtCashReq.Value))
     End Sub
 
+    <Fact>
+    Public Sub TheDetailOfTheBankReconciliationSelectsTheTickedChecks()
+        Dim m = StartWithCompany()
+        For Each iChk In {100, 101}
+            APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo, regGross) VALUES (1, " & iChk & ", '" & Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00', 1, 500)")
+        Next
+        Dim sFormula As String = ""
+        OnForm(Of frmBRBankRecRpt)(Sub(r)
+                                       r.btnDetail.Checked = True
+                                       r.btnPrint.PerformClick()
+                                       Pump(10)
+                                       sFormula = Forms.frmGNReportView.oRpt.RecordSelectionFormula
+                                       Forms.frmGNReportView.Close()
+                                       r.Close()
+                                   End Sub)
+        OnForm(Of frmBRBankRec)(Sub(d)
+                                    TickRow(d.grdEXChecks, 0)
+                                    TickRow(d.grdEXChecks, 1)
+                                    d.btnPrint.PerformClick()
+                                    d.Close()
+                                End Sub)
+        ClickRibbon(m.cmdAPBankRec)
+        Assert.EndsWith("' AND ({BRDeposits.BRRefr} in ['100','101'])", sFormula)
+    End Sub
+
 End Class
 
 ''' <summary>The Payables utilities.</summary>
@@ -604,6 +642,20 @@ Public Class APUtilityTests
         Assert.Equal(101L, CLng(Scalar(CompanyDB, "SELECT group_concat(regCheckNo) FROM APCHKREG")))
     End Sub
 
+    <Fact>
+    Public Sub ACheckNumberChangedTwiceTakesTheSecondNumber()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1)")
+        APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatChNo, DatCAct, DatPaidFlag) VALUES ('AP', 1, 'INV-3', 100, 1, -1)")
+        OnForm(Of frmAPUtilChgChkNum)(Sub(d)
+                                          APSetup.TypeInCell(d.grdEX1, "regCheckNo", "150")
+                                          APSetup.TypeInCell(d.grdEX1, "regCheckNo", "175")
+                                          d.Close()
+                                      End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Change Check Number")
+        Assert.Equal("175|175", Scalar(CompanyDB, "SELECT (SELECT regCheckNo FROM APCHKREG) || '|' || (SELECT DatChNo FROM JCJTD)"))
+    End Sub
+
 End Class
 
 ''' <summary>The Payables reports: each form hands its report and formulas to the report viewer.</summary>
@@ -656,6 +708,21 @@ Public Class APReportTests
         Assert.Equal("Job to Date Cost - Vendor Audit Summary - All Items", CStr(rpt.DataDefinition.ParameterFields("Title").CurrentValues.Cast(Of CrystalDecisions.Shared.ParameterDiscreteValue).Single.Value))
         Assert.Empty(rpt.DataDefinition.FormulaFields)
         Assert.False(m.g_FromPopupMenu)
+    End Sub
+
+    <Fact>
+    Public Sub TheCashFlowForecastTotalsOpenInvoicesToTheCent()
+        Dim m = StartWithCompany()
+        For Each sInv In {"'INV-1', 250.40, 0", "'INV-2', 100.30, 0.50"}
+            APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatDDat, DatInNo, DatAmnt, DatDisc) VALUES ('AP', 1, '" & Today.ToString("yyyy-MM-dd") & " 00:00:00', " & sInv & ")")
+        Next
+        OnForm(Of frmAPRptCashFlow)(Sub(d)
+                                        d.btnOK.PerformClick()
+                                        d.Close()
+                                    End Sub)
+        DoubleClickNode(m.tvwAPReports, "Cash Flow Forecast")
+        Pump(10)
+        Assert.Equal(350.2, CDbl(Forms.frmGNReportView.oRpt.DataDefinition.FormulaFields("Formula3").Text), 2)
     End Sub
 
 End Class
