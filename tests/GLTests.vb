@@ -512,6 +512,22 @@ Public Class GLReportTests
         Assert.Contains("CmpName = 'Test Builders Inc'", text)
     End Sub
 
+    <Fact>
+    Public Sub TheInquiryOfAnAccountInAChosenMonthEndsWithThatMonthsTransactions()
+        Dim m = StartOnGL()
+        Query(CompanyDB, "UPDATE SHACT SET ActBeg=1000 WHERE ActAcct='000-100-00000'")
+        Query(CompanyDB, "INSERT INTO SHDAT (RecCounter, DatSor, DatDate, DatAcct, DatDbit, DatCrdt) VALUES (1, 'AR', '" & m.g_CmpFYStart.ToString("yyyy-MM-dd") & " 00:00:00', '000-100-00000', 300, 0)")
+        Query(CompanyDB, "INSERT INTO SHDAT (RecCounter, DatSor, DatDate, DatAcct, DatDbit, DatCrdt) VALUES (2, 'AP', '" & m.g_CmpFYStart.AddMonths(1).ToString("yyyy-MM-dd") & " 00:00:00', '000-100-00000', 0, 50)")
+        DoubleClickNode(m.tvwGLReports, "Account Balance Inquiry")
+        Dim f = Forms.frmGLAcctBalInquiry
+        f.cboPeriod.SelectedIndex = 1
+        f.txtAccount.Text = "100"
+        LeaveControl(f.txtAccount)
+        Assert.Equal(1, f.grdEX1.RowCount)
+        Assert.Equal(1000D, CDec(f.txtBegBal.Value))
+        Assert.Equal(1300D, CDec(f.txtEndBal.Value))
+    End Sub
+
 End Class
 
 ''' <summary>G/L utilities: clearing, inserting, renumbering, recalculating and closing the year.</summary>
@@ -728,6 +744,23 @@ Public Class GLUtilityTests
         Next
         Assert.Equal("DataBase '" & lastFile & "' does not exist.", Messages.Last)
         Assert.Equal(3, Messages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ClearTransactionsForAllMonthsAsksFirstAndKeepsThemOnNo()
+        Dim m = StartOnGL()
+        History("AR", Today, "000-100-00000", 10, 0)
+        History("JC", Today, "000-100-00000", 0, 10)
+        OnForm(Of frmGLClearTrans)(Sub(f)
+                                       f.cboMonth.SelectedIndex = 0
+                                       Answer(MsgBoxResult.No)
+                                       f.btnOK.PerformClick()
+                                       ClickLater(f.btnCancel)
+                                   End Sub)
+        DoubleClickNode(m.tvwGLUtil, "Clear Transactions")
+        Assert.Equal({"Are you sure you want to clear all Tranactions?"}, Messages)
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM SHDAT"))
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM BRDeposits"))
     End Sub
 
 End Class
