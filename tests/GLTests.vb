@@ -226,6 +226,28 @@ Public Class GLMaintenanceTests
         Assert.Equal("Accounts Payable", Scalar(CompanyDB, "SELECT SorDesc FROM GLSOR WHERE SorCode='AP'"))
     End Sub
 
+    <Fact>
+    Public Sub TwoCheckedDepartmentsAreDeletedWithTheAccountsOfBoth()
+        Dim m = StartOnGL()
+        For Each n In {25, 26}
+            Query(CompanyDB, "INSERT INTO GLDept (DeptNo, DeptName) VALUES (" & n & ", 'Dept " & n & "')")
+            Query(CompanyDB, "INSERT INTO SHACT (ActAcct, ActType, ActGroup, ActDesc) VALUES ('0" & n & "-100-00000', '0', '0', 'Cash')")
+        Next
+        DoubleClickNode(m.tvwGLMaint, "Departments")
+        Dim f = Forms.frmGLDept
+        ' Department 25 is checked last, so it is the current row.
+        For Each n In {26, 25}
+            Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("DeptNo"), ConditionOperator.Equal, n, -1, 1))
+            f.grdEX1.GetRow.IsChecked = True
+        Next
+        Answer(MsgBoxResult.Yes)
+        f.btnDelete.PerformClick()
+        Pump()
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLDept WHERE DeptNo IN (25, 26)"))
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '025-%' OR ActAcct LIKE '026-%'"))
+        Assert.Equal(24L, Count("SELECT COUNT(*) FROM SHACT WHERE ActAcct LIKE '000-%'"))
+    End Sub
+
 End Class
 
 ''' <summary>G/L entry: journal entries and cash receipts, accepted and posted.</summary>
@@ -526,6 +548,26 @@ Public Class GLReportTests
         Assert.Equal(1, f.grdEX1.RowCount)
         Assert.Equal(1000D, CDec(f.txtBegBal.Value))
         Assert.Equal(1300D, CDec(f.txtEndBal.Value))
+    End Sub
+
+    <Fact>
+    Public Sub TheStandardStatementsAfterAnIncomeStatementWithPeriod13LeavePeriod13Out()
+        Dim m = StartOnGL()
+        OnForm(Of frmGLRptFinancials)(Sub(f)
+                                          Pump(20)
+                                          f.cboReportsDest.SelectedIndex = 0
+                                          f.btnIncStmt.Checked = True
+                                          f.cboRptOption.SelectedIndex = 1
+                                          f.btnOK.PerformClick()
+                                          Viewers().ForEach(Sub(x) x.Close())
+                                          f.btnStdRpts.Checked = True
+                                          f.btnOK.PerformClick()
+                                          ClickLater(f.btnCancel)
+                                      End Sub)
+        DoubleClickNode(m.tvwGLReports, "Financial Statements")
+        Dim v = Viewers()
+        Assert.Equal(3, v.Count)
+        Assert.All(v, Sub(x) Assert.Equal("False", x.oRpt.DataDefinition.FormulaFields("P13").Text))
     End Sub
 
 End Class
