@@ -807,6 +807,31 @@ Public Class JCEntryTests
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDATTEMP")))
     End Sub
 
+    <Fact>
+    Public Sub TheTotalsCountALineOnceWhileItIsTypedAndWhenItIsEditedAgain()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
+        Dim f = Forms.frmJCDataEntry
+        f.txtSource.Text = "JC"
+        LeaveBox(f.txtSource)
+        Dim g = f.grdEX1
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", "300")
+        TypeCell(g, "DatDebit", "000-125-00042")
+        g.UpdateData()
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", "200")
+        TypeCell(g, "DatCredit", "000-100-00000")
+        Assert.Equal({300D, 200D}, {CDec(f.txtTotalDebit.Value), CDec(f.txtTotalCredit.Value)})
+        g.UpdateData()
+        g.Row = 1
+        TypeCell(g, "DatAmnt", "300")
+        Assert.Equal({300D, 300D}, {CDec(f.txtTotalDebit.Value), CDec(f.txtTotalCredit.Value)})
+    End Sub
+
 End Class
 
 ''' <summary>Closing statements: the job the statement closes must keep its own WIP account.</summary>
@@ -867,6 +892,38 @@ Public Class JCClosingTests
         Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-420-00042'")))
         Assert.Equal(4L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHDAT WHERE PostedFrom='ClosingStatement'")))
         Assert.Equal(0L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCCSTEMP")))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingLinesWhoseOtherAccountWasClearedPostToTheirOwnAccountAndCostTheJob()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        DoubleClickNode(m.tvwJCEntry, "Enter Closing Statements")
+        Dim f = Forms.frmJCClosingStmt
+        f.txtProjNo.Text = "3"
+        f.txtJobNo.Text = "42"
+        LeaveBox(f.txtJobNo)
+        Dim g = f.grdEX1
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatPhNo", "400")
+        TypeCell(g, "DatAmnt", "500")
+        TypeCell(g, "DatCredit", "")
+        g.UpdateData()
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", "500")
+        TypeCell(g, "DatDebit", "")
+        TypeCell(g, "DatCredit", "000-100-00000")
+        g.UpdateData()
+        RaiseClick(f.btnAccept)
+        Answer(MsgBoxResult.Yes)
+        RaiseClick(f.btnPost)
+        Pump()
+        Dim baln = "ActBaln" & Today.Month
+        Assert.Equal(-500.0, CDbl(Scalar(CompanyDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
+        Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-420-00042'")))
+        Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT JPhJtdD FROM JCJPH WHERE JPhJbNo=42 AND JPhPhNo=400")))
     End Sub
 
 End Class
