@@ -577,6 +577,26 @@ Public Class JCReportTests
                                                                      End Sub))
     End Sub
 
+    <Fact>
+    Public Sub AJobNotInTheChosenProjectReachesNoReport()
+        Dim m = StartJobCost()
+        AddJobRows()
+        Dim errs As New List(Of String)
+        Assert.Equal("(no report)", Run(Of frmJCRptJTD)(Sub() DoubleClick(Leaves(m, "JTD Detail")(0)), Sub(d)
+                                                                                                        d.txtProjNo.Text = "3"
+                                                                                                        d.txtJobNo.Text = "43"
+                                                                                                    End Sub, Sub(d) errs.Add(d.ErrorProvider1.GetError(d.txtJobNo))))
+        Assert.Equal("(no report)", Run(Of frmJCRptGP)(Sub() DoubleClick(Leaves(m, "Sales and Gross Profit")(1)), Sub(d)
+                                                                                                                   d.txtProjNo.Text = "3"
+                                                                                                                   d.txtJobNo.Text = "43"
+                                                                                                               End Sub, Sub(d) errs.Add(d.ErrorProvider1.GetError(d.txtJobNo))))
+        Assert.Equal("(no report)", Run(Of frmJCRptSumm)(Sub() DoubleClick(Leaves(m, "Summary")(0)), Sub(d)
+                                                                                                     d.txtProjNo.Text = "3"
+                                                                                                     d.txtJobNo.Text = "43"
+                                                                                                 End Sub, Sub(d) errs.Add(d.ErrorProvider1.GetError(d.txtJobNo))))
+        Assert.Equal({"Invalid Project/Job selection.", "Invalid Project/Job combo", "Invalid Project/Job combo"}, errs.ToArray)
+    End Sub
+
 End Class
 
 ''' <summary>Estimates: entered on a job, loaded from one job to another, cleared.</summary>
@@ -924,6 +944,26 @@ Public Class JCClosingTests
         Assert.Equal(-500.0, CDbl(Scalar(CompanyDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-100-00000'")))
         Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT " & baln & " FROM SHACT WHERE ActAcct='000-420-00042'")))
         Assert.Equal(500.0, CDbl(Scalar(CompanyDB, "SELECT JPhJtdD FROM JCJPH WHERE JPhJbNo=42 AND JPhPhNo=400")))
+    End Sub
+
+    <Fact>
+    Public Sub AJobClosedOnItsFormJournalsItsWIPToCOCUnderOneReferenceInTheLedgerAndTheDeposits()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        Exec("UPDATE JCDES SET DesCost=500 WHERE DesJbNo=42")
+        DoubleClickNode(m.tvwJCMaint, "Jobs")
+        OnForm(Of frmJCJobsDetail)(Sub(d)
+                                       d.UiTab1.SelectedTab = d.UiTabPage5
+                                       d.datpkrClosSoldDate.Value = Today
+                                       Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+                                       RaiseClick(d.btnCloseJob)
+                                       d.btnCancel.PerformClick()
+                                   End Sub)
+        RaiseClick(Forms.frmJCJobs.btnEdit)
+        Forms.frmJCJobs.Close()
+        Assert.Contains("Final Journal Entry completed successfully.  The Job is closed." & vbNewLine & "Default G/L option has been set to COC + Job No.", Messages)
+        Dim refs = Query(CompanyDB, "SELECT BRRefr FROM BRDeposits WHERE BRSor='JC' UNION ALL SELECT DatRefr FROM SHDAT WHERE PostedFrom='SetupJobs'")
+        Assert.Equal({"Job-03-00042", "Job-03-00042", "Job-03-00042", "Job-03-00042"}, refs.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
     End Sub
 
 End Class
