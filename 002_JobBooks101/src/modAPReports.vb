@@ -8,7 +8,7 @@ Module modAPReports
 
         With frmToSetup.oRpt.DataDefinition.FormulaFields
 
-            .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+            .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
             .Item("Title").Text = "'" & frmToSetup.Text & "'"
 
             Select Case frmToSetup.Text
