@@ -10,7 +10,7 @@ Module modARReports
 
         With frmToSetup.oRpt.DataDefinition.FormulaFields
 
-            .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+            .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
             .Item("Title").Text = "'" & frmToSetup.Text & "'"
 
             Dim datStart, datEnd As Janus.Windows.CalendarCombo.CalendarCombo
