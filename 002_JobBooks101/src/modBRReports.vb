@@ -6,7 +6,7 @@ Module modBRReports
     ''' </summary>
     Public Sub BRSetupReportFormulaFields(ByVal frmToSetup As frmGNReportView)
         With frmToSetup.oRpt.DataDefinition.FormulaFields
-            .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+            .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
             .Item("Title").Text = "'" & frmToSetup.Text & "'"
             .Item("Account").Text = "'" & frmBRBankRec.cboAccount.Value & "'"
             .Item("CutOffDate").Text = CrDate(frmBRBankRec.datpkrCutOff.Value)
