@@ -6,7 +6,7 @@ Module modJCReports
     ''' </summary>
     Public Sub JCSetupReportFormulaFields(ByVal frmToSetup As frmGNReportView)
         With frmToSetup.oRpt.DataDefinition.FormulaFields
-            .Item("CmpName").Text = "'" & frmMain.g_CmpName & "'"
+            .Item("CmpName").Text = "'" & Replace(frmMain.g_CmpName, "'", "''") & "'"
             .Item("ReportName").Text = "'" & frmJCRptComp.ReportName & "'"
             .Item("BasedOn").Text = "'" & frmJCRptComp.BasedOn & "'"
             .Item("JobCount").Text = CStr(frmJCRptComp.JobCount)
