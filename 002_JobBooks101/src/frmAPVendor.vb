@@ -165,7 +165,7 @@ End Sub
         ' Check jcjtd file
         wavApRec = "SELECT * FROM JCJTD " & _
                      "WHERE DatVnNo = ?" & _
-                     " and DatIDat >= #" & frmMain.g_CmpFYStart & "# "
+                     " and DatIDat >= #" & frmMain.g_CmpFYStart.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
         ' The vendor number is bound as a parameter, but the fiscal-year start is spliced into the
         ' text between # date delimiters. Entries dated before that start do not block the delete.
         Dim adoJctd As New OleDbDataAdapter(wavApRec, frmMain.g_CompanyConnection)
