@@ -403,7 +403,7 @@ Public Class frmGLJournalEntry
                 ' support date entry in this style (09151997) without separators
                 If Len(e.Value) = 8 And IsNumeric(e.Value) Then
                     ' The digits are read as month, day, year: "09151997" becomes "09/15/1997".
-                    e.Row.Cells("DatDate").Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
+                    e.Value = Mid(e.Value, 1, 2) & "/" & Mid(e.Value, 3, 2) & "/" & Mid(e.Value, 5, 4)
                 End If
         End Select
     End Sub
