@@ -228,6 +228,7 @@ Module modAPChks
             LineIndex += 1
         Next
         oGraphics.DrawString(sNote, fnt, Brushes.Black, 40, iLineTop + 5)
+        fnt.Dispose()
     End Sub
 
     ''' <summary>The check: number, date, amount in figures and words, payee and address.</summary>
@@ -250,6 +251,7 @@ Module modAPChks
                 iLineTop += 18
             End If
         Next
+        fnt.Dispose()
     End Sub
 
     ''' <summary>
