@@ -60,7 +60,7 @@ Public Class frmAPWCClass
 
         ' Any failed match, including an empty search box under an unsorted grid, sends the cursor
         ' back to row 0.
-        If found = False Then grdEX1.Row = 0
+        If found = False AndAlso grdEX1.RowCount <> 0 Then grdEX1.Row = 0
 
     End Sub
 
