@@ -63,7 +63,7 @@ Public Class frmAPWCClassLookup
         End Select
         ' A failed match moves the cursor back to the first row instead of leaving it on an older
         ' hit.
-        If Not blnFound Then
+        If Not blnFound AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
