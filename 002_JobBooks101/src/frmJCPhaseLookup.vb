@@ -99,7 +99,7 @@ Public Class frmJCPhaseLookup
                 Success = grdEX1.Find(grdEX1.RootTable.Columns("JPhDesc"), ConditionOperator.BeginsWith, txtSearch.Text, -1, 1)
         End Select
         ' A failed or skipped search moves back to the first row.
-        If Not Success Then
+        If Not Success AndAlso grdEX1.RowCount <> 0 Then
             grdEX1.Row = 0
         End If
     End Sub
