@@ -256,6 +256,61 @@ Public Class GNCompanyTests
         Assert.Equal("ADMN3", m.g_UserIDLoggedIn)
     End Sub
 
+    <Fact>
+    Public Sub ARestoreOfOneCheckedCompanyLeavesTheOtherCompanyInMainAsItIs()
+        StartWithCompany()
+        AddCompanyThroughList("02", "Second Builders")
+        Dim iOther As Integer = CInt("02" & CompanyYear)
+        Dim sZipDir As String = Path.Combine(DataFolder, "backups")
+        Directory.CreateDirectory(sZipDir)
+        Dim f = CompanyList(Cmp)
+        Forms.frmGNBackupRestore = Nothing
+        OnNextForm(Of frmGNBackupRestore)(Sub(b)
+                                              b.txtBackupFile.Text = "companies"
+                                              b.FolderBrowserDialog1.SelectedPath = sZipDir
+                                              b.btnSelectAll.PerformClick()
+                                              b.btnOption.PerformClick()
+                                          End Sub)
+        OnFileDialog()
+        Answer(MsgBoxResult.Yes)
+        f.btnBackup.PerformClick()
+        ' The second company gets an address after the backup; only the first is restored.
+        OnNextForm(Of frmGNCompany)(Sub(d)
+                                        d.txtAddr1.Text = "9 Side St"
+                                        d.btnOK.PerformClick()
+                                    End Sub)
+        CompanyList(iOther).btnEdit.PerformClick()
+        Forms.frmGNBackupRestore = Nothing
+        OnNextForm(Of frmGNBackupRestore)(Sub(b)
+                                              b.UiTab1.SelectedTab = b.tabRestore
+                                              b.btnLocate.PerformClick()
+                                              For i = 0 To b.grdRestore.RowCount - 1
+                                                  b.grdRestore.GetRow(i).IsChecked = (CInt(b.grdRestore.GetRow(i).Cells("CmpNo").Value) = Cmp)
+                                              Next
+                                              b.btnOption.PerformClick()
+                                          End Sub)
+        OnFileDialog(Path.Combine(sZipDir, "companies.zip"))
+        Answer(MsgBoxResult.Yes)
+        f.btnBackup.PerformClick()
+        Assert.Contains("Restore completed successfully.", Messages)
+        Assert.Equal("9 Side St", Scalar(MainDB, "SELECT CmpAdd1 FROM SHCMP WHERE CmpNo=" & iOther))
+    End Sub
+
+    <Fact>
+    Public Sub ACompanyWhoseNumberIsInItsYearIsCopiedWithThatYear()
+        StartWithCompany()
+        AddCompanyThroughList("02", "Second Builders")
+        OnNextForm(Of frmGNCopyCompany)(Sub(d)
+                                            d.txtCompanyNo_New.Text = "03"
+                                            d.txtCompanyName_New.Text = "Copy Builders"
+                                            d.OK_Button.PerformClick()
+                                            If Not d.IsDisposed Then d.Cancel_Button.PerformClick()
+                                        End Sub)
+        CompanyList(CInt("02" & CompanyYear)).btnCopy.PerformClick()
+        Assert.Contains("Company copied successfully and balances were not cleared.", Messages)
+        Assert.True(File.Exists(Path.Combine(DataFolder, "C03" & CompanyYear & ".mdb")))
+    End Sub
+
 End Class
 
 ''' <summary>Define Security, log-in as a different user and System Administration, from the ribbon menu.</summary>
@@ -394,6 +449,27 @@ Public Class GNSecurityTests
         Assert.Empty(Messages)
         Assert.Equal("BOSS BOSS Smith pw1|CHIEF CHIEF Smith pw1", Scalar(MainDB, "SELECT group_concat(UsrAccCode || ' ' || UsrAccName || ' ' || UsrPassword, '|') FROM (SELECT * FROM SHADM WHERE UsrAdmin<>0 AND UsrEnable<>0 AND UsrCmpNo=" & Cmp & " AND UsrAccCode<>'ADMN3' ORDER BY UsrAccCode)"))
         Assert.Equal(16L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHACC WHERE AccDataEntry<>0 AND AccAccCode IN ('BOSS', 'CHIEF')")))
+    End Sub
+
+    <Fact>
+    Public Sub AUserDeletedWhileAnotherIsAddedKeepsTheirRightsWhenSecurityIsCancelled()
+        Dim m = StartWithCompany()
+        Query(CompanyDB, "INSERT INTO SHUSR (UsrAccCode, UsrAccName, UsrEnable, UsrPassword, UsrAdmin) VALUES ('CLERK', 'Pat Clerk', -1, 'pw1', 0)")
+        Query(CompanyDB, "INSERT INTO SHACC (AccModule, AccAccCode) SELECT AccModule, 'CLERK' FROM SHACC WHERE AccAccCode='ADMN3'")
+        OnNextForm(Of frmGNSetupUsers)(Sub(u)
+                                           u.grdEX1.GetRow(0).IsChecked = True
+                                           u.btnDelete.PerformClick()
+                                           u.grdEX1.MoveToNewRecord()
+                                           TypeCell(u.grdEX1, "User ID", "TEMP")
+                                           TypeCell(u.grdEX1, "Password", "pw2")
+                                           TypeCell(u.grdEX1, "UsrAdmin", False)
+                                           u.grdEX1.UpdateData()
+                                           u.btnCancel.PerformClick()
+                                       End Sub)
+        Answer(MsgBoxResult.Yes)
+        ClickCommand(m.cmdDefineSecurity)
+        Assert.Equal("Pat Clerk", Scalar(CompanyDB, "SELECT UsrAccName FROM SHUSR WHERE UsrAccCode='CLERK'"))
+        Assert.Equal(8L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM SHACC WHERE AccAccCode='CLERK'")))
     End Sub
 
 End Class
