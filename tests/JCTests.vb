@@ -370,6 +370,54 @@ Public Class JCDrawTests
         Assert.Equal(3L, CLng(Scalar(CompanyDB, "SELECT HdrDrawNo FROM JCDrwHeader WHERE HdrProjNo=3 AND HdrJobNo=42")))
     End Sub
 
+    <Fact>
+    Public Sub ANewTemplatesPhasesTotalTheirPercentAndANegativePhaseIDIsSavedPositive()
+        Dim m = StartJobCost()
+        DoubleClickNode(m.tvwJCDraw, "Draw Schedule Template")
+        Dim phases As New Queue(Of Object())({New Object() {-1, "Foundation", 40}, New Object() {2, "Framing", 60}})
+        OnForm(Of frmJCDrwSchTmpDtlDtl)(Sub(d)
+                                            Dim p = phases.Dequeue
+                                            d.txtPhaseID.Value = p(0)
+                                            d.txtDesc.Text = p(1)
+                                            d.txtPct.Value = p(2)
+                                            d.btnOK.PerformClick()
+                                        End Sub)
+        OnForm(Of frmJCDrwSchTmpDtl)(Sub(d)
+                                         d.txtTemplate.Text = "Standard"
+                                         RaiseClick(d.btnAdd)
+                                         RaiseClick(d.btnAdd)
+                                         d.btnOK.PerformClick()
+                                     End Sub)
+        RaiseClick(Forms.frmJCDrwSchTmp.btnAdd)
+        Assert.DoesNotContain("Total Percentage does not equal 100%.  Continue?", Messages)
+        Assert.Equal("1,2", String.Join(",", Query(CompanyDB, "SELECT DrwPhaseID FROM JCDrwTemplate WHERE DrwID='Standard' ORDER BY DrwPhaseID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
+    End Sub
+
+    <Fact>
+    Public Sub APhaseIsAddedToADrawScheduleThatHasNoLinesLeft()
+        Dim m = StartJobCost()
+        Exec("INSERT INTO JCPRJ (PrjNo, PrjName) VALUES (3, 'Project 3')")
+        Exec("INSERT INTO JCDES (DesPrNo, DesJbNo, DesName) VALUES (3, 42, 'Lot 5 Elm')")
+        Exec("INSERT INTO JCDrwHeader (HdrProjNo, HdrJobNo, HdrLoanNo) VALUES (3, 42, 'L-77')")
+        DoubleClickNode(m.tvwJCDraw, "Maintain Draw Schedules")
+        OnForm(Of frmJCDrwSchEditAdd)(Sub(d)
+                                          d.txtPhaseID.Value = 1
+                                          d.txtPhase.Text = "Foundation"
+                                          d.txtPercent.Value = 100
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+        OnForm(Of frmJCDrwSchEdit)(Sub(d)
+                                       Try
+                                           RaiseClick(d.btnAdd)
+                                       Catch ex As Exception
+                                           Messages.Add(ex.ToString)
+                                       End Try
+                                       RaiseClick(d.btnClose)
+                                   End Sub)
+        RaiseClick(Forms.frmJCDrwSch.btnEdit)
+        Assert.Equal("Foundation 100", Scalar(CompanyDB, "SELECT DtlPhase || ' ' || DtlPercent FROM JCDrwDetail WHERE DtlPrjNo=3 AND DtlJobNo=42"))
+    End Sub
+
 End Class
 
 ''' <summary>The report entries of the Job Cost tab: the tree's and the popup menu's, each to the report stand-in.</summary>
