@@ -173,16 +173,7 @@ Public Class frmGLAcctBalInquiry
                 grdEX1.RootTable.FilterCondition = myexpression
                 ' SHDAT is filled after the filter is set, and SetBalances runs only after the
                 ' fill, because it sums the grid totals.
-                Select Case cboPeriod.SelectedValue
-                    Case "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12"
-                        daSHDATAdapter.FillByMonth(frmMain.CometDataSet.SHDAT, cboPeriod.SelectedValue)
-                    Case "13"
-                        daSHDATAdapter.FillByFiscalYear(frmMain.CometDataSet.SHDAT, frmMain.g_CmpFYEnd)
-                    Case "14"
-                        daSHDATAdapter.FillByPeriod13(frmMain.CometDataSet.SHDAT, frmMain.g_CmpFYEnd)
-                    Case Else
-                        daSHDATAdapter.Fill(frmMain.CometDataSet.SHDAT)
-                End Select
+                FillTransactionsForPeriod()
                 SetBalances()
             Else
                 ErrorProvider1.SetError(picAcctLookup, "Account Number not found.")
@@ -314,11 +305,8 @@ Public Class frmGLAcctBalInquiry
     End Sub
 
 
-    Private Sub cboPeriod_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPeriod.SelectedItemChanged
-        grdEX1.RemoveFilters()
-        ' Clearing before each fill keeps rows from the previous period out of the table.
-        daSHDATAdapter.ClearBeforeFill = True
-
+    ''' <summary>Fills SHDAT with the transactions of the period chosen in cboPeriod.</summary>
+    Private Sub FillTransactionsForPeriod()
         ' Values "0" to "14" must match the item values set in the designer and in
         ' SetupPeriodCombo.
         Select Case cboPeriod.SelectedValue
@@ -331,6 +319,14 @@ Public Class frmGLAcctBalInquiry
             Case "14"
                 daSHDATAdapter.FillByPeriod13(frmMain.CometDataSet.SHDAT, frmMain.g_CmpFYEnd)
         End Select
+    End Sub
+
+    Private Sub cboPeriod_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPeriod.SelectedItemChanged
+        grdEX1.RemoveFilters()
+        ' Clearing before each fill keeps rows from the previous period out of the table.
+        daSHDATAdapter.ClearBeforeFill = True
+
+        FillTransactionsForPeriod()
 
         Dim mycolumn As GridEXColumn
         mycolumn = grdEX1.RootTable.Columns("DatAcct")
