@@ -26,12 +26,18 @@ Module modGNSQLFunctions
             Dim strSQLString As String
             Dim strSQLCommand As String
             Dim arySQLStatments As Array
-            strSQLString = GetFileContents(sqlFilePath)
+            Dim strReadError As String = ""
+            strSQLString = GetFileContents(sqlFilePath, strReadError)
+            If strReadError <> "" Then
+                MsgBox("Error: Operation cannot be completed. " & vbNewLine & strReadError, MsgBoxStyle.Exclamation, "SQL Execution Failed")
+                result = False
+            End If
             ' Splitting on every semicolon also splits a semicolon inside a quoted string.
             arySQLStatments = Split(strSQLString, ";")
             For Each strSQLCommand In arySQLStatments
-                ' A chunk containing "--" anywhere is skipped whole, including any statement
-                ' before the comment in that chunk.
+                ' Text from "--" to the end of its line is removed from the chunk, so a statement
+                ' before or after a comment line in that chunk still runs.
+                strSQLCommand = System.Text.RegularExpressions.Regex.Replace(strSQLCommand, "--[^\r\n]*", "")
                 If Not strSQLCommand.Contains("--") Then
                     strSQLCommand = Replace(strSQLCommand, vbCr, " ")
                     strSQLCommand = Replace(strSQLCommand, vbLf, " ")
