@@ -321,6 +321,9 @@ Module modGNDatabaseVersioning
 
                 ' Line breaks become spaces so each statement is sent as a single line. Blank
                 ' pieces, such as the one after a final ";", are skipped.
+                ' A comment runs from "--" to the end of its line; it is removed before the line breaks go,
+                ' so it does not hide the statement after it.
+                strCommand = Regex.Replace(strCommand, "--[^\r\n]*", "")
                 strCommand = Replace(strCommand, vbCr, " ")
                 strCommand = Replace(strCommand, vbLf, " ")
 
