@@ -201,6 +201,20 @@ Public Class GNCompanyTests
     End Sub
 
     <Fact>
+    Public Sub AScriptRunsEachStatementAfterItsCommentLineAndAnUnreadableScriptFails()
+        Dim m = StartWithCompany()
+        Dim sScript As String = Path.Combine(DataFolder, "vendors.sql")
+        File.WriteAllText(sScript, "-- first vendor" & vbCrLf & "Insert Into APVEN (VenNo,VenName) Values (1,'Lumber Co');" & vbCrLf &
+            "-- second vendor" & vbCrLf & "Insert Into APVEN (VenNo,VenName) Values (2,'Steel Co');" & vbCrLf)
+        Assert.True(ExecuteSQLFile(sScript, m.g_CompanyConnection))
+        Assert.Equal(2, CInt(Scalar(CompanyDB, "SELECT COUNT(*) FROM APVEN WHERE VenNo IN (1,2)")))
+        Using fsLock As New FileStream(sScript, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.False(ExecuteSQLFile(sScript, m.g_CompanyConnection))
+        End Using
+        Assert.Single(Messages, Function(s) s.StartsWith("Error: Operation cannot be completed. "))
+    End Sub
+
+    <Fact>
     Public Sub ACompanyBackedUpToAZipIsRestoredFromIt()
         StartWithCompany()
         Dim sZipDir As String = Path.Combine(DataFolder, "backups")
