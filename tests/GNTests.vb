@@ -214,12 +214,10 @@ Public Class GNCompanyTests
         Assert.Single(Messages, Function(s) s.StartsWith("Error: Operation cannot be completed. "))
     End Sub
 
-    <Fact>
-    Public Sub ACompanyBackedUpToAZipIsRestoredFromIt()
-        StartWithCompany()
+    ''' <summary>Backs up every company, from the company list f, to companies.zip in a new backups folder; returns the zip's path.</summary>
+    Private Shared Function BackUpEveryCompany(ByVal f As frmGNCompanies) As String
         Dim sZipDir As String = Path.Combine(DataFolder, "backups")
         Directory.CreateDirectory(sZipDir)
-        Dim f = CompanyList(Cmp)
         ' The form keeps the data folder it was made with: each showing here is a new one.
         Forms.frmGNBackupRestore = Nothing
         OnNextForm(Of frmGNBackupRestore)(Sub(b)
@@ -231,8 +229,15 @@ Public Class GNCompanyTests
         OnFileDialog()
         Answer(MsgBoxResult.Yes)
         f.btnBackup.PerformClick()
+        Return Path.Combine(sZipDir, "companies.zip")
+    End Function
+
+    <Fact>
+    Public Sub ACompanyBackedUpToAZipIsRestoredFromIt()
+        StartWithCompany()
+        Dim f = CompanyList(Cmp)
+        Dim sZip As String = BackUpEveryCompany(f)
         Assert.Contains("Backup completed successfully.", Messages)
-        Dim sZip As String = Path.Combine(sZipDir, "companies.zip")
         Assert.True(File.Exists(sZip))
 
         Dim iAccounts = Scalar(CompanyDB, "SELECT COUNT(*) FROM SHACT")
@@ -275,19 +280,8 @@ Public Class GNCompanyTests
         StartWithCompany()
         AddCompanyThroughList("02", "Second Builders")
         Dim iOther As Integer = CInt("02" & CompanyYear)
-        Dim sZipDir As String = Path.Combine(DataFolder, "backups")
-        Directory.CreateDirectory(sZipDir)
         Dim f = CompanyList(Cmp)
-        Forms.frmGNBackupRestore = Nothing
-        OnNextForm(Of frmGNBackupRestore)(Sub(b)
-                                              b.txtBackupFile.Text = "companies"
-                                              b.FolderBrowserDialog1.SelectedPath = sZipDir
-                                              b.btnSelectAll.PerformClick()
-                                              b.btnOption.PerformClick()
-                                          End Sub)
-        OnFileDialog()
-        Answer(MsgBoxResult.Yes)
-        f.btnBackup.PerformClick()
+        Dim sZip As String = BackUpEveryCompany(f)
         ' The second company gets an address after the backup; only the first is restored.
         OnNextForm(Of frmGNCompany)(Sub(d)
                                         d.txtAddr1.Text = "9 Side St"
@@ -303,7 +297,7 @@ Public Class GNCompanyTests
                                               Next
                                               b.btnOption.PerformClick()
                                           End Sub)
-        OnFileDialog(Path.Combine(sZipDir, "companies.zip"))
+        OnFileDialog(sZip)
         Answer(MsgBoxResult.Yes)
         f.btnBackup.PerformClick()
         Assert.Contains("Restore completed successfully.", Messages)
