@@ -371,7 +371,7 @@ Namespace Janus.Windows.GridEX
                 Dim props As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(list)
                 Dim pv As PropertyDescriptor = props.Find(valueMember, True), pt As PropertyDescriptor = props.Find(displayMember, True)
                 For Each item As Object In list
-                    Add(New GridEXValueListItem With {.Value = pv.GetValue(item), .Text = CStr(If(pt.GetValue(item), "").ToString())})
+                    Add(New GridEXValueListItem With {.Value = pv.GetValue(item), .Text = If(pt.GetValue(item), "").ToString()})
                 Next
             End If
             If Changed IsNot Nothing Then Changed()
