@@ -13,10 +13,10 @@ Namespace Janus.Windows.CalendarCombo
 
     ' Same numbers as DateTimePickerFormat.
     Public Enum DateFormat
-        [Long] = 1
-        [Short] = 2
-        Time = 4
-        Custom = 8
+        [Long] = DateTimePickerFormat.Long
+        [Short] = DateTimePickerFormat.Short
+        Time = DateTimePickerFormat.Time
+        Custom = DateTimePickerFormat.Custom
     End Enum
 
     Public Class DropDownCalendar

@@ -6,8 +6,8 @@ Imports System.ComponentModel
 Namespace Janus.Windows.EditControls
 
     Public Enum ComboStyle
-        Combo = 1
-        DropDownList = 2
+        Combo = ComboBoxStyle.DropDown
+        DropDownList = ComboBoxStyle.DropDownList
     End Enum
 
     Public Class UIComboBoxItem

@@ -14,11 +14,11 @@ Namespace Janus.Windows.UI.Dock
 
     ' Same numbers as DockStyle.
     Public Enum PanelDockStyle
-        Top = 1
-        Bottom = 2
-        Left = 3
-        Right = 4
-        Fill = 5
+        Top = DockStyle.Top
+        Bottom = DockStyle.Bottom
+        Left = DockStyle.Left
+        Right = DockStyle.Right
+        Fill = DockStyle.Fill
     End Enum
 
     Public Enum PanelCaptionStyle
