@@ -65,7 +65,7 @@ Namespace Global.System.Data.OleDb
         Inherits DbConnection
         ' One SQLite connection per file, shared by every open OleDbConnection to it (Jet's one engine
         ' per process), with its use count.
-        Private Shared ReadOnly Shared_ As New Dictionary(Of String, KeyValuePair(Of SqliteConnection, Integer))
+        Private Shared ReadOnly SharedConnections As New Dictionary(Of String, KeyValuePair(Of SqliteConnection, Integer))
         Private _cs As String = "", _state As ConnectionState, _file As String
         Friend Sql As SqliteConnection
 
@@ -145,9 +145,9 @@ Namespace Global.System.Data.OleDb
             If _state = ConnectionState.Open Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
             _file = JetPath(Part("Data Source"))
             If Not File.Exists(_file) Then Throw New OleDbException("Could not find file '" & _file & "'.", -2147467259)
-            SyncLock Shared_
+            SyncLock SharedConnections
                 Dim e As KeyValuePair(Of SqliteConnection, Integer)
-                If Not Shared_.TryGetValue(_file, e) Then
+                If Not SharedConnections.TryGetValue(_file, e) Then
                     Dim c As New SqliteConnection("Data Source=" & _file & ";Version=3")
                     c.Open()
                     Using b As New SqliteCommand("PRAGMA busy_timeout=5000", c)
@@ -155,7 +155,7 @@ Namespace Global.System.Data.OleDb
                     End Using
                     e = New KeyValuePair(Of SqliteConnection, Integer)(c, 0)
                 End If
-                Shared_(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value + 1)
+                SharedConnections(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value + 1)
                 Sql = e.Key
             End SyncLock
             _state = ConnectionState.Open
@@ -164,13 +164,13 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Close()
             If _state <> ConnectionState.Open Then Return
-            SyncLock Shared_
-                Dim e = Shared_(_file)
+            SyncLock SharedConnections
+                Dim e = SharedConnections(_file)
                 If e.Value = 1 Then
-                    Shared_.Remove(_file)
+                    SharedConnections.Remove(_file)
                     e.Key.Close()
                 Else
-                    Shared_(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value - 1)
+                    SharedConnections(_file) = New KeyValuePair(Of SqliteConnection, Integer)(e.Key, e.Value - 1)
                 End If
             End SyncLock
             Sql = Nothing
