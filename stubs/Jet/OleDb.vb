@@ -594,26 +594,26 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbParameterCollection
         Inherits DbParameterCollection
-        Private ReadOnly L As New List(Of OleDbParameter)
+        Private ReadOnly _items As New List(Of OleDbParameter)
 
         Default Public Shadows Property Item(index As Integer) As OleDbParameter
             Get
-                Return L(index)
+                Return _items(index)
             End Get
             Set(value As OleDbParameter)
-                L(index) = value
+                _items(index) = value
             End Set
         End Property
         Default Public Shadows Property Item(name As String) As OleDbParameter
             Get
-                Return L(IndexOf(name))
+                Return _items(IndexOf(name))
             End Get
             Set(value As OleDbParameter)
-                L(IndexOf(name)) = value
+                _items(IndexOf(name)) = value
             End Set
         End Property
         Public Overloads Function Add(value As OleDbParameter) As OleDbParameter
-            L.Add(value)
+            _items.Add(value)
             Return value
         End Function
         Public Overloads Function Add(name As String, dataType As OleDbType) As OleDbParameter
@@ -630,8 +630,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function Add(value As Object) As Integer
-            L.Add(DirectCast(value, OleDbParameter))
-            Return L.Count - 1
+            _items.Add(DirectCast(value, OleDbParameter))
+            Return _items.Count - 1
         End Function
         Public Overrides Sub AddRange(values As Array)
             For Each v In values
@@ -639,59 +639,59 @@ Namespace Global.System.Data.OleDb
             Next
         End Sub
         Public Overrides Sub Clear()
-            L.Clear()
+            _items.Clear()
         End Sub
         Public Overrides Function Contains(value As Object) As Boolean
-            Return L.Contains(TryCast(value, OleDbParameter))
+            Return _items.Contains(TryCast(value, OleDbParameter))
         End Function
         Public Overrides Function Contains(value As String) As Boolean
             Return IndexOf(value) >= 0
         End Function
         Public Overrides Sub CopyTo(array As Array, index As Integer)
-            CType(L, ICollection).CopyTo(array, index)
+            CType(_items, ICollection).CopyTo(array, index)
         End Sub
         Public Overrides ReadOnly Property Count As Integer
             Get
-                Return L.Count
+                Return _items.Count
             End Get
         End Property
         Public Overrides ReadOnly Property SyncRoot As Object
             Get
-                Return L
+                Return _items
             End Get
         End Property
         Public Overrides Function GetEnumerator() As IEnumerator
-            Return L.GetEnumerator()
+            Return _items.GetEnumerator()
         End Function
         Public Overrides Function IndexOf(value As Object) As Integer
-            Return L.IndexOf(TryCast(value, OleDbParameter))
+            Return _items.IndexOf(TryCast(value, OleDbParameter))
         End Function
         Public Overrides Function IndexOf(parameterName As String) As Integer
-            Return L.FindIndex(Function(p) String.Equals(p.ParameterName, parameterName, StringComparison.OrdinalIgnoreCase))
+            Return _items.FindIndex(Function(p) String.Equals(p.ParameterName, parameterName, StringComparison.OrdinalIgnoreCase))
         End Function
         Public Overrides Sub Insert(index As Integer, value As Object)
-            L.Insert(index, DirectCast(value, OleDbParameter))
+            _items.Insert(index, DirectCast(value, OleDbParameter))
         End Sub
         Public Overrides Sub Remove(value As Object)
-            L.Remove(TryCast(value, OleDbParameter))
+            _items.Remove(TryCast(value, OleDbParameter))
         End Sub
         Public Overrides Sub RemoveAt(index As Integer)
-            L.RemoveAt(index)
+            _items.RemoveAt(index)
         End Sub
         Public Overrides Sub RemoveAt(parameterName As String)
-            L.RemoveAt(IndexOf(parameterName))
+            _items.RemoveAt(IndexOf(parameterName))
         End Sub
         Protected Overrides Function GetParameter(index As Integer) As DbParameter
-            Return L(index)
+            Return _items(index)
         End Function
         Protected Overrides Function GetParameter(parameterName As String) As DbParameter
-            Return L(IndexOf(parameterName))
+            Return _items(IndexOf(parameterName))
         End Function
         Protected Overrides Sub SetParameter(index As Integer, value As DbParameter)
-            L(index) = DirectCast(value, OleDbParameter)
+            _items(index) = DirectCast(value, OleDbParameter)
         End Sub
         Protected Overrides Sub SetParameter(parameterName As String, value As DbParameter)
-            L(IndexOf(parameterName)) = DirectCast(value, OleDbParameter)
+            _items(IndexOf(parameterName)) = DirectCast(value, OleDbParameter)
         End Sub
     End Class
 
