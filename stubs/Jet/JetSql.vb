@@ -347,7 +347,7 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
-        ' Jet's Format: m = month, n = minute (NET: M, m); a date-like text is formatted as a date.
+        ' Jet's Format: m = month, n = minute (.NET: M, m); a date-like text is formatted as a date.
         Friend Function JetFormat(v As Object, f As String) As Object
             Dim d = If(TypeOf v Is String AndAlso IsNumeric(v), Nothing, ToDate(v))
             If d Is Nothing Then Return Format(If(IsNumeric(v), CDbl(v), v), f)
