@@ -134,7 +134,7 @@ Module modGLYearEnd
         Try
         con_GnConn.Open()
 
-        cmd_GnCmd.CommandText = "DELETE * FROM SHDAT WHERE DatDate <=#" & CDate(frmMain.g_CmpFYEnd).ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
+        cmd_GnCmd.CommandText = "DELETE * FROM SHDAT WHERE DatDate <=#" & frmMain.g_CmpFYEnd.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#"
         cmd_GnCmd.ExecuteNonQuery()
 
         frmGLYearEndCompany.YECProgress.Value = 20
