@@ -117,7 +117,7 @@ Module modJCUtil
     End Sub
 
     ''' <summary>
-    ''' Deletes a job's job-to-date transactions and phases from the database, before the job itself
+    ''' Deletes a job's job-to-date transactions and phases from the database, once the job itself
     ''' is deleted.
     ''' </summary>
     Public Sub JCDeleteJobRecsFromJCJTDandJCJPH(ByVal Project As String, ByVal Job As String)
