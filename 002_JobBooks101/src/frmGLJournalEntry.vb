@@ -902,6 +902,12 @@ Public Class frmGLJournalEntry
                 frmMain.CometDataSet.BRDeposits.AcceptChanges()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+                ' Nothing is deleted from GLDATTEMP, and the unsaved rows are dropped, so the
+                ' entries can be posted again.
+                frmMain.CometDataSet.SHACT.RejectChanges()
+                frmMain.CometDataSet.SHDAT.RejectChanges()
+                frmMain.CometDataSet.BRDeposits.RejectChanges()
+                Exit Sub
             End Try
             ' Year-end adjustments are written to the current year's database: its ActBeg and
             ' ActPrior columns. Afterwards the connection is switched back to last year's file, so
