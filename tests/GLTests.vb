@@ -396,6 +396,38 @@ Public Class GLEntryTests
         Assert.Equal(0L, Count("SELECT COUNT(*) FROM GLDATTEMP"))
     End Sub
 
+    <Fact>
+    Public Sub PostingKeepsTheHeldEntriesAndAllEntriesWhoseSaveFailed()
+        Dim m = StartOnGL()
+        ' Two AP entries accepted last year, before the fiscal year moved on, are held at Post.
+        For Each l In {({"000-100-00000", 30, 0}), ({"000-350-00000", 0, 30})}
+            Query(CompanyDB, String.Format("INSERT INTO GLDATTEMP (DatSor, DatDate, DatAcct, DatDbit, DatCrdt, DatOptrID) VALUES ('AP', '{0:yyyy-MM-dd} 00:00:00', '{1}', {2}, {3}, '{4}')", m.g_CmpFYStart.AddDays(-10), l(0), l(1), l(2), m.g_UserIDLoggedIn))
+        Next
+        ' The first post cannot save the account balances: every entry stays unposted.
+        Query(CompanyDB, "CREATE TRIGGER NoSave BEFORE UPDATE ON SHACT BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        Dim f = OpenJournal(m, "ar")
+        AddLine(f.grdEX1, "100", "250", "0")
+        AddLine(f.grdEX1, "350", "0", "250")
+        Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.Contains(Messages, Function(s) s.Contains("database is locked"))
+        Assert.DoesNotContain(Messages, Function(s) s.Contains("posted successfully"))
+        Assert.Equal(4L, Count("SELECT COUNT(*) FROM GLDATTEMP"))
+        Assert.Equal(0L, Count("SELECT COUNT(*) FROM SHDAT"))
+        ' Posted again once the save works: the two entries of this year post once, the held two stay.
+        Query(CompanyDB, "DROP TRIGGER NoSave")
+        Messages.Clear()
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Pump()
+        Assert.Contains("2 record(s) posted successfully." & vbNewLine & vbNewLine & "2 record(s) held because Date is out of Fiscal Year.", Messages)
+        Assert.Equal(250.0, CDbl(Acct("000-100-00000", "ActBaln" & Today.Month)))
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM SHDAT"))
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM GLDATTEMP WHERE DatSor='AP'"))
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM GLDATTEMP"))
+    End Sub
+
 End Class
 
 ''' <summary>G/L reports: what reaches the report stand-in, and the inquiry's balances.</summary>

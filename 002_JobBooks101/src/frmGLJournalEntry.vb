@@ -752,6 +752,7 @@ Public Class frmGLJournalEntry
             Dim iPostCount As Integer = 0
             Dim iCount As Integer = 0
             Dim alHeldSources As New ArrayList
+            Dim alPosted As New ArrayList
             Dim SHACT As CometDatabaseDataSet.SHACTRow
             Dim SHDAT As CometDatabaseDataSet.SHDATRow
             Dim BRDeposits As CometDatabaseDataSet.BRDepositsRow
@@ -891,6 +892,7 @@ Public Class frmGLJournalEntry
                 frmMain.CometDataSet.BRDeposits.AddBRDepositsRow(BRDeposits)
                 tmpMaxCounter += 1
                 iPostCount += 1
+                alPosted.Add(GLDATTEMP)
             Next
 
             Try
@@ -972,9 +974,9 @@ Public Class frmGLJournalEntry
                 modGNTableAdapters.InitializeCompanyAdapters()
             End If
 
-            ' Every selected row is deleted from GLDATTEMP once the posted tables have been
-            ' written.
-            For Each GLDATTEMP As CometDatabaseDataSet.GLDATTEMPRow In ledgers
+            ' The posted rows are deleted from GLDATTEMP once the posted tables have been
+            ' written. Held rows stay for a later post.
+            For Each GLDATTEMP As CometDatabaseDataSet.GLDATTEMPRow In alPosted
                 GLDATTEMP.Delete()
             Next
             Try
