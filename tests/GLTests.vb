@@ -583,6 +583,30 @@ Public Class GLReportTests
     End Sub
 
     <Fact>
+    Public Sub TheInquiryOfTheFiscalYearOrPeriod13ShowsAndPrintsThatPeriodsTransactions()
+        Dim m = StartOnGL()
+        Query(CompanyDB, "UPDATE SHACT SET ActBeg=1000, ActBaln3=300, ActBaln13=40 WHERE ActAcct='000-100-00000'")
+        Query(CompanyDB, "INSERT INTO SHDAT (RecCounter, DatSor, DatDate, DatAcct, DatDbit, DatCrdt) VALUES (1, 'AR', '" & m.g_CmpFYStart.AddMonths(2).ToString("yyyy-MM-dd") & " 00:00:00', '000-100-00000', 300, 0)")
+        Query(CompanyDB, "INSERT INTO SHDAT (RecCounter, DatSor, DatDate, DatAcct, DatDbit, DatCrdt) VALUES (2, 'AR', '" & m.g_CmpFYEnd.AddDays(5).ToString("yyyy-MM-dd") & " 00:00:00', '000-100-00000', 40, 0)")
+        DoubleClickNode(m.tvwGLReports, "Account Balance Inquiry")
+        Dim f = Forms.frmGLAcctBalInquiry
+        Dim fyEnd = m.g_CmpFYEnd.ToString("yyyy, M, d", Globalization.CultureInfo.InvariantCulture)
+        ' Fiscal Year: the year's transaction from the beginning balance; Period 13: the later one after all twelve months.
+        For Each p In {({"Fiscal Year", "1000", "1300", "<="}), ({"Period 13", "1300", "1340", ">"})}
+            f.cboPeriod.SelectedIndex = f.cboPeriod.Items.Cast(Of Object).ToList.FindIndex(Function(x) x.ToString = p(0))
+            f.txtAccount.Text = "100"
+            LeaveControl(f.txtAccount)
+            Assert.Equal(1, f.grdEX1.RowCount)
+            Assert.Equal(CDec(p(1)), CDec(f.txtBegBal.Value))
+            Assert.Equal(CDec(p(2)), CDec(f.txtEndBal.Value))
+            f.btnPrint.PerformClick()
+            Dim v = Viewers().Single
+            Assert.Equal("{SHDAT.DatAcct} = '000-100-00000' and {SHDAT.DatDate} " & p(3) & " DateTime (" & fyEnd & ", 0, 0, 0)", v.oRpt.RecordSelectionFormula)
+            v.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TheStandardStatementsAfterAnIncomeStatementWithPeriod13LeavePeriod13Out()
         Dim m = StartOnGL()
         OnForm(Of frmGLRptFinancials)(Sub(f)

@@ -199,7 +199,8 @@ Public Class frmGLAcctBalInquiry
             dBalance = AcctRow.ActBeg
             ' This keys on the item's position, not its value. Index n adds ActBaln1 through
             ' ActBaln(n-1) to ActBeg, so index 4 gives ActBeg + ActBaln1 + ActBaln2 + ActBaln3.
-            ' "All" (index 0) and any index above 13 match no case and show ActBeg alone.
+            ' "All" (index 0) and "Fiscal Year" (index 13) match no case and show ActBeg alone;
+            ' "Period 13" (index 14) starts after all twelve months.
             Select Case cboPeriod.SelectedIndex
                 Case 1
                     dBalance = dBalance
@@ -280,7 +281,7 @@ Public Class frmGLAcctBalInquiry
                     dBalance += AcctRow.ActBaln9
                     dBalance += AcctRow.ActBaln10
                     dBalance += AcctRow.ActBaln11
-                Case 13
+                Case 14
                     dBalance += AcctRow.ActBaln1
                     dBalance += AcctRow.ActBaln2
                     dBalance += AcctRow.ActBaln3
@@ -360,14 +361,16 @@ Public Class frmGLAcctBalInquiry
         FYEndDay = DatePart("d", FYEnd)
         FYEndYear = DatePart("yyyy", FYEnd)
 
-        ' Only month values and "13" narrow the date. "0" and "14" add nothing to the account
-        ' clause.
+        ' Month values, "13" (Fiscal Year) and "14" (Period 13) narrow the date as the grid's
+        ' fill does. "0" adds nothing to the account clause.
         Select Case cboPeriod.SelectedValue
             Case "0"
                 'Nothing...
             Case "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12"
                 frmMain.g_ReportSQL += " and DatePart (""m"", {SHDAT.DatDate}) = " & cboPeriod.SelectedValue
             Case "13"
+                frmMain.g_ReportSQL += " and {SHDAT.DatDate} <= DateTime (" & FYEndYear & ", " & FYEndMonth & ", " & FYEndDay & ", 0, 0, 0)"
+            Case "14"
                 frmMain.g_ReportSQL += " and {SHDAT.DatDate} > DateTime (" & FYEndYear & ", " & FYEndMonth & ", " & FYEndDay & ", 0, 0, 0)"
         End Select
         If frmMain.g_ReportSQL.StartsWith(" and ") Then frmMain.g_ReportSQL = frmMain.g_ReportSQL.Substring(5)
