@@ -719,6 +719,10 @@ Public Class GLUtilityTests
         Dim d = m.g_CmpFYStart.AddMonths(2).AddDays(3)
         History("AR", d, "000-100-00000", 300, 0)
         History("AR", d, "000-350-00000", 0, 300)
+        ' Dated on the first day of the year and on the period-13 cutoff: both are counted.
+        History("AR", m.g_CmpFYStart, "000-100-00000", 20, 0)
+        History("AR", m.g_CmpFYStart, "000-350-00000", 0, 20)
+        History("AR", m.g_CmpPeriod13Cutoff, "000-100-00000", 7, 0)
         Query(CompanyDB, "UPDATE SHACT SET ActBaln3=77, ActBaln5=5")
         OnForm(Of frmGLRecalc)(Sub(f)
                                    Answer(MsgBoxResult.Yes)
@@ -729,6 +733,9 @@ Public Class GLUtilityTests
         Assert.Equal(300.0, CDbl(Acct("000-100-00000", "ActBaln3")))
         Assert.Equal(300.0, CDbl(Acct("000-350-00000", "ActBaln3")))
         Assert.Equal(300.0, CDbl(Acct(m.g_CmpProfitAcc, "ActBaln3")))
+        Assert.Equal(20.0, CDbl(Acct("000-100-00000", "ActBaln1")))
+        Assert.Equal(20.0, CDbl(Acct("000-350-00000", "ActBaln1")))
+        Assert.Equal(327.0, CDbl(Acct("000-100-00000", String.Join("+", Enumerable.Range(1, 13).Select(Function(i) "ActBaln" & i)))))
         Assert.Equal(0L, Count("SELECT COUNT(*) FROM SHACT WHERE ActBaln5<>0 OR (ActBaln3<>0 AND ActAcct NOT IN ('000-100-00000','000-350-00000','" & m.g_CmpProfitAcc & "'))"))
         Assert.Contains("Financials Successfully Updated", Messages)
     End Sub

@@ -85,9 +85,9 @@ Public Class frmGLRecalc
         With frmMain.CometDataSet.SHDAT
             For Each rowSHDAT In .Rows
                 recalcProgress.Value = recalcProgress.Value + 1
-                ' Both bounds are exclusive: a transaction dated exactly on the fiscal-year start
-                ' or on the period-13 cutoff is not counted.
-                If rowSHDAT.DatDate > frmMain.g_CmpFYStart And rowSHDAT.DatDate < frmMain.g_CmpPeriod13Cutoff Then
+                ' Both bounds are inclusive, as in posting: a transaction dated exactly on the
+                ' fiscal-year start or on the period-13 cutoff is counted.
+                If rowSHDAT.DatDate >= frmMain.g_CmpFYStart And rowSHDAT.DatDate <= frmMain.g_CmpPeriod13Cutoff Then
                     ' Period is the number of calendar-month boundaries crossed since the year
                     ' start, plus one, capped at 13. Example: start 15 Jan, transaction 2 Mar
                     ' gives 2 + 1 = 3. Anything 12 or more months on goes to period 13.
