@@ -804,6 +804,7 @@ Public Class frmARPostPmts
 
         PostEntryIndex = 0
         PostEntryCount = 0
+        bPostError = False
 
         ' Each entry runs its steps in this order. Once bPostError is set, the remaining steps are
         ' skipped. Until the final update, changes stay in frmMain.CometDataSet and nothing is
