@@ -825,7 +825,9 @@ Public Class frmARPostPmts
             End If
 
             ' shdat and brdeposits
-            UpdateSHDATandBRDEPOSITS(tmpAREntryDataTable.Rows(PostEntryIndex - 1), tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntCusNo").ToString)
+            If bPostError = False Then
+                UpdateSHDATandBRDEPOSITS(tmpAREntryDataTable.Rows(PostEntryIndex - 1), tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntCusNo").ToString)
+            End If
 
             ' arcus
             If bPostError = False Then
@@ -909,6 +911,18 @@ Public Class frmARPostPmts
 
         End If
 
+        ' A failed post leaves none of its changes in the shared tables
+        If bPostError = True Then
+            frmMain.CometDataSet.ArInvMaster.RejectChanges()
+            frmMain.CometDataSet.ArCus.RejectChanges()
+            frmMain.CometDataSet.ARDAT.RejectChanges()
+            frmMain.CometDataSet.JCDES.RejectChanges()
+            frmMain.CometDataSet.ARJCJTD.RejectChanges()
+            frmMain.CometDataSet.SHACT.RejectChanges()
+            frmMain.CometDataSet.SHDAT.RejectChanges()
+            frmMain.CometDataSet.BRDeposits.RejectChanges()
+            frmMain.CometDataSet.AREntry.RejectChanges()
+        End If
 
     End Sub
 
