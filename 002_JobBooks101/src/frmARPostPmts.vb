@@ -813,6 +813,7 @@ Public Class frmARPostPmts
 
             ' Get appropriate related JCDES details to avoid redundant calls to database
             ' afterwards if necessary
+            strDeptNo = 0
             If tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntProjNo").ToString <> "0" And CLng(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntJobNo").ToString) <> 0 Then
                 GetNeededJCDESDetails(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntProjNo").ToString, CLng(tmpAREntryDataTable.Rows(PostEntryIndex - 1)("EntJobNo").ToString))
                 If tmpJCDESRow Is Nothing Then
