@@ -745,7 +745,7 @@ Public Class frmARVoidInv
         myAdapter.SelectCommand.Parameters.AddWithValue("InvNo", Convert.ToString(cboInvoice.SelectedValue))
         Dim tblInvoiceInfo As New System.Data.DataTable
 
-        InvDataTable.Clear()
+        tblInvoiceInfo.Clear()
 
         myAdapter.Fill(tblInvoiceInfo)
 
