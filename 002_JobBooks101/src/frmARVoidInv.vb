@@ -755,7 +755,9 @@ Public Class frmARVoidInv
         InvoiceTotal = tblInvoiceInfo.Rows(0).Item("DatInvTotal").ToString
 
         ' CByte throws for a project number outside 0 to 255. The job fields are filled only when
-        ' the JCDES row exists; otherwise ProjectNo and JobNo keep their current values.
+        ' the JCDES row exists; otherwise ProjectNo and JobNo stay 0.
+        ProjectNo = 0
+        JobNo = 0
         If CByte(tblInvoiceInfo.Rows(0).Item("PrjNo").ToString) <> 0 And CLng(tblInvoiceInfo.Rows(0).Item("JobNo").ToString) <> 0 Then
 
             tmpJCDESRow = frmMain.CometDataSet.JCDES.FindByDesPrNoDesJbNo(CByte(tblInvoiceInfo.Rows(0).Item("PrjNo").ToString), CLng(tblInvoiceInfo.Rows(0).Item("JobNo").ToString))
