@@ -1275,9 +1275,10 @@ Public Class frmARVoidInv
         Dim tmpDataTable As New DataTable
         Dim InvoiceToVoidRow As CometDatabaseDataSet.JCJTDRow
 
-        SqlSelect = "SELECT DatID FROM JCJTD WHERE DatARBillInvNo='" & datpkrInvDate.Value & "'"
+        SqlSelect = "SELECT DatID FROM JCJTD WHERE DatARBillInvNo=?"
 
         myAdapter = New OleDb.OleDbDataAdapter(SqlSelect, frmMain.g_CompanyConnection)
+        myAdapter.SelectCommand.Parameters.AddWithValue("DatARBillInvNo", cboInvoice.Text)
         myAdapter.Fill(tmpDataTable)
 
         If tmpDataTable.Rows.Count > 0 Then
