@@ -1298,7 +1298,7 @@ Public Class frmARVoidInv
                         .DatARBillInvNo = String.Empty
                         .DatARCustNo = 0
                         .DatARMarkupType = String.Empty
-                        .DatARBilledDate = CDate(String.Empty)
+                        .SetDatARBilledDateNull()
                     End With
 
                 End If
