@@ -637,6 +637,7 @@ Public Class frmARVoidInv
         ' This must run first, because it sets InvoiceTotal, ProjectNo, JobNo and strDeptNo, which
         ' the steps below read.
         GetNeededDetails()
+        bPostError = False
 
         Dim InvLinesInfo As Janus.Windows.GridEX.GridEXRow()
         Dim InvLineRow As Janus.Windows.GridEX.GridEXRow
@@ -645,7 +646,9 @@ Public Class frmARVoidInv
 
         For Each InvLineRow In InvLinesInfo
 
-            Call UpdateSHDATandBRDEPOSITS(cboInvoice.Text, cboCustomer.Text)
+            If bPostError = False Then
+                Call UpdateSHDATandBRDEPOSITS(cboInvoice.Text, cboCustomer.Text)
+            End If
 
             If bPostError = False Then
                 Dim iCtr As Integer = 0
@@ -732,6 +735,19 @@ Public Class frmARVoidInv
 
             MsgBox("Error voiding invoice.", MsgBoxStyle.Information, "Void Invoice")
 
+        End If
+
+        ' A failed void leaves none of its changes in the shared tables
+        If bPostError = True Then
+            frmMain.CometDataSet.ArInvMaster.RejectChanges()
+            frmMain.CometDataSet.ArCus.RejectChanges()
+            frmMain.CometDataSet.ARDAT.RejectChanges()
+            frmMain.CometDataSet.JCDES.RejectChanges()
+            frmMain.CometDataSet.ARJCJTD.RejectChanges()
+            frmMain.CometDataSet.SHACT.RejectChanges()
+            frmMain.CometDataSet.SHDAT.RejectChanges()
+            frmMain.CometDataSet.BRDeposits.RejectChanges()
+            frmMain.CometDataSet.JCJTD.RejectChanges()
         End If
 
     End Sub
@@ -864,9 +880,9 @@ Public Class frmARVoidInv
                     Else
                         'Error if the BillCode is not in the billing table
                         bPostError = True
-                        ' A billing code missing from ArBillCod stops the void. Rows already added
-                        ' for earlier lines stay in the dataset, but bPostError keeps
-                        ' ARVoidPostedInvoice from writing any table.
+                        ' A billing code missing from ArBillCod stops the void. bPostError keeps
+                        ' ARVoidPostedInvoice from writing any table, and it rejects the rows already
+                        ' added for earlier lines.
                         MsgBox("Error updating SHDAT and BRDEPOSITS.", MsgBoxStyle.Critical, "Post Error")
                         MsgBox("Billing Category " & tmpDatRow.DatBillCod & " does not exist.", MsgBoxStyle.Critical, "Post Error")
                         Exit Sub
