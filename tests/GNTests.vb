@@ -412,6 +412,30 @@ Public Class GNSecurityTests
         Assert.Equal(4L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM GLSOR")))
     End Sub
 
+    <Fact>
+    Public Sub SystemAdministrationShowsAndSavesTheCustomersAndTheStateTaxes()
+        Dim m = StartWithCompany()
+        Query(CompanyDB, "INSERT INTO ArCus (CusNo, CusName) VALUES (120, 'Hill Homes'), (130, 'Oak Homes')")
+        Query(CompanyDB, "INSERT INTO ArStateTax (StateNo, StateName) VALUES (12, 'Florida'), (13, 'Georgia')")
+        ClickCommand(m.cmdSystemAdmin)
+        Dim f = Forms.frmGNSystemAdmin
+        Pick(f.cboTable, "ARCUS")
+        Assert.Equal(2, f.grdEX1.RecordCount)
+        Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("CusNo"), ConditionOperator.Equal, 130, -1, 1))
+        TypeCell(f.grdEX1, "CusName", "Oak Hill Homes")
+        f.btnClose.PerformClick()
+        ClickCommand(m.cmdSystemAdmin)
+        f = Forms.frmGNSystemAdmin
+        Pick(f.cboTable, "ARSTATETAX")
+        Assert.Equal(2, f.grdEX1.RecordCount)
+        Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("StateNo"), ConditionOperator.Equal, 13, -1, 1))
+        TypeCell(f.grdEX1, "StateName", "Georgia State")
+        f.btnClose.PerformClick()
+        Assert.Equal("Oak Hill Homes", Scalar(CompanyDB, "SELECT CusName FROM ArCus WHERE CusNo=130"))
+        Assert.Equal("Hill Homes", Scalar(CompanyDB, "SELECT CusName FROM ArCus WHERE CusNo=120"))
+        Assert.Equal("Georgia State", Scalar(CompanyDB, "SELECT StateName FROM ArStateTax WHERE StateNo=13"))
+    End Sub
+
 
     <Fact>
     Public Sub CancelOnTheLogInToACompanyWithPasswordsLeavesNoUserNorRightsThere()

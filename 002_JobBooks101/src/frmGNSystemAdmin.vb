@@ -454,6 +454,60 @@ Public Class frmGNSystemAdmin
                 Next
                 cboFields.SelectedIndex = 0
                 EnableFilterButtons()
+            Case "ARCOUNTYTAX"
+                daArCountyTaxAdapter.Fill(frmMain.CometDataSet.ArCountytax)
+                grdEX1.DataSource = frmMain.CometDataSet.ArCountytax
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArCountytax.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArCountytax.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARSTATETAX"
+                daArStateTaxAdapter.Fill(frmMain.CometDataSet.ArStateTax)
+                grdEX1.DataSource = frmMain.CometDataSet.ArStateTax
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArStateTax.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArStateTax.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "JCDRLNDR"
+                daJCDrLndrAdapter.Fill(frmMain.CometDataSet.JCDrLndr)
+                grdEX1.DataSource = frmMain.CometDataSet.JCDrLndr
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.JCDrLndr.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.JCDrLndr.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "JCDRWDETAIL"
+                daJCDrwDetailAdapter.Fill(frmMain.CometDataSet.JCDrwDetail)
+                grdEX1.DataSource = frmMain.CometDataSet.JCDrwDetail
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.JCDrwDetail.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.JCDrwDetail.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "JCDRWHEADER"
+                daJCDrwHeaderAdapter.Fill(frmMain.CometDataSet.JCDrwHeader)
+                grdEX1.DataSource = frmMain.CometDataSet.JCDrwHeader
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.JCDrwHeader.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.JCDrwHeader.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "JCDRWTEMPLATE"
+                daJCDrwTemplateAdapter.Fill(frmMain.CometDataSet.JCDrwTemplate)
+                grdEX1.DataSource = frmMain.CometDataSet.JCDrwTemplate
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.JCDrwTemplate.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.JCDrwTemplate.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
 
             '' gl tables
             Case "GLDEPT"
@@ -498,6 +552,71 @@ Public Class frmGNSystemAdmin
                 cboFields.Items.Clear()
                 For i = 0 To frmMain.CometDataSet.GLSOR.Columns.Count - 1
                     cboFields.Items.Add(frmMain.CometDataSet.GLSOR.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+
+            '' ar tables
+            Case "ARBILLCOD"
+                daARBILLCODEAdapter.Fill(frmMain.CometDataSet.ArBillCod)
+                grdEX1.DataSource = frmMain.CometDataSet.ArBillCod
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArBillCod.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArBillCod.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARCUS"
+                daARCusAdapter.Fill(frmMain.CometDataSet.ArCus)
+                grdEX1.DataSource = frmMain.CometDataSet.ArCus
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArCus.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArCus.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARDAT"
+                daARDatAdapter.Fill(frmMain.CometDataSet.ARDAT)
+                grdEX1.DataSource = frmMain.CometDataSet.ARDAT
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ARDAT.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ARDAT.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARENTRY"
+                daAREntryAdapter.Fill(frmMain.CometDataSet.AREntry)
+                grdEX1.DataSource = frmMain.CometDataSet.AREntry
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.AREntry.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.AREntry.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARINVMASTER"
+                daARInvMasterAdapter.Fill(frmMain.CometDataSet.ArInvMaster)
+                grdEX1.DataSource = frmMain.CometDataSet.ArInvMaster
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArInvMaster.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArInvMaster.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARJCJTD"
+                daARJCJTDAdapter.Fill(frmMain.CometDataSet.ARJCJTD)
+                grdEX1.DataSource = frmMain.CometDataSet.ARJCJTD
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ARJCJTD.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ARJCJTD.Columns(i).ColumnName)
+                Next
+                cboFields.SelectedIndex = 0
+                EnableFilterButtons()
+            Case "ARTERM"
+                daARTermAdapter.Fill(frmMain.CometDataSet.ArTerm)
+                grdEX1.DataSource = frmMain.CometDataSet.ArTerm
+                cboFields.Items.Clear()
+                For i = 0 To frmMain.CometDataSet.ArTerm.Columns.Count - 1
+                    cboFields.Items.Add(frmMain.CometDataSet.ArTerm.Columns(i).ColumnName)
                 Next
                 cboFields.SelectedIndex = 0
                 EnableFilterButtons()
@@ -832,6 +951,78 @@ Public Class frmGNSystemAdmin
                         End Try
                     End If
                 End If
+            Case "ARCOUNTYTAX"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArCountytax.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daArCountyTaxAdapter.Update(frmMain.CometDataSet.ArCountytax)
+                            frmMain.CometDataSet.ArCountytax.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARSTATETAX"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArStateTax.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daArStateTaxAdapter.Update(frmMain.CometDataSet.ArStateTax)
+                            frmMain.CometDataSet.ArStateTax.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "JCDRLNDR"
+                Dim objChanges As DataTable = frmMain.CometDataSet.JCDrLndr.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daJCDrLndrAdapter.Update(frmMain.CometDataSet.JCDrLndr)
+                            frmMain.CometDataSet.JCDrLndr.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "JCDRWDETAIL"
+                Dim objChanges As DataTable = frmMain.CometDataSet.JCDrwDetail.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daJCDrwDetailAdapter.Update(frmMain.CometDataSet.JCDrwDetail)
+                            frmMain.CometDataSet.JCDrwDetail.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "JCDRWHEADER"
+                Dim objChanges As DataTable = frmMain.CometDataSet.JCDrwHeader.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daJCDrwHeaderAdapter.Update(frmMain.CometDataSet.JCDrwHeader)
+                            frmMain.CometDataSet.JCDrwHeader.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "JCDRWTEMPLATE"
+                Dim objChanges As DataTable = frmMain.CometDataSet.JCDrwTemplate.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daJCDrwTemplateAdapter.Update(frmMain.CometDataSet.JCDrwTemplate)
+                            frmMain.CometDataSet.JCDrwTemplate.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
 
             '' gl tables
             Case "GLDEPT"
@@ -877,6 +1068,92 @@ Public Class frmGNSystemAdmin
                         Try
                             daGLSORAdapter.Update(frmMain.CometDataSet.GLSOR)
                             frmMain.CometDataSet.GLSOR.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+
+            '' ar tables
+            Case "ARBILLCOD"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArBillCod.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARBILLCODEAdapter.Update(frmMain.CometDataSet.ArBillCod)
+                            frmMain.CometDataSet.ArBillCod.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARCUS"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArCus.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARCusAdapter.Update(frmMain.CometDataSet.ArCus)
+                            frmMain.CometDataSet.ArCus.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARDAT"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ARDAT.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARDatAdapter.Update(frmMain.CometDataSet.ARDAT)
+                            frmMain.CometDataSet.ARDAT.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARENTRY"
+                Dim objChanges As DataTable = frmMain.CometDataSet.AREntry.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daAREntryAdapter.Update(frmMain.CometDataSet.AREntry)
+                            frmMain.CometDataSet.AREntry.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARINVMASTER"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArInvMaster.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARInvMasterAdapter.Update(frmMain.CometDataSet.ArInvMaster)
+                            frmMain.CometDataSet.ArInvMaster.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARJCJTD"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ARJCJTD.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARJCJTDAdapter.Update(frmMain.CometDataSet.ARJCJTD)
+                            frmMain.CometDataSet.ARJCJTD.AcceptChanges()
+                        Catch ex As Exception
+                            MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
+                        End Try
+                    End If
+                End If
+            Case "ARTERM"
+                Dim objChanges As DataTable = frmMain.CometDataSet.ArTerm.GetChanges
+                If Not (objChanges Is Nothing) Then
+                    If objChanges.Rows.Count > 0 Then
+                        Try
+                            daARTermAdapter.Update(frmMain.CometDataSet.ArTerm)
+                            frmMain.CometDataSet.ArTerm.AcceptChanges()
                         Catch ex As Exception
                             MessageBox.Show("Database update failed with error: " & ex.Message, "Database Update Failed", MessageBoxButtons.OK)
                         End Try
