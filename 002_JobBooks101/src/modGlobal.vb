@@ -83,7 +83,7 @@ Module modGlobal
             If TypeOf ctlControl Is DateTimePicker Then
                 Dim p_ctl As DateTimePicker = TryCast(ctlControl, DateTimePicker)
                 If p_ctl IsNot Nothing Then
-                    p_ctl.Value = ""
+                    p_ctl.Value = Now
                 End If
             End If
             If TypeOf ctlControl Is CheckBox Then
