@@ -423,9 +423,6 @@ Public Class GNSecurityTests
         Assert.Equal(2, f.grdEX1.RecordCount)
         Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("CusNo"), ConditionOperator.Equal, 130, -1, 1))
         TypeCell(f.grdEX1, "CusName", "Oak Hill Homes")
-        f.btnClose.PerformClick()
-        ClickCommand(m.cmdSystemAdmin)
-        f = Forms.frmGNSystemAdmin
         Pick(f.cboTable, "ARSTATETAX")
         Assert.Equal(2, f.grdEX1.RecordCount)
         Assert.True(f.grdEX1.Find(f.grdEX1.RootTable.Columns("StateNo"), ConditionOperator.Equal, 13, -1, 1))

@@ -742,7 +742,7 @@ Namespace Janus.Windows.GridEX
         Private Sub ShowCurrent()
             If m_pos < 0 OrElse m_pos >= m_dgv.RowCount Then Return
             Dim c As DataGridViewColumn = Nothing
-            If m_col < RootTable.Columns.Count Then c = RootTable.Columns(m_col).DgvColumn
+            If m_col >= 0 AndAlso m_col < RootTable.Columns.Count Then c = RootTable.Columns(m_col).DgvColumn
             If c Is Nothing OrElse Not c.Visible Then c = m_dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
             If c Is Nothing Then Return
             Try
