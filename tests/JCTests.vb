@@ -616,6 +616,12 @@ Public Class JCReportTests
         Dim plan = Leaves(m, "By Plan")
         Assert.Equal("Job Cost Summary by Plan|JCSumPl.rpt|{JCDES.DesStat}= 0 and {JCDES.DesPrNo}=3",
                      Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(0)), Sub(d) d.txtProjNo.Text = "3"))
+        ' The project box emptied while typed in, then OK (as its Alt+O does, the focus staying in the box).
+        Assert.Equal("Job Cost Summary by Plan|JCSumPl.rpt|{JCDES.DesStat}= 0",
+                     Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(0)), Sub(d)
+                                                                         d.txtProjNo.Focus()
+                                                                         d.txtProjNo.Text = ""
+                                                                     End Sub))
         Assert.Equal("Job Cost by Plan - YTD|JCYTD.rpt|{JCDES.DesStat}= 1 and {JCDES.DesPlan}='Ranch A'",
                      Run(Of frmJCRptPlan)(Sub() DoubleClick(plan(1)), Sub(d) d.cboPlan.Text = "Ranch A"))
         Assert.Equal("Job Cost by Plan - YTD|JCYTD.rpt|{JCDES.DesPlan}='Ranch A'",

@@ -147,7 +147,7 @@ Public Class frmJCRptPlan
 
         Select Case Me.Text
             Case "Job Cost Summary by Plan"
-                If txtProjNo.Text <> "0" Then
+                If txtProjNo.Text.Trim <> "" And txtProjNo.Text <> "0" Then
                     ' The project number goes in unquoted, as a number.
                     If frmMain.g_ReportSQL = "" Then
                         frmMain.g_ReportSQL = "{JCDES.DesPrNo}=" & txtProjNo.Text
