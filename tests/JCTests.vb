@@ -1020,4 +1020,28 @@ Public Class JCClosingTests
         Assert.Equal({"Job-03-00042", "Job-03-00042", "Job-03-00042", "Job-03-00042"}, refs.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
     End Sub
 
+    <Fact>
+    Public Sub AJobWhoseJournalCannotBeSavedIsNotReportedJournaled()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        Exec("UPDATE JCDES SET DesCost=500 WHERE DesJbNo=42")
+        Exec("CREATE TRIGGER BRDepositsFull BEFORE INSERT ON BRDeposits BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+        DoubleClickNode(m.tvwJCMaint, "Jobs")
+        OnForm(Of frmJCJobsDetail)(Sub(d)
+                                       d.UiTab1.SelectedTab = d.UiTabPage5
+                                       d.datpkrClosSoldDate.Value = Today
+                                       Answer(MsgBoxResult.Yes, MsgBoxResult.Yes)
+                                       Try
+                                           RaiseClick(d.btnCloseJob)
+                                       Catch ex As Exception
+                                           Messages.Add(ex.ToString)
+                                       End Try
+                                       d.btnCancel.PerformClick()
+                                   End Sub)
+        RaiseClick(Forms.frmJCJobs.btnEdit)
+        Forms.frmJCJobs.Close()
+        Assert.StartsWith("Journal Entry failed with error: ", Messages.Last)
+        Assert.DoesNotContain(Messages, Function(s) s.StartsWith("Final Journal Entry completed successfully."))
+    End Sub
+
 End Class

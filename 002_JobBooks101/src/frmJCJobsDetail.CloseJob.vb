@@ -126,7 +126,7 @@ Partial Public Class frmJCJobsDetail
         'Write SHACT, SHDAT and BRDeposits data
         Try
             ' Each table is accepted right after its own save. If a later save fails, the earlier
-            ' tables stay saved and only a message is shown.
+            ' tables stay saved, a message is shown and the entry is not counted as made.
             modGNTableAdapters.daSHACTAdapter.Update(frmMain.CometDataSet.SHACT)
             frmMain.CometDataSet.SHACT.AcceptChanges()
             modGNTableAdapters.daSHDATAdapter.Update(frmMain.CometDataSet.SHDAT)
@@ -135,6 +135,7 @@ Partial Public Class frmJCJobsDetail
             frmMain.CometDataSet.BRDeposits.AcceptChanges()
         Catch ex As Exception
             MsgBox("Journal Entry failed with error: " & ex.Message, MsgBoxStyle.OkOnly, "Journal Entry")
+            bWIPJournalEntryMade = False
             Me.Cursor = Cursors.Default
         End Try
 
@@ -211,10 +212,11 @@ Partial Public Class frmJCJobsDetail
                         ' posted, so a one-sided entry is never written.
                         If bWIPAcctFound And bCOCAcctFound Then
                             ' Order matters here. The WIP credit records the balance that the COC
-                            ' debit then posts, so both sides carry the same amount.
-                            WriteJournalEntryForJob(WIPAcct, "Credit")
-                            WriteJournalEntryForJob(COCAcct, "Debit")
+                            ' debit then posts, so both sides carry the same amount; a credit that
+                            ' fails to save gets no debit.
                             bWIPJournalEntryMade = True
+                            WriteJournalEntryForJob(WIPAcct, "Credit")
+                            If bWIPJournalEntryMade Then WriteJournalEntryForJob(COCAcct, "Debit")
                         Else
                             MsgBox("Either the WIP Account or COC Account is not found in the Chart of Accounts." + vbNewLine + "Final Journal Entry for the job was not made.", MsgBoxStyle.Critical, "Close Job")
                             Me.Cursor = Cursors.Default
