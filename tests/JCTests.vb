@@ -847,6 +847,37 @@ Public Class JCEntryTests
     End Sub
 
     <Fact>
+    Public Sub EntriesWhoseJobCostCannotBeWrittenStayUnpostedAndAreNotReportedPosted()
+        Dim m = StartJobCost()
+        AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
+        Exec("CREATE TRIGGER JCJTDFull BEFORE INSERT ON JCJTD BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
+        Dim f = Forms.frmJCDataEntry
+        f.txtSource.Text = "JC"
+        LeaveBox(f.txtSource)
+        Dim g = f.grdEX1
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatPrNo", "3")
+        TypeCell(g, "DatJbNo", "42")
+        TypeCell(g, "DatPhNo", "400")
+        TypeCell(g, "DatAmnt", "1000")
+        g.UpdateData()
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", "1000")
+        TypeCell(g, "DatCredit", "000-100-00000")
+        g.UpdateData()
+        RaiseClick(f.btnAccept)
+        Answer(MsgBoxResult.Yes)
+        RaiseClick(f.btnPost)
+        Pump()
+        Assert.Contains(Messages, Function(s) s.Contains("disk full"))
+        Assert.DoesNotContain(Messages, Function(s) s.Contains("posted successfully"))
+        Assert.Equal(2L, CLng(Scalar(CompanyDB, "SELECT COUNT(*) FROM JCDATTEMP WHERE DatSorc='JC'")))
+    End Sub
+
+    <Fact>
     Public Sub AnEntryRefusedOutOfBalanceIsCorrectedAndBooksTheCostToThePhase()
         Dim m = StartJobCost()
         AddProjectAndJob(m, 3, 42, "Lot 5 Elm")

@@ -1630,14 +1630,14 @@ Public Class frmJCDataEntry
             Try
                 ' Each adapter writes on its own. If one throws, the tables written before it stay
                 ' saved, the later ones are not written, and AcceptChanges is skipped for every
-                ' table.
-                daJCDATTEMPAdapter.Update(frmMain.CometDataSet.JCDATTEMP)
+                ' table. The entries leave JCDATTEMP last, so they stay when a write fails.
                 daSHACTAdapter.Update(frmMain.CometDataSet.SHACT)
                 daSHDATAdapter.Update(frmMain.CometDataSet.SHDAT)
                 daBRDepositsAdapter.Update(frmMain.CometDataSet.BRDeposits)
                 daJCJTDAdapter.Update(frmMain.CometDataSet.JCJTD)
                 daJCJPHAdapter.Update(frmMain.CometDataSet.JCJPH)
                 daJCDESAdapter.Update(frmMain.CometDataSet.JCDES)
+                daJCDATTEMPAdapter.Update(frmMain.CometDataSet.JCDATTEMP)
 
                 frmMain.CometDataSet.JCDATTEMP.AcceptChanges()
                 frmMain.CometDataSet.SHACT.AcceptChanges()
@@ -1649,6 +1649,7 @@ Public Class frmJCDataEntry
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+                Exit Sub
             End Try
 
             btnAccept.Enabled = False
