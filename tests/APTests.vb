@@ -328,6 +328,32 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
+    Public Sub OfTwoVoidsInARowTheOneThatFailsKeepsItsInvoiceAndTheOtherSavesOnlyItsOwn()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        ' INV-1's second line has no invoice date, so its reversal fails after the first line's.
+        Dim sDate As String = "'" & Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        For Each sLine In {"0, 'INV-1', 600, " & sDate, "1, 'INV-1', 400, NULL", "0, 'INV-2', 300, " & sDate}
+            APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatTerm, DatGlNo, DatIdNo, DatInNo, DatAmnt, DatIDat) VALUES ('AP', 1, 1, '000-420-00000', " & sLine & ")")
+        Next
+        OnForm(Of frmAPVoidInv)(Sub(d)
+                                    For Each sInv In {"INV-1", "INV-2"}
+                                        d.txtVenNo.Text = "1"
+                                        APSetup.LeaveControl(d.txtVenNo, d.cboVendor)
+                                        d.cboInvoice.Text = sInv
+                                        d.datpkrVoidDate.Value = Today
+                                        Answer(MsgBoxResult.Yes)
+                                        d.btnVoid.PerformClick()
+                                    Next
+                                    d.Close()
+                                End Sub)
+        DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
+        Assert.Equal(1, Messages.Where(Function(s) s.Contains("voided successfully")).Count)
+        Assert.Equal("INV-1|INV-1", Scalar(CompanyDB, "SELECT group_concat(DatInNo, '|') FROM JCJTD"))
+        Assert.Equal("INV-2", Scalar(CompanyDB, "SELECT group_concat(DISTINCT DatRefr) FROM SHDAT"))
+    End Sub
+
+    <Fact>
     Public Sub TheWarningsPostPostsTheWaitingBatch()
         Dim m = StartWithCompany()
         EnterInvoice(m).Close()

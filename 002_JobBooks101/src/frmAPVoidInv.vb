@@ -562,6 +562,13 @@ Public Class frmAPVoidInv
                             MsgBox(sMessage, MsgBoxStyle.Information, "Void Posted Entry Results")
                         Catch ex As Exception
                             MsgBox(ex.Message(), MsgBoxStyle.Critical, "Error Voiding Posted A/P Entry")
+                            ' The unsaved part of the reversal is dropped so no later save writes it.
+                            frmMain.CometDataSet.SHACT.RejectChanges()
+                            frmMain.CometDataSet.SHDAT.RejectChanges()
+                            frmMain.CometDataSet.BRDeposits.RejectChanges()
+                            frmMain.CometDataSet.JCDES.RejectChanges()
+                            frmMain.CometDataSet.JCJPH.RejectChanges()
+                            frmMain.CometDataSet.APVEN.RejectChanges()
                         End Try
                     End If
                 End If
@@ -1050,7 +1057,8 @@ Public Class frmAPVoidInv
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message(), MsgBoxStyle.Critical, "Error Voiding Posted A/P Entry")
+            ' btnVoid_Click shows the error and stops before the invoice rows are deleted.
+            Throw
         End Try
 
     End Sub
@@ -1416,7 +1424,8 @@ Public Class frmAPVoidInv
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message(), MsgBoxStyle.Critical, "Error Voiding Posted A/P Entry")
+            ' btnVoid_Click shows the error and stops before the invoice rows are deleted.
+            Throw
         End Try
     End Sub
 
