@@ -348,7 +348,7 @@ Public Class APEntryTests
                                     d.Close()
                                 End Sub)
         DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
-        Assert.Equal(1, Messages.Where(Function(s) s.Contains("voided successfully")).Count)
+        Assert.Equal({"1 record(s) voided successfully."}, Messages.Where(Function(s) s.Contains("voided successfully")).ToArray)
         Assert.Equal("INV-1|INV-1", Scalar(CompanyDB, "SELECT group_concat(DatInNo, '|') FROM JCJTD"))
         Assert.Equal("INV-2", Scalar(CompanyDB, "SELECT group_concat(DISTINCT DatRefr) FROM SHDAT"))
     End Sub

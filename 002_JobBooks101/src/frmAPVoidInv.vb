@@ -518,6 +518,8 @@ Public Class frmAPVoidInv
                             Else
                                 RecCounter = 0
                             End If
+                            ' The form stays open for the next void, so the count starts again.
+                            numSuccessful = 0
 
                             ' The current grid row's DatType picks the path for the whole invoice:
                             ' 0 runs VoidInvoice and 2 runs VoidCredit. Inside, each row reads its
