@@ -249,6 +249,28 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
+    Public Sub AManualChecksLineTakesTheCheckNumberAsItIsAdded()
+        Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        DoubleClickNode(m.tvwAPEntry, "Enter Invoices/Manual Chks")
+        Dim f = Forms.frmAPEnterInv
+        f.txtVenNo.Text = "1"
+        APSetup.LeaveControl(f.txtVenNo, f.txtInvNo)
+        f.cboInvType.SelectedIndex = 1
+        f.txtInvNo.Text = "INV-1"
+        APSetup.LeaveControl(f.txtInvNo, f.txtAmount)
+        f.txtAmount.Text = "1000"
+        APSetup.LeaveControl(f.txtAmount, f.grdEX1)
+        f.txtChkNo.Text = "501"
+        f.txtChkDate.Text = Today.ToString("MM/dd/yyyy")
+        APSetup.LeaveControl(f.txtChkDate, f.grdEX1)
+        APSetup.TypeInCell(f.grdEX1, "DatDisc", "0")
+        f.btnAccept.Focus()
+        Pump(1)
+        Assert.Equal("501|1", f.grdEX1.GetRow(0).Cells("DatChNo").Value.ToString & "|" & f.grdEX1.GetRow(0).Cells("DatCAct").Value.ToString)
+    End Sub
+
+    <Fact>
     Public Sub AnInvoiceNumberAlreadyPostedForTheVendorIsRefused()
         Dim m = StartWithCompany()
         APSetup.AddTermAndVendor()

@@ -348,7 +348,7 @@ Partial Public Class frmAPEnterInv
                 grdEX1.CurrentRow.Cells("DatCAct").Value = 0
 
             Case "1"
-                grdEX1.CurrentRow.Cells("DatChNo").Value = txtChkAcctNo.Text
+                grdEX1.CurrentRow.Cells("DatChNo").Value = txtChkNo.Value
                 grdEX1.CurrentRow.Cells("DatCDat").Value = txtChkDate.Text
                 grdEX1.CurrentRow.Cells("DatCAct").Value = txtChkAcctNo.Value
         End Select
