@@ -738,6 +738,19 @@ Public Class APReportTests
     End Sub
 
     <Fact>
+    Public Sub TheCheckRegisterSummaryFromOneCheckNumberSelectsThatCheckOnly()
+        Dim m = StartWithCompany()
+        OnForm(Of frmAPRptChkReg)(Sub(d)
+                                      d.txtChkFrom.Text = "100"
+                                      d.btnOK.PerformClick()
+                                      If d.Visible Then d.Close()
+                                  End Sub)
+        DoubleClickNode(m.tvwAPReports, "Check Register")
+        Pump(10)
+        Assert.Equal("{APChkReg.regCheckNo} =100", Forms.frmGNReportView.oRpt.RecordSelectionFormula.Trim)
+    End Sub
+
+    <Fact>
     Public Sub TheJTDDetailsOfTheRibbonReachTheViewerWithTheJobCostTitle()
         Dim m = StartWithCompany()
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing

@@ -435,7 +435,7 @@ Public Class frmAPRptChkReg
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{APChkReg.regCheckNo} " & ">=" & txtChkFrom.Text & ""
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{APChkReg.regCheckNo} " & "<=" & txtChkTo.Text & ""
                     Else
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{APChkReg.regCheckNo} " & ">=" & txtChkFrom.Text & ""
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{APChkReg.regCheckNo} " & "=" & txtChkFrom.Text & ""
                     End If
                 Else
                     If txtChkTo.Text <> "" Then
@@ -450,7 +450,7 @@ Public Class frmAPRptChkReg
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " " & "{APChkReg.regCheckNo} " & ">=" & txtChkFrom.Text & ""
                         frmMain.g_ReportSQL = frmMain.g_ReportSQL & " and " & "{APChkReg.regCheckNo} " & "<=" & txtChkTo.Text & ""
                     Else
-                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " " & "{APChkReg.regCheckNo} " & ">=" & txtChkFrom.Text & ""
+                        frmMain.g_ReportSQL = frmMain.g_ReportSQL & " " & "{APChkReg.regCheckNo} " & "=" & txtChkFrom.Text & ""
                     End If
                 Else
                     If txtChkTo.Text <> "" Then
