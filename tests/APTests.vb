@@ -664,15 +664,23 @@ Public Class APUtilityTests
     <Fact>
     Public Sub ChangeCheckNumberRenumbersTheCheckAndItsInvoices()
         Dim m = StartWithCompany()
+        APSetup.AddTermAndVendor()
+        ' Vendor 2, Birch Supply, has a check 100 of its own, from checking account 2.
+        APSetup.Exec("INSERT INTO APVEN (VenNo, VenName) VALUES (2, 'Birch Supply')")
         APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1)")
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (2, 100, '" & CompanyYear & "-03-02 00:00:00', 2)")
         APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatInNo, DatChNo, DatCAct, DatPaidFlag) VALUES ('AP', 1, 'INV-3', 100, 1, -1)")
+        For Each sLine In {"1, '000-100-00000', 'Acme Lumber'", "2, '000-205-00000', 'Acme Lumber'", "3, '000-100-00000', 'Birch Supply'"}
+            APSetup.Exec("INSERT INTO SHDAT (DatSor, DatRefr, RecCounter, DatAcct, DatComnt) VALUES ('AP', '100', " & sLine & ")")
+        Next
         OnForm(Of frmAPUtilChgChkNum)(Sub(d)
                                           APSetup.TypeInCell(d.grdEX1, "regCheckNo", "150")
                                           d.Close()
                                       End Sub)
         DoubleClickNode(m.tvwAPUtil, "Change Check Number")
-        Assert.Equal(150L, CLng(Scalar(CompanyDB, "SELECT regCheckNo FROM APCHKREG")))
+        Assert.Equal("150|100", Scalar(CompanyDB, "SELECT group_concat(regCheckNo, '|') FROM (SELECT regCheckNo FROM APCHKREG ORDER BY regChkAccNo)"))
         Assert.Equal(150L, CLng(Scalar(CompanyDB, "SELECT DatChNo FROM JCJTD")))
+        Assert.Equal("150|150|100", Scalar(CompanyDB, "SELECT group_concat(DatRefr, '|') FROM (SELECT DatRefr FROM SHDAT ORDER BY RecCounter)"))
     End Sub
 
     <Fact>

@@ -141,10 +141,12 @@ Public Class frmAPUtilChgChkNum
             cmd2.ExecuteNonQuery()
             cn.Close()
 
-            ' SHDat keeps the reference as text, so 1234 is written as '1234'. Only source and
-            ' reference are matched here, with no account or vendor filter.
-            sq = "Update SHDat Set DatRefr= '" & NewChkNo & "' Where DatSor= 'AP' And DatRefr='" & OldChkNo & "'"
+            ' SHDat keeps the reference as text, so 1234 is written as '1234'. It holds no vendor
+            ' number; a cheque's lines carry the vendor's name as their comment, so that is matched.
+            sq = "Update SHDat Set DatRefr= '" & NewChkNo & "' Where DatSor= 'AP' And DatRefr='" & OldChkNo & "'" & _
+                 " And DatComnt=(Select VenName From APVEN Where VenNo=?)"
             cmd3 = New OleDbCommand(sq, cn)
+            cmd3.Parameters.AddWithValue("?", VenNo)
             cn.Open()
             cmd3.CommandType = CommandType.Text
             cmd3.ExecuteNonQuery()
