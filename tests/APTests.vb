@@ -271,6 +271,22 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
+    Public Sub AManualCheckPostsAfterAnotherCheckWasRenumbered()
+        Dim m = StartWithCompany()
+        APSetup.Exec("INSERT INTO APCHKREG (regChkAccNo, regCheckNo, regDate, regVenNo) VALUES (1, 100, '" & CompanyYear & "-03-01 00:00:00', 1)")
+        OnForm(Of frmAPUtilChgChkNum)(Sub(d)
+                                          APSetup.TypeInCell(d.grdEX1, "regCheckNo", "150")
+                                          d.Close()
+                                      End Sub)
+        DoubleClickNode(m.tvwAPUtil, "Change Check Number")
+        Dim f = EnterInvoice(m, 1)
+        Answer(MsgBoxResult.Yes)
+        f.btnPost.PerformClick()
+        Assert.Contains("1 record(s) posted successfully.", Messages)
+        Assert.Equal("150|501", Scalar(CompanyDB, "SELECT group_concat(regCheckNo, '|') FROM (SELECT regCheckNo FROM APCHKREG ORDER BY regCheckNo)"))
+    End Sub
+
+    <Fact>
     Public Sub AnInvoiceNumberAlreadyPostedForTheVendorIsRefused()
         Dim m = StartWithCompany()
         APSetup.AddTermAndVendor()

@@ -88,6 +88,9 @@ Public Class frmAPUtilChgChkNum
                 Else
                     mDt.Dispose()
                     UpdateCheckNo()
+                    ' The database holds the new number now, so the shared row is no pending change
+                    ' for a later save of the register.
+                    CType(grdEX1.CurrentRow.DataRow, DataRowView).Row.AcceptChanges()
                     OldChkNo = NewChkNo
                 End If
                 Exit Sub
