@@ -803,6 +803,28 @@ End Class
 Public Class JCEntryTests
     Inherits JCTestBase
 
+    ''' <summary>Opens Enter Job Costs for source JC and types a cost of sCost on job 3-42, phase 400, and a credit of sCredit to cash.</summary>
+    Private Shared Function TypeCostAndCredit(ByVal m As frmMain, ByVal sCost As String, ByVal sCredit As String) As frmJCDataEntry
+        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
+        Dim f = Forms.frmJCDataEntry
+        f.txtSource.Text = "JC"
+        LeaveBox(f.txtSource)
+        Dim g = f.grdEX1
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatPrNo", "3")
+        TypeCell(g, "DatJbNo", "42")
+        TypeCell(g, "DatPhNo", "400")
+        TypeCell(g, "DatAmnt", sCost)
+        g.UpdateData()
+        g.MoveToNewRecord()
+        TypeCell(g, "DatDate", Today.ToShortDateString)
+        TypeCell(g, "DatAmnt", sCredit)
+        TypeCell(g, "DatCredit", "000-100-00000")
+        g.UpdateData()
+        Return f
+    End Function
+
     <Fact>
     Public Sub JobCostsAreEnteredAndPostedToTheJobItsPhaseAndTheLedgerButNotToAPhaseThatDoesNotExist()
         Dim m = StartJobCost()
@@ -851,23 +873,7 @@ Public Class JCEntryTests
         Dim m = StartJobCost()
         AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
         Exec("CREATE TRIGGER JCJTDFull BEFORE INSERT ON JCJTD BEGIN SELECT RAISE(ABORT, 'disk full'); END")
-        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
-        Dim f = Forms.frmJCDataEntry
-        f.txtSource.Text = "JC"
-        LeaveBox(f.txtSource)
-        Dim g = f.grdEX1
-        g.MoveToNewRecord()
-        TypeCell(g, "DatDate", Today.ToShortDateString)
-        TypeCell(g, "DatPrNo", "3")
-        TypeCell(g, "DatJbNo", "42")
-        TypeCell(g, "DatPhNo", "400")
-        TypeCell(g, "DatAmnt", "1000")
-        g.UpdateData()
-        g.MoveToNewRecord()
-        TypeCell(g, "DatDate", Today.ToShortDateString)
-        TypeCell(g, "DatAmnt", "1000")
-        TypeCell(g, "DatCredit", "000-100-00000")
-        g.UpdateData()
+        Dim f = TypeCostAndCredit(m, "1000", "1000")
         RaiseClick(f.btnAccept)
         Answer(MsgBoxResult.Yes)
         RaiseClick(f.btnPost)
@@ -881,23 +887,8 @@ Public Class JCEntryTests
     Public Sub AnEntryRefusedOutOfBalanceIsCorrectedAndBooksTheCostToThePhase()
         Dim m = StartJobCost()
         AddProjectAndJob(m, 3, 42, "Lot 5 Elm")
-        DoubleClickNode(m.tvwJCEntry, "Enter Job Costs")
-        Dim f = Forms.frmJCDataEntry
-        f.txtSource.Text = "JC"
-        LeaveBox(f.txtSource)
+        Dim f = TypeCostAndCredit(m, "1250.50", "1200")
         Dim g = f.grdEX1
-        g.MoveToNewRecord()
-        TypeCell(g, "DatDate", Today.ToShortDateString)
-        TypeCell(g, "DatPrNo", "3")
-        TypeCell(g, "DatJbNo", "42")
-        TypeCell(g, "DatPhNo", "400")
-        TypeCell(g, "DatAmnt", "1250.50")
-        g.UpdateData()
-        g.MoveToNewRecord()
-        TypeCell(g, "DatDate", Today.ToShortDateString)
-        TypeCell(g, "DatAmnt", "1200")
-        TypeCell(g, "DatCredit", "000-100-00000")
-        g.UpdateData()
         Answer(MsgBoxResult.No)
         RaiseClick(f.btnAccept)
         Assert.Contains(Messages, Function(s) s.StartsWith("Credit and Debit entries out of balance"))
