@@ -366,16 +366,18 @@ Public Class APEntryTests
     End Sub
 
     <Fact>
-    Public Sub OfTwoVoidsInARowTheOneThatFailsKeepsItsInvoiceAndTheOtherSavesOnlyItsOwn()
+    Public Sub OfThreeVoidsInARowTheTwoThatFailKeepTheirInvoicesAndTheOtherSavesOnlyItsOwn()
         Dim m = StartWithCompany()
         APSetup.AddTermAndVendor()
         ' INV-1's second line has no invoice date, so its reversal fails after the first line's.
         Dim sDate As String = "'" & Today.ToString("yyyy-MM-dd") & " 00:00:00'"
-        For Each sLine In {"0, 'INV-1', 600, " & sDate, "1, 'INV-1', 400, NULL", "0, 'INV-2', 300, " & sDate}
+        For Each sLine In {"0, 'INV-1', 600, " & sDate, "1, 'INV-1', 400, NULL", "0, 'INV-2', 300, " & sDate, "0, 'INV-3', 200, " & sDate}
             APSetup.Exec("INSERT INTO JCJTD (DatSource, DatVnNo, DatTerm, DatGlNo, DatIdNo, DatInNo, DatAmnt, DatIDat) VALUES ('AP', 1, 1, '000-420-00000', " & sLine & ")")
         Next
+        ' INV-3's rows cannot be deleted, as when the database is locked.
+        APSetup.Exec("CREATE TRIGGER Inv3Locked BEFORE DELETE ON JCJTD WHEN OLD.DatInNo='INV-3' BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
         OnForm(Of frmAPVoidInv)(Sub(d)
-                                    For Each sInv In {"INV-1", "INV-2"}
+                                    For Each sInv In {"INV-1", "INV-2", "INV-3"}
                                         d.txtVenNo.Text = "1"
                                         APSetup.LeaveControl(d.txtVenNo, d.cboVendor)
                                         d.cboInvoice.Text = sInv
@@ -387,7 +389,7 @@ Public Class APEntryTests
                                 End Sub)
         DoubleClickNode(m.tvwAPEntry, "Void Posted Entry")
         Assert.Equal({"1 record(s) voided successfully."}, Messages.Where(Function(s) s.Contains("voided successfully")).ToArray)
-        Assert.Equal("INV-1|INV-1", Scalar(CompanyDB, "SELECT group_concat(DatInNo, '|') FROM JCJTD"))
+        Assert.Equal("INV-1|INV-1|INV-3", Scalar(CompanyDB, "SELECT group_concat(DatInNo, '|') FROM JCJTD"))
         Assert.Equal("INV-2", Scalar(CompanyDB, "SELECT group_concat(DISTINCT DatRefr) FROM SHDAT"))
     End Sub
 

@@ -386,8 +386,8 @@ Public Class frmAPVoidInv
 
     ''' <summary>
     ''' Deletes this vendor's unpaid AP rows for the chosen invoice straight from the database, on
-    ''' its own connection. Retainage rows are not filtered out. Errors are shown and not rethrown,
-    ''' so btnVoid_Click goes on to save the other tables.
+    ''' its own connection. Retainage rows are not filtered out. Errors are rethrown, so
+    ''' btnVoid_Click saves none of the reversal.
     ''' </summary>
     Private Sub DeleteJCJTDInvoiceEntries()
 
@@ -405,7 +405,8 @@ Public Class frmAPVoidInv
 
             End Using
         Catch ex As Exception
-            MsgBox(ex.Message(), MsgBoxStyle.Critical, "Error Removing JCJTD Entries")
+            ' btnVoid_Click shows the error and drops the unsaved reversal.
+            Throw
         End Try
 
     End Sub
