@@ -76,7 +76,7 @@ Public Class frmJCRptPlan
         frmJCProjectLookup.ShowDialog()
         Me.BringToFront()
 
-        If txtProjNo.Text <> 0 Then
+        If txtProjNo.Text.Trim <> "" And txtProjNo.Text <> "0" Then
             Dim drPrj As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(txtProjNo.Text)
             txtProjectName.Text = GetDBValue(drPrj, "PrjName")
         End If
@@ -96,8 +96,10 @@ Public Class frmJCRptPlan
             frmJCProjectLookup.DestinationField = sender
             frmJCProjectLookup.ShowDialog()
             Me.BringToFront()
-            Dim drPrj As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(txtProjNo.Text)
-            txtProjectName.Text = GetDBValue(drPrj, "PrjName")
+            If txtProjNo.Text.Trim <> "" Then
+                Dim drPrj As CometDatabaseDataSet.JCPRJRow = frmMain.CometDataSet.JCPRJ.FindByPrjNo(txtProjNo.Text)
+                txtProjectName.Text = GetDBValue(drPrj, "PrjName")
+            End If
             cboJobStatus.Select()
         End If
     End Sub
