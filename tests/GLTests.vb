@@ -428,6 +428,28 @@ Public Class GLEntryTests
         Assert.Equal(2L, Count("SELECT COUNT(*) FROM GLDATTEMP"))
     End Sub
 
+    <Fact>
+    Public Sub AnAcceptWhoseSaveFailsKeepsTheEntriesToAcceptAgain()
+        Dim m = StartOnGL()
+        Query(CompanyDB, "CREATE TRIGGER NoSave BEFORE INSERT ON GLDATTEMP BEGIN SELECT RAISE(ABORT, 'database is locked'); END")
+        Dim f = OpenJournal(m, "ar")
+        AddLine(f.grdEX1, "100", "250", "0")
+        AddLine(f.grdEX1, "350", "0", "250")
+        RaiseClick(f.btnAccept)
+        Assert.Contains(Messages, Function(s) s.Contains("database is locked"))
+        Assert.Equal("AR", f.txtSource.Text)
+        Assert.Equal({"000-100-00000", "000-350-00000"}, f.grdEX1.GetRows.Select(Function(r) r.Cells("DatAcct").Text))
+        ' The close asks to accept them; the save fails again and the form stays open.
+        Messages.Clear()
+        Answer(MsgBoxResult.Yes)
+        f.Close()
+        Assert.Contains(Messages, Function(s) s.Contains("database is locked"))
+        Assert.True(f.Visible)
+        Query(CompanyDB, "DROP TRIGGER NoSave")
+        RaiseClick(f.btnAccept)
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM GLDATTEMP WHERE DatSor='AR'"))
+    End Sub
+
 End Class
 
 ''' <summary>G/L reports: what reaches the report stand-in, and the inquiry's balances.</summary>

@@ -490,8 +490,8 @@ Public Class frmGLJournalEntry
 
     ''' <summary>
     ''' Checks every grid row, then saves through AcceptRoutine. Returns False at the first failing
-    ''' row, with focus on the offending cell, or when an imbalance is not accepted. Returns True
-    ''' once AcceptRoutine has run.
+    ''' row, with focus on the offending cell, when an imbalance is not accepted, or when the save
+    ''' fails. Returns True once AcceptRoutine has saved the rows.
     ''' </summary>
     Private Function AcceptEntries() As Boolean
         ' Year-end mode checks the dates against last year's range, as its posting does.
@@ -557,13 +557,15 @@ Public Class frmGLJournalEntry
         Else
             AcceptRoutine()
         End If
-        Return True
+        ' A failed save leaves its rows pending in GLDATTEMP.
+        Return frmMain.CometDataSet.GLDATTEMP.GetChanges() Is Nothing
     End Function
 
     ''' <summary>
     ''' Saves the grid rows to GLDATTEMP, stamping the source, DatDist 0 and DatPost False. Outside
     ''' year-end mode it then unbinds the grid and resets the form for a new source. In year-end
-    ''' mode the grid stays bound for further entries.
+    ''' mode the grid stays bound for further entries. A failed save leaves the rows unsaved in the
+    ''' grid and the form as it is, to accept them again.
     ''' </summary>
     Private Sub AcceptRoutine()
         Dim tmpRowView As System.Data.DataRowView
@@ -637,13 +639,14 @@ Public Class frmGLJournalEntry
             End If
         Next
 
-        ' A save failure is only reported. The refill below then reloads whatever the database
-        ' holds.
+        ' A save failure is reported, and the refill and reset below are skipped so the keyed
+        ' entries stay in the grid.
         Try
             modGNTableAdapters.daGLDATTEMPAdapter.Update(frmMain.CometDataSet.GLDATTEMP)
             frmMain.CometDataSet.GLDATTEMP.AcceptChanges()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Transaction Exception")
+            Exit Sub
         End Try
         modGNTableAdapters.daGLDATTEMPAdapter.Fill(frmMain.CometDataSet.GLDATTEMP)
         If Not bYearEndJournalMode Then
