@@ -834,6 +834,15 @@ Public Class GLUtilityTests
         Pump()
         Assert.Equal("Row 5 does not meet validation.  Each row must have a date within the Fiscal Year or Period 13.", Messages.Last)
         Assert.Equal(4L, CLng(Scalar(lastDB, "SELECT COUNT(*) FROM GLDATTEMP")))
+        ' Accept refuses row 5, dated this year, and keeps the references typed meanwhile on the accepted rows.
+        For Each i In {0, 2}
+            f.grdEX1.Row = i
+            TypeCell(f.grdEX1, "DatRefr", "R" & i)
+        Next
+        Messages.Clear()
+        RaiseClick(f.btnAccept)
+        Assert.Equal("Row 5 does not meet validation.  Each row must have a date within the Fiscal Year or Period 13.", Messages.Last)
+        Assert.Equal({"R0", "R2"}, {f.grdEX1.GetRow(0).Cells("DatRefr").Text, f.grdEX1.GetRow(2).Cells("DatRefr").Text})
         For Each r In f.grdEX1.GetRows
             r.Cells("DatDate").Value = m.g_CmpFYEnd.AddYears(-1)
         Next

@@ -458,7 +458,7 @@ Public Class frmGLJournalEntry
     ''' alongside the source and operator match.
     ''' </summary>
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
-        AcceptEntries()
+        If Not AcceptEntries() Then Exit Sub
         If bYearEndJournalMode Then
             modGNTableAdapters.daGLDATTEMPAdapter.Fill(frmMain.CometDataSet.GLDATTEMP)
             grdEX1.RootTable.RemoveFilter()
