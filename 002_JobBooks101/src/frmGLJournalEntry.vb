@@ -701,7 +701,7 @@ Public Class frmGLJournalEntry
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim tmSource As String = txtSource.Text
         If grdEX1.RowCount > 1 AndAlso (grdEX1.GetRow(0).Cells("DatAcct").Text <> String.Empty And (grdEX1.GetRow(0).Cells("DatDbit").Value <> 0 Or grdEX1.GetRow(0).Cells("DatCrdt").Value <> 0)) Then
-            AcceptEntries()
+            If Not AcceptEntries() Then Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
 
