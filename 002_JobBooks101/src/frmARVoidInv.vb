@@ -911,14 +911,15 @@ Public Class frmARVoidInv
 
                             Select Case tmpSHACTRow.ActGroup
 
-                                ' Groups 0 and 4 rise by the line amount and groups 1 to 3 fall by
-                                ' it. For example, DatAmt 100 gives +100 in group 0 and -100 in
-                                ' group 2. Any other group leaves the balance unchanged.
+                                ' Groups 0 and 4 rise by the line amount net of tax, the debit written
+                                ' to SHDAT below, and groups 1 to 3 fall by it. For example, DatAmt 107
+                                ' with DatSalesTax 7 gives +100 in group 0 and -100 in group 2. Any
+                                ' other group leaves the balance unchanged.
                                 Case 0, 4
-                                    tmpEndingBaln = tmpEndingBaln + tmpDatRow.DatAmt
+                                    tmpEndingBaln = tmpEndingBaln + (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax)
 
                                 Case 1, 2, 3 'These categories will never have losses because Allow Showing is always Yes
-                                    tmpEndingBaln = tmpEndingBaln - tmpDatRow.DatAmt
+                                    tmpEndingBaln = tmpEndingBaln - (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax)
 
                             End Select
 
@@ -932,7 +933,7 @@ Public Class frmARVoidInv
                                 ' The column name comes from GetActBalnNo, so the same balance
                                 ' column is used for every account on this line.
                                 tmpSHACTRow.Item(tmpActBalnNo) = tmpSHACTRow.Item(tmpActBalnNo) + tmpEndingBaln
-                                Call modGLUtil.UpdateYTDProfit(strAccountNo, tmpDatRow.DatAmt, True, datpkrVoidDate.Value)
+                                Call modGLUtil.UpdateYTDProfit(strAccountNo, (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax), True, datpkrVoidDate.Value)
 
                             End If
                         Else
@@ -960,8 +961,8 @@ Public Class frmARVoidInv
 
                             If bGotSalesTax = False Then
 
-                                ' Without tax, the full DatAmt moves this account. With tax, only
-                                ' the amount net of tax does; for example, 107 less 7 gives 100.
+                                ' The full DatAmt moves this account, with tax or without, as the
+                                ' credit written to SHDAT below does.
                                 Select Case tmpSHACTRow.ActGroup
 
                                     Case 0, 4
@@ -978,11 +979,11 @@ Public Class frmARVoidInv
                                 Select Case tmpSHACTRow.ActGroup
 
                                     Case 0, 4
-                                        tmpEndingBaln = tmpEndingBaln - (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax)
+                                        tmpEndingBaln = tmpEndingBaln - tmpDatRow.DatAmt
 
                                     Case 1, 2, 3 'These categories will never have losses because Allow Showing is always Yes
 
-                                        tmpEndingBaln = tmpEndingBaln + (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax)
+                                        tmpEndingBaln = tmpEndingBaln + tmpDatRow.DatAmt
 
                                 End Select
 
@@ -996,7 +997,7 @@ Public Class frmARVoidInv
                                 If bGotSalesTax = False Then
                                     Call modGLUtil.UpdateYTDProfit(strDebitAcctNumber, tmpDatRow.DatAmt, False, datpkrVoidDate.Value)
                                 Else
-                                    Call modGLUtil.UpdateYTDProfit(strDebitAcctNumber, (tmpDatRow.DatAmt - tmpDatRow.DatSalesTax), False, datpkrVoidDate.Value)
+                                    Call modGLUtil.UpdateYTDProfit(strDebitAcctNumber, tmpDatRow.DatAmt, False, datpkrVoidDate.Value)
                                     Call modGLUtil.UpdateYTDProfit(strSalesTaxAcct, tmpDatRow.DatSalesTax, False, datpkrVoidDate.Value)
                                 End If
 
