@@ -685,7 +685,7 @@ Public Class frmARPostPmts
             ' entry. Zero entries or several entries leave it in add mode.
             qryText = "SELECT * FROM AREntry WHERE EntInvNo=? AND EntPost=False"
             PmtAdapater = New OleDbDataAdapter(qryText, frmMain.g_CompanyConnection)
-            PmtAdapater.SelectCommand.Parameters.AddWithValue("@EntInvNo", If(grdEX1.CurrentRow.Cells("InvNo").Value, String.Empty))
+            PmtAdapater.SelectCommand.Parameters.AddWithValue("@EntInvNo", If(e.Row.Cells("InvNo").Value, String.Empty))
 
             ' Empty this datatable
             PmtDataTable.Clear()
@@ -713,11 +713,11 @@ Public Class frmARPostPmts
         End If
 
         If e.CheckState = Janus.Windows.GridEX.RowCheckState.Checked Then
-            ' The running total is adjusted by the balance of the grid's current row. This treats
-            ' that row as the one whose check state changed.
-            txtTotalSelected.Value += CDec(grdEX1.CurrentRow.Cells("DatInvBal").Value)
+            ' The running total is adjusted by the balance of the row whose check state changed,
+            ' which need not be the grid's current row.
+            txtTotalSelected.Value += CDec(e.Row.Cells("DatInvBal").Value)
         Else
-            txtTotalSelected.Value -= CDec(grdEX1.CurrentRow.Cells("DatInvBal").Value)
+            txtTotalSelected.Value -= CDec(e.Row.Cells("DatInvBal").Value)
         End If
 
         Me.Cursor = Cursors.Default
