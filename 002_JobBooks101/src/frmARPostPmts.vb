@@ -416,7 +416,8 @@ Public Class frmARPostPmts
 
     Private Sub AcceptRoutine()
 
-        If Not bEditMode Then
+        ' Edit mode is for one invoice: with several checked, each gets an entry of its own
+        If Not bEditMode Or bMultipleInv Then
 
             ' Add an AREntry Record for each selected invoice
 
