@@ -149,6 +149,9 @@ Public Class frmARPostPmts
 
     Private Sub GetUnpaidInvoices()
 
+        ' No invoice of this customer is ticked yet, so no entry is being edited
+        bEditMode = False
+
         ' Fill the ARINVMASTER table based on customer number
         daARInvMasterAdapter.FillByInvCusNoDatPaid(frmMain.CometDataSet.ArInvMaster, CLng(txtCustomer.Value), False)
 
